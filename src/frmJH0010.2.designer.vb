@@ -1,0 +1,56 @@
+Partial Class frmJH0010
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tlStrpAc As System.Windows.Forms.ToolStrip
+    Friend WithEvents tlStrpBttnSave As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlStrpBttnRetrieve As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlStrpBttnClear As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlStrpBttnPrtScreen As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlStrpBttnClose As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsmSave As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmClearScreen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CancelCloseF12ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents txtfocusdummy As System.Windows.Forms.TextBox
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents qcmbInactive As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qtxtDescription As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel22 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qcmbType As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents TeltanorLabel4 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtFormatID As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qlblActivate As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qgrdFields As TELTANORSystem.GUI.Controls.TELTANORGridNET
+    Friend WithEvents qddSize As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents TeltanorLabel3 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qbttnRemove As System.Windows.Forms.Button
+    Friend WithEvents qbttnAdd As System.Windows.Forms.Button
+    Friend WithEvents qlstBxFrom As System.Windows.Forms.ListBox
+    Friend WithEvents qcmbDistrict As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents TeltanorLabel2 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtCopyFrom As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel1 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents TeltanorLabel23 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents tsmRetrieve As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlStrpBttnGetFormat As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsmGetFormat As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TeltanorLabel6 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qbttnFormat As System.Windows.Forms.Button
+    Friend WithEvents qbttnCopyFrom As System.Windows.Forms.Button
+    Friend WithEvents qlblInactive As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents mnuClearSettings As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnMoveDown As System.Windows.Forms.Button
+    Friend WithEvents btnMoveUp As System.Windows.Forms.Button
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuMoveRowUp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMoveRowDown As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuRowAdd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuRowRemove As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TeltanorLabel5 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtDefaultLine As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents FieldNum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FieldName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Title As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Line As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,72 @@
+Partial Class ucABT500
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents qcmbSortOption As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents TeltanorLabel1 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qcmbBxReport As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qlblReport As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtBxRpTitle As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qlblRpTitle As TELTANORSystem.GUI.Controls.TELTANORLabel
+
+    Friend WithEvents qdateDateFrom As TELTANORSystem.GUI.Controls.TELTANORDateTimePicker2
+    Friend WithEvents TeltanorLabel2 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qdateDateTo As TELTANORSystem.GUI.Controls.TELTANORDateTimePicker2
+    Friend WithEvents TeltanorLabel23 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qchkIncludeTerm As TELTANORSystem.GUI.Controls.TELTANORCheckBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents qcmbLGInclude As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents TeltanorLabel3 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qlblLV As System.Windows.Forms.Label
+    Friend WithEvents qbttnLvGp As System.Windows.Forms.Button
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents qcmbARInclude As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents TeltanorLabel4 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents qbttnAR As System.Windows.Forms.Button
+    Friend WithEvents qchkOrphanInclude As TELTANORSystem.GUI.Controls.TELTANORCheckBox
+    Friend WithEvents qchkMovedInclude As TELTANORSystem.GUI.Controls.TELTANORCheckBox
+    Friend WithEvents qlblSsnMaskExp As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qcmbBxSsnMask As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qlblSsnMask As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtLeaveGrp20 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLeaveGrp19 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLeaveGrp18 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLeaveGrp17 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLeaveGrp16 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLeaveGrp15 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLeaveGrp14 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLeaveGrp13 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLeaveGrp12 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLeaveGrp11 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLeaveGrp10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLeaveGrp9 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLeaveGrp8 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLeaveGrp7 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLeaveGrp6 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLeaveGrp5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLeaveGrp4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLeaveGrp3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLeaveGrp2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLeaveGrp1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtAR20 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtAR19 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtAR18 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtAR17 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtAR16 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtAR15 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtAR14 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtAR13 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtAR12 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtAR11 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtAR10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtAR9 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtAR8 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtAR7 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtAR6 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtAR5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtAR4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtAR3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtAR2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtAR1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+
+End Class

@@ -1,0 +1,67 @@
+Partial Class ucABT910
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents qgrpBxReport As System.Windows.Forms.GroupBox
+    Friend WithEvents qtxtBxRpTitle As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qlblRpTitle As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qrdBttnN As System.Windows.Forms.RadioButton
+    Friend WithEvents qlblConvertBal As System.Windows.Forms.Label
+    Friend WithEvents qrdBttnY As System.Windows.Forms.RadioButton
+    Friend WithEvents qgrpBxTransfer As System.Windows.Forms.GroupBox
+    Friend WithEvents qlblInCurrent As System.Windows.Forms.Label
+    Friend WithEvents qlblInNew As System.Windows.Forms.Label
+    Friend WithEvents qlblNLG As System.Windows.Forms.Label
+    Friend WithEvents qlblCLG As System.Windows.Forms.Label
+    Friend WithEvents qcmbBxNew As System.Windows.Forms.ComboBox
+    Friend WithEvents qcmbBxCurrent As System.Windows.Forms.ComboBox
+    Friend WithEvents qspltCntnrACcrual As System.Windows.Forms.SplitContainer
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents qtxtBxMap0 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBxMap1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents qtxtBxMap9 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBxMap8 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBxMap7 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBxMap6 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBxMap5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBxMap4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBxMap3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBxMap2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qlblMsg As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtBxHrDayC As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBxHrDayN As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qlblCurrent As System.Windows.Forms.Label
+    Friend WithEvents qlblNew As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,49 @@
+Partial Class ucDEDCSB
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents grpGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents lblDist As System.Windows.Forms.Label
+    Friend WithEvents lblRunOpt As System.Windows.Forms.Label
+    Friend WithEvents lblReptName As System.Windows.Forms.Label
+    Friend WithEvents qtxtReportName As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qcboRunOption As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qcmdNext As TELTANORSystem.GUI.Controls.TELTANORCommandButton
+    Friend WithEvents qcmdPrevious As TELTANORSystem.GUI.Controls.TELTANORCommandButton
+    Friend WithEvents qtxtSelectionNo As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents lblSelNo As System.Windows.Forms.Label
+    Friend WithEvents grpSelection As System.Windows.Forms.GroupBox
+    Friend WithEvents lblPlanCode As System.Windows.Forms.Label
+    Friend WithEvents qtxtPlanCode As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents lblSkip19 As System.Windows.Forms.Label
+    Friend WithEvents lblSkipIH As System.Windows.Forms.Label
+    Friend WithEvents qcboFreqSchedOpt As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qcboSubjectOpt As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qcboLimitOpt As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qcboBalanceOpt As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qcboEmployerOpt As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qcboEmployeeOpt As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qtxtVolDedName As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents lblFreqSched As System.Windows.Forms.Label
+    Friend WithEvents lblSubjectivity As System.Windows.Forms.Label
+    Friend WithEvents lblLimit As System.Windows.Forms.Label
+    Friend WithEvents lblBalance As System.Windows.Forms.Label
+    Friend WithEvents lblEmployer As System.Windows.Forms.Label
+    Friend WithEvents lblEmployee As System.Windows.Forms.Label
+    Friend WithEvents lblNew As System.Windows.Forms.Label
+    Friend WithEvents lblOld As System.Windows.Forms.Label
+    Friend WithEvents lblOption As System.Windows.Forms.Label
+    Friend WithEvents lblSelect As System.Windows.Forms.Label
+    Friend WithEvents lblVolDed As System.Windows.Forms.Label
+    Friend WithEvents qtxtFreqSchedNew As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtFreqSchedOld As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSubjectNew As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSubjectOld As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qchkSkipFreq As TELTANORSystem.GUI.Controls.TELTANORCheckBox
+    Friend WithEvents qchkSkipIH As TELTANORSystem.GUI.Controls.TELTANORCheckBox
+    Friend WithEvents qtxtCode10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtCode09 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtCode08 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtCode07 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtCode06 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+End Class

@@ -1,0 +1,56 @@
+Partial Class ucPAY802
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents qbttnLine3 As System.Windows.Forms.Button
+    Friend WithEvents qtxtSecondLine9 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSecondLine8 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSecondLine7 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSecondLine6 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel4 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtSecondLine5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSecondLine4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSecondLine3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSecondLine2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSecondLine1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qbttnLine2 As System.Windows.Forms.Button
+    Friend WithEvents qtxtFirstline9 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtFirstline8 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtFirstline7 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtFirstline6 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel1 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtFirstline5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtFirstline4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtFirstline3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtFirstline2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtFirstline1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qbttnLine1 As System.Windows.Forms.Button
+    Friend WithEvents TeltanorLabel2 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtPayCode5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qbttnPayCode As System.Windows.Forms.Button
+    Friend WithEvents qcmbBxSort As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents TeltanorLabel21 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtBxRpTitle As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel22 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qcmbDistrict As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents TeltanorLabel3 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents TeltanorLabel16 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents cmbEmployeeList As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents TeltanorLabel17 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtSSN20 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSSN19 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSSN18 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSSN17 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSSN16 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSSN15 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSSN14 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSSN13 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSSN12 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSSN11 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSSN10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSSN9 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSSN8 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+End Class

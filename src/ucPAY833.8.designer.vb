@@ -1,0 +1,55 @@
+Partial Class ucPAY833
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents qtxtBU4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBU3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBU2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBU1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qbttnBU As System.Windows.Forms.Button
+    Friend WithEvents TeltanorLabel44 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtLG10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLG9 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLG8 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLG7 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLG6 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLG5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLG4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLG3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLG2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtLG1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qbttnLG As System.Windows.Forms.Button
+    Friend WithEvents TeltanorLabel45 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtCtrlGrp10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtCtrlGrp9 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtCtrlGrp8 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtCtrlGrp7 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtCtrlGrp6 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel5 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtCtrlGrp5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtCtrlGrp4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtCtrlGrp3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtCtrlGrp2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtCtrlGrp1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qbttnControlGroup As System.Windows.Forms.Button
+    Friend WithEvents qtxtPayCode10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode9 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode8 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode7 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode6 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayLocation10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayLocation9 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayLocation8 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayLocation7 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayLocation6 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayType10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayType9 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayType8 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayType7 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayType6 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel7 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtPayType5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayType4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayType3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayType2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayType1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+End Class

@@ -1,0 +1,1286 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ucPCN900
+    Inherits System.Windows.Forms.UserControl
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.tabSelections = New System.Windows.Forms.TabControl
+        Me.pageMain = New System.Windows.Forms.TabPage
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.qtxtYear = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qcboRun = New TELTANORSystem.GUI.Controls.TELTANORComboBox
+        Me.lblSort = New System.Windows.Forms.Label
+        Me.lblYear = New System.Windows.Forms.Label
+        Me.qtxtCtrlGrp6 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qtxtCtrlGrp7 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qtxtCtrlGrp8 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qbtnContractType = New System.Windows.Forms.Button
+        Me.qtxtCtrlGrp9 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qtxtCtrlGrp10 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qtxtPayCode6 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qtxtPayCode7 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qtxtPayCode8 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qtxtPayCode9 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qtxtPayCode10 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qlblPayCode = New TELTANORSystem.GUI.Controls.TELTANORLabel
+        Me.qtxtPayCode1 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qtxtPayCode2 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qbttnPayCode = New System.Windows.Forms.Button
+        Me.qbttnControlGroup = New System.Windows.Forms.Button
+        Me.qtxtCtrlGrp1 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qtxtPayCode3 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qtxtPayCode4 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qtxtPayCode5 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qlblCtrlGrp = New TELTANORSystem.GUI.Controls.TELTANORLabel
+        Me.mskSSN5 = New System.Windows.Forms.MaskedTextBox
+        Me.qtxtCtrlGrp2 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qtxtCtrlGrp3 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qtxtCtrlGrp4 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.mskSSN4 = New System.Windows.Forms.MaskedTextBox
+        Me.qtxtCtrlGrp5 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.mskSSN3 = New System.Windows.Forms.MaskedTextBox
+        Me.mskSSN2 = New System.Windows.Forms.MaskedTextBox
+        Me.mskSSN1 = New System.Windows.Forms.MaskedTextBox
+        Me.qtxtContType10 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qtxtContType9 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qtxtContType8 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qtxtContType7 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qtxtContType6 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qtxtContType5 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qtxtContType4 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qtxtContType3 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qtxtContType2 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.qtxtContType1 = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.lblSSN = New System.Windows.Forms.Label
+        Me.lblContType = New System.Windows.Forms.Label
+        Me.qtxtReportTitle = New TELTANORSystem.GUI.Controls.TELTANORTextBox
+        Me.lblReportTitle = New System.Windows.Forms.Label
+        Me.tabSelections.SuspendLayout()
+        Me.pageMain.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'tabSelections
+        '
+        Me.tabSelections.Controls.Add(Me.pageMain)
+        Me.tabSelections.Location = New System.Drawing.Point(15, 13)
+        Me.tabSelections.Name = "tabSelections"
+        Me.tabSelections.SelectedIndex = 0
+        Me.tabSelections.Size = New System.Drawing.Size(759, 453)
+        Me.tabSelections.TabIndex = 1
+        '
+        'pageMain
+        '
+        Me.pageMain.BackColor = System.Drawing.Color.Transparent
+        Me.pageMain.Controls.Add(Me.GroupBox1)
+        Me.pageMain.Location = New System.Drawing.Point(4, 22)
+        Me.pageMain.Name = "pageMain"
+        Me.pageMain.Padding = New System.Windows.Forms.Padding(3)
+        Me.pageMain.Size = New System.Drawing.Size(751, 427)
+        Me.pageMain.TabIndex = 0
+        Me.pageMain.Text = "Main Selection"
+        Me.pageMain.UseVisualStyleBackColor = True
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.qtxtYear)
+        Me.GroupBox1.Controls.Add(Me.qcboRun)
+        Me.GroupBox1.Controls.Add(Me.lblSort)
+        Me.GroupBox1.Controls.Add(Me.lblYear)
+        Me.GroupBox1.Controls.Add(Me.qtxtCtrlGrp6)
+        Me.GroupBox1.Controls.Add(Me.qtxtCtrlGrp7)
+        Me.GroupBox1.Controls.Add(Me.qtxtCtrlGrp8)
+        Me.GroupBox1.Controls.Add(Me.qbtnContractType)
+        Me.GroupBox1.Controls.Add(Me.qtxtCtrlGrp9)
+        Me.GroupBox1.Controls.Add(Me.qtxtCtrlGrp10)
+        Me.GroupBox1.Controls.Add(Me.qtxtPayCode6)
+        Me.GroupBox1.Controls.Add(Me.qtxtPayCode7)
+        Me.GroupBox1.Controls.Add(Me.qtxtPayCode8)
+        Me.GroupBox1.Controls.Add(Me.qtxtPayCode9)
+        Me.GroupBox1.Controls.Add(Me.qtxtPayCode10)
+        Me.GroupBox1.Controls.Add(Me.qlblPayCode)
+        Me.GroupBox1.Controls.Add(Me.qtxtPayCode1)
+        Me.GroupBox1.Controls.Add(Me.qtxtPayCode2)
+        Me.GroupBox1.Controls.Add(Me.qbttnPayCode)
+        Me.GroupBox1.Controls.Add(Me.qbttnControlGroup)
+        Me.GroupBox1.Controls.Add(Me.qtxtCtrlGrp1)
+        Me.GroupBox1.Controls.Add(Me.qtxtPayCode3)
+        Me.GroupBox1.Controls.Add(Me.qtxtPayCode4)
+        Me.GroupBox1.Controls.Add(Me.qtxtPayCode5)
+        Me.GroupBox1.Controls.Add(Me.qlblCtrlGrp)
+        Me.GroupBox1.Controls.Add(Me.mskSSN5)
+        Me.GroupBox1.Controls.Add(Me.qtxtCtrlGrp2)
+        Me.GroupBox1.Controls.Add(Me.qtxtCtrlGrp3)
+        Me.GroupBox1.Controls.Add(Me.qtxtCtrlGrp4)
+        Me.GroupBox1.Controls.Add(Me.mskSSN4)
+        Me.GroupBox1.Controls.Add(Me.qtxtCtrlGrp5)
+        Me.GroupBox1.Controls.Add(Me.mskSSN3)
+        Me.GroupBox1.Controls.Add(Me.mskSSN2)
+        Me.GroupBox1.Controls.Add(Me.mskSSN1)
+        Me.GroupBox1.Controls.Add(Me.qtxtContType10)
+        Me.GroupBox1.Controls.Add(Me.qtxtContType9)
+        Me.GroupBox1.Controls.Add(Me.qtxtContType8)
+        Me.GroupBox1.Controls.Add(Me.qtxtContType7)
+        Me.GroupBox1.Controls.Add(Me.qtxtContType6)
+        Me.GroupBox1.Controls.Add(Me.qtxtContType5)
+        Me.GroupBox1.Controls.Add(Me.qtxtContType4)
+        Me.GroupBox1.Controls.Add(Me.qtxtContType3)
+        Me.GroupBox1.Controls.Add(Me.qtxtContType2)
+        Me.GroupBox1.Controls.Add(Me.qtxtContType1)
+        Me.GroupBox1.Controls.Add(Me.lblSSN)
+        Me.GroupBox1.Controls.Add(Me.lblContType)
+        Me.GroupBox1.Controls.Add(Me.qtxtReportTitle)
+        Me.GroupBox1.Controls.Add(Me.lblReportTitle)
+        Me.GroupBox1.Location = New System.Drawing.Point(19, 15)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(717, 406)
+        Me.GroupBox1.TabIndex = 3
+        Me.GroupBox1.TabStop = False
+        '
+        'qtxtYear
+        '
+        Me.qtxtYear.AllowNegativeNumbers = False
+        Me.qtxtYear.AssociateLabel = Nothing
+        Me.qtxtYear.AssociateLabelAutoSize = False
+        Me.qtxtYear.AssociateLabelHighlightOnFocus = False
+        Me.qtxtYear.AssociateLabelPadding = 0
+        Me.qtxtYear.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtYear.AssociateLabelText = Nothing
+        Me.qtxtYear.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtYear.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtYear.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtYear.ChangeBackColorOnFocus = True
+        Me.qtxtYear.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtYear.Editable = True
+        Me.qtxtYear.EnforceLowerCase = False
+        Me.qtxtYear.EnforceNormalCase = False
+        Me.qtxtYear.EnforceUpperCase = False
+        Me.qtxtYear.HasAssociateLabel = False
+        Me.qtxtYear.Location = New System.Drawing.Point(210, 48)
+        Me.qtxtYear.MaxLength = 2
+        Me.qtxtYear.MoneyPrecision = 2
+        Me.qtxtYear.Name = "qtxtYear"
+        Me.qtxtYear.Size = New System.Drawing.Size(38, 20)
+        Me.qtxtYear.TabIndex = 2
+        '
+        'qcboRun
+        '
+        Me.qcboRun.AssociateLabel = Nothing
+        Me.qcboRun.AssociateLabelAutoSize = False
+        Me.qcboRun.AssociateLabelHighlightOnFocus = False
+        Me.qcboRun.AssociateLabelPadding = 0
+        Me.qcboRun.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qcboRun.AssociateLabelText = Nothing
+        Me.qcboRun.BackColor = System.Drawing.Color.White
+        Me.qcboRun.BackColorOnUnEditable = System.Drawing.Color.LemonChiffon
+        Me.qcboRun.Editable = True
+        Me.qcboRun.FormattingEnabled = True
+        Me.qcboRun.GrowOnGotFocus = False
+        Me.qcboRun.GrowToFit = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORControlGrowToFitSpecs.[Default]
+        Me.qcboRun.HasAssociateLabel = False
+        Me.qcboRun.IsMasterFile = False
+        Me.qcboRun.Items.AddRange(New Object() {"1 - Report only", "2 - Update/Report"})
+        Me.qcboRun.Location = New System.Drawing.Point(210, 74)
+        Me.qcboRun.Name = "qcboRun"
+        Me.qcboRun.Size = New System.Drawing.Size(120, 21)
+        Me.qcboRun.TabIndex = 3
+        Me.qcboRun.Text = "1 - Report only"
+        '
+        'lblSort
+        '
+        Me.lblSort.AutoSize = True
+        Me.lblSort.Location = New System.Drawing.Point(134, 78)
+        Me.lblSort.Name = "lblSort"
+        Me.lblSort.Size = New System.Drawing.Size(67, 13)
+        Me.lblSort.TabIndex = 208
+        Me.lblSort.Text = "Run Option :"
+        Me.lblSort.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblYear
+        '
+        Me.lblYear.AutoSize = True
+        Me.lblYear.Location = New System.Drawing.Point(165, 52)
+        Me.lblYear.Name = "lblYear"
+        Me.lblYear.Size = New System.Drawing.Size(35, 13)
+        Me.lblYear.TabIndex = 207
+        Me.lblYear.Text = "Year :"
+        Me.lblYear.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'qtxtCtrlGrp6
+        '
+        Me.qtxtCtrlGrp6.AllowNegativeNumbers = False
+        Me.qtxtCtrlGrp6.AssociateLabel = Nothing
+        Me.qtxtCtrlGrp6.AssociateLabelAutoSize = False
+        Me.qtxtCtrlGrp6.AssociateLabelHighlightOnFocus = False
+        Me.qtxtCtrlGrp6.AssociateLabelPadding = 0
+        Me.qtxtCtrlGrp6.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtCtrlGrp6.AssociateLabelText = Nothing
+        Me.qtxtCtrlGrp6.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtCtrlGrp6.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtCtrlGrp6.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtCtrlGrp6.ChangeBackColorOnFocus = True
+        Me.qtxtCtrlGrp6.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtCtrlGrp6.Editable = False
+        Me.qtxtCtrlGrp6.EnforceLowerCase = False
+        Me.qtxtCtrlGrp6.EnforceNormalCase = False
+        Me.qtxtCtrlGrp6.EnforceUpperCase = True
+        Me.qtxtCtrlGrp6.HasAssociateLabel = False
+        Me.qtxtCtrlGrp6.Location = New System.Drawing.Point(420, 158)
+        Me.qtxtCtrlGrp6.MaxLength = 4
+        Me.qtxtCtrlGrp6.MoneyPrecision = 2
+        Me.qtxtCtrlGrp6.Name = "qtxtCtrlGrp6"
+        Me.qtxtCtrlGrp6.ReadOnly = True
+        Me.qtxtCtrlGrp6.Size = New System.Drawing.Size(38, 20)
+        Me.qtxtCtrlGrp6.TabIndex = 190
+        Me.qtxtCtrlGrp6.TabStop = False
+        '
+        'qtxtCtrlGrp7
+        '
+        Me.qtxtCtrlGrp7.AllowNegativeNumbers = False
+        Me.qtxtCtrlGrp7.AssociateLabel = Nothing
+        Me.qtxtCtrlGrp7.AssociateLabelAutoSize = False
+        Me.qtxtCtrlGrp7.AssociateLabelHighlightOnFocus = False
+        Me.qtxtCtrlGrp7.AssociateLabelPadding = 0
+        Me.qtxtCtrlGrp7.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtCtrlGrp7.AssociateLabelText = Nothing
+        Me.qtxtCtrlGrp7.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtCtrlGrp7.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtCtrlGrp7.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtCtrlGrp7.ChangeBackColorOnFocus = True
+        Me.qtxtCtrlGrp7.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtCtrlGrp7.Editable = False
+        Me.qtxtCtrlGrp7.EnforceLowerCase = False
+        Me.qtxtCtrlGrp7.EnforceNormalCase = False
+        Me.qtxtCtrlGrp7.EnforceUpperCase = True
+        Me.qtxtCtrlGrp7.HasAssociateLabel = False
+        Me.qtxtCtrlGrp7.Location = New System.Drawing.Point(462, 158)
+        Me.qtxtCtrlGrp7.MaxLength = 4
+        Me.qtxtCtrlGrp7.MoneyPrecision = 2
+        Me.qtxtCtrlGrp7.Name = "qtxtCtrlGrp7"
+        Me.qtxtCtrlGrp7.ReadOnly = True
+        Me.qtxtCtrlGrp7.Size = New System.Drawing.Size(38, 20)
+        Me.qtxtCtrlGrp7.TabIndex = 191
+        Me.qtxtCtrlGrp7.TabStop = False
+        '
+        'qtxtCtrlGrp8
+        '
+        Me.qtxtCtrlGrp8.AllowNegativeNumbers = False
+        Me.qtxtCtrlGrp8.AssociateLabel = Nothing
+        Me.qtxtCtrlGrp8.AssociateLabelAutoSize = False
+        Me.qtxtCtrlGrp8.AssociateLabelHighlightOnFocus = False
+        Me.qtxtCtrlGrp8.AssociateLabelPadding = 0
+        Me.qtxtCtrlGrp8.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtCtrlGrp8.AssociateLabelText = Nothing
+        Me.qtxtCtrlGrp8.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtCtrlGrp8.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtCtrlGrp8.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtCtrlGrp8.ChangeBackColorOnFocus = True
+        Me.qtxtCtrlGrp8.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtCtrlGrp8.Editable = False
+        Me.qtxtCtrlGrp8.EnforceLowerCase = False
+        Me.qtxtCtrlGrp8.EnforceNormalCase = False
+        Me.qtxtCtrlGrp8.EnforceUpperCase = True
+        Me.qtxtCtrlGrp8.HasAssociateLabel = False
+        Me.qtxtCtrlGrp8.Location = New System.Drawing.Point(504, 158)
+        Me.qtxtCtrlGrp8.MaxLength = 4
+        Me.qtxtCtrlGrp8.MoneyPrecision = 2
+        Me.qtxtCtrlGrp8.Name = "qtxtCtrlGrp8"
+        Me.qtxtCtrlGrp8.ReadOnly = True
+        Me.qtxtCtrlGrp8.Size = New System.Drawing.Size(38, 20)
+        Me.qtxtCtrlGrp8.TabIndex = 192
+        Me.qtxtCtrlGrp8.TabStop = False
+        '
+        'qbtnContractType
+        '
+        Me.qbtnContractType.Location = New System.Drawing.Point(90, 106)
+        Me.qbtnContractType.Name = "qbtnContractType"
+        Me.qbtnContractType.Size = New System.Drawing.Size(26, 26)
+        Me.qbtnContractType.TabIndex = 4
+        Me.qbtnContractType.UseVisualStyleBackColor = True
+        '
+        'qtxtCtrlGrp9
+        '
+        Me.qtxtCtrlGrp9.AllowNegativeNumbers = False
+        Me.qtxtCtrlGrp9.AssociateLabel = Nothing
+        Me.qtxtCtrlGrp9.AssociateLabelAutoSize = False
+        Me.qtxtCtrlGrp9.AssociateLabelHighlightOnFocus = False
+        Me.qtxtCtrlGrp9.AssociateLabelPadding = 0
+        Me.qtxtCtrlGrp9.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtCtrlGrp9.AssociateLabelText = Nothing
+        Me.qtxtCtrlGrp9.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtCtrlGrp9.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtCtrlGrp9.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtCtrlGrp9.ChangeBackColorOnFocus = True
+        Me.qtxtCtrlGrp9.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtCtrlGrp9.Editable = False
+        Me.qtxtCtrlGrp9.EnforceLowerCase = False
+        Me.qtxtCtrlGrp9.EnforceNormalCase = False
+        Me.qtxtCtrlGrp9.EnforceUpperCase = True
+        Me.qtxtCtrlGrp9.HasAssociateLabel = False
+        Me.qtxtCtrlGrp9.Location = New System.Drawing.Point(546, 158)
+        Me.qtxtCtrlGrp9.MaxLength = 4
+        Me.qtxtCtrlGrp9.MoneyPrecision = 2
+        Me.qtxtCtrlGrp9.Name = "qtxtCtrlGrp9"
+        Me.qtxtCtrlGrp9.ReadOnly = True
+        Me.qtxtCtrlGrp9.Size = New System.Drawing.Size(38, 20)
+        Me.qtxtCtrlGrp9.TabIndex = 193
+        Me.qtxtCtrlGrp9.TabStop = False
+        '
+        'qtxtCtrlGrp10
+        '
+        Me.qtxtCtrlGrp10.AllowNegativeNumbers = False
+        Me.qtxtCtrlGrp10.AssociateLabel = Nothing
+        Me.qtxtCtrlGrp10.AssociateLabelAutoSize = False
+        Me.qtxtCtrlGrp10.AssociateLabelHighlightOnFocus = False
+        Me.qtxtCtrlGrp10.AssociateLabelPadding = 0
+        Me.qtxtCtrlGrp10.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtCtrlGrp10.AssociateLabelText = Nothing
+        Me.qtxtCtrlGrp10.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtCtrlGrp10.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtCtrlGrp10.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtCtrlGrp10.ChangeBackColorOnFocus = True
+        Me.qtxtCtrlGrp10.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtCtrlGrp10.Editable = False
+        Me.qtxtCtrlGrp10.EnforceLowerCase = False
+        Me.qtxtCtrlGrp10.EnforceNormalCase = False
+        Me.qtxtCtrlGrp10.EnforceUpperCase = True
+        Me.qtxtCtrlGrp10.HasAssociateLabel = False
+        Me.qtxtCtrlGrp10.Location = New System.Drawing.Point(588, 158)
+        Me.qtxtCtrlGrp10.MaxLength = 4
+        Me.qtxtCtrlGrp10.MoneyPrecision = 2
+        Me.qtxtCtrlGrp10.Name = "qtxtCtrlGrp10"
+        Me.qtxtCtrlGrp10.ReadOnly = True
+        Me.qtxtCtrlGrp10.Size = New System.Drawing.Size(38, 20)
+        Me.qtxtCtrlGrp10.TabIndex = 194
+        Me.qtxtCtrlGrp10.TabStop = False
+        '
+        'qtxtPayCode6
+        '
+        Me.qtxtPayCode6.AllowNegativeNumbers = False
+        Me.qtxtPayCode6.AssociateLabel = Nothing
+        Me.qtxtPayCode6.AssociateLabelAutoSize = False
+        Me.qtxtPayCode6.AssociateLabelHighlightOnFocus = False
+        Me.qtxtPayCode6.AssociateLabelPadding = 0
+        Me.qtxtPayCode6.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtPayCode6.AssociateLabelText = Nothing
+        Me.qtxtPayCode6.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtPayCode6.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtPayCode6.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtPayCode6.ChangeBackColorOnFocus = True
+        Me.qtxtPayCode6.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtPayCode6.Editable = False
+        Me.qtxtPayCode6.EnforceLowerCase = False
+        Me.qtxtPayCode6.EnforceNormalCase = False
+        Me.qtxtPayCode6.EnforceUpperCase = False
+        Me.qtxtPayCode6.HasAssociateLabel = False
+        Me.qtxtPayCode6.Location = New System.Drawing.Point(340, 134)
+        Me.qtxtPayCode6.MaxLength = 2
+        Me.qtxtPayCode6.MoneyPrecision = 2
+        Me.qtxtPayCode6.Name = "qtxtPayCode6"
+        Me.qtxtPayCode6.ReadOnly = True
+        Me.qtxtPayCode6.Size = New System.Drawing.Size(22, 20)
+        Me.qtxtPayCode6.TabIndex = 185
+        Me.qtxtPayCode6.TabStop = False
+        '
+        'qtxtPayCode7
+        '
+        Me.qtxtPayCode7.AllowNegativeNumbers = False
+        Me.qtxtPayCode7.AssociateLabel = Nothing
+        Me.qtxtPayCode7.AssociateLabelAutoSize = False
+        Me.qtxtPayCode7.AssociateLabelHighlightOnFocus = False
+        Me.qtxtPayCode7.AssociateLabelPadding = 0
+        Me.qtxtPayCode7.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtPayCode7.AssociateLabelText = Nothing
+        Me.qtxtPayCode7.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtPayCode7.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtPayCode7.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtPayCode7.ChangeBackColorOnFocus = True
+        Me.qtxtPayCode7.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtPayCode7.Editable = False
+        Me.qtxtPayCode7.EnforceLowerCase = False
+        Me.qtxtPayCode7.EnforceNormalCase = False
+        Me.qtxtPayCode7.EnforceUpperCase = False
+        Me.qtxtPayCode7.HasAssociateLabel = False
+        Me.qtxtPayCode7.Location = New System.Drawing.Point(366, 134)
+        Me.qtxtPayCode7.MaxLength = 2
+        Me.qtxtPayCode7.MoneyPrecision = 2
+        Me.qtxtPayCode7.Name = "qtxtPayCode7"
+        Me.qtxtPayCode7.ReadOnly = True
+        Me.qtxtPayCode7.Size = New System.Drawing.Size(22, 20)
+        Me.qtxtPayCode7.TabIndex = 186
+        Me.qtxtPayCode7.TabStop = False
+        '
+        'qtxtPayCode8
+        '
+        Me.qtxtPayCode8.AllowNegativeNumbers = False
+        Me.qtxtPayCode8.AssociateLabel = Nothing
+        Me.qtxtPayCode8.AssociateLabelAutoSize = False
+        Me.qtxtPayCode8.AssociateLabelHighlightOnFocus = False
+        Me.qtxtPayCode8.AssociateLabelPadding = 0
+        Me.qtxtPayCode8.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtPayCode8.AssociateLabelText = Nothing
+        Me.qtxtPayCode8.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtPayCode8.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtPayCode8.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtPayCode8.ChangeBackColorOnFocus = True
+        Me.qtxtPayCode8.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtPayCode8.Editable = False
+        Me.qtxtPayCode8.EnforceLowerCase = False
+        Me.qtxtPayCode8.EnforceNormalCase = False
+        Me.qtxtPayCode8.EnforceUpperCase = False
+        Me.qtxtPayCode8.HasAssociateLabel = False
+        Me.qtxtPayCode8.Location = New System.Drawing.Point(392, 134)
+        Me.qtxtPayCode8.MaxLength = 2
+        Me.qtxtPayCode8.MoneyPrecision = 2
+        Me.qtxtPayCode8.Name = "qtxtPayCode8"
+        Me.qtxtPayCode8.ReadOnly = True
+        Me.qtxtPayCode8.Size = New System.Drawing.Size(22, 20)
+        Me.qtxtPayCode8.TabIndex = 187
+        Me.qtxtPayCode8.TabStop = False
+        '
+        'qtxtPayCode9
+        '
+        Me.qtxtPayCode9.AllowNegativeNumbers = False
+        Me.qtxtPayCode9.AssociateLabel = Nothing
+        Me.qtxtPayCode9.AssociateLabelAutoSize = False
+        Me.qtxtPayCode9.AssociateLabelHighlightOnFocus = False
+        Me.qtxtPayCode9.AssociateLabelPadding = 0
+        Me.qtxtPayCode9.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtPayCode9.AssociateLabelText = Nothing
+        Me.qtxtPayCode9.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtPayCode9.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtPayCode9.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtPayCode9.ChangeBackColorOnFocus = True
+        Me.qtxtPayCode9.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtPayCode9.Editable = False
+        Me.qtxtPayCode9.EnforceLowerCase = False
+        Me.qtxtPayCode9.EnforceNormalCase = False
+        Me.qtxtPayCode9.EnforceUpperCase = False
+        Me.qtxtPayCode9.HasAssociateLabel = False
+        Me.qtxtPayCode9.Location = New System.Drawing.Point(418, 134)
+        Me.qtxtPayCode9.MaxLength = 2
+        Me.qtxtPayCode9.MoneyPrecision = 2
+        Me.qtxtPayCode9.Name = "qtxtPayCode9"
+        Me.qtxtPayCode9.ReadOnly = True
+        Me.qtxtPayCode9.Size = New System.Drawing.Size(22, 20)
+        Me.qtxtPayCode9.TabIndex = 188
+        Me.qtxtPayCode9.TabStop = False
+        '
+        'qtxtPayCode10
+        '
+        Me.qtxtPayCode10.AllowNegativeNumbers = False
+        Me.qtxtPayCode10.AssociateLabel = Nothing
+        Me.qtxtPayCode10.AssociateLabelAutoSize = False
+        Me.qtxtPayCode10.AssociateLabelHighlightOnFocus = False
+        Me.qtxtPayCode10.AssociateLabelPadding = 0
+        Me.qtxtPayCode10.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtPayCode10.AssociateLabelText = Nothing
+        Me.qtxtPayCode10.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtPayCode10.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtPayCode10.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtPayCode10.ChangeBackColorOnFocus = True
+        Me.qtxtPayCode10.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtPayCode10.Editable = False
+        Me.qtxtPayCode10.EnforceLowerCase = False
+        Me.qtxtPayCode10.EnforceNormalCase = False
+        Me.qtxtPayCode10.EnforceUpperCase = False
+        Me.qtxtPayCode10.HasAssociateLabel = False
+        Me.qtxtPayCode10.Location = New System.Drawing.Point(444, 134)
+        Me.qtxtPayCode10.MaxLength = 2
+        Me.qtxtPayCode10.MoneyPrecision = 2
+        Me.qtxtPayCode10.Name = "qtxtPayCode10"
+        Me.qtxtPayCode10.ReadOnly = True
+        Me.qtxtPayCode10.Size = New System.Drawing.Size(22, 20)
+        Me.qtxtPayCode10.TabIndex = 189
+        Me.qtxtPayCode10.TabStop = False
+        '
+        'qlblPayCode
+        '
+        Me.qlblPayCode.AutoSize = True
+        Me.qlblPayCode.BorderColor = System.Drawing.Color.Blue
+        Me.qlblPayCode.BorderDashStyle = System.Drawing.Drawing2D.DashStyle.Dash
+        Me.qlblPayCode.BorderWidth = 1.3!
+        Me.qlblPayCode.Location = New System.Drawing.Point(136, 138)
+        Me.qlblPayCode.Name = "qlblPayCode"
+        Me.qlblPayCode.OnFocusForeColor = System.Drawing.Color.Blue
+        Me.qlblPayCode.Size = New System.Drawing.Size(64, 13)
+        Me.qlblPayCode.TabIndex = 181
+        Me.qlblPayCode.Text = "Pay Codes :"
+        Me.qlblPayCode.WillDrawBorder = True
+        '
+        'qtxtPayCode1
+        '
+        Me.qtxtPayCode1.AllowNegativeNumbers = False
+        Me.qtxtPayCode1.AssociateLabel = Nothing
+        Me.qtxtPayCode1.AssociateLabelAutoSize = False
+        Me.qtxtPayCode1.AssociateLabelHighlightOnFocus = False
+        Me.qtxtPayCode1.AssociateLabelPadding = 0
+        Me.qtxtPayCode1.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtPayCode1.AssociateLabelText = Nothing
+        Me.qtxtPayCode1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtPayCode1.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtPayCode1.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtPayCode1.ChangeBackColorOnFocus = True
+        Me.qtxtPayCode1.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtPayCode1.Editable = False
+        Me.qtxtPayCode1.EnforceLowerCase = False
+        Me.qtxtPayCode1.EnforceNormalCase = False
+        Me.qtxtPayCode1.EnforceUpperCase = False
+        Me.qtxtPayCode1.HasAssociateLabel = False
+        Me.qtxtPayCode1.Location = New System.Drawing.Point(210, 134)
+        Me.qtxtPayCode1.MaxLength = 2
+        Me.qtxtPayCode1.MoneyPrecision = 2
+        Me.qtxtPayCode1.Name = "qtxtPayCode1"
+        Me.qtxtPayCode1.ReadOnly = True
+        Me.qtxtPayCode1.Size = New System.Drawing.Size(22, 20)
+        Me.qtxtPayCode1.TabIndex = 178
+        Me.qtxtPayCode1.TabStop = False
+        '
+        'qtxtPayCode2
+        '
+        Me.qtxtPayCode2.AllowNegativeNumbers = False
+        Me.qtxtPayCode2.AssociateLabel = Nothing
+        Me.qtxtPayCode2.AssociateLabelAutoSize = False
+        Me.qtxtPayCode2.AssociateLabelHighlightOnFocus = False
+        Me.qtxtPayCode2.AssociateLabelPadding = 0
+        Me.qtxtPayCode2.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtPayCode2.AssociateLabelText = Nothing
+        Me.qtxtPayCode2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtPayCode2.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtPayCode2.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtPayCode2.ChangeBackColorOnFocus = True
+        Me.qtxtPayCode2.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtPayCode2.Editable = False
+        Me.qtxtPayCode2.EnforceLowerCase = False
+        Me.qtxtPayCode2.EnforceNormalCase = False
+        Me.qtxtPayCode2.EnforceUpperCase = False
+        Me.qtxtPayCode2.HasAssociateLabel = False
+        Me.qtxtPayCode2.Location = New System.Drawing.Point(236, 134)
+        Me.qtxtPayCode2.MaxLength = 2
+        Me.qtxtPayCode2.MoneyPrecision = 2
+        Me.qtxtPayCode2.Name = "qtxtPayCode2"
+        Me.qtxtPayCode2.ReadOnly = True
+        Me.qtxtPayCode2.Size = New System.Drawing.Size(22, 20)
+        Me.qtxtPayCode2.TabIndex = 179
+        Me.qtxtPayCode2.TabStop = False
+        '
+        'qbttnPayCode
+        '
+        Me.qbttnPayCode.Location = New System.Drawing.Point(90, 132)
+        Me.qbttnPayCode.Name = "qbttnPayCode"
+        Me.qbttnPayCode.Size = New System.Drawing.Size(26, 26)
+        Me.qbttnPayCode.TabIndex = 5
+        Me.qbttnPayCode.UseVisualStyleBackColor = True
+        '
+        'qbttnControlGroup
+        '
+        Me.qbttnControlGroup.Location = New System.Drawing.Point(90, 158)
+        Me.qbttnControlGroup.Name = "qbttnControlGroup"
+        Me.qbttnControlGroup.Size = New System.Drawing.Size(26, 26)
+        Me.qbttnControlGroup.TabIndex = 6
+        Me.qbttnControlGroup.UseVisualStyleBackColor = True
+        '
+        'qtxtCtrlGrp1
+        '
+        Me.qtxtCtrlGrp1.AllowNegativeNumbers = False
+        Me.qtxtCtrlGrp1.AssociateLabel = Nothing
+        Me.qtxtCtrlGrp1.AssociateLabelAutoSize = False
+        Me.qtxtCtrlGrp1.AssociateLabelHighlightOnFocus = False
+        Me.qtxtCtrlGrp1.AssociateLabelPadding = 0
+        Me.qtxtCtrlGrp1.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtCtrlGrp1.AssociateLabelText = Nothing
+        Me.qtxtCtrlGrp1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtCtrlGrp1.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtCtrlGrp1.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtCtrlGrp1.ChangeBackColorOnFocus = True
+        Me.qtxtCtrlGrp1.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtCtrlGrp1.Editable = False
+        Me.qtxtCtrlGrp1.EnforceLowerCase = False
+        Me.qtxtCtrlGrp1.EnforceNormalCase = False
+        Me.qtxtCtrlGrp1.EnforceUpperCase = True
+        Me.qtxtCtrlGrp1.HasAssociateLabel = False
+        Me.qtxtCtrlGrp1.Location = New System.Drawing.Point(210, 158)
+        Me.qtxtCtrlGrp1.MaxLength = 4
+        Me.qtxtCtrlGrp1.MoneyPrecision = 2
+        Me.qtxtCtrlGrp1.Name = "qtxtCtrlGrp1"
+        Me.qtxtCtrlGrp1.ReadOnly = True
+        Me.qtxtCtrlGrp1.Size = New System.Drawing.Size(38, 20)
+        Me.qtxtCtrlGrp1.TabIndex = 171
+        Me.qtxtCtrlGrp1.TabStop = False
+        '
+        'qtxtPayCode3
+        '
+        Me.qtxtPayCode3.AllowNegativeNumbers = False
+        Me.qtxtPayCode3.AssociateLabel = Nothing
+        Me.qtxtPayCode3.AssociateLabelAutoSize = False
+        Me.qtxtPayCode3.AssociateLabelHighlightOnFocus = False
+        Me.qtxtPayCode3.AssociateLabelPadding = 0
+        Me.qtxtPayCode3.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtPayCode3.AssociateLabelText = Nothing
+        Me.qtxtPayCode3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtPayCode3.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtPayCode3.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtPayCode3.ChangeBackColorOnFocus = True
+        Me.qtxtPayCode3.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtPayCode3.Editable = False
+        Me.qtxtPayCode3.EnforceLowerCase = False
+        Me.qtxtPayCode3.EnforceNormalCase = False
+        Me.qtxtPayCode3.EnforceUpperCase = False
+        Me.qtxtPayCode3.HasAssociateLabel = False
+        Me.qtxtPayCode3.Location = New System.Drawing.Point(262, 134)
+        Me.qtxtPayCode3.MaxLength = 2
+        Me.qtxtPayCode3.MoneyPrecision = 2
+        Me.qtxtPayCode3.Name = "qtxtPayCode3"
+        Me.qtxtPayCode3.ReadOnly = True
+        Me.qtxtPayCode3.Size = New System.Drawing.Size(22, 20)
+        Me.qtxtPayCode3.TabIndex = 180
+        Me.qtxtPayCode3.TabStop = False
+        '
+        'qtxtPayCode4
+        '
+        Me.qtxtPayCode4.AllowNegativeNumbers = False
+        Me.qtxtPayCode4.AssociateLabel = Nothing
+        Me.qtxtPayCode4.AssociateLabelAutoSize = False
+        Me.qtxtPayCode4.AssociateLabelHighlightOnFocus = False
+        Me.qtxtPayCode4.AssociateLabelPadding = 0
+        Me.qtxtPayCode4.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtPayCode4.AssociateLabelText = Nothing
+        Me.qtxtPayCode4.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtPayCode4.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtPayCode4.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtPayCode4.ChangeBackColorOnFocus = True
+        Me.qtxtPayCode4.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtPayCode4.Editable = False
+        Me.qtxtPayCode4.EnforceLowerCase = False
+        Me.qtxtPayCode4.EnforceNormalCase = False
+        Me.qtxtPayCode4.EnforceUpperCase = False
+        Me.qtxtPayCode4.HasAssociateLabel = False
+        Me.qtxtPayCode4.Location = New System.Drawing.Point(288, 134)
+        Me.qtxtPayCode4.MaxLength = 2
+        Me.qtxtPayCode4.MoneyPrecision = 2
+        Me.qtxtPayCode4.Name = "qtxtPayCode4"
+        Me.qtxtPayCode4.ReadOnly = True
+        Me.qtxtPayCode4.Size = New System.Drawing.Size(22, 20)
+        Me.qtxtPayCode4.TabIndex = 182
+        Me.qtxtPayCode4.TabStop = False
+        '
+        'qtxtPayCode5
+        '
+        Me.qtxtPayCode5.AllowNegativeNumbers = False
+        Me.qtxtPayCode5.AssociateLabel = Nothing
+        Me.qtxtPayCode5.AssociateLabelAutoSize = False
+        Me.qtxtPayCode5.AssociateLabelHighlightOnFocus = False
+        Me.qtxtPayCode5.AssociateLabelPadding = 0
+        Me.qtxtPayCode5.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtPayCode5.AssociateLabelText = Nothing
+        Me.qtxtPayCode5.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtPayCode5.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtPayCode5.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtPayCode5.ChangeBackColorOnFocus = True
+        Me.qtxtPayCode5.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtPayCode5.Editable = False
+        Me.qtxtPayCode5.EnforceLowerCase = False
+        Me.qtxtPayCode5.EnforceNormalCase = False
+        Me.qtxtPayCode5.EnforceUpperCase = False
+        Me.qtxtPayCode5.HasAssociateLabel = False
+        Me.qtxtPayCode5.Location = New System.Drawing.Point(314, 134)
+        Me.qtxtPayCode5.MaxLength = 2
+        Me.qtxtPayCode5.MoneyPrecision = 2
+        Me.qtxtPayCode5.Name = "qtxtPayCode5"
+        Me.qtxtPayCode5.ReadOnly = True
+        Me.qtxtPayCode5.Size = New System.Drawing.Size(22, 20)
+        Me.qtxtPayCode5.TabIndex = 183
+        Me.qtxtPayCode5.TabStop = False
+        '
+        'qlblCtrlGrp
+        '
+        Me.qlblCtrlGrp.AutoSize = True
+        Me.qlblCtrlGrp.BorderColor = System.Drawing.Color.Blue
+        Me.qlblCtrlGrp.BorderDashStyle = System.Drawing.Drawing2D.DashStyle.Dash
+        Me.qlblCtrlGrp.BorderWidth = 1.3!
+        Me.qlblCtrlGrp.Location = New System.Drawing.Point(122, 163)
+        Me.qlblCtrlGrp.Name = "qlblCtrlGrp"
+        Me.qlblCtrlGrp.OnFocusForeColor = System.Drawing.Color.Blue
+        Me.qlblCtrlGrp.Size = New System.Drawing.Size(78, 13)
+        Me.qlblCtrlGrp.TabIndex = 172
+        Me.qlblCtrlGrp.Text = "Control Group :"
+        Me.qlblCtrlGrp.WillDrawBorder = True
+        '
+        'mskSSN5
+        '
+        Me.mskSSN5.Location = New System.Drawing.Point(530, 184)
+        Me.mskSSN5.Mask = "000-00-0000"
+        Me.mskSSN5.Name = "mskSSN5"
+        Me.mskSSN5.Size = New System.Drawing.Size(74, 20)
+        Me.mskSSN5.TabIndex = 11
+        Me.mskSSN5.TextMaskFormat = System.Windows.Forms.MaskFormat.ExcludePromptAndLiterals
+        '
+        'qtxtCtrlGrp2
+        '
+        Me.qtxtCtrlGrp2.AllowNegativeNumbers = False
+        Me.qtxtCtrlGrp2.AssociateLabel = Nothing
+        Me.qtxtCtrlGrp2.AssociateLabelAutoSize = False
+        Me.qtxtCtrlGrp2.AssociateLabelHighlightOnFocus = False
+        Me.qtxtCtrlGrp2.AssociateLabelPadding = 0
+        Me.qtxtCtrlGrp2.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtCtrlGrp2.AssociateLabelText = Nothing
+        Me.qtxtCtrlGrp2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtCtrlGrp2.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtCtrlGrp2.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtCtrlGrp2.ChangeBackColorOnFocus = True
+        Me.qtxtCtrlGrp2.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtCtrlGrp2.Editable = False
+        Me.qtxtCtrlGrp2.EnforceLowerCase = False
+        Me.qtxtCtrlGrp2.EnforceNormalCase = False
+        Me.qtxtCtrlGrp2.EnforceUpperCase = True
+        Me.qtxtCtrlGrp2.HasAssociateLabel = False
+        Me.qtxtCtrlGrp2.Location = New System.Drawing.Point(252, 158)
+        Me.qtxtCtrlGrp2.MaxLength = 4
+        Me.qtxtCtrlGrp2.MoneyPrecision = 2
+        Me.qtxtCtrlGrp2.Name = "qtxtCtrlGrp2"
+        Me.qtxtCtrlGrp2.ReadOnly = True
+        Me.qtxtCtrlGrp2.Size = New System.Drawing.Size(38, 20)
+        Me.qtxtCtrlGrp2.TabIndex = 173
+        Me.qtxtCtrlGrp2.TabStop = False
+        '
+        'qtxtCtrlGrp3
+        '
+        Me.qtxtCtrlGrp3.AllowNegativeNumbers = False
+        Me.qtxtCtrlGrp3.AssociateLabel = Nothing
+        Me.qtxtCtrlGrp3.AssociateLabelAutoSize = False
+        Me.qtxtCtrlGrp3.AssociateLabelHighlightOnFocus = False
+        Me.qtxtCtrlGrp3.AssociateLabelPadding = 0
+        Me.qtxtCtrlGrp3.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtCtrlGrp3.AssociateLabelText = Nothing
+        Me.qtxtCtrlGrp3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtCtrlGrp3.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtCtrlGrp3.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtCtrlGrp3.ChangeBackColorOnFocus = True
+        Me.qtxtCtrlGrp3.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtCtrlGrp3.Editable = False
+        Me.qtxtCtrlGrp3.EnforceLowerCase = False
+        Me.qtxtCtrlGrp3.EnforceNormalCase = False
+        Me.qtxtCtrlGrp3.EnforceUpperCase = True
+        Me.qtxtCtrlGrp3.HasAssociateLabel = False
+        Me.qtxtCtrlGrp3.Location = New System.Drawing.Point(294, 158)
+        Me.qtxtCtrlGrp3.MaxLength = 4
+        Me.qtxtCtrlGrp3.MoneyPrecision = 2
+        Me.qtxtCtrlGrp3.Name = "qtxtCtrlGrp3"
+        Me.qtxtCtrlGrp3.ReadOnly = True
+        Me.qtxtCtrlGrp3.Size = New System.Drawing.Size(38, 20)
+        Me.qtxtCtrlGrp3.TabIndex = 174
+        Me.qtxtCtrlGrp3.TabStop = False
+        '
+        'qtxtCtrlGrp4
+        '
+        Me.qtxtCtrlGrp4.AllowNegativeNumbers = False
+        Me.qtxtCtrlGrp4.AssociateLabel = Nothing
+        Me.qtxtCtrlGrp4.AssociateLabelAutoSize = False
+        Me.qtxtCtrlGrp4.AssociateLabelHighlightOnFocus = False
+        Me.qtxtCtrlGrp4.AssociateLabelPadding = 0
+        Me.qtxtCtrlGrp4.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtCtrlGrp4.AssociateLabelText = Nothing
+        Me.qtxtCtrlGrp4.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtCtrlGrp4.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtCtrlGrp4.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtCtrlGrp4.ChangeBackColorOnFocus = True
+        Me.qtxtCtrlGrp4.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtCtrlGrp4.Editable = False
+        Me.qtxtCtrlGrp4.EnforceLowerCase = False
+        Me.qtxtCtrlGrp4.EnforceNormalCase = False
+        Me.qtxtCtrlGrp4.EnforceUpperCase = True
+        Me.qtxtCtrlGrp4.HasAssociateLabel = False
+        Me.qtxtCtrlGrp4.Location = New System.Drawing.Point(336, 158)
+        Me.qtxtCtrlGrp4.MaxLength = 4
+        Me.qtxtCtrlGrp4.MoneyPrecision = 2
+        Me.qtxtCtrlGrp4.Name = "qtxtCtrlGrp4"
+        Me.qtxtCtrlGrp4.ReadOnly = True
+        Me.qtxtCtrlGrp4.Size = New System.Drawing.Size(38, 20)
+        Me.qtxtCtrlGrp4.TabIndex = 175
+        Me.qtxtCtrlGrp4.TabStop = False
+        '
+        'mskSSN4
+        '
+        Me.mskSSN4.Location = New System.Drawing.Point(450, 184)
+        Me.mskSSN4.Mask = "000-00-0000"
+        Me.mskSSN4.Name = "mskSSN4"
+        Me.mskSSN4.Size = New System.Drawing.Size(74, 20)
+        Me.mskSSN4.TabIndex = 10
+        Me.mskSSN4.TextMaskFormat = System.Windows.Forms.MaskFormat.ExcludePromptAndLiterals
+        '
+        'qtxtCtrlGrp5
+        '
+        Me.qtxtCtrlGrp5.AllowNegativeNumbers = False
+        Me.qtxtCtrlGrp5.AssociateLabel = Nothing
+        Me.qtxtCtrlGrp5.AssociateLabelAutoSize = False
+        Me.qtxtCtrlGrp5.AssociateLabelHighlightOnFocus = False
+        Me.qtxtCtrlGrp5.AssociateLabelPadding = 0
+        Me.qtxtCtrlGrp5.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtCtrlGrp5.AssociateLabelText = Nothing
+        Me.qtxtCtrlGrp5.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtCtrlGrp5.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtCtrlGrp5.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtCtrlGrp5.ChangeBackColorOnFocus = True
+        Me.qtxtCtrlGrp5.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtCtrlGrp5.Editable = False
+        Me.qtxtCtrlGrp5.EnforceLowerCase = False
+        Me.qtxtCtrlGrp5.EnforceNormalCase = False
+        Me.qtxtCtrlGrp5.EnforceUpperCase = True
+        Me.qtxtCtrlGrp5.HasAssociateLabel = False
+        Me.qtxtCtrlGrp5.Location = New System.Drawing.Point(378, 158)
+        Me.qtxtCtrlGrp5.MaxLength = 4
+        Me.qtxtCtrlGrp5.MoneyPrecision = 2
+        Me.qtxtCtrlGrp5.Name = "qtxtCtrlGrp5"
+        Me.qtxtCtrlGrp5.ReadOnly = True
+        Me.qtxtCtrlGrp5.Size = New System.Drawing.Size(38, 20)
+        Me.qtxtCtrlGrp5.TabIndex = 176
+        Me.qtxtCtrlGrp5.TabStop = False
+        '
+        'mskSSN3
+        '
+        Me.mskSSN3.Location = New System.Drawing.Point(370, 184)
+        Me.mskSSN3.Mask = "000-00-0000"
+        Me.mskSSN3.Name = "mskSSN3"
+        Me.mskSSN3.Size = New System.Drawing.Size(74, 20)
+        Me.mskSSN3.TabIndex = 9
+        Me.mskSSN3.TextMaskFormat = System.Windows.Forms.MaskFormat.ExcludePromptAndLiterals
+        '
+        'mskSSN2
+        '
+        Me.mskSSN2.Location = New System.Drawing.Point(290, 184)
+        Me.mskSSN2.Mask = "000-00-0000"
+        Me.mskSSN2.Name = "mskSSN2"
+        Me.mskSSN2.Size = New System.Drawing.Size(74, 20)
+        Me.mskSSN2.TabIndex = 8
+        Me.mskSSN2.TextMaskFormat = System.Windows.Forms.MaskFormat.ExcludePromptAndLiterals
+        '
+        'mskSSN1
+        '
+        Me.mskSSN1.Location = New System.Drawing.Point(210, 184)
+        Me.mskSSN1.Mask = "000-00-0000"
+        Me.mskSSN1.Name = "mskSSN1"
+        Me.mskSSN1.Size = New System.Drawing.Size(74, 20)
+        Me.mskSSN1.TabIndex = 7
+        Me.mskSSN1.TextMaskFormat = System.Windows.Forms.MaskFormat.ExcludePromptAndLiterals
+        '
+        'qtxtContType10
+        '
+        Me.qtxtContType10.AllowNegativeNumbers = False
+        Me.qtxtContType10.AssociateLabel = Nothing
+        Me.qtxtContType10.AssociateLabelAutoSize = False
+        Me.qtxtContType10.AssociateLabelHighlightOnFocus = False
+        Me.qtxtContType10.AssociateLabelPadding = 0
+        Me.qtxtContType10.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtContType10.AssociateLabelText = Nothing
+        Me.qtxtContType10.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtContType10.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtContType10.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtContType10.ChangeBackColorOnFocus = True
+        Me.qtxtContType10.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtContType10.Editable = False
+        Me.qtxtContType10.EnforceLowerCase = False
+        Me.qtxtContType10.EnforceNormalCase = False
+        Me.qtxtContType10.EnforceUpperCase = False
+        Me.qtxtContType10.HasAssociateLabel = False
+        Me.qtxtContType10.Location = New System.Drawing.Point(444, 110)
+        Me.qtxtContType10.MaxLength = 2
+        Me.qtxtContType10.MoneyPrecision = 2
+        Me.qtxtContType10.Name = "qtxtContType10"
+        Me.qtxtContType10.ReadOnly = True
+        Me.qtxtContType10.Size = New System.Drawing.Size(22, 20)
+        Me.qtxtContType10.TabIndex = 165
+        Me.qtxtContType10.TabStop = False
+        '
+        'qtxtContType9
+        '
+        Me.qtxtContType9.AllowNegativeNumbers = False
+        Me.qtxtContType9.AssociateLabel = Nothing
+        Me.qtxtContType9.AssociateLabelAutoSize = False
+        Me.qtxtContType9.AssociateLabelHighlightOnFocus = False
+        Me.qtxtContType9.AssociateLabelPadding = 0
+        Me.qtxtContType9.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtContType9.AssociateLabelText = Nothing
+        Me.qtxtContType9.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtContType9.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtContType9.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtContType9.ChangeBackColorOnFocus = True
+        Me.qtxtContType9.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtContType9.Editable = False
+        Me.qtxtContType9.EnforceLowerCase = False
+        Me.qtxtContType9.EnforceNormalCase = False
+        Me.qtxtContType9.EnforceUpperCase = False
+        Me.qtxtContType9.HasAssociateLabel = False
+        Me.qtxtContType9.Location = New System.Drawing.Point(418, 110)
+        Me.qtxtContType9.MaxLength = 2
+        Me.qtxtContType9.MoneyPrecision = 2
+        Me.qtxtContType9.Name = "qtxtContType9"
+        Me.qtxtContType9.ReadOnly = True
+        Me.qtxtContType9.Size = New System.Drawing.Size(22, 20)
+        Me.qtxtContType9.TabIndex = 164
+        Me.qtxtContType9.TabStop = False
+        '
+        'qtxtContType8
+        '
+        Me.qtxtContType8.AllowNegativeNumbers = False
+        Me.qtxtContType8.AssociateLabel = Nothing
+        Me.qtxtContType8.AssociateLabelAutoSize = False
+        Me.qtxtContType8.AssociateLabelHighlightOnFocus = False
+        Me.qtxtContType8.AssociateLabelPadding = 0
+        Me.qtxtContType8.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtContType8.AssociateLabelText = Nothing
+        Me.qtxtContType8.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtContType8.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtContType8.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtContType8.ChangeBackColorOnFocus = True
+        Me.qtxtContType8.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtContType8.Editable = False
+        Me.qtxtContType8.EnforceLowerCase = False
+        Me.qtxtContType8.EnforceNormalCase = False
+        Me.qtxtContType8.EnforceUpperCase = False
+        Me.qtxtContType8.HasAssociateLabel = False
+        Me.qtxtContType8.Location = New System.Drawing.Point(392, 110)
+        Me.qtxtContType8.MaxLength = 2
+        Me.qtxtContType8.MoneyPrecision = 2
+        Me.qtxtContType8.Name = "qtxtContType8"
+        Me.qtxtContType8.ReadOnly = True
+        Me.qtxtContType8.Size = New System.Drawing.Size(22, 20)
+        Me.qtxtContType8.TabIndex = 163
+        Me.qtxtContType8.TabStop = False
+        '
+        'qtxtContType7
+        '
+        Me.qtxtContType7.AllowNegativeNumbers = False
+        Me.qtxtContType7.AssociateLabel = Nothing
+        Me.qtxtContType7.AssociateLabelAutoSize = False
+        Me.qtxtContType7.AssociateLabelHighlightOnFocus = False
+        Me.qtxtContType7.AssociateLabelPadding = 0
+        Me.qtxtContType7.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtContType7.AssociateLabelText = Nothing
+        Me.qtxtContType7.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtContType7.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtContType7.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtContType7.ChangeBackColorOnFocus = True
+        Me.qtxtContType7.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtContType7.Editable = False
+        Me.qtxtContType7.EnforceLowerCase = False
+        Me.qtxtContType7.EnforceNormalCase = False
+        Me.qtxtContType7.EnforceUpperCase = False
+        Me.qtxtContType7.HasAssociateLabel = False
+        Me.qtxtContType7.Location = New System.Drawing.Point(366, 110)
+        Me.qtxtContType7.MaxLength = 2
+        Me.qtxtContType7.MoneyPrecision = 2
+        Me.qtxtContType7.Name = "qtxtContType7"
+        Me.qtxtContType7.ReadOnly = True
+        Me.qtxtContType7.Size = New System.Drawing.Size(22, 20)
+        Me.qtxtContType7.TabIndex = 162
+        Me.qtxtContType7.TabStop = False
+        '
+        'qtxtContType6
+        '
+        Me.qtxtContType6.AllowNegativeNumbers = False
+        Me.qtxtContType6.AssociateLabel = Nothing
+        Me.qtxtContType6.AssociateLabelAutoSize = False
+        Me.qtxtContType6.AssociateLabelHighlightOnFocus = False
+        Me.qtxtContType6.AssociateLabelPadding = 0
+        Me.qtxtContType6.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtContType6.AssociateLabelText = Nothing
+        Me.qtxtContType6.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtContType6.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtContType6.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtContType6.ChangeBackColorOnFocus = True
+        Me.qtxtContType6.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtContType6.Editable = False
+        Me.qtxtContType6.EnforceLowerCase = False
+        Me.qtxtContType6.EnforceNormalCase = False
+        Me.qtxtContType6.EnforceUpperCase = False
+        Me.qtxtContType6.HasAssociateLabel = False
+        Me.qtxtContType6.Location = New System.Drawing.Point(340, 110)
+        Me.qtxtContType6.MaxLength = 2
+        Me.qtxtContType6.MoneyPrecision = 2
+        Me.qtxtContType6.Name = "qtxtContType6"
+        Me.qtxtContType6.ReadOnly = True
+        Me.qtxtContType6.Size = New System.Drawing.Size(22, 20)
+        Me.qtxtContType6.TabIndex = 161
+        Me.qtxtContType6.TabStop = False
+        '
+        'qtxtContType5
+        '
+        Me.qtxtContType5.AllowNegativeNumbers = False
+        Me.qtxtContType5.AssociateLabel = Nothing
+        Me.qtxtContType5.AssociateLabelAutoSize = False
+        Me.qtxtContType5.AssociateLabelHighlightOnFocus = False
+        Me.qtxtContType5.AssociateLabelPadding = 0
+        Me.qtxtContType5.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtContType5.AssociateLabelText = Nothing
+        Me.qtxtContType5.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtContType5.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtContType5.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtContType5.ChangeBackColorOnFocus = True
+        Me.qtxtContType5.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtContType5.Editable = False
+        Me.qtxtContType5.EnforceLowerCase = False
+        Me.qtxtContType5.EnforceNormalCase = False
+        Me.qtxtContType5.EnforceUpperCase = False
+        Me.qtxtContType5.HasAssociateLabel = False
+        Me.qtxtContType5.Location = New System.Drawing.Point(314, 110)
+        Me.qtxtContType5.MaxLength = 2
+        Me.qtxtContType5.MoneyPrecision = 2
+        Me.qtxtContType5.Name = "qtxtContType5"
+        Me.qtxtContType5.ReadOnly = True
+        Me.qtxtContType5.Size = New System.Drawing.Size(22, 20)
+        Me.qtxtContType5.TabIndex = 160
+        Me.qtxtContType5.TabStop = False
+        '
+        'qtxtContType4
+        '
+        Me.qtxtContType4.AllowNegativeNumbers = False
+        Me.qtxtContType4.AssociateLabel = Nothing
+        Me.qtxtContType4.AssociateLabelAutoSize = False
+        Me.qtxtContType4.AssociateLabelHighlightOnFocus = False
+        Me.qtxtContType4.AssociateLabelPadding = 0
+        Me.qtxtContType4.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtContType4.AssociateLabelText = Nothing
+        Me.qtxtContType4.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtContType4.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtContType4.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtContType4.ChangeBackColorOnFocus = True
+        Me.qtxtContType4.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtContType4.Editable = False
+        Me.qtxtContType4.EnforceLowerCase = False
+        Me.qtxtContType4.EnforceNormalCase = False
+        Me.qtxtContType4.EnforceUpperCase = False
+        Me.qtxtContType4.HasAssociateLabel = False
+        Me.qtxtContType4.Location = New System.Drawing.Point(288, 110)
+        Me.qtxtContType4.MaxLength = 2
+        Me.qtxtContType4.MoneyPrecision = 2
+        Me.qtxtContType4.Name = "qtxtContType4"
+        Me.qtxtContType4.ReadOnly = True
+        Me.qtxtContType4.Size = New System.Drawing.Size(22, 20)
+        Me.qtxtContType4.TabIndex = 159
+        Me.qtxtContType4.TabStop = False
+        '
+        'qtxtContType3
+        '
+        Me.qtxtContType3.AllowNegativeNumbers = False
+        Me.qtxtContType3.AssociateLabel = Nothing
+        Me.qtxtContType3.AssociateLabelAutoSize = False
+        Me.qtxtContType3.AssociateLabelHighlightOnFocus = False
+        Me.qtxtContType3.AssociateLabelPadding = 0
+        Me.qtxtContType3.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtContType3.AssociateLabelText = Nothing
+        Me.qtxtContType3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtContType3.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtContType3.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtContType3.ChangeBackColorOnFocus = True
+        Me.qtxtContType3.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtContType3.Editable = False
+        Me.qtxtContType3.EnforceLowerCase = False
+        Me.qtxtContType3.EnforceNormalCase = False
+        Me.qtxtContType3.EnforceUpperCase = False
+        Me.qtxtContType3.HasAssociateLabel = False
+        Me.qtxtContType3.Location = New System.Drawing.Point(262, 110)
+        Me.qtxtContType3.MaxLength = 2
+        Me.qtxtContType3.MoneyPrecision = 2
+        Me.qtxtContType3.Name = "qtxtContType3"
+        Me.qtxtContType3.ReadOnly = True
+        Me.qtxtContType3.Size = New System.Drawing.Size(22, 20)
+        Me.qtxtContType3.TabIndex = 158
+        Me.qtxtContType3.TabStop = False
+        '
+        'qtxtContType2
+        '
+        Me.qtxtContType2.AllowNegativeNumbers = False
+        Me.qtxtContType2.AssociateLabel = Nothing
+        Me.qtxtContType2.AssociateLabelAutoSize = False
+        Me.qtxtContType2.AssociateLabelHighlightOnFocus = False
+        Me.qtxtContType2.AssociateLabelPadding = 0
+        Me.qtxtContType2.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtContType2.AssociateLabelText = Nothing
+        Me.qtxtContType2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtContType2.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtContType2.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtContType2.ChangeBackColorOnFocus = True
+        Me.qtxtContType2.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtContType2.Editable = False
+        Me.qtxtContType2.EnforceLowerCase = False
+        Me.qtxtContType2.EnforceNormalCase = False
+        Me.qtxtContType2.EnforceUpperCase = False
+        Me.qtxtContType2.HasAssociateLabel = False
+        Me.qtxtContType2.Location = New System.Drawing.Point(236, 110)
+        Me.qtxtContType2.MaxLength = 2
+        Me.qtxtContType2.MoneyPrecision = 2
+        Me.qtxtContType2.Name = "qtxtContType2"
+        Me.qtxtContType2.ReadOnly = True
+        Me.qtxtContType2.Size = New System.Drawing.Size(22, 20)
+        Me.qtxtContType2.TabIndex = 157
+        Me.qtxtContType2.TabStop = False
+        '
+        'qtxtContType1
+        '
+        Me.qtxtContType1.AllowNegativeNumbers = False
+        Me.qtxtContType1.AssociateLabel = Nothing
+        Me.qtxtContType1.AssociateLabelAutoSize = False
+        Me.qtxtContType1.AssociateLabelHighlightOnFocus = False
+        Me.qtxtContType1.AssociateLabelPadding = 0
+        Me.qtxtContType1.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtContType1.AssociateLabelText = Nothing
+        Me.qtxtContType1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtContType1.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtContType1.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtContType1.ChangeBackColorOnFocus = True
+        Me.qtxtContType1.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtContType1.Editable = False
+        Me.qtxtContType1.EnforceLowerCase = False
+        Me.qtxtContType1.EnforceNormalCase = False
+        Me.qtxtContType1.EnforceUpperCase = False
+        Me.qtxtContType1.HasAssociateLabel = False
+        Me.qtxtContType1.Location = New System.Drawing.Point(210, 110)
+        Me.qtxtContType1.MaxLength = 2
+        Me.qtxtContType1.MoneyPrecision = 2
+        Me.qtxtContType1.Name = "qtxtContType1"
+        Me.qtxtContType1.ReadOnly = True
+        Me.qtxtContType1.Size = New System.Drawing.Size(22, 20)
+        Me.qtxtContType1.TabIndex = 156
+        Me.qtxtContType1.TabStop = False
+        '
+        'lblSSN
+        '
+        Me.lblSSN.AutoSize = True
+        Me.lblSSN.Location = New System.Drawing.Point(165, 188)
+        Me.lblSSN.Name = "lblSSN"
+        Me.lblSSN.Size = New System.Drawing.Size(35, 13)
+        Me.lblSSN.TabIndex = 155
+        Me.lblSSN.Text = "SSN :"
+        Me.lblSSN.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblContType
+        '
+        Me.lblContType.AutoSize = True
+        Me.lblContType.Location = New System.Drawing.Point(120, 113)
+        Me.lblContType.Name = "lblContType"
+        Me.lblContType.Size = New System.Drawing.Size(80, 13)
+        Me.lblContType.TabIndex = 154
+        Me.lblContType.Text = "Contract Type :"
+        Me.lblContType.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'qtxtReportTitle
+        '
+        Me.qtxtReportTitle.AllowNegativeNumbers = False
+        Me.qtxtReportTitle.AssociateLabel = Nothing
+        Me.qtxtReportTitle.AssociateLabelAutoSize = False
+        Me.qtxtReportTitle.AssociateLabelHighlightOnFocus = False
+        Me.qtxtReportTitle.AssociateLabelPadding = 0
+        Me.qtxtReportTitle.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.[Default]
+        Me.qtxtReportTitle.AssociateLabelText = Nothing
+        Me.qtxtReportTitle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtReportTitle.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtReportTitle.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtReportTitle.ChangeBackColorOnFocus = True
+        Me.qtxtReportTitle.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.All
+        Me.qtxtReportTitle.Editable = True
+        Me.qtxtReportTitle.EnforceLowerCase = False
+        Me.qtxtReportTitle.EnforceNormalCase = False
+        Me.qtxtReportTitle.EnforceUpperCase = False
+        Me.qtxtReportTitle.HasAssociateLabel = False
+        Me.qtxtReportTitle.Location = New System.Drawing.Point(210, 22)
+        Me.qtxtReportTitle.MaxLength = 30
+        Me.qtxtReportTitle.MoneyPrecision = 2
+        Me.qtxtReportTitle.Name = "qtxtReportTitle"
+        Me.qtxtReportTitle.Size = New System.Drawing.Size(271, 20)
+        Me.qtxtReportTitle.TabIndex = 1
+        '
+        'lblReportTitle
+        '
+        Me.lblReportTitle.AutoSize = True
+        Me.lblReportTitle.Location = New System.Drawing.Point(126, 25)
+        Me.lblReportTitle.Name = "lblReportTitle"
+        Me.lblReportTitle.Size = New System.Drawing.Size(68, 13)
+        Me.lblReportTitle.TabIndex = 65
+        Me.lblReportTitle.Text = "Report Title :"
+        Me.lblReportTitle.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'ucPCN900
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.Controls.Add(Me.tabSelections)
+        Me.Name = "ucPCN900"
+        Me.Size = New System.Drawing.Size(785, 488)
+        Me.tabSelections.ResumeLayout(False)
+        Me.pageMain.ResumeLayout(False)
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents tabSelections As System.Windows.Forms.TabControl
+    Friend WithEvents pageMain As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents qtxtReportTitle As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents lblReportTitle As System.Windows.Forms.Label
+    Friend WithEvents qtxtCtrlGrp6 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtCtrlGrp7 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtCtrlGrp8 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qbtnContractType As System.Windows.Forms.Button
+    Friend WithEvents qtxtCtrlGrp9 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtCtrlGrp10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode6 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode7 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode8 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode9 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qlblPayCode As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtPayCode1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qbttnPayCode As System.Windows.Forms.Button
+    Friend WithEvents qbttnControlGroup As System.Windows.Forms.Button
+    Friend WithEvents qtxtCtrlGrp1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qlblCtrlGrp As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents mskSSN5 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents qtxtCtrlGrp2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtCtrlGrp3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtCtrlGrp4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents mskSSN4 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents qtxtCtrlGrp5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents mskSSN3 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents mskSSN2 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents mskSSN1 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents qtxtContType10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtContType9 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtContType8 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtContType7 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtContType6 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtContType5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtContType4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtContType3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtContType2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtContType1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents lblSSN As System.Windows.Forms.Label
+    Friend WithEvents lblContType As System.Windows.Forms.Label
+    Friend WithEvents qtxtYear As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qcboRun As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents lblSort As System.Windows.Forms.Label
+    Friend WithEvents lblYear As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,56 @@
+Partial Public Class ucPRTSUB
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents qbttnPaySched As System.Windows.Forms.Button
+    Friend WithEvents qtxtPaySched3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPaySched2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPaySched1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel15 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtPayType16 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayType15 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayType14 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayType13 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayType12 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayType11 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode15 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode14 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode13 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode12 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode11 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents qtxtSSN10 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents qtxtSSN9 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents qtxtSSN8 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents qtxtSSN7 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents qtxtSSN6 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents qtxtSSN5 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents qtxtSSN4 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents qtxtSSN3 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents qtxtSSN2 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents qtxtSSN1 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents qtxtRetroPct1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel1 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtBxRpTitle As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel22 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtEndPayrollNumber As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel34 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtStartPayrollNumber As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel33 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtStaDedProfile As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel21 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtPaySchedule As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel11 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents TeltanorLabel10 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtTargetYear As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel9 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents TeltanorLabel8 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qchkPageBreak As TELTANORSystem.GUI.Controls.TELTANORCheckBox
+    Friend WithEvents qchkIncludeTotals As TELTANORSystem.GUI.Controls.TELTANORCheckBox
+    Friend WithEvents TeltanorLabel2 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qcmbRetroSign2 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qtxtRetroPct2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel4 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents TeltanorLabel7 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qcmbRetroSign1 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qlstBxFields As System.Windows.Forms.ListBox
+End Class

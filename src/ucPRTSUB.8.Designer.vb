@@ -1,0 +1,53 @@
+Partial Class ucPRTSUB
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents tabctrlReports As System.Windows.Forms.TabControl
+    Friend WithEvents tabReportSelections As System.Windows.Forms.TabPage
+    Friend WithEvents qbttnListFiles As System.Windows.Forms.Button
+    Friend WithEvents TeltanorLabel6 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents TeltanorLabel5 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents TeltanorLabel3 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtFileMnemonic As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qgrdFiles As TELTANORSystem.GUI.Controls.TELTANORGridNET
+    Friend WithEvents TeltanorLabel23 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents tabSSN As System.Windows.Forms.TabPage
+    Friend WithEvents BackgroundWorker2 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents qtxtBU15 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBU14 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBU13 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBU12 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBU11 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qchkInclPayTransfers As TELTANORSystem.GUI.Controls.TELTANORCheckBox
+    Friend WithEvents qchkInclCancelled As TELTANORSystem.GUI.Controls.TELTANORCheckBox
+    Friend WithEvents qchkInclStartEndDates As TELTANORSystem.GUI.Controls.TELTANORCheckBox
+    Friend WithEvents qchkInclTerm As TELTANORSystem.GUI.Controls.TELTANORCheckBox
+    Friend WithEvents TeltanorLabel30 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtPositionTo As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPositionFrom As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel25 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtSourceYear As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qlblSourceYear As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtPayType10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayType9 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayType8 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayType7 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel12 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtPayType6 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayType5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayType4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayType3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayType1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qbttnPayType As System.Windows.Forms.Button
+    Friend WithEvents qtxtPayType2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode9 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode8 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode7 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtPayCode6 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBU10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBU9 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBU8 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBU7 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBU6 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class ucPaysub
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents qtxtBoxPayLocation5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBoxPayLocation4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBoxPayLocation3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBoxPayLocation2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBoxPayLocation1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qlblPayLocation As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtBoxPayCode5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBoxPayCode4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBoxPayCode3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBoxPayCode2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBoxPayCode1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qlblPayCode As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtBoxCtrlGrp5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBoxCtrlGrp4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBoxCtrlGrp3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBoxCtrlGrp2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBoxCtrlGrp1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qlblCtrlGrp As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtBoxNameTo As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qlblNameTo As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtBoxNameFrom As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qlblNameFrom As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qlblMaxPay As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtBoxMaxPay As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qbttnSnapshot As System.Windows.Forms.Button
+    Friend WithEvents qbttnLoad As System.Windows.Forms.Button
+    Friend WithEvents qchkReportZero As TELTANORSystem.GUI.Controls.TELTANORCheckBox
+    Friend WithEvents qchkBalContract As TELTANORSystem.GUI.Controls.TELTANORCheckBox
+    Friend WithEvents qcbxPrintDeduction As TELTANORSystem.GUI.Controls.TELTANORCheckBox
+    Friend WithEvents qchkOverwrite As TELTANORSystem.GUI.Controls.TELTANORCheckBox
+    Friend WithEvents qgrdPaySchedules As TELTANORSystem.GUI.Controls.TELTANORGridNET
+    Friend WithEvents qbttnPaySchedules As System.Windows.Forms.Button
+    Friend WithEvents TeltanorLabel25 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qlblScheduleDisplayed As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtRCA310File As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel29 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtRCA320File As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel30 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qcboMonthID As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qlMonthID As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qcboMonth As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qtxtYear As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel14 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents TeltanorLabel31 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents btnClearSSN As System.Windows.Forms.Button
+    Friend WithEvents qgrpBxPAY600 As System.Windows.Forms.GroupBox
+    Friend WithEvents TeltanorLabel32 As TELTANORSystem.GUI.Controls.TELTANORLabel
+End Class

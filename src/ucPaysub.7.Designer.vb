@@ -1,0 +1,56 @@
+Partial Class ucPaysub
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents qtbCntrlPaySub1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents qcmbBxAction As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qlblRange As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qlblTitle1 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qlblAction As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qcmbBxFrom As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qcmbBxTo As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qgrpBxAction As System.Windows.Forms.GroupBox
+    Friend WithEvents qlblTitle2 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qgrpBxReport As System.Windows.Forms.GroupBox
+    Friend WithEvents qtxtBxYr As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qlblYr As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qlblPayrollName As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qlblPayDate As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qlblPeriodEnd As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qdtpPayDate As TELTANORSystem.GUI.Controls.TELTANORDateTimePicker2
+    Friend WithEvents qdtpEndDate As TELTANORSystem.GUI.Controls.TELTANORDateTimePicker2
+    Friend WithEvents qlblTitle3 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qgrdNtDistrict As TELTANORSystem.GUI.Controls.TELTANORGridNET
+    Friend WithEvents qgrdNtPayroll As TELTANORSystem.GUI.Controls.TELTANORGridNET
+    Friend WithEvents qgrdNtLstRpt As TELTANORSystem.GUI.Controls.TELTANORGridNET
+    Friend WithEvents qlblTitle4 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qgrpBxReport3 As System.Windows.Forms.GroupBox
+    Friend WithEvents qcmbBxSsnMask As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qlblSsnMask As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtBxRepTitle3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qlblRepTitle3 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qlblSsnMaskExp As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qcmbBxPayName As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qgrpBxPAY500 As System.Windows.Forms.GroupBox
+    Friend WithEvents qcmbBx500Sort As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qlblPay500Sort As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qlblPay500RpTitle As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtBxRpTitle500 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qgrpBxSnapshot As System.Windows.Forms.GroupBox
+    Friend WithEvents qtxtBxSnapDesc As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel24 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtBxSnapName As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel23 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qgrpBxPAY615 As System.Windows.Forms.GroupBox
+    Friend WithEvents TeltanorLabel22 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents TeltanorLabel21 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtBxSer615T As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel20 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtBxSer615F As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel19 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents TeltanorLabel18 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qgrpBxRCA320 As System.Windows.Forms.GroupBox
+End Class

@@ -1,0 +1,49 @@
+Partial Class ucPaysub
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents qtxtBxPayType1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qlblPayType As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qcmbBx512Sort As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qcmbBx510Sort As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qlbl512Sort As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qlbl510Sort As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qgrpBoxOption As System.Windows.Forms.GroupBox
+    Friend WithEvents qbttnRetSys As System.Windows.Forms.Button
+    Friend WithEvents qbttnPayCode As System.Windows.Forms.Button
+    Friend WithEvents qbttnPayLocation As System.Windows.Forms.Button
+    Friend WithEvents qbttnCtrlGp As System.Windows.Forms.Button
+    Friend WithEvents qtxtBxSSN5T As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel9 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents TeltanorLabel10 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtBxSSN5S As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBxSSN5F As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBxSSN4T As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel7 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents TeltanorLabel8 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtBxSSN4S As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBxSSN4F As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBxSSN3T As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel5 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents TeltanorLabel6 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtBxSSN3S As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBxSSN3F As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBxSSN2T As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel3 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents TeltanorLabel4 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtBxSSN2S As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBxSSN2F As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBxSSN1T As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents TeltanorLabel2 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents TeltanorLabel1 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtBxSSN1S As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBxSSN1F As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qlblSSN As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtBoxGrp As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qlblGrp As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtBoxRet5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBoxRet4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBoxRet3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBoxRet2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBoxRet1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qlblRetSystem As TELTANORSystem.GUI.Controls.TELTANORLabel
+End Class

@@ -1,0 +1,51 @@
+Partial Class ucReprint
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents qcmbBx320_19 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qcmbBx320_17 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qcmbBx320_15 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qcmbBx320_13 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qcmbBx320_11 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qlbl320_19 As QSSSystem.GUI.Controls.QSSLabel
+    Friend WithEvents qlbl320_17 As QSSSystem.GUI.Controls.QSSLabel
+    Friend WithEvents qlbl320_15 As QSSSystem.GUI.Controls.QSSLabel
+    Friend WithEvents qlbl320_13 As QSSSystem.GUI.Controls.QSSLabel
+    Friend WithEvents qlbl320_11 As QSSSystem.GUI.Controls.QSSLabel
+    Friend WithEvents qcmbBx320_10 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qcmbBx320_20 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qcmbBx320_18 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qcmbBx320_16 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qcmbBx320_14 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qcmbBx320_12 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qlbl320_20 As QSSSystem.GUI.Controls.QSSLabel
+    Friend WithEvents qlbl320_18 As QSSSystem.GUI.Controls.QSSLabel
+    Friend WithEvents qlbl320_16 As QSSSystem.GUI.Controls.QSSLabel
+    Friend WithEvents qlbl320_14 As QSSSystem.GUI.Controls.QSSLabel
+    Friend WithEvents qlbl320_12 As QSSSystem.GUI.Controls.QSSLabel
+    Friend WithEvents qcmbBx320_24 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qcmbBx320_22 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qlbl320_24 As QSSSystem.GUI.Controls.QSSLabel
+    Friend WithEvents qlbl320_22 As QSSSystem.GUI.Controls.QSSLabel
+    Friend WithEvents qcmbBx320_23 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qcmbBx320_21 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qlbl320_23 As QSSSystem.GUI.Controls.QSSLabel
+    Friend WithEvents qlbl320_21 As QSSSystem.GUI.Controls.QSSLabel
+    Friend WithEvents qgrpBxPay322 As System.Windows.Forms.GroupBox
+    Friend WithEvents qcmbBx322_24 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qcmbBx322_22 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qlbl322_24 As QSSSystem.GUI.Controls.QSSLabel
+    Friend WithEvents qlbl322_22 As QSSSystem.GUI.Controls.QSSLabel
+    Friend WithEvents qcmbBx322_23 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qcmbBx322_21 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qlbl322_23 As QSSSystem.GUI.Controls.QSSLabel
+    Friend WithEvents qlbl322_21 As QSSSystem.GUI.Controls.QSSLabel
+    Friend WithEvents qcmbBx322_20 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qcmbBx322_18 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qcmbBx322_16 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qcmbBx322_14 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qcmbBx322_12 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents qlbl322_20 As QSSSystem.GUI.Controls.QSSLabel
+    Friend WithEvents qlbl322_18 As QSSSystem.GUI.Controls.QSSLabel
+    Friend WithEvents qlbl322_16 As QSSSystem.GUI.Controls.QSSLabel
+    Friend WithEvents qlbl322_14 As QSSSystem.GUI.Controls.QSSLabel
+End Class
