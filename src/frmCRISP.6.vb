@@ -14,7 +14,6 @@ Partial Public Class frmCRISP
     Implements TELTANORSystem.TELTANORNetBase.IDataForm
     Implements IEmployeeStatusContainer
 
-    Public Event DataFormShown As TELTANORSystem.TELTANORNetBase.IDataForm.DataFormShownEventHandler Implements TELTANORSystem.TELTANORNetBase.IDataForm.DataFormShown
 
 
 

@@ -39,13 +39,6 @@ Partial Public Class frmCRISP
     Friend WithEvents qtxtSSN As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents tsmSearch As System.Windows.Forms.ToolStripMenuItem
 
-    ''' <summary>
-    ''' These events satisfy the IDataForm contract. Their names and delegate types must match the
-    ''' interface declarations, or the Implements clauses will not compile.
-    ''' </summary>
-    Public Event DataFormClosed As IDataForm.DataFormClosedEventHandler Implements IDataForm.DataFormClosed
-    Public Event DataFormShown As IDataForm.DataFormShownEventHandler Implements IDataForm.DataFormShown
-    Public Event DataObjectChanged As IDataForm.DataObjectChangedEventHandler Implements IDataForm.DataObjectChanged
 
     Private _MyMode As ConstantsAndStructures.TELTANOREnumerations.DATA_FORM_MODE
     Private _MyID As String

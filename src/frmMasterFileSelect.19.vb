@@ -16,8 +16,6 @@ Partial Public Class frmMasterFileSelect
     Private arrayEntryFound() As Boolean = New Boolean(20) {}
     Private arrayEntryValue() As String = New String(20) {}
     Private _IsSearching As Boolean = False
-    Private booSortByCode As Boolean = False
-    Private booSortByDesc As Boolean = False
     Private _intcount As Integer = 20
     Private WithEvents _XDSCB As New MyXDSCallBack
 

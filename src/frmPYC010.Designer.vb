@@ -74,13 +74,6 @@ Partial Public Class frmPYC010
 
 
 
-    Private WithEvents _dgrdcmbReportCycle As System.Windows.Forms.DataGridViewComboBoxColumn
-    Private WithEvents _dgrdcmbPayName As System.Windows.Forms.DataGridViewComboBoxColumn
-    Private WithEvents _dgrdcmbType As System.Windows.Forms.DataGridViewComboBoxColumn
-
-    Private WithEvents _dgrdcmbReportCycle2 As System.Windows.Forms.DataGridViewComboBoxColumn
-    Private WithEvents _dgrdcmbPayName2 As System.Windows.Forms.DataGridViewComboBoxColumn
-    Private WithEvents _dgrdcmbType2 As System.Windows.Forms.DataGridViewComboBoxColumn
 
 
 

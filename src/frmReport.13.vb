@@ -10,7 +10,7 @@ Partial Public Class frmReport
     ''' User control holding the PAY802 entry boxes that CheckPAY802 reads through the With block
     ''' below.
     ''' </summary>
-    Friend WithEvents PAY802 As ucPAY802
+    Private _PAY802 As ucPAY802
 
 #Region "Control Validation - PAY802"
 

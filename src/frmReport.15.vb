@@ -9,29 +9,29 @@ Partial Public Class frmReport
     ''' WithEvents lets Handles clauses in this partial class bind to these panels' events.
     ''' Assigning a new instance to one of these fields moves those handlers onto the new instance.
     ''' </summary>
-    Friend WithEvents CRD005 As ucCRD005
-    Friend WithEvents PAY9SB As ucPAY9SB
-    Friend WithEvents SMFBMR As ucSMFBMR
-    Friend WithEvents PYB000 As ucPYB000
-    Friend WithEvents PYB400 As ucPYB400
-    Friend WithEvents PYB010 As ucPYB010
-    Friend WithEvents PYB200 As ucPYB200
-    Friend WithEvents PTA200 As ucPTA200
-    Friend WithEvents PTA210 As ucPTA210
-    Friend WithEvents PTA400 As ucPTA400
-    Friend WithEvents PTA910 As ucPTA910
-    Friend WithEvents XPIR10 As ucXPIR10
-    Friend WithEvents XPI200 As ucXPI200
-    Friend WithEvents XPI410 As ucXPI410
-    Friend WithEvents BEN310 As ucBEN310
-    Friend WithEvents PERCECN As ucPERCECN
-    Friend WithEvents PPR901 As ucPPR901
-    Friend WithEvents PAY698 As ucPAY698
-    Friend WithEvents PAF500 As ucPAF500
-    Friend WithEvents PAF510 As ucPAF510
-    Friend WithEvents SBFDTR As ucSBFDTR
-    Friend WithEvents SBFUPL As ucSBFUPL
-    Friend WithEvents DED622 As ucDED622
+    Private _CRD005 As ucCRD005
+    Private _PAY9SB As ucPAY9SB
+    Private _SMFBMR As ucSMFBMR
+    Private _PYB000 As ucPYB000
+    Private _PYB400 As ucPYB400
+    Private _PYB010 As ucPYB010
+    Private _PYB200 As ucPYB200
+    Private _PTA200 As ucPTA200
+    Private _PTA210 As ucPTA210
+    Private _PTA400 As ucPTA400
+    Private _PTA910 As ucPTA910
+    Private _XPIR10 As ucXPIR10
+    Private _XPI200 As ucXPI200
+    Private _XPI410 As ucXPI410
+    Private _BEN310 As ucBEN310
+    Private _PERCECN As ucPERCECN
+    Private _PPR901 As ucPPR901
+    Private _PAY698 As ucPAY698
+    Private _PAF500 As ucPAF500
+    Private _PAF510 As ucPAF510
+    Private _SBFDTR As ucSBFDTR
+    Private _SBFUPL As ucSBFUPL
+    Private _DED622 As ucDED622
 
 #Region "Event"
     ''' <summary>

@@ -5,9 +5,9 @@ Imports TELTANORSystem.TELTANORNetBase.CoreRoutines
 Partial Public Class frmReport
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents PAYGCCSC As ucPAYGCCSC
-    Friend WithEvents PAYGCC As ucPAYGCC
-    Friend WithEvents BMGAFI As ucBMGAMFidelity
+    Private _PAYGCCSC As ucPAYGCCSC
+    Private _PAYGCC As ucPAYGCC
+    Private _BMGAFI As ucBMGAMFidelity
 
     ''' <summary>
     ''' Returns True when an entry fails and False when all pass. Equal From and To dates are

@@ -72,16 +72,6 @@ Partial Public Class ucBMI010
 
 
     ''' <summary>
-    ''' This is a value type. Reading an element of MonthCycles into a variable copies the
-    ''' structure, so reassigning a field on the copy leaves the array element unchanged. Changes
-    ''' made through the control references do reach the shared controls.
-    ''' </summary>
-    Structure MonthCyclesStruct
-        Dim lblMonth As Label
-        Dim lblMonthYear As TELTANORTextBox
-        Dim cmbInvCycle As TELTANORComboBox
-    End Structure
-    ''' <summary>
     ''' This starts as an empty string rather than Nothing, so code in the assembly can read it
     ''' without a Nothing check.
     ''' </summary>
