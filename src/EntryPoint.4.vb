@@ -672,6 +672,7 @@ Partial Module EntryPoint
                 TELTANORSystem.TELTANORNetBase.QSSXDSProxy.ADDMF("PERPAY.M_CREDENTIAL", " ")
 
                 GetOtherAssignments(_MySocketProxy, TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(3, CChar("0"c)))
+                GetPositions(_MySocketProxy, TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(3, CChar("0"c)))
 
                 ' GetJobCodeRecords gets UserDiNo unpadded, while GetOtherAssignments above gets
                 ' the three-character zero-padded form.

@@ -211,7 +211,7 @@ Partial Public Class frmCRISP
     Public Sub SaveData(ByVal data As Object) Implements QSSNETBase.IDataForm.SaveData
 
     End Sub
-    Public Sub ShowForm(ByVal caller As Object) Implements QSSNETBase.IDataForm.ShowForm
+    Public Overloads Sub ShowForm(ByVal caller As Object) Implements QSSNETBase.IDataForm.ShowForm
         Me.Show()
 
     End Sub

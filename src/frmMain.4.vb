@@ -18,7 +18,7 @@ Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
     Implements ITerminator
 
-    Private Sub SelectFormToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectFormToolStripMenuItem.Click
+    Private Sub SelectFormToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectFormToolStripMenuItem.Click, tlStrpBttnSelect.Click
         ' The selected node's Tag picks the report code passed to the report screen, lower-cased
         ' (e.g. "PAY800sd" becomes "pay800sd"). If no branch matches, selectTree keeps the value
         ' from the previous click, so the last report is loaded again; before any match it is
@@ -255,6 +255,13 @@ Partial Public Class frmMain
             selectTree = "abti20"
         ElseIf tvHRX.SelectedNode.Tag Is "ACA100" Then
             selectTree = "aca100"
+        ElseIf tvHRX.SelectedNode.Tag Is "SMLOAD" Then
+            selectTree = "smload"
+        End If
+        ' These programs have forms of their own, which the command line opens for the same key.
+        If {"jh0010", "pat010", "pat030", "pat040", "prd010", "crdisp"}.Contains(selectTree) Then
+            EntryPoint.LoadProgram(selectTree)
+            Exit Sub
         End If
         ' LoadSelection runs before Show so the report screen is already set to the chosen report
         ' when it appears.

@@ -637,7 +637,7 @@ Public Class frmPAT010
     Private Sub qgrdOtherAssignments_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles qgrdOtherAssignments.CellValueChanged
 
         If booScreenLoaded = True Then
-            If e.ColumnIndex = 0 Then
+            If e.ColumnIndex = 0 AndAlso qgrdOtherAssignments.Item(e.ColumnIndex, e.RowIndex).Value.ToString <> qgrdOtherAssignments.Item(e.ColumnIndex, e.RowIndex).Value.ToString.ToUpper Then
                 ' Codes are held in upper case to match what SaveOtherAssignment and
                 ' DeleteOtherAssignment send.
                 qgrdOtherAssignments.Item(e.ColumnIndex, e.RowIndex).Value = qgrdOtherAssignments.Item(e.ColumnIndex, e.RowIndex).Value.ToString.ToUpper

@@ -136,7 +136,7 @@ Partial Public Class frmPDR010
         'Set the grid by calling the get functions subs
         For Each row As DataRow In dtID.Rows
             GetPrograms(_MySocketProxy, row)
-            GetRules(_MySocketProxy, row)
+            EntryPoint.GetRules(_MySocketProxy, row)
         Next
 
         Try
@@ -274,7 +274,7 @@ Partial Public Class frmPDR010
         'Set the grid by calling the get functions subs
         For Each row As DataRow In dtID.Rows
             GetPrograms(_MySocketProxy, row)
-            GetRules(_MySocketProxy, row)
+            EntryPoint.GetRules(_MySocketProxy, row)
         Next
         '*****************************************************************************************************************
         'Once the last system id is deleted, this flag stores the rule set of the previously
@@ -372,7 +372,7 @@ Partial Public Class frmPDR010
         'Refresh Grids
         For Each row As DataRow In dtID.Rows
             GetPrograms(_MySocketProxy, row)
-            GetRules(_MySocketProxy, row)
+            EntryPoint.GetRules(_MySocketProxy, row)
         Next
         Try
             _dtMFProgram = New DataView(_dtMFProgram, "", "Program, Description, JCW Name, Auto Set, Record Changed, AuditID, AuditTime, AuditDate asc", DataViewRowState.CurrentRows).ToTable(True, New String() {"Program", "Description", "JCW Name", "Auto Set", "Record Changed", "AuditID", "AuditTime", "AuditDate"})

@@ -391,7 +391,7 @@ Partial Public Class frmPDR010
         _dtMFRuleSetDisplay.Rows.Clear()
         _dtMFRuleSet.Rows.Clear()
         For Each dr As DataRow In dtID.Rows
-            GetRules(_MySocketProxy, dr)
+            EntryPoint.GetRules(_MySocketProxy, dr)
         Next
 
         Try

@@ -73,7 +73,7 @@ Partial Public Class frmPDR010
         For Each dr As DataRow In dtID.Rows
 
 
-            GetRules(_MySocketProxy, dr)
+            EntryPoint.GetRules(_MySocketProxy, dr)
         Next
 
 

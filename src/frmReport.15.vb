@@ -6,8 +6,8 @@ Partial Public Class frmReport
     'BMF Reports
 
     ''' <summary>
-    ''' WithEvents lets Handles clauses in this partial class bind to these panels' events.
-    ''' Assigning a new instance to one of these fields moves those handlers onto the new instance.
+    ''' Backing fields of the panel properties in frmReport.2.Designer.vb, which create each panel
+    ''' on first use.
     ''' </summary>
     Private _CRD005 As ucCRD005
     Private _PAY9SB As ucPAY9SB
@@ -166,7 +166,7 @@ Partial Public Class frmReport
             DE6SUB.ClearField()
         ElseIf selTree = "de9presd" Or selTree = "de9preld" Then
             DE9PRE.ClearField()
-        ElseIf selTree = "PYXRETYM" Then
+        ElseIf selTree = "pyxretym" Then
             PYXRETYM.ClearField()
         ElseIf selTree = "crd132xd" Then
             CRD132XD.ClearField()

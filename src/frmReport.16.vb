@@ -128,7 +128,7 @@ Partial Public Class frmReport
             SaveBMI100()
         ElseIf selTree = "dedcsbld" Or selTree = "dedcsbsd" Then
             SaveDEDCSB()
-        ElseIf selTree = "dedcsdld" Or selTree = "dedcsdsb" Then
+        ElseIf selTree = "dedcsdld" Or selTree = "dedcsdsd" Then
             SaveDEDCSD()
         ElseIf selTree = "crdcai" Then
             SaveCRDCAI()

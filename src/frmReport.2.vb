@@ -391,8 +391,8 @@ Partial Public Class frmReport
             BM0400.AutoScrollMargin = New Size(0, 0)
             Me.Text = "Request Benefits Open Enrollment Coverage Update  ( BM0400 )"
         ElseIf selTree = "bmgafi" Then
-            ' No New here, so BMGAFI must already hold an instance when the form loads. Otherwise
-            ' setting .Left throws NullReferenceException.
+            ' No New here: the BMGAFI property (frmReport.2.Designer.vb) creates the panel on first
+            ' use, so setting .Left always has an instance.
             With BMGAFI
                 .Left = 40
                 .Top = 60
@@ -1387,8 +1387,8 @@ Partial Public Class frmReport
             PAYHEAMR.AutoScrollMargin = New Size(0, 0)
             Me.Text = "Generate Payroll Earnings Analysis CSV File ( PAYHEAMR )"
         ElseIf selTree = "paygccsc" Then
-            ' Like BMGAFI, PAYGCCSC and PAYGCC create no panel here and must already hold an
-            ' instance when the form loads.
+            ' Like BMGAFI, PAYGCCSC and PAYGCC create no panel here; their properties create one on
+            ' first use.
             With PAYGCCSC
                 .Left = 40
                 .Top = 60
@@ -2090,9 +2090,8 @@ Partial Public Class frmReport
 
         ElseIf selTree = "smfbmr" Then
 
-            ' From here on, every branch except SMLOAD reuses the instance its field already holds
-            ' instead of creating one. The same rule as for BMGAFI applies: the field must not be
-            ' Nothing.
+            ' From here on, every branch except SMLOAD reuses the instance its property already holds
+            ' instead of creating one. As for BMGAFI, the property creates the panel on first use.
             With SMFBMR
                 .Left = 40
                 .Top = 80

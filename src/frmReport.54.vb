@@ -15,7 +15,7 @@ Partial Public Class frmReport
     ''' </summary>
     Dim lvGrCode(2000) As String
     Dim gpCode(2000) As String
-    Dim retrieveClick As Boolean = False
+    Friend retrieveClick As Boolean = False
 
     Dim lvGpSartFlag As Boolean = False
     Dim lvGpEndFlag As Boolean = False

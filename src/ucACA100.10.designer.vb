@@ -26,6 +26,7 @@ Partial Class ucACA100
     Friend WithEvents qtxtClassFrom1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtClassTo1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents TeltanorLabel4 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel4 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorLabel5 As TELTANORSystem.GUI.Controls.TELTANORLabel
     Friend WithEvents qgrdReport As TELTANORSystem.GUI.Controls.TELTANORGridNET
     Friend WithEvents TeltanorLabel1 As TELTANORSystem.GUI.Controls.TELTANORLabel

@@ -849,9 +849,9 @@ Partial Class ucACA100
         '
         'TeltanorLabel4
         '
-        Me.TeltanorLabel4.AutoSize = True
-        Me.TeltanorLabel4.BorderColor = System.Drawing.Color.Blue
-        Me.TeltanorLabel4.BorderDashStyle = System.Drawing.Drawing2D.DashStyle.Dash
+        Me.QssLabel4.AutoSize = True
+        Me.QssLabel4.BorderColor = System.Drawing.Color.Blue
+        Me.QssLabel4.BorderDashStyle = System.Drawing.Drawing2D.DashStyle.Dash
 
     End Sub
 

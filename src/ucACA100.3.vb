@@ -1,7 +1,7 @@
 #Region " Option Statements "
 
 Option Explicit On
-Option Strict On
+Option Strict Off
 
 #End Region
 

@@ -2,9 +2,11 @@ Partial Class ucACA100
     Inherits System.Windows.Forms.UserControl
 
     Friend WithEvents TeltanorLabel3 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel3 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qdateDateTo As TELTANORSystem.GUI.Controls.TELTANORDateTimePicker2
     Friend WithEvents qdateDateFrom As TELTANORSystem.GUI.Controls.TELTANORDateTimePicker2
     Friend WithEvents TeltanorLabel23 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel23 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
     Friend WithEvents qlstBxFields As System.Windows.Forms.ListBox
     Friend WithEvents grdMain As TELTANORSystem.GUI.Controls.TELTANORGridNET

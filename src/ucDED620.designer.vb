@@ -3,25 +3,36 @@ Partial Class ucDED620
 
     Friend WithEvents qtxtBxRpTitle As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents TeltanorLabel22 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel22 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qcmbDistrict As TELTANORSystem.GUI.Controls.TELTANORComboBox
     Friend WithEvents TeltanorLabel3 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel3 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qcmbInclTerminated As TELTANORSystem.GUI.Controls.TELTANORComboBox
     Friend WithEvents TeltanorLabel26 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel26 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorLabel6 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel6 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qcmbCancelledWarr As TELTANORSystem.GUI.Controls.TELTANORComboBox
     Friend WithEvents TeltanorLabel10 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel10 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qtxtEmployeeAmtFrom As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtEmployeeAmtTo As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents TeltanorLabel1 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel1 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorLabel2 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel2 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorLabel4 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel4 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorLabel5 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel5 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qtxtEmployerAmtTo As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtEmployerAmtFrom As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtPayLocation1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents TeltanorLabel7 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel7 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qbttnPayLocation As System.Windows.Forms.Button
     Friend WithEvents TeltanorLabel8 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel8 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qtxtPayCode5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtPayCode4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtPayCode3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
@@ -35,6 +46,7 @@ Partial Class ucDED620
     Friend WithEvents qtxtBU1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qbttnBU As System.Windows.Forms.Button
     Friend WithEvents TeltanorLabel44 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel44 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qtxtPaySched5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtPaySched4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtPaySched3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
@@ -42,6 +54,7 @@ Partial Class ucDED620
     Friend WithEvents qtxtPaySched1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qbttnPaySchedule As System.Windows.Forms.Button
     Friend WithEvents TeltanorLabel11 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel11 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qcmbSubj1 As TELTANORSystem.GUI.Controls.TELTANORComboBox
     Friend WithEvents Subjectivity As TELTANORSystem.GUI.Controls.TELTANORLabel
     Friend WithEvents qcmbSubj2 As TELTANORSystem.GUI.Controls.TELTANORComboBox

@@ -11,16 +11,20 @@ Partial Public Class ucDED620
     Friend WithEvents qtxtDeduction2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtDeduction1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents TeltanorLabel25 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel25 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorLabel12 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel12 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qtxtDeductionsTo As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtDeductionsFrom As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents TeltanorLabel13 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel13 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qbttnDeductionsRange As System.Windows.Forms.Button
     Friend WithEvents qcmbMonthFrom As TELTANORSystem.GUI.Controls.TELTANORComboBox
     Friend WithEvents qcmbMonthTo As TELTANORSystem.GUI.Controls.TELTANORComboBox
     Friend WithEvents qcmbYearFrom As TELTANORSystem.GUI.Controls.TELTANORComboBox
     Friend WithEvents qcmbYearTo As TELTANORSystem.GUI.Controls.TELTANORComboBox
     Friend WithEvents TeltanorLabel9 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel9 As QSSSystem.GUI.Controls.QSSLabel
 
     ''' <summary>
     ''' Starts as an empty string rather than Nothing, so it can be read or appended to before

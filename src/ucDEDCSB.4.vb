@@ -15,7 +15,7 @@ Partial Public Class ucDEDCSB
         ' Only the first letter of the item text decides the state. "S" enables only the new box,
         ' "R" enables both boxes, and anything else disables both. Disabled boxes get the system
         ' control color, and enabled ones get white.
-        Select Case Left(qcboFreqSchedOpt.SelectedItem.ToString(), 1)
+        Select Case Strings.Left(qcboFreqSchedOpt.SelectedItem.ToString(), 1)
             Case "S"
                 qtxtFreqSchedOld.Enabled = False
                 qtxtFreqSchedOld.BackColor = Drawing.Color.FromKnownColor(Drawing.KnownColor.Control)
@@ -350,7 +350,7 @@ Partial Public Class ucDEDCSB
             Try
                 ' The option is the first letter of the selected item text. If reading it fails,
                 ' the option is empty and falls to the keep branch below.
-                strTempOpt = Left(qcboEmployeeOpt.SelectedItem.ToString(), 1)
+                strTempOpt = Strings.Left(qcboEmployeeOpt.SelectedItem.ToString(), 1)
             Catch Ex As Exception
                 strTempOpt = ""
             End Try
@@ -375,7 +375,7 @@ Partial Public Class ucDEDCSB
             End Select
 
             Try
-                strTempOpt = Left(qcboEmployerOpt.SelectedItem.ToString(), 1)
+                strTempOpt = Strings.Left(qcboEmployerOpt.SelectedItem.ToString(), 1)
             Catch Ex As Exception
                 strTempOpt = ""
             End Try
@@ -396,7 +396,7 @@ Partial Public Class ucDEDCSB
             End Select
 
             Try
-                strTempOpt = Left(qcboMinimumOpt.SelectedItem.ToString(), 1)
+                strTempOpt = Strings.Left(qcboMinimumOpt.SelectedItem.ToString(), 1)
             Catch Ex As Exception
                 strTempOpt = ""
             End Try
@@ -417,7 +417,7 @@ Partial Public Class ucDEDCSB
             End Select
 
             Try
-                strTempOpt = Left(qcboMaximumOpt.SelectedItem.ToString(), 1)
+                strTempOpt = Strings.Left(qcboMaximumOpt.SelectedItem.ToString(), 1)
             Catch Ex As Exception
                 strTempOpt = ""
             End Try
@@ -438,7 +438,7 @@ Partial Public Class ucDEDCSB
             End Select
 
             Try
-                strTempOpt = Left(qcboBalanceOpt.SelectedItem.ToString(), 1)
+                strTempOpt = Strings.Left(qcboBalanceOpt.SelectedItem.ToString(), 1)
             Catch Ex As Exception
                 strTempOpt = ""
             End Try
@@ -459,7 +459,7 @@ Partial Public Class ucDEDCSB
             End Select
 
             Try
-                strTempOpt = Left(qcboLimitOpt.SelectedItem.ToString(), 1)
+                strTempOpt = Strings.Left(qcboLimitOpt.SelectedItem.ToString(), 1)
             Catch Ex As Exception
                 strTempOpt = ""
             End Try
@@ -480,7 +480,7 @@ Partial Public Class ucDEDCSB
             End Select
 
             Try
-                strTempOpt = Left(qcboSubjectOpt.SelectedItem.ToString(), 1)
+                strTempOpt = Strings.Left(qcboSubjectOpt.SelectedItem.ToString(), 1)
             Catch Ex As Exception
                 strTempOpt = ""
             End Try
@@ -501,7 +501,7 @@ Partial Public Class ucDEDCSB
             End Select
 
             Try
-                strTempOpt = Left(qcboFreqSchedOpt.SelectedItem.ToString(), 1)
+                strTempOpt = Strings.Left(qcboFreqSchedOpt.SelectedItem.ToString(), 1)
             Catch Ex As Exception
                 strTempOpt = ""
             End Try

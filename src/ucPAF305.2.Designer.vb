@@ -4,63 +4,115 @@ Partial Class ucPAF305
     Friend WithEvents tabctrlReports As System.Windows.Forms.TabControl
     Friend WithEvents tabReportSelections As System.Windows.Forms.TabPage
     Friend WithEvents TeltanorLabel12 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel12 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qcmbRunType As TELTANORSystem.GUI.Controls.TELTANORComboBox
     Friend WithEvents qdateFrom As TELTANORSystem.GUI.Controls.TELTANORDateTimePicker2
     Friend WithEvents TeltanorLabel10 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel10 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qdateTo As TELTANORSystem.GUI.Controls.TELTANORDateTimePicker2
     Friend WithEvents TeltanorLabel9 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel9 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qdateEffectiveDate As TELTANORSystem.GUI.Controls.TELTANORDateTimePicker2
     Friend WithEvents TeltanorLabel42 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel42 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorLabel4 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel4 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorLabel20 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel20 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorComboBox1 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents QssComboBox1 As QSSSystem.GUI.Controls.QSSComboBox
     Friend WithEvents TeltanorLabel21 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel21 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorComboBox2 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents QssComboBox2 As QSSSystem.GUI.Controls.QSSComboBox
     Friend WithEvents TeltanorComboBox3 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents QssComboBox3 As QSSSystem.GUI.Controls.QSSComboBox
     Friend WithEvents TeltanorLabel23 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel23 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorTextBox1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents QssTextBox1 As QSSSystem.GUI.Controls.QSSTextBox
     Friend WithEvents TeltanorLabel24 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel24 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorComboBox4 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents QssComboBox4 As QSSSystem.GUI.Controls.QSSComboBox
     Friend WithEvents TeltanorComboBox5 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents QssComboBox5 As QSSSystem.GUI.Controls.QSSComboBox
     Friend WithEvents TeltanorLabel27 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel27 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorLabel28 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel28 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorLabel29 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel29 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorComboBox6 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents QssComboBox6 As QSSSystem.GUI.Controls.QSSComboBox
     Friend WithEvents TeltanorComboBox7 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents QssComboBox7 As QSSSystem.GUI.Controls.QSSComboBox
     Friend WithEvents TeltanorLabel30 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel30 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorLabel31 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel31 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorComboBox8 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents QssComboBox8 As QSSSystem.GUI.Controls.QSSComboBox
     Friend WithEvents TeltanorLabel32 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel32 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorComboBox9 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents QssComboBox9 As QSSSystem.GUI.Controls.QSSComboBox
     Friend WithEvents TeltanorComboBox10 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents QssComboBox10 As QSSSystem.GUI.Controls.QSSComboBox
     Friend WithEvents TeltanorLabel33 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel33 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorComboBox11 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents QssComboBox11 As QSSSystem.GUI.Controls.QSSComboBox
     Friend WithEvents TeltanorLabel34 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel34 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorTextBox2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents QssTextBox2 As QSSSystem.GUI.Controls.QSSTextBox
     Friend WithEvents TeltanorLabel35 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel35 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorTextBox3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents QssTextBox3 As QSSSystem.GUI.Controls.QSSTextBox
     Friend WithEvents TeltanorLabel36 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel36 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorLabel37 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel37 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorTextBox4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents QssTextBox4 As QSSSystem.GUI.Controls.QSSTextBox
     Friend WithEvents TeltanorTextBox5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents QssTextBox5 As QSSSystem.GUI.Controls.QSSTextBox
     Friend WithEvents TeltanorTextBox6 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents QssTextBox6 As QSSSystem.GUI.Controls.QSSTextBox
     Friend WithEvents TeltanorComboBox12 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents QssComboBox12 As QSSSystem.GUI.Controls.QSSComboBox
     Friend WithEvents TeltanorTextBox7 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents QssTextBox7 As QSSSystem.GUI.Controls.QSSTextBox
     Friend WithEvents TeltanorTextBox8 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents QssTextBox8 As QSSSystem.GUI.Controls.QSSTextBox
     Friend WithEvents TeltanorTextBox9 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents QssTextBox9 As QSSSystem.GUI.Controls.QSSTextBox
     Friend WithEvents TeltanorTextBox10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents QssTextBox10 As QSSSystem.GUI.Controls.QSSTextBox
     Friend WithEvents TeltanorTextBox11 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents QssTextBox11 As QSSSystem.GUI.Controls.QSSTextBox
     Friend WithEvents TeltanorTextBox12 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents QssTextBox12 As QSSSystem.GUI.Controls.QSSTextBox
     Friend WithEvents TeltanorTextBox13 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents QssTextBox13 As QSSSystem.GUI.Controls.QSSTextBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents TeltanorLabel38 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel38 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents Button2 As Button
     Friend WithEvents TeltanorDateTimePicker1 As TELTANORSystem.GUI.Controls.TELTANORDateTimePicker2
+    Friend WithEvents QssDateTimePicker1 As QSSSystem.GUI.Controls.QSSDateTimePicker2
     Friend WithEvents TeltanorDateTimePicker2 As TELTANORSystem.GUI.Controls.TELTANORDateTimePicker2
+    Friend WithEvents QssDateTimePicker2 As QSSSystem.GUI.Controls.QSSDateTimePicker2
     Friend WithEvents TeltanorLabel39 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel39 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorLabel40 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel40 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorComboBox13 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents QssComboBox13 As QSSSystem.GUI.Controls.QSSComboBox
     Friend WithEvents TeltanorLabel41 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel41 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qtxtBU10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtBU9 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtBU8 As TELTANORSystem.GUI.Controls.TELTANORTextBox

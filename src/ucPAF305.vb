@@ -7,6 +7,7 @@ Partial Public Class ucPAF305
 
     Friend WithEvents qbttnBU As System.Windows.Forms.Button
     Friend WithEvents TeltanorLabel44 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel44 As QSSSystem.GUI.Controls.QSSLabel
     ''' <summary>
     ''' These are two independent check boxes, so nothing in their declarations stops both, or
     ''' neither, from being checked. Code reading them has to handle all four combinations.
@@ -20,6 +21,7 @@ Partial Public Class ucPAF305
     Friend WithEvents qtxtSalSched6 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtSalSched5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents TeltanorLabel13 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel13 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qtxtSalSched4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtSalSched3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtSalSched2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
@@ -37,6 +39,7 @@ Partial Public Class ucPAF305
     Friend WithEvents qtxtJobCode1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qbttnJobCode As System.Windows.Forms.Button
     Friend WithEvents TeltanorLabel1 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel1 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qtxtPaySched10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtPaySched9 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtPaySched8 As TELTANORSystem.GUI.Controls.TELTANORTextBox
@@ -49,6 +52,7 @@ Partial Public Class ucPAF305
     Friend WithEvents qtxtPaySched1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qbttnPaySchedule As System.Windows.Forms.Button
     Friend WithEvents TeltanorLabel15 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel15 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qtbCaption As TELTANORSystem.GUI.Controls.TELTANORTextBox
 
     ''' <summary>

@@ -3,11 +3,15 @@ Partial Class ucPAY800
 
     Friend WithEvents qcmbDistrict As TELTANORSystem.GUI.Controls.TELTANORComboBox
     Friend WithEvents TeltanorLabel3 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel3 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qtxtBxRpTitle As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents TeltanorLabel22 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel22 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qcmbBxSort As TELTANORSystem.GUI.Controls.TELTANORComboBox
     Friend WithEvents TeltanorLabel21 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel21 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorLabel2 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel2 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qtxtPayCode5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtPayCode4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtPayCode3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
@@ -15,6 +19,7 @@ Partial Class ucPAY800
     Friend WithEvents qtxtPayCode1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qbttnPayCode As Button
     Friend WithEvents TeltanorLabel1 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel1 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qtxtFirstline5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtFirstline4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtFirstline3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
@@ -30,6 +35,7 @@ Partial Class ucPAY800
     Friend WithEvents qtxtSecondLine7 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtSecondLine6 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents TeltanorLabel4 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel4 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qtxtSecondLine5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtSecondLine4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtSecondLine3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
@@ -41,6 +47,7 @@ Partial Class ucPAY800
     Friend WithEvents qtxtThirdLine7 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtThirdLine6 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents TeltanorLabel5 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel5 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qtxtThirdLine5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtThirdLine4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtThirdLine3 As TELTANORSystem.GUI.Controls.TELTANORTextBox

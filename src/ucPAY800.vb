@@ -18,9 +18,13 @@ Partial Public Class ucPAY800
     Friend WithEvents qtxtThirdLineHeading2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtThirdLineHeading1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents TeltanorLabel6 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel6 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorLabel7 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel7 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorLabel8 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel8 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorLabel9 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel9 As QSSSystem.GUI.Controls.QSSLabel
     ''' <summary>
     ''' There are six selections. Each one is matched by its number suffix to a From box and a To
     ''' box, for example qtxtSelection3 with qtxtSelectionFrom3 and qtxtSelectionTo3.
@@ -30,21 +34,27 @@ Partial Public Class ucPAY800
     Friend WithEvents qtxtSelectionTo1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtSelectionFrom1 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents TeltanorLabel10 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel10 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents TeltanorLabel11 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel11 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qtxtSelectionTo2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtSelectionFrom2 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents TeltanorLabel12 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel12 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qtxtSelectionTo4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtSelectionFrom4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents TeltanorLabel13 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel13 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qtxtSelectionTo3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtSelectionFrom3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtSelection4 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtSelection3 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents TeltanorLabel14 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel14 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qtxtSelectionTo6 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtSelectionFrom6 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents TeltanorLabel15 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel15 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents qtxtSelectionTo5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtSelectionFrom5 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents qtxtSelection6 As TELTANORSystem.GUI.Controls.TELTANORTextBox

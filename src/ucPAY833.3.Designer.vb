@@ -709,7 +709,7 @@ Partial Class ucPAY833
         'tabSSN
         '
         Me.tabSSN.Controls.Add(Me.lblBoiler)
-        Me.tabSSN.Controls.Add(Me.TeltanorLabel11)
+        Me.tabSSN.Controls.Add(Me.QssLabel11)
         Me.tabSSN.Controls.Add(Me.qcmbSSNDi10)
         Me.tabSSN.Controls.Add(Me.qcmbSSNDi9)
         Me.tabSSN.Controls.Add(Me.qcmbSSNDi8)

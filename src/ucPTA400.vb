@@ -42,13 +42,11 @@ Public Class ucPTA400
     End Sub
     Private Function GetData() As String
         With New StringBuilder(4000)
-            With frmReport.PTA400
-                .Append(GetFixedLengthString(.txtBatch.Text, 4, "0", False))     'batch
-                .Append(GetFixedLengthString(.qtxtYear.Text, 2, "0", False))     'year
-                .Append(GetFixedLengthString(.qtxtBxTitle.Text, 30, " "c, True))     'title
-                ' The key is one character, "1" or "2", from dtOption.
-                .Append(GetFixedLengthString(.qcmbOption.SelectedValue.ToString, 1, " "c, False))   'option
-            End With
+            .Append(GetFixedLengthString(frmReport.PTA400.txtBatch.Text, 4, "0", False))     'batch
+            .Append(GetFixedLengthString(frmReport.PTA400.qtxtYear.Text, 2, "0", False))     'year
+            .Append(GetFixedLengthString(frmReport.PTA400.qtxtBxTitle.Text, 30, " "c, True))     'title
+            ' The key is one character, "1" or "2", from dtOption.
+            .Append(GetFixedLengthString(frmReport.PTA400.qcmbOption.SelectedValue.ToString, 1, " "c, False))   'option
             Return .ToString
         End With
     End Function
