@@ -43,7 +43,7 @@ Partial Public Class frmJH0010
             booLoadingFormat = True
             ' The key is the district number fixed to three characters with "0" fill, followed by
             ' the format ID in upper case.
-            GetFormat(EntryPoint._MySocketProxy, CoreRoutines.GetFixedLengthString(TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.ToString.Trim, 3, "0"c) & qtxtFormatID.Text.ToUpper)
+            GetFormat(EntryPoint._MySocketProxy, CoreRoutines.GetFixedLengthString(TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.ToString.Trim, 3, "0"c, False) & qtxtFormatID.Text.ToUpper)
 
             ' When nothing is found, the screen and the grid are left untouched.
             If booRecordFound = False Then
@@ -58,7 +58,7 @@ Partial Public Class frmJH0010
             ' _ReadDIFormat and leaves _SaveDIFormat as it was.
             BuildScreen(_SaveDIFormat)
 
-            GetFields(EntryPoint._MySocketProxy, CoreRoutines.GetFixedLengthString(TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.ToString.Trim, 3, "0"c) & qtxtFormatID.Text.ToUpper)
+            GetFields(EntryPoint._MySocketProxy, CoreRoutines.GetFixedLengthString(TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.ToString.Trim, 3, "0"c, False) & qtxtFormatID.Text.ToUpper)
 
             ' This marks that a format was loaded, for the check in Retrieve. District, Copy From
             ' and Retrieve are disabled after a load.
@@ -85,7 +85,7 @@ Partial Public Class frmJH0010
             Exit Sub
         End If
         booLoadingFormat = True
-        GetFormat(EntryPoint._MySocketProxy, CoreRoutines.GetFixedLengthString(TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.ToString.Trim, 3, "0"c) & qtxtFormatID.Text.ToUpper)
+        GetFormat(EntryPoint._MySocketProxy, CoreRoutines.GetFixedLengthString(TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.ToString.Trim, 3, "0"c, False) & qtxtFormatID.Text.ToUpper)
         ' Copying onto an ID that already exists is refused unless that format was loaded with Get
         ' Format first. This lookup also replaces _ReadDIFormat and booRecordFound.
         If booRecordFound = True And booFormatIDRead = False Then
@@ -97,9 +97,9 @@ Partial Public Class frmJH0010
         ' if they just want the copy from then use their district number
         ' if they are going against a different district then use that district number
         If qcmbDistrict.SelectedItem.ToString.Substring(0, 3).Trim = "" Then
-            strDistrict = CoreRoutines.GetFixedLengthString(TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.ToString.Trim, 3, "0"c)
+            strDistrict = CoreRoutines.GetFixedLengthString(TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.ToString.Trim, 3, "0"c, False)
         Else
-            strDistrict = CoreRoutines.GetFixedLengthString(qcmbDistrict.SelectedItem.ToString.Substring(0, 3).Trim, 3, "0"c)
+            strDistrict = CoreRoutines.GetFixedLengthString(qcmbDistrict.SelectedItem.ToString.Substring(0, 3).Trim, 3, "0"c, False)
         End If
 
         GetFormat(EntryPoint._MySocketProxy, strDistrict & qtxtCopyFrom.Text.ToUpper)

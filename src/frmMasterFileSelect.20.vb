@@ -38,6 +38,20 @@ Partial Public Class frmMasterFileSelect
             End If
         Next
     End Sub
+
+    ''' <summary>
+    ''' Asks the back end for a master file the start did not load for this program, then waits until
+    ''' the start's master-file handler has put it into its global dictionary. The handler always
+    ''' assigns a new dictionary, also when the file has no records.
+    ''' </summary>
+    Private Sub RequestMasterFile(ByVal strName As String, ByVal getDictionary As Func(Of Dictionary(Of String, IMasterfileRetriever)))
+        Dim dctBefore As Dictionary(Of String, IMasterfileRetriever) = getDictionary()
+        QSSXDSProxy.ADDMF(strName, " ")
+        QSSXDSProxy.GetRequestedMF()
+        Do While getDictionary() Is dctBefore
+            System.Windows.Forms.Application.DoEvents()
+        Loop
+    End Sub
 #End Region
 
 #Region "Populate Methods"
@@ -107,6 +121,10 @@ Partial Public Class frmMasterFileSelect
                 ReadEntries(_frmReport.PAY9SB, "qtxtStaDed", 1)
         End Select
 
+        If _StatutoryDedProfileDictionary.Count = 0 Then
+            RequestMasterFile("PERPAY.M_STA_DED_PROFLE", Function() _StatutoryDedProfileDictionary)
+        End If
+
         ' The profile record is read late-bound: Dist, Code and Name.
         For Each kvp As KeyValuePair(Of String, IMasterfileRetriever) In _StatutoryDedProfileDictionary
             Dim objProfile As Object = kvp.Value
@@ -173,6 +191,10 @@ Partial Public Class frmMasterFileSelect
                 Dist = _frmReport.ACA100.qcmbDistrict.SelectedItem.ToString.Substring(0, 2)
         End Select
 
+        If _EmpTypeDictionary.Count = 0 Then
+            RequestMasterFile("PERPAY.M_EMP_TYPE", Function() _EmpTypeDictionary)
+        End If
+
         For Each kvp As KeyValuePair(Of String, IMasterfileRetriever) In _EmpTypeDictionary
             With DirectCast(kvp.Value, M_EMP_TYPE)
                 If .Dist = Dist AndAlso .Code.Trim <> "" Then
@@ -220,6 +242,10 @@ Partial Public Class frmMasterFileSelect
             Case "pcn900"
                 ReadEntries(_frmReport.PCN900, "qtxtCtrlGrp", 10)
         End Select
+
+        If _CtrlGpDictionary.Count = 0 Then
+            RequestMasterFile("PERPAY.M_CONTROL_GROUP", Function() _CtrlGpDictionary)
+        End If
 
         For Each kvp As KeyValuePair(Of String, IMasterfileRetriever) In _CtrlGpDictionary
             With DirectCast(kvp.Value, M_CONTROL_GROUP)
@@ -288,6 +314,10 @@ Partial Public Class frmMasterFileSelect
                 ReadEntries(frmReport.BENSUB, "qtxtBoxRet", 5)
         End Select
 
+        If _RetSystemDictionary.Count = 0 Then
+            RequestMasterFile("PERPAY.M_RET_SYSTEM", Function() _RetSystemDictionary)
+        End If
+
         ' The retirement system record is read late-bound: Dist, Code and Name.
         For Each kvp As KeyValuePair(Of String, IMasterfileRetriever) In _RetSystemDictionary
             Dim objRetSystem As Object = kvp.Value
@@ -309,6 +339,10 @@ Partial Public Class frmMasterFileSelect
             Case "paysub"
                 ReadEntries(frmReport.PAYSUB1, "qtxtBxCmtType", 10)
         End Select
+
+        If _CmnTypeDictionary.Count = 0 Then
+            RequestMasterFile("PERPAY.M_COMMENT_TYPE", Function() _CmnTypeDictionary)
+        End If
 
         ' The comment type record is read late-bound: Dist, Code and Name.
         For Each kvp As KeyValuePair(Of String, IMasterfileRetriever) In _CmnTypeDictionary
@@ -350,6 +384,10 @@ Partial Public Class frmMasterFileSelect
                 Dist = frmReport.PAY833.qcmbDistrict.SelectedItem.ToString.Substring(0, 2)
         End Select
 
+        If _LvCodeDictionary.Count = 0 Then
+            RequestMasterFile("PERPAY.M_ABT_LV_GROUP", Function() _LvCodeDictionary)
+        End If
+
         For Each kvp As KeyValuePair(Of String, IMasterfileRetriever) In _LvCodeDictionary
             With DirectCast(kvp.Value, M_ABT_LV_GROUP)
                 If .LvgDiNo = Dist AndAlso .LvgCode.Trim <> "" Then
@@ -371,6 +409,10 @@ Partial Public Class frmMasterFileSelect
             Case "bm0220"
                 ReadEntries(frmReport.BM0220, "qtxtDependentCode", 10)
         End Select
+
+        If _DependentCodeDictionary.Count = 0 Then
+            RequestMasterFile("BENMGT.M_DEPENDENT_CODE", Function() _DependentCodeDictionary)
+        End If
 
         ' The dependent code record is read late-bound: BdcDist, BdcCode and BdcName.
         For Each kvp As KeyValuePair(Of String, IMasterfileRetriever) In _DependentCodeDictionary
@@ -408,6 +450,10 @@ Partial Public Class frmMasterFileSelect
                 ReadEntries(_frmReport.BM0900, "qtxtDeduction", 20)
         End Select
 
+        If _VolDedsDictionary.Count = 0 Then
+            RequestMasterFile("PERPAY.VOL_DEDS", Function() _VolDedsDictionary)
+        End If
+
         For Each kvp As KeyValuePair(Of String, IMasterfileRetriever) In _VolDedsDictionary
             With DirectCast(kvp.Value, VOL_DEDS)
                 If .No.Trim <> "" Then
@@ -429,6 +475,10 @@ Partial Public Class frmMasterFileSelect
             Case "paf100"
                 ReadEntries(_frmReport.PAF100, "qtxtPAF", 5)
         End Select
+
+        If _PAFActionDictionary.Count = 0 Then
+            RequestMasterFile("PERPAY.M_PAF_CODES", Function() _PAFActionDictionary)
+        End If
 
         ' The PAF code record is read late-bound: Dist, Code and Name.
         For Each kvp As KeyValuePair(Of String, IMasterfileRetriever) In _PAFActionDictionary
@@ -463,6 +513,11 @@ Partial Public Class frmMasterFileSelect
             Case "paf305"
                 ReadEntries(_frmReport.PAF305, "qtxtJobCode", 10)
         End Select
+
+        ' The start reads job codes for a few programs only; otherwise they are read once here.
+        If Not gbooReadJobCode Then
+            GetJobCodeRecords(_MySocketProxy, TELTANORClass.UserDiNo, "")
+        End If
 
         ' An empty reply leaves one blank element in _JobCodes.
         If _JobCodes IsNot Nothing Then

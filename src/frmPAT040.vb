@@ -271,7 +271,7 @@ Public Class frmPAT040
 
     End Sub
 
-    Private Sub tsbSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbSave.Click
+    Private Sub tsbSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbSave.Click, tsmSave.Click
 
         If DataValidation() = False Then
 
@@ -295,7 +295,7 @@ Public Class frmPAT040
     End Sub
 
 
-    Private Sub tsbAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbAdd.Click
+    Private Sub tsbAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbAdd.Click, tsmAddRow.Click
         _IsDirty = True
         ' Add Row does nothing once the grid holds 96 rows, but the form is still marked dirty.
         If qgrdCrossRef.RowCount <> 96 Then

@@ -47,7 +47,7 @@ Partial Public Class ucPAY328
 
     Private Sub ApplyUserSecDefaults()
         qtxtFileMnemonic.Text = If(usersecBNRQST.Substring(0, 2) <> "  ", usersecBNRQST.Substring(0, 2), "PE")
-        If usersecBNRQST.Substring(3, 1).Trim <> "" Then
+        If qcmbBxSsnMask.Items.Contains(usersecBNRQST.Substring(3, 1).ToUpper) Then
             qcmbBxSsnMask.SelectedItem = usersecBNRQST.Substring(3, 1).ToUpper
         End If
     End Sub

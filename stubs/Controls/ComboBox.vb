@@ -45,6 +45,21 @@ Namespace TELTANORSystem.GUI.Controls
             End Set
         End Property
 
+        ''' <summary>Selects the item whose text matches, in any letter case.</summary>
+        Public Shadows Property SelectedItem As Object
+            Get
+                Return MyBase.SelectedItem
+            End Get
+            Set(ByVal value As Object)
+                If value IsNot Nothing Then
+                    For Each item As Object In Items
+                        If String.Equals(GetItemText(item), value.ToString, StringComparison.OrdinalIgnoreCase) Then value = item : Exit For
+                    Next
+                End If
+                MyBase.SelectedItem = value
+            End Set
+        End Property
+
         ''' <summary>Adds an item showing text, with tag as its ListItemTag.</summary>
         Public Sub AddItem(ByVal text As String, Optional ByVal tag As String = "")
             Dim index As Integer = Items.Add(text)

@@ -120,9 +120,9 @@ Namespace TELTANORSystem.GUI.Controls
     End Class
 
     ''' <summary>
-    ''' The date picker the panels use: DateOnScreen is the date shown, Date.MinValue (the zero
-    ''' date) when the picker is blank; setting the zero date, or any date before the picker's
-    ''' range, blanks it.
+    ''' The date picker the panels use: DateOnScreen is the date shown, the server's null date
+    ''' #12/31/1899# when the picker is blank; setting a zero date (see isZeroDate), or any date
+    ''' outside the picker's range, blanks it.
     ''' </summary>
     Public Class TELTANORDateTimePicker2
         Inherits TELTANORDateTimePicker
@@ -131,11 +131,11 @@ Namespace TELTANORSystem.GUI.Controls
 
         Public Property DateOnScreen As Date
             Get
-                If IsBlank Then Return Date.MinValue
+                If IsBlank Then Return #12/31/1899#
                 Return Value.Date
             End Get
             Set(ByVal value As Date)
-                If value < DateTimePicker.MinimumDateTime OrElse value > DateTimePicker.MaximumDateTime Then
+                If isZeroDate(value) OrElse value < DateTimePicker.MinimumDateTime OrElse value > DateTimePicker.MaximumDateTime Then
                     ClearDate()
                 Else
                     Me.Value = value
@@ -151,9 +151,9 @@ Namespace TELTANORSystem.GUI.Controls
             End Get
         End Property
 
-        ''' <summary>True for the zero date (Date.MinValue, #12:00:00 AM#) that stands for no date.</summary>
+        ''' <summary>True for a date that stands for no date: Date.MinValue, #12/31/1899# or #1/1/1900#.</summary>
         Public Shared Function isZeroDate(ByVal d As Date) As Boolean
-            Return d = Date.MinValue
+            Return d = Date.MinValue OrElse d = #12/31/1899# OrElse d = #1/1/1900#
         End Function
 
     End Class

@@ -56,7 +56,8 @@ Namespace TELTANORSystem.Databases.BENMGT
     Public Class M_PACKAGE_CODE : Inherits FixedRecord(Of M_PACKAGE_CODE)
         Public BpkDist, BpkPackage, BpkName As String
     End Class
-    <Layout("")> Public Class M_DEPENDENT_CODE : Inherits FixedRecord(Of M_DEPENDENT_CODE)
+    <Layout("BdcDist 2, BdcCode 2, BdcName 30")> Public Class M_DEPENDENT_CODE : Inherits FixedRecord(Of M_DEPENDENT_CODE)
+        Public BdcDist, BdcCode, BdcName As String
     End Class
 End Namespace
 

@@ -90,18 +90,24 @@ Namespace TELTANORSystem.Databases.PERPAY
         Public MpbDiNo, MpbYrNo, MpbCode, MpbName As String
     End Class
 
-    ' Master files the program asks for (ADDMF) but whose fields it never reads.
-    <Layout("")> Public Class M_RET_SYSTEM : Inherits FixedRecord(Of M_RET_SYSTEM)
+    ' Master files the pickers and the start read late-bound by Dist, Code and Name.
+    <Layout("Dist 2, Code 2, Name 30")> Public Class M_RET_SYSTEM : Inherits FixedRecord(Of M_RET_SYSTEM)
+        Public Dist, Code, Name As String
     End Class
-    <Layout("")> Public Class M_STA_DED_PROFLE : Inherits FixedRecord(Of M_STA_DED_PROFLE)
+    <Layout("Dist 2, Code 2, Name 30")> Public Class M_STA_DED_PROFLE : Inherits FixedRecord(Of M_STA_DED_PROFLE)
+        Public Dist, Code, Name As String
     End Class
-    <Layout("")> Public Class M_SUBJECT : Inherits FixedRecord(Of M_SUBJECT)
+    <Layout("Dist 2, Code 4, Name 30")> Public Class M_SUBJECT : Inherits FixedRecord(Of M_SUBJECT)
+        Public Dist, Code, Name As String
     End Class
-    <Layout("")> Public Class M_COMMENT_TYPE : Inherits FixedRecord(Of M_COMMENT_TYPE)
+    <Layout("Dist 2, Code 2, Name 30")> Public Class M_COMMENT_TYPE : Inherits FixedRecord(Of M_COMMENT_TYPE)
+        Public Dist, Code, Name As String
     End Class
-    <Layout("")> Public Class M_PAF_CODES : Inherits FixedRecord(Of M_PAF_CODES)
+    <Layout("Dist 2, Code 2, Name 30")> Public Class M_PAF_CODES : Inherits FixedRecord(Of M_PAF_CODES)
+        Public Dist, Code, Name As String
     End Class
-    <Layout("")> Public Class LOCATION : Inherits FixedRecord(Of LOCATION)
+    <Layout("Dist 2, Code 4, Name 30")> Public Class LOCATION : Inherits FixedRecord(Of LOCATION)
+        Public Dist, Code, Name As String
     End Class
 
     <Layout("Code 4, Name 30")>
@@ -195,11 +201,11 @@ Namespace TELTANORSystem.Databases.PERPAY
         Public PbsIdOpen, PbsIdClosed, PbsIdReleased, PbsIdProcessed As String
     End Class
 
-    <Layout("PbdCode 4, PbdSite 4, PbdAcctclass 30, PbdRateType 1, PbdRegularRate 10, PbdDegreeRate 10, PbdCertifiedRate 10, PbdHoursDay 5, PbdAllowOveride 1, PbdStatDedProfile 2, PbdPayType 1, PbdFieldNo(10) 2, PbdFieldValue(10) 10")>
+    <Layout("PbdCode 4, PbdSite 4, PbdAcctclass 30, PbdRateType 1, PbdRegularRate 10, PbdDegreeRate 10, PbdCertifiedRate 10, PbdHoursDay 5, PbdAllowOveride 1, PbdStatDedProfile 2, PbdPayType 1, PbdFieldNo(16) 2, PbdFieldValue(16) 10")>
     Public Class M_PAY_BATCH_DEF : Inherits FixedRecord(Of M_PAY_BATCH_DEF)
         Public PbdCode, PbdSite, PbdAcctclass, PbdRateType, PbdRegularRate, PbdDegreeRate, PbdCertifiedRate, PbdHoursDay, PbdAllowOveride, PbdStatDedProfile, PbdPayType As String
-        Public PbdFieldNo(9) As Integer
-        Public PbdFieldValue(9) As String
+        Public PbdFieldNo(15) As Integer
+        Public PbdFieldValue(15) As String
     End Class
 
     <Layout("PatAmDist 3, PatAmCode 8, PatAmName 30, PatAmAbbr 10")>
