@@ -476,7 +476,7 @@ Partial Public Class frmJH0010
         'sets up the active flag, Report type and size on the screen
         Me.qcmbInactive.SelectedValue = holdrecord.ActiveFlag
         Me.qcmbType.SelectedValue = holdrecord.ReportType
-        Me.qddSize.SelectedValue = holdrecord.ReportSize
+        Me.qddSize.SelectedValue = holdrecord.ReportSize.Trim
 
     End Sub
 
@@ -546,7 +546,7 @@ Partial Public Class frmJH0010
         End If
     End Sub
 
-    Private Sub tlStrpBttnSave_Click(sender As Object, e As EventArgs) Handles tlStrpBttnSave.Click
+    Private Sub tlStrpBttnSave_Click(sender As Object, e As EventArgs) Handles tlStrpBttnSave.Click, tsmSave.Click
 
         ' Nothing is sent unless BuildFieldParm returns True. The format record goes first, then
         ' the fields, then SaveDone.

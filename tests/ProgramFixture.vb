@@ -1,0 +1,69 @@
+Imports System.IO
+Imports System.Threading
+
+''' <summary>
+''' Starts the program once, through its own Sub Main, on a thread of its own against the stand-in
+''' back end in a fresh runtime folder, and runs the tests' steps on that thread.
+''' </summary>
+Public Class ProgramFixture
+
+    Friend ReadOnly Runtime As String = Path.Combine(Path.GetTempPath(), "RalviDorTests", Guid.NewGuid.ToString("N"))
+    Friend MainForm As frmMain
+
+    Public Sub New()
+        Environment.SetEnvironmentVariable("RALVIDOR_RUNTIME", Runtime)
+        Dim program As New Thread(Sub() EntryPoint.Main(New String() {}))
+        program.SetApartmentState(ApartmentState.STA)
+        program.IsBackground = True
+        program.Start()
+        MainForm = CType(WaitFor(Function() Application.OpenForms.OfType(Of frmMain).FirstOrDefault(Function(f) f.Visible), 60), frmMain)
+    End Sub
+
+    ''' <summary>Polls until the condition gives something (not Nothing, not False) or the seconds run out.</summary>
+    Friend Shared Function WaitFor(ByVal condition As Func(Of Object), Optional ByVal seconds As Integer = 20) As Object
+        Dim limit As Date = Now.AddSeconds(seconds)
+        Do
+            Dim found As Object = condition()
+            If found IsNot Nothing AndAlso Not (TypeOf found Is Boolean AndAlso Not CBool(found)) Then Return found
+            Thread.Sleep(50)
+        Loop While Now < limit
+        Throw New TimeoutException("The program did not get there in " & seconds & " seconds.")
+    End Function
+
+    ''' <summary>Runs a step on the program's thread.</summary>
+    Friend Function Ui(Of T)(ByVal work As Func(Of T)) As T
+        Return CType(MainForm.Invoke(work), T)
+    End Function
+
+    Friend Sub Ui(ByVal work As Action)
+        MainForm.Invoke(work)
+    End Sub
+
+    ''' <summary>Selects the tree node whose Tag is the program and presses the toolbar's Select, as a user does.</summary>
+    Friend Function OpenFromTree(ByVal program As String) As frmReport
+        Ui(Sub()
+               For Each node As TreeNode In MainForm.tvHRX.Nodes(0).Nodes
+                   If CStr(node.Tag) = program Then MainForm.tvHRX.SelectedNode = node
+               Next
+               MainForm.tlStrpBttnSelect.PerformClick()
+           End Sub)
+        Return CType(WaitFor(Function() Application.OpenForms.OfType(Of frmReport).FirstOrDefault(Function(f) f.Visible)), frmReport)
+    End Function
+
+    ''' <summary>What the form's status bar says.</summary>
+    Friend Function StatusMessage(ByVal form As Form) As String
+        Return String.Join(" ", form.Controls.OfType(Of StatusStrip).SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)).Select(Function(i) i.Text))
+    End Function
+
+    ''' <summary>The lines the back end wrote to its job log.</summary>
+    Friend Function JobLog() As String()
+        Dim log As String = Path.Combine(Runtime, "joblog.txt")
+        Return If(File.Exists(log), File.ReadAllLines(log), New String() {})
+    End Function
+
+End Class
+
+<CollectionDefinition("Program")>
+Public Class ProgramCollection
+    Implements ICollectionFixture(Of ProgramFixture)
+End Class
