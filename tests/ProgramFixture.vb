@@ -50,6 +50,25 @@ Public Class ProgramFixture
         Return CType(WaitFor(Function() Application.OpenForms.OfType(Of frmReport).FirstOrDefault(Function(f) f.Visible)), frmReport)
     End Function
 
+    ''' <summary>Opens a program's report window as the command line does (input-file=key).</summary>
+    Friend Function OpenReport(ByVal key As String) As frmReport
+        Ui(Sub()
+               frmReport.LoadSelection(key)
+               Global.RalviDor.My.MyProject.Forms.frmReport.Show()
+           End Sub)
+        Return CType(WaitFor(Function() Application.OpenForms.OfType(Of frmReport).FirstOrDefault(Function(f) f.Visible)), frmReport)
+    End Function
+
+    ''' <summary>Runs a step that shows a message box; gives the box's text once it is closed.</summary>
+    Friend Function UiMessage(ByVal work As Action) As String
+        Dim running As IAsyncResult = MainForm.BeginInvoke(work)
+        Dim box As Form = CType(WaitFor(Function() Application.OpenForms.Cast(Of Form).ToArray.FirstOrDefault(Function(f) f.GetType.Name = "MessageBoxForm")), Form)
+        Dim text As String = CStr(box.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+        Ui(Sub() box.Close())
+        MainForm.EndInvoke(running)
+        Return text
+    End Function
+
     ''' <summary>What the form's status bar says.</summary>
     Friend Function StatusMessage(ByVal form As Form) As String
         Return String.Join(" ", form.Controls.OfType(Of StatusStrip).SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)).Select(Function(i) i.Text))
