@@ -259,7 +259,7 @@ Partial Module EntryPoint
         End If
     End Sub
 
-    Private Function GetPayScheduleRecords(ByRef SearchSocket As TELTANORSocketProxy) As String
+    Friend Function GetPayScheduleRecords(ByRef SearchSocket As TELTANORSocketProxy) As String
         Dim strSource As String = ""
         ' Same RunProgram rule as the salary-schedule request, but kept in strSource for the
         ' blank-row check below.

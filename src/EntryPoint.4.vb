@@ -641,6 +641,8 @@ Partial Module EntryPoint
 
             Case "jh0100"
 
+                SetupDataTables()
+                GetFormatList(_MySocketProxy, TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(3, CChar("0"c)))
                 TELTANORSystem.TELTANORNetBase.QSSXDSProxy.ADDMF("PERPAY.M_CONTROL_GROUP", " ")
                 TELTANORSystem.TELTANORNetBase.QSSXDSProxy.ADDMF("PERPAY.M_BARG_UNIT", " ")
 

@@ -274,7 +274,6 @@ Partial Module EntryPoint
         SetColumns(_JobCategoryDataTable, False, "Value", "Description", "District")
         SetColumns(_PositionsDataTable, False, "Value", "Description", "District")
         SetColumns(_PresetDataTable, True, "Value", "Description")
-        SetColumns(_PayNameDataTable, True, "Value", "Description")
         SetColumns(_ReportCycleDataTable, False, "Value", "Description", "DiRepCycle", "RowChanged")
         SetColumns(_SaveIDDataTable, False, "Key", "Description")
         SetColumns(_PYCSUBReportList, False, "Value", "Description")
@@ -428,8 +427,8 @@ Partial Module EntryPoint
         For Each strRec As String In ReplyRecords(MH, "04", "03")
             SetupDataTables()
             Dim objFormat As PERPAY.PHST_M_DI_FORMAT = New PERPAY.PHST_M_DI_FORMAT().FromString(strRec, _MySocketProxy.ServerDataType)
-            If _FormatDataTable.Select("District = " & CInt(Val(objFormat.DiNo)) & " AND Value = '" & CStr(objFormat.FormatId).Trim & "'").Length = 0 Then
-                _FormatDataTable.Rows.Add(CStr(objFormat.FormatId).Trim, CStr(objFormat.FormatId).Trim & " - " & CStr(objFormat.FormatName).Trim, CInt(Val(objFormat.DiNo)))
+            If _FormatDataTable.Select("District = " & CInt(Val(objFormat.DiNo)) & " AND Value = '" & CStr(objFormat.FormatId).Trim.PadRight(6) & "'").Length = 0 Then
+                _FormatDataTable.Rows.Add(CStr(objFormat.FormatId).Trim.PadRight(6), CStr(objFormat.FormatId).Trim.PadRight(6) & " - " & CStr(objFormat.FormatName).Trim, CInt(Val(objFormat.DiNo)))
             End If
         Next
     End Sub
@@ -455,7 +454,7 @@ Partial Module EntryPoint
     ''' </summary>
     Private Sub ProcessPayNameRecord(ByVal sender As Object, ByRef MH As MessageHeaderNET, ByVal strInfo As String, ByVal ServerReqStatus As ServerRequestStatus)
         For Each strRec As String In ReplyRecords(MH, "12", "01")
-            SetupDataTables()
+            SetColumns(_PayNameDataTable, True, "Value", "Description")
             If _PayNameDataTable.Rows.Find(Mid(strRec, 3, 6).Trim) Is Nothing Then _PayNameDataTable.Rows.Add(Mid(strRec, 3, 6).Trim, Mid(strRec, 9).Trim)
         Next
     End Sub

@@ -234,7 +234,7 @@ Partial Public Class frmPYC010
             .Columns(6).HeaderText = ""
             .Columns(6).Resizable = DataGridViewTriState.False
             .Columns(6).ReadOnly = True
-            .Columns(6).Width = 1
+            .Columns(6).Width = 5
         End With
 
         ' Each DataPropertyName must match a dtRules column name set up below; renaming only one
@@ -311,7 +311,7 @@ Partial Public Class frmPYC010
             .Columns(6).HeaderText = ""
             .Columns(6).Resizable = DataGridViewTriState.False
             .Columns(6).ReadOnly = True
-            .Columns(6).Width = 1
+            .Columns(6).Width = 5
         End With
 
         Me.qgrdPayrolls.Columns("Report Cycle").DataPropertyName = "Report Cycle"
@@ -367,7 +367,7 @@ Partial Public Class frmPYC010
         ' UpdateReportCycle saves.
         Me.qgrdCycles.DataSource = _ReportCycleDataTable
         Me.qgrdCycles.Columns(2).Visible = True
-        Me.qgrdCycles.Columns(2).Width = 0
+        Me.qgrdCycles.Columns(2).Width = 5
         Me.qgrdCycles.Columns(2).Resizable = DataGridViewTriState.False
         Me.qgrdCycles.Columns(3).Visible = False
 

@@ -3,7 +3,7 @@ Partial Public Class frmMasterFileSelect
 
 #Region " Listbox Sorting"
 
-    Private Sub tsbSortbyDesc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbSortbyDesc.Click
+    Private Sub tsbSortbyDesc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbSortbyDesc.Click, ToolStripMenuItem1.Click
 
         Call Me.SortByDesc()
 

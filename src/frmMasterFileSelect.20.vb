@@ -88,6 +88,9 @@ Partial Public Class frmMasterFileSelect
                 ReadEntries(_frmReport.PCN300, "qtxtPaySched", 20)
         End Select
 
+        ' The start loads schedules for a few programs only; otherwise they are read here.
+        If _PayScheduleDataTable.Columns.Count = 0 Then GetPayScheduleRecords(_MySocketProxy)
+
         For Each row As DataRow In _PayScheduleDataTable.Rows
             ' The blank row some programs add for their combo boxes is not a schedule.
             If row.Item("KeyCol").ToString.Trim <> "" Then

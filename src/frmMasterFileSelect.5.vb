@@ -187,6 +187,11 @@ Partial Public Class frmMasterFileSelect
 
                 End Select
 
+            Case "jh0100"
+                HideListBoxes1()
+                isFormatID = _FormatDataTable.Select("District = " & strDistrict)
+                arrayEntryValue(0) = _frmReport.JH0100.qtxtFormatID.Text
+
             Case "user control"
                 With _UCFormat
                     isFormatID = _FormatDataTable.Select("District = " & strDistrict)
@@ -225,6 +230,12 @@ Partial Public Class frmMasterFileSelect
 
                 End With
         End Select
+
+        ' A program opened from the tree has not read its district's formats; they are read here once.
+        If isFormatID IsNot Nothing AndAlso isFormatID.Length = 0 AndAlso strCallingForm <> "jh0010" Then
+            GetFormatList(_MySocketProxy, strDistrict)
+            isFormatID = _FormatDataTable.Select("District = " & strDistrict)
+        End If
 
         'format code
         With qlstBxFrom

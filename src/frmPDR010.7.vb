@@ -609,7 +609,7 @@ Partial Public Class frmPDR010
     Dim booRecordExists As Boolean = False
 
 
-    Private Sub tlStrpBttnSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tlStrpBttnSave.Click
+    Private Sub tlStrpBttnSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tlStrpBttnSave.Click, tsmSave.Click
 
         ' Matching is done on tab names. Renaming a tab in the designer sends it to Case Else, and
         ' the save is then silently skipped.

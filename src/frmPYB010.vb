@@ -1108,12 +1108,12 @@ Public Class frmPYB010
         Dim varRecFound() As String = Nothing
         Dim intRecordSize As Integer = MH.strRec_Size
         Dim intNumRecs As Integer = MH.strNum_Recs
-        Select Case MH.strCmd
+        Select Case CInt(MH.strCmd)
             Case 3
                 'PAY cmd 3 option 22 get pay batch
-                Select Case MH.strOption
+                Select Case CInt(MH.strOption)
                     Case 22
-                        Select Case MH.strStatus
+                        Select Case CInt(MH.strStatus)
                             Case TELTANORSocketProxy.ServerRequestStatus.RequestProcessSuccessful
                                 _IsProcessing = True
                             Case TELTANORSocketProxy.ServerRequestStatus.ReturnData
@@ -1232,7 +1232,7 @@ Public Class frmPYB010
                                 _IsProcessing = False
                         End Select
                     Case 23
-                        Select Case MH.strStatus
+                        Select Case CInt(MH.strStatus)
                             Case TELTANORSocketProxy.ServerRequestStatus.RequestProcessSuccessful
                                 _IsProcessing = True
                             Case TELTANORSocketProxy.ServerRequestStatus.ReturnData
@@ -1296,9 +1296,9 @@ Public Class frmPYB010
                 End Select
             Case 4
                 'PAY cmd 4 update record
-                Select Case MH.strOption
+                Select Case CInt(MH.strOption)
                     Case 22
-                        Select Case MH.strStatus
+                        Select Case CInt(MH.strStatus)
                             Case TELTANORSocketProxy.ServerRequestStatus.RequestProcessSuccessful
                                 _IsProcessing = True
                             Case TELTANORSocketProxy.ServerRequestStatus.ReturnData
@@ -1315,7 +1315,7 @@ Public Class frmPYB010
                                 _IsProcessing = False
                         End Select
                     Case 23
-                        Select Case MH.strStatus
+                        Select Case CInt(MH.strStatus)
                             Case TELTANORSocketProxy.ServerRequestStatus.RequestProcessSuccessful
                                 _IsProcessing = True
                             Case TELTANORSocketProxy.ServerRequestStatus.ReturnData
@@ -1333,9 +1333,9 @@ Public Class frmPYB010
 
             Case 5
                 'PAY cmd 5 add record
-                Select Case MH.strOption
+                Select Case CInt(MH.strOption)
                     Case 22
-                        Select Case MH.strStatus
+                        Select Case CInt(MH.strStatus)
                             Case TELTANORSocketProxy.ServerRequestStatus.RequestProcessSuccessful
                                 _IsProcessing = True
                             Case TELTANORSocketProxy.ServerRequestStatus.ReturnData
@@ -1352,9 +1352,9 @@ Public Class frmPYB010
                 End Select
             Case 9
                 'PAY cmd 9 release batch
-                Select Case MH.strOption
+                Select Case CInt(MH.strOption)
                     Case 3
-                        Select Case MH.strStatus
+                        Select Case CInt(MH.strStatus)
                             Case TELTANORSocketProxy.ServerRequestStatus.RequestProcessSuccessful
                                 _IsProcessing = True
                             Case TELTANORSocketProxy.ServerRequestStatus.ReturnData
@@ -1371,9 +1371,9 @@ Public Class frmPYB010
                 End Select
             Case 12
                 'PAY cmd 12 - Batch Copy
-                Select Case MH.strOption
+                Select Case CInt(MH.strOption)
                     Case 1
-                        Select Case MH.strStatus
+                        Select Case CInt(MH.strStatus)
                             Case TELTANORSocketProxy.ServerRequestStatus.RequestProcessSuccessful
                                 _IsProcessing = True
                             Case TELTANORSocketProxy.ServerRequestStatus.ReturnData
@@ -1389,7 +1389,7 @@ Public Class frmPYB010
                                 _IsProcessing = False
                         End Select
                     Case 2
-                        Select Case MH.strStatus
+                        Select Case CInt(MH.strStatus)
                             Case TELTANORSocketProxy.ServerRequestStatus.RequestProcessSuccessful
                                 _IsProcessing = True
                             Case TELTANORSocketProxy.ServerRequestStatus.ReturnData

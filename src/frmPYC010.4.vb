@@ -719,7 +719,7 @@ Partial Public Class frmPYC010
         Me.qgrdRules.Columns(5).Width = settingsGridRulesTypeWidth
         ' Column 6 stays 1 pixel wide but present, because the validators move the current cell to
         ' it to commit edits.
-        Me.qgrdRules.Columns(6).Width = 1
+        Me.qgrdRules.Columns(6).Width = 5
     End Sub
 
     Protected Friend Function SaveRulesFirstCall(ByRef SearchSocket As TELTANORSocketProxy, Optional ByVal booDelete As Boolean = False) As String

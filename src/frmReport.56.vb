@@ -92,8 +92,8 @@ Partial Public Class frmReport
     End Sub
 
     ''' <summary>
-    ''' True when none of the named text boxes (prefix & 1 .. count, looked up anywhere in the
-    ''' panel) holds an entry.
+    ''' True when none of the text boxes prefix & first .. prefix & last, looked up anywhere in the
+    ''' panel, holds an entry (dashes of a mask are ignored).
     ''' </summary>
     Private Function AllBlank(ByVal panel As Control, ByVal prefix As String, ByVal first As Integer, ByVal last As Integer) As Boolean
         For i As Integer = first To last
@@ -589,7 +589,7 @@ Partial Public Class frmReport
                 DisplayMsg("Year is required.")
                 Return True
             End If
-            If .qcmbBxPayName.SelectedIndex < 0 OrElse .qcmbBxPayName.Text.Trim = "" Then
+            If .qcmbBxPayName.SelectedIndex <= 0 Then
                 .qtbCntrlPaySub1.SelectedIndex = 0
                 .qcmbBxPayName.Focus()
                 DisplayMsg("Payroll Name is required.")
@@ -1064,14 +1064,19 @@ Partial Public Class frmReport
     End Function
 
     ''' <summary>
-    ''' JH0100: returns True when no format is chosen, the years or dates run backwards, or an
-    ''' SSN is invalid.
+    ''' JH0100: returns True when no format is chosen or it could not be read (the Send reads its
+    ''' report type), the years or dates run backwards, or an SSN is invalid.
     ''' </summary>
     Private Function CheckJH0100() As Boolean
         With JH0100
-            If .qtxtFormatID.Text.Trim = "" Then
-                .qtxtFormatID.Focus()
+            If .qcmbFormat.SelectedValue Is Nothing OrElse CStr(.qcmbFormat.SelectedValue).Trim = "" Then
+                .qcmbFormat.Focus()
                 DisplayMsg("Format ID is required.")
+                Return True
+            End If
+            If ._readFormat Is Nothing Then
+                .qcmbFormat.Focus()
+                DisplayMsg("Format " & CStr(.qcmbFormat.SelectedValue).Trim & " could not be read.")
                 Return True
             End If
             If .qtxtFromYear.Text.Trim <> "" AndAlso .qtxtToYear.Text.Trim <> "" AndAlso

@@ -62,16 +62,16 @@ Partial Public Class ucBM0210
         ' Literal blanks here and below are fixed filler positions. Their lengths count toward the
         ' layout just as the fields do.
         strReturn = strReturn + "  "
-        strReturn = strReturn + CStr(CType(frmReport.BM0210.qcmbSection125.ListItemTag((frmReport.BM0210.qcmbSection125.SelectedIndex)), Integer)).ToString
-        strReturn = strReturn + CStr(CType(frmReport.BM0210.qcmbPrimary.ListItemTag((frmReport.BM0210.qcmbPrimary.SelectedIndex)), Integer)).ToString
-        strReturn = strReturn + CStr(CType(frmReport.BM0210.qcmbCobra.ListItemTag((frmReport.BM0210.qcmbCobra.SelectedIndex)), Integer)).ToString
+        strReturn = strReturn + frmReport.BM0210.qcmbSection125.ListItemTag(frmReport.BM0210.qcmbSection125.SelectedIndex)
+        strReturn = strReturn + frmReport.BM0210.qcmbPrimary.ListItemTag(frmReport.BM0210.qcmbPrimary.SelectedIndex)
+        strReturn = strReturn + frmReport.BM0210.qcmbCobra.ListItemTag(frmReport.BM0210.qcmbCobra.SelectedIndex)
         strReturn = strReturn + "        "
         strReturn = strReturn + frmReport.BM0210.qtxtMFlag.Text.ToString.PadRight(2, " ")
         strReturn = strReturn + "        "
         strReturn = strReturn + frmReport.BM0210.qtxtDFlag.Text.ToString.PadRight(1, " ")
-        strReturn = strReturn + CStr(CType(frmReport.BM0210.qcmbPrintTotals.ListItemTag((frmReport.BM0210.qcmbPrintTotals.SelectedIndex)), Integer)).ToString
-        strReturn = strReturn + CStr(CType(frmReport.BM0210.qcmbPrintDependents.ListItemTag((frmReport.BM0210.qcmbPrintDependents.SelectedIndex)), Integer)).ToString
-        strReturn = strReturn + CStr(CType(frmReport.BM0210.qcmbPosted.ListItemTag((frmReport.BM0210.qcmbPosted.SelectedIndex)), Integer)).ToString
+        strReturn = strReturn + frmReport.BM0210.qcmbPrintTotals.ListItemTag(frmReport.BM0210.qcmbPrintTotals.SelectedIndex)
+        strReturn = strReturn + frmReport.BM0210.qcmbPrintDependents.ListItemTag(frmReport.BM0210.qcmbPrintDependents.SelectedIndex)
+        strReturn = strReturn + frmReport.BM0210.qcmbPosted.ListItemTag(frmReport.BM0210.qcmbPosted.SelectedIndex)
         ' Twenty 9-wide ID slots, in box order 1 to 20. An empty box writes 9 spaces, so each ID
         ' keeps its fixed position.
         strReturn = strReturn + frmReport.BM0210.mskSSN1.Text.ToString.PadRight(9, " ")

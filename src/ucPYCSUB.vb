@@ -141,7 +141,7 @@ Public Class ucPYCSUB
         Dim oCombo As TELTANORSystem.GUI.Controls.TELTANORComboBox = DirectCast(sender, TELTANORSystem.GUI.Controls.TELTANORComboBox)
         oCombo.SelectedItem = oCombo.Text.ToUpper
 
-        If oCombo.SelectedItem Is Nothing Then
+        If oCombo.SelectedItem Is Nothing AndAlso oCombo.Items.Count > 0 Then
             oCombo.SelectedIndex = 0
         End If
     End Sub

@@ -29,7 +29,7 @@ Public Class ucPYXRETYM
         Dim strUserDiNo As String = TELTANORClass.UserDiNo.PadLeft(3, "0"c)
         Dim strUserYear As String = TELTANORClass.UserYear.PadLeft(4, "0"c)
         Dim strUserSite As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
-        Dim strReportName As String = "pyxretym.!pjsch.!pact         "
+        Dim strReportName As String = "pyxretymst.!pjsch.!pact       "
         msgSend = "00" & strUserDiNo & strUserYear & strUserSite & Space(37) & strReportName & frmReport.PYXRETYM.GetData
     End Sub
 

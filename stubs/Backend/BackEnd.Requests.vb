@@ -56,6 +56,12 @@ Namespace StandIn
             Return New List(Of Message) From {Msg(cmd, opt, "01", 0, 0, ""), Msg(cmd, opt, "04", 0, 0, reason)}
         End Function
 
+        ''' <summary>As Answer, but 01 + 05 (no record) when there are none: how frmPYC010 learns a list is empty.</summary>
+        Private Function AnswerOrNone(ByVal cmd As String, ByVal opt As String, ByVal recs As List(Of String), ByVal reason As String) As List(Of Message)
+            If recs.Count > 0 Then Return Answer(cmd, opt, recs, reason)
+            Return New List(Of Message) From {Msg(cmd, opt, "01", 0, 0, ""), Msg(cmd, opt, "05", 0, 0, reason)}
+        End Function
+
         Private Function Done(ByVal cmd As String, ByVal opt As String, Optional ByVal info As String = "") As List(Of Message)
             Return New List(Of Message) From {Msg(cmd, opt, "01", 0, 0, ""), Msg(cmd, opt, "03", 0, 0, info)}
         End Function
@@ -133,6 +139,8 @@ Namespace StandIn
                     Return Answer(cmd, opt, Recs("PERPAY.M_JOB_CODE", Find("PERPAY.M_JOB_CODE", "Dist", Left(data, 2), "Code", Mid(data, 3, 6))), "no job codes")
                 Case "12/21"
                     Return Answer(cmd, opt, Recs("PERPAY.M_PAY_SCHEDULE", Table("PERPAY.M_PAY_SCHEDULE")), "no pay schedules")
+                Case "12/13" ' district(2) + category(4): code(4) + name(30)
+                    Return Answer(cmd, opt, Find("HRMFMN2.JOBCAT", "Dist", Left(data, 2), "Code", Mid(data, 3, 4)).Select(Function(r) Fixed(V(r, "Code"), 4) & Fixed(V(r, "Name"), 30)).ToList(), "no job categories")
             End Select
             Return Nothing
         End Function
@@ -142,8 +150,10 @@ Namespace StandIn
         Private Function JobHistory(ByVal cmd As String, ByVal opt As String, ByVal data As String) As List(Of Message)
             Const MF As String = "PERPAY.PHST_M_DI_FORMAT", DF As String = "PERPAY.PHST_D_FORMAT"
             Select Case cmd & "/" & opt
-                Case "11/03" ' field number(3), name(20), description(30), type(1)
-                    Return Answer(cmd, opt, Table("HRJHMN.FIELD").Select(Function(r) Fixed(V(r, "FldNum"), 3) & Fixed(V(r, "FldName"), 20) & Fixed(V(r, "Description"), 30) & Fixed(V(r, "Type"), 1)).ToList(), "no field names")
+                Case "11/03" ' field number(3), name(20), description(30), type(1), size(2)
+                    Return Answer(cmd, opt, Table("HRJHMN.FIELD").Select(Function(r) Fixed(V(r, "FldNum"), 3) & Fixed(V(r, "FldName"), 20) & Fixed(V(r, "Description"), 30) & Fixed(V(r, "Type"), 1) & Fixed(V(r, "Size"), 2)).ToList(), "no field names")
+                Case "12/03" ' district(3): the district's positions
+                    Return Answer(cmd, opt, Recs("PERPAY.D_PC_POSITION", Find("PERPAY.D_PC_POSITION", "Dist", Left(data, 3))), "no positions for district " & Left(data, 3))
                 Case "04/03"
                     Return Answer(cmd, opt, Recs(MF, Find(MF, "DiNo", Left(data, 3))), "no formats")
                 Case "11/04"
@@ -174,7 +184,10 @@ Namespace StandIn
         ''' (06/xx): records code(8)+type(1)+name(30), saved in three calls.</summary>
         Private Function Assignments(ByVal cmd As String, ByVal opt As String, ByVal level As String, ByVal data As String) As List(Of Message)
             Const AM As String = "PERPAY.M_ASSIGN_MASTER", REQ As String = "HRPAT.REQ"
-            Dim kind As String = If(cmd = "05", "P", "X")
+            Dim kind As String = If(cmd = "05", "P", "X"), key As String = Mid(data, 4)
+            ' Job codes and positions (types J, P) are 6 digits; frmPAT040's save sends the first 8
+            ' characters of the shown "code - name", its read the code and 2 blanks.
+            If cmd = "06" AndAlso Mid(data, 12, 1) Like "[JP]" Then key = Mid(data, 4, 6) & Space(2) & Mid(data, 12)
             Select Case cmd & "/" & opt
                 Case "03/01"
                     Return Answer(cmd, opt, Recs(AM, Find(AM, "PatAmDist", Left(data, 3))), "no other assignments")
@@ -187,13 +200,13 @@ Namespace StandIn
                     Replace(AM, RowList(), "PatAmDist", Left(data, 3), "PatAmCode", Mid(data, 4))
                     Return Done(cmd, opt)
                 Case "05/01", "06/01"
-                    Return Answer(cmd, opt, Table(REQ).Where(Function(r) Matches(r, True, {"Kind", kind, "Dist", Left(data, 3), "Key", Mid(data, 4)})) _
+                    Return Answer(cmd, opt, Table(REQ).Where(Function(r) Matches(r, True, {"Kind", kind, "Dist", Left(data, 3), "Key", key})) _
                                   .Select(Function(r) Fixed(V(r, "ReqCode"), 8) & Fixed(V(r, "ReqType"), 1) & Fixed(CredentialName(V(r, "ReqCode"), V(r, "ReqType")), 30)).ToList(),
                                   "no requirements for " & Trim(Mid(data, 4)))
                 Case "05/02", "06/02"
                     Select Case level
                         Case "01"
-                            Dim dist As String = Left(data, 3), key As String = Mid(data, 4)
+                            Dim dist As String = Left(data, 3)
                             Return Begin(cmd, opt, Sub(rows)
                                                        For Each r As Dictionary(Of String, String) In rows
                                                            r("Kind") = kind : r("Dist") = dist : r("Key") = key
@@ -231,9 +244,9 @@ Namespace StandIn
                 Case "04/03"
                     Return Answer(cmd, opt, Recs(RC, Table(RC)), "no report cycles")
                 Case "04/04"
-                    Return Answer(cmd, opt, Recs(PR, Table(PR).Where(Function(r) Matches(r, False, ReportKey("Pypr", data, False)))), "no rules")
+                    Return AnswerOrNone(cmd, opt, Recs(PR, Table(PR).Where(Function(r) Matches(r, False, ReportKey("Pypr", data, False)))), "no rules")
                 Case "04/05"
-                    Return Answer(cmd, opt, Recs(SR, Table(SR).Where(Function(r) Matches(r, False, ReportKey("Pysr", data, False)))), "no payrolls")
+                    Return AnswerOrNone(cmd, opt, Recs(SR, Table(SR).Where(Function(r) Matches(r, False, ReportKey("Pysr", data, False)))), "no payrolls")
                 Case "05/02", "06/02"
                     Dim row As Dictionary(Of String, String) = Parsed(RC, data)
                     If cmd = "06" AndAlso Not Table(RC).Any(Function(r) Matches(r, True, {"PyrcReportCycle", row("PyrcReportCycle")})) Then Return Fail(cmd, opt, "report cycle " & row("PyrcReportCycle") & " not found")
@@ -428,6 +441,9 @@ Namespace StandIn
                 Case "04/01", "02/01"
                     If flag <> "Y" Then Return Nothing
                     Return Submit(cmd, opt, data, s)
+                Case "03/01" ' program(8): index 0-1, id 2-9, description 10-59, flags 60-65
+                    Return Answer(cmd, opt, Find("HRXSUB.REPORT", "Program", Left(data, 8)).Select(Function(r) Fixed(V(r, "Index"), 2) & Fixed(V(r, "RptId"), 8) & Fixed(V(r, "Desc"), 50) &
+                                  Fixed(V(r, "Flags"), 6)).ToList(), "no reports for " & Trim(Left(data, 8)))
                 Case "12/01" ' flag(2) + pay name(6) + description(30), 58 each
                     Return Answer(cmd, opt, Find("HRXSUB.PAYNAME", "Dist", s("UserDiNo"), "Year", Left(data, 2)).Select(Function(r) Fixed(V(r, "Flag"), 2) & Fixed(V(r, "PayName"), 6) & Fixed(V(r, "Description"), 50)).ToList(), "no pay names")
                 Case "12/02" ' year(2) + pay name(6) + date(10): 113-char schedules
@@ -471,10 +487,11 @@ Namespace StandIn
         End Function
 
         ''' <summary>Checks the 50-char header against the session, takes the program from the
-        ''' "&lt;prog&gt;st.!pjsch" token (legacy 02: code + tag list), numbers the job, logs the command
+        ''' "&lt;prog&gt;st.!pjsch" token (legacy 02 without the token, e.g. ABT400, PYRREQ: code + tag list;
+        ''' the paysub family sends 02 with the token), numbers the job, logs the command
         ''' and replies 01, the job-script lines, 03 "#J&lt;n&gt; &lt;PROG&gt; submitted".</summary>
         Private Function Submit(ByVal cmd As String, ByVal opt As String, ByVal data As String, ByVal s As Dictionary(Of String, String)) As List(Of Message)
-            Dim legacy As Boolean = (cmd = "02")
+            Dim legacy As Boolean = (cmd = "02" AndAlso InStr(Mid(data, 51, 30), "st.!pjsch") = 0)
             Dim di As String = If(legacy, Mid(data, 3, 2), Mid(data, 3, 3))
             Dim yr As String = If(legacy, Mid(data, 5, 2), Mid(data, 6, 4))
             Dim site As String = If(legacy, Mid(data, 7, 4), Mid(data, 10, 4))

@@ -204,8 +204,8 @@ Namespace StandIn
             Return result
         End Function
 
-        ''' <summary>REST: /XPIR/GetXPIRHdrRecs/ filters the XPIR headers by district, year or paid-date
-        ''' range and IncludeProcessed. Other routes have no rows.</summary>
+        ''' <summary>REST: /XPIR/GetXPIRHdrRecs/ filters the XPIR headers by district, year (by its last two
+        ''' digits, as the client sends "24" for 2024) or paid-date range and IncludeProcessed. Other routes have no rows.</summary>
         Public Function RestQuery(ByVal route As String, ByVal query As Dictionary(Of String, String)) As List(Of Dictionary(Of String, String))
             If Not route.Trim("/"c).Equals("XPIR/GetXPIRHdrRecs", StringComparison.OrdinalIgnoreCase) Then Return New List(Of Dictionary(Of String, String))
             Dim q As Dictionary(Of String, String) = NewRow()
@@ -213,7 +213,7 @@ Namespace StandIn
                 q(kv.Key) = If(kv.Value, "")
             Next
             Return Table("XPIR.HDR").Where(Function(r) Val(V(r, "DiNo")) = Val(V(q, "DiNo")) _
-                AndAlso InRange(Val(V(r, "YrNo")), V(q, "YrNoFrom"), V(q, "YrNoTo"), Function(s) Val(s)) _
+                AndAlso InRange(Val(V(r, "YrNo")) Mod 100, V(q, "YrNoFrom"), V(q, "YrNoTo"), Function(s) Val(s) Mod 100) _
                 AndAlso InRange(AsDate(V(r, "DatePaid")).Ticks, V(q, "DatePaidFrom"), V(q, "DatePaidTo"), Function(s) AsDate(s).Ticks) _
                 AndAlso (V(r, "ProcessedDate") = "" OrElse V(q, "IncludeProcessed").ToUpper.StartsWith("T") OrElse V(q, "IncludeProcessed").ToUpper = "Y")) _
                 .Select(Function(r) New Dictionary(Of String, String)(r)).ToList()

@@ -4,16 +4,16 @@ Imports StandIn
 
 Namespace QSSSystem.Databases.GLDSYS
     ''' <summary>A district's account structure (AcNoFields fields: id, length, type A/N, delimiter).</summary>
-    <Layout("No 2, AcctTitle 30, AcNoFields 2, AcctclassLen 2, AcFieldId(10) 4, AcFieldLen(10) 2, AcFieldType(10) 1, AcFieldDelim(10) 1")>
+    <Layout("No 2, AcctTitle 30, AcNoFields 2, AcctclassLen 2, AcFieldId(16) 4, AcFieldLen(16) 2, AcFieldType(16) 1, AcFieldDelim(16) 1")>
     Public Class DISTRICT : Inherits FixedRecord(Of TELTANORSystem.Databases.GLDSYS.DISTRICT)
         Public No, AcctTitle As String
         Public AcNoFields, AcctclassLen As Integer
-        Public AcFieldId(9) As String
-        Public AcFieldLen(9) As Integer
-        Public AcFieldType(9), AcFieldDelim(9) As String
+        Public AcFieldId(15) As String
+        Public AcFieldLen(15) As Integer
+        Public AcFieldType(15), AcFieldDelim(15) As String
     End Class
 
-    <Layout("FieldMnemonic 10")>
+    <Layout("FieldMnemonic 2")>
     Public Class M_FIELD_MASTER : Inherits FixedRecord(Of TELTANORSystem.Databases.GLDSYS.M_FIELD_MASTER)
         Public FieldMnemonic As String
     End Class

@@ -63,7 +63,7 @@ Namespace TELTANORSystem.Databases.PERPAY
         Public Code, Name As String
     End Class
 
-    <Layout("No 3, Name 30")>
+    <Layout("No 4, Name 30")>
     Public Class VOL_DEDS : Inherits FixedRecord(Of VOL_DEDS)
         Public No, Name As String
     End Class
@@ -94,7 +94,7 @@ Namespace TELTANORSystem.Databases.PERPAY
     <Layout("Dist 2, Code 2, Name 30")> Public Class M_RET_SYSTEM : Inherits FixedRecord(Of M_RET_SYSTEM)
         Public Dist, Code, Name As String
     End Class
-    <Layout("Dist 2, Code 2, Name 30")> Public Class M_STA_DED_PROFLE : Inherits FixedRecord(Of M_STA_DED_PROFLE)
+    <Layout("Dist 2, Code 6, Name 30")> Public Class M_STA_DED_PROFLE : Inherits FixedRecord(Of M_STA_DED_PROFLE)
         Public Dist, Code, Name As String
     End Class
     <Layout("Dist 2, Code 4, Name 30")> Public Class M_SUBJECT : Inherits FixedRecord(Of M_SUBJECT)
@@ -103,7 +103,7 @@ Namespace TELTANORSystem.Databases.PERPAY
     <Layout("Dist 2, Code 2, Name 30")> Public Class M_COMMENT_TYPE : Inherits FixedRecord(Of M_COMMENT_TYPE)
         Public Dist, Code, Name As String
     End Class
-    <Layout("Dist 2, Code 2, Name 30")> Public Class M_PAF_CODES : Inherits FixedRecord(Of M_PAF_CODES)
+    <Layout("Dist 2, Code 4, Name 30")> Public Class M_PAF_CODES : Inherits FixedRecord(Of M_PAF_CODES)
         Public Dist, Code, Name As String
     End Class
     <Layout("Dist 2, Code 4, Name 30")> Public Class LOCATION : Inherits FixedRecord(Of LOCATION)
