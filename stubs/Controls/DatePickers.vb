@@ -106,7 +106,7 @@ Namespace TELTANORSystem.GUI.Controls
         Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
             If e.KeyCode = Keys.Delete OrElse e.KeyCode = Keys.Back Then
                 ClearDate()
-            ElseIf Char.IsDigit(ChrW(e.KeyValue)) OrElse e.KeyCode = Keys.Up OrElse e.KeyCode = Keys.Down Then
+            ElseIf (e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9) OrElse (e.KeyCode >= Keys.NumPad0 AndAlso e.KeyCode <= Keys.NumPad9) OrElse e.KeyCode = Keys.Up OrElse e.KeyCode = Keys.Down Then
                 SetBlank(False)
             End If
             MyBase.OnKeyDown(e)

@@ -173,12 +173,16 @@ Namespace TELTANORSystem.GUI.Controls
             End Set
         End Property
 
+        ''' <summary>The cell's value; an empty cell of a bound grid gives DBNull, as on Windows.</summary>
         Public Function GetCellValue(ByVal col As Integer, ByVal row As Integer) As Object
+            If Me(col, row).Value Is Nothing AndAlso DataSource IsNot Nothing Then Return DBNull.Value
             Return Me(col, row).Value
         End Function
 
         Public Sub SetCellValue(ByVal col As Integer, ByVal row As Integer, ByVal value As Object)
             Me(col, row).Value = value
+            ' A cell being edited shows the new value, so ending the edit keeps it.
+            If IsCurrentCellInEditMode AndAlso CurrentCell Is Me(col, row) Then RefreshEdit()
         End Sub
 
         ''' <summary>Adds an empty row and returns its index.</summary>
