@@ -198,6 +198,8 @@ Partial Public Class frmReport
             PAY910.ClearField()
         ElseIf selTree = "pyc010" Then
             PYC010.ClearField()
+        ElseIf selTree = "pycftd" Then
+            PYCFTD.ClearField()
         ElseIf selTree = "pyrept" Then
             PYREPT.ClearField()
         ElseIf selTree = "paf100" Then

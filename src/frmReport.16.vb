@@ -280,6 +280,8 @@ Partial Public Class frmReport
             SavePYB400()
         ElseIf selTree = "pyb100" OrElse selTree = "pyb110" Then
             SavePYB010()
+        ElseIf selTree = "pyb200" Then
+            SavePYB200()
         ElseIf selTree = "pta200" Then
             SavePTA200()
         ElseIf selTree = "pta210" Then

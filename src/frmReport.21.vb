@@ -58,7 +58,7 @@ Partial Public Class frmReport
 
     Public Sub SavePYCFTD()
         With PYCFTD
-            Preset.AddBulkTagValue("Dist", .qcmbDistrict.SelectedValue.ToString, True)
+            Preset.AddBulkTagValue("Dist", .qcmbDistrict.Items(.qcmbDistrict.SelectedIndex).ToString.Substring(0, 2), True)
             Preset.AddBulkTagValue("Title", .qtxtBxRpTitle.Text, False)
             Preset.AddBulkTagValue("DateFrom", .qdateDateFrom.DateOnScreen.ToString, False)
             Preset.AddBulkTagValue("DateTo", .qdateDateTo.DateOnScreen.ToString, False)

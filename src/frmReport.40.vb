@@ -352,7 +352,7 @@ Partial Public Class frmReport
         With PTA910
             If Preset.GetBulkTags(PresetSystem, selTree.ToUpper) Then
                 .qtxtFrom.Text = Preset.BulkTagsValue("From")
-                .qtxtFrom.Text = Preset.BulkTagsValue("To")
+                .qtxtTo.Text = Preset.BulkTagsValue("To")
             End If
         End With
     End Sub

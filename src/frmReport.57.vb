@@ -235,10 +235,11 @@ Partial Public Class frmReport
     End Function
 
     ''' <summary>
-    ''' True (message shown) when the combo box has no selection.
+    ''' True (message shown) when the combo box has no selection, or a bound one has its blank
+    ''' ("Select One ...") row selected.
     ''' </summary>
     Private Function CheckSelected(ByVal cmb As ComboBox, ByVal caption As String) As Boolean
-        If cmb.SelectedIndex < 0 OrElse (cmb.ValueMember <> "" AndAlso cmb.SelectedValue Is Nothing) Then
+        If cmb.SelectedIndex < 0 OrElse (cmb.ValueMember <> "" AndAlso Trim(CStr(cmb.SelectedValue)) = "") Then
             DisplayMsg("Please select " & caption)
             cmb.Focus()
             Return True
@@ -732,7 +733,8 @@ Partial Public Class frmReport
                 Return True
             End If
             If .qchkCreateFile.Checked AndAlso CheckRequired(.qtxtFileName, "File Name") Then Return True
-            If CheckSelected(.qcmbSort, "a Sort") OrElse CheckSelected(.qcmbReportType, "a Report Type") Then Return True
+            If CheckSelected(.qcmbSort, "a Sort") OrElse CheckSelected(.qcmbReportType, "a Report Type") OrElse
+               CheckSelected(.qcmbBxSsnMask, "a SSN Mask") Then Return True
             For i As Integer = 0 To .grdResults.RowCount - 1
                 Dim v As Object = .grdResults.Item(0, i).Value
                 If v IsNot Nothing AndAlso CBool(v) Then Return False

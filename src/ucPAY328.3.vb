@@ -104,7 +104,7 @@ Partial Public Class ucPAY328
         End Select
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim sb As New System.Text.StringBuilder
         Dim strPayEIS As String = EntryPoint._SecuritySettings("PAYEIS").ToString
         Dim strVersion As String

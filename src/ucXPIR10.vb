@@ -87,7 +87,6 @@ Public Class ucXPIR10
         ' Columns come from the designer and are bound by DataPropertyName, so these names must
         ' match the DataTable columns.
         grdResults.AutoGenerateColumns = False
-        grdResults.DataSource = _dtHeaders
         grdResults.Columns("colSelected").DataPropertyName = "colSelected"
         grdResults.Columns("colDatePaid").DataPropertyName = "colDatePaid"
         grdResults.Columns("colPayName").DataPropertyName = "colPayName"
@@ -95,6 +94,7 @@ Public Class ucXPIR10
         grdResults.Columns("colId").DataPropertyName = "colId"
         grdResults.Columns("colDistrict").DataPropertyName = "colDistrict"
         grdResults.Columns("colYear").DataPropertyName = "colYear"
+        grdResults.DataSource = _dtHeaders
         Return ""
     End Function
 

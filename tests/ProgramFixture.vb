@@ -69,6 +69,14 @@ Public Class ProgramFixture
         Return text
     End Function
 
+    ''' <summary>Runs a step that opens a window of type T and gives the window once it shows and the step
+    ''' has finished (a modal window: once it shows; the step finishes when it closes).</summary>
+    Friend Function OpenWindow(Of T As Form)(ByVal work As Action) As T
+        Dim before As T() = Ui(Function() Application.OpenForms.OfType(Of T).ToArray)
+        Dim running As IAsyncResult = MainForm.BeginInvoke(work)
+        Return CType(WaitFor(Function() Application.OpenForms.Cast(Of Form).ToArray.OfType(Of T).Except(before).FirstOrDefault(Function(f) f.Visible AndAlso (f.Modal OrElse running.IsCompleted))), T)
+    End Function
+
     ''' <summary>What the form's status bar says.</summary>
     Friend Function StatusMessage(ByVal form As Form) As String
         Return String.Join(" ", form.Controls.OfType(Of StatusStrip).SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)).Select(Function(i) i.Text))

@@ -368,7 +368,7 @@ Namespace StandIn
         ''' <summary>Sets the date (CCYYMMDD), time (HHMMSS) and user of an action on a batch or site.</summary>
         Private Sub Stamp(ByVal row As Dictionary(Of String, String), ByVal prefix As String, ByVal action As String, ByVal user As String)
             row(prefix & "Date" & action) = Date.Now.ToString("yyyyMMdd")
-            row(prefix & "Time" & action) = Date.Now.ToString("HHmmss")
+            row(prefix & "Time" & action) = Date.Now.ToString("HHmmss") & "00" ' HP time: hhmmsstt
             row(prefix & "Id" & action) = user
         End Sub
 
