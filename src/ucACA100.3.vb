@@ -1,7 +1,7 @@
 #Region " Option Statements "
 
 Option Explicit On
-Option Strict Off
+Option Strict On
 
 #End Region
 

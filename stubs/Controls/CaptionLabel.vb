@@ -9,7 +9,7 @@ Namespace TELTANORSystem.GUI.Controls
         Property AssociateLabel As Label
         Property AssociateLabelText As String
         Property HasAssociateLabel As Boolean
-        Property AssociateLabelPosition As TELTANORCaptionlabelPosition
+        Property AssociateLabelPosition As Object
         Property AssociateLabelPadding As Integer
         Property AssociateLabelAutoSize As Boolean
     End Interface

@@ -24,14 +24,14 @@ Namespace TELTANORSystem.GUI.Controls
         Public Property AssociateLabel As Label Implements ICaptioned.AssociateLabel
         Public Property AssociateLabelText As String Implements ICaptioned.AssociateLabelText
         Public Property HasAssociateLabel As Boolean Implements ICaptioned.HasAssociateLabel
-        Public Property AssociateLabelPosition As TELTANORCaptionlabelPosition Implements ICaptioned.AssociateLabelPosition
+        Public Property AssociateLabelPosition As Object Implements ICaptioned.AssociateLabelPosition
         Public Property AssociateLabelPadding As Integer Implements ICaptioned.AssociateLabelPadding
         Public Property AssociateLabelAutoSize As Boolean Implements ICaptioned.AssociateLabelAutoSize
         Public Property AssociateLabelHighlightOnFocus As Boolean
         Public Property BackColorOnUnEditable As Color = Color.LemonChiffon
-        Public Property DateOnError As TELTANORDateOnErrorSpecs
-        Public Property DateTimeFormat As TELTANORDateTimeFormat
-        Public Property Style As TELTANORDatePickerStyle
+        Public Property DateOnError As Object
+        Public Property DateTimeFormat As Object
+        Public Property Style As Object
         Public Property Editable As Boolean = True
 
         ''' <summary>True while the picker shows no date.</summary>

@@ -22,11 +22,11 @@ Namespace TELTANORSystem.GUI.Controls
         Public Property AssociateLabel As Label Implements ICaptioned.AssociateLabel
         Public Property AssociateLabelText As String Implements ICaptioned.AssociateLabelText
         Public Property HasAssociateLabel As Boolean Implements ICaptioned.HasAssociateLabel
-        Public Property AssociateLabelPosition As TELTANORCaptionlabelPosition Implements ICaptioned.AssociateLabelPosition
+        Public Property AssociateLabelPosition As Object Implements ICaptioned.AssociateLabelPosition
         Public Property AssociateLabelPadding As Integer Implements ICaptioned.AssociateLabelPadding
         Public Property AssociateLabelAutoSize As Boolean Implements ICaptioned.AssociateLabelAutoSize
         Public Property AssociateLabelHighlightOnFocus As Boolean
-        Public Property ContentSpec As TELTANORTextSpec
+        Public Property ContentSpec As Object
         Public Property AllowNegativeNumbers As Boolean
         Public Property MoneyPrecision As Integer = 2
         Public Property BackColorOnFocus As Color = Color.AliceBlue
