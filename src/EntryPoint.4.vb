@@ -516,6 +516,7 @@ Partial Module EntryPoint
                 ' SetupDataTables comes before the ADDMF call, and this case then continues to
                 ' GetRequestedMF.
                 SetupDataTables()
+                GetReportCycles(_MySocketProxy) : GetReports(_MySocketProxy) : GetReportsAvailable(_MySocketProxy)
                 '-o sort file
                 TELTANORSystem.TELTANORNetBase.QSSXDSProxy.ADDMF("PERPAY.VOL_DEDS", " ")
     

@@ -269,15 +269,17 @@ Partial Module EntryPoint
         SetColumns(dtID, False, "System ID", "Name", "Group", "Record Exists", "Record Changed", "Dropdown Desc")
         SetColumns(_dtMFProgram, False, "Program", "Description", "JCW Name", "Auto Set", "Record Changed", "AuditID", "AuditTime", "AuditDate")
         SetColumns(_dtMFRuleSet, False, "Rule Set", "System ID", "Program", "IDProgramKey", "RecordKey")
-        SetColumns(_OtherAssignmentDataTable, False, "Value", "Description", "Abbreviation", "AddChange", "RowChanged")
+        SetColumns(_OtherAssignmentDataTable, True, "Value", "Description", "Abbreviation", "AddChange", "RowChanged")
         SetColumns(_FormatDataTable, False, "Value", "Description", "District")
         SetColumns(_JobCategoryDataTable, False, "Value", "Description", "District")
         SetColumns(_PositionsDataTable, False, "Value", "Description", "District")
         SetColumns(_PresetDataTable, True, "Value", "Description")
         SetColumns(_ReportCycleDataTable, False, "Value", "Description", "DiRepCycle", "RowChanged")
         SetColumns(_SaveIDDataTable, False, "Key", "Description")
-        SetColumns(_PYCSUBReportList, False, "Value", "Description")
-        SetColumns(_PYCSUBReportListAllowed, False, "Value", "Description")
+        SetColumns(_PYCSUBReportList, False, "Reports", "Description")
+        SetColumns(_PYCSUBReportListAllowed, False, "Reports", "Description")
+        ' ucPYCSUB's grid binds its checkbox to "Select": unticked rows read False, not Nothing.
+        If _PYCSUBReportListAllowed.Columns.Count = 2 Then _PYCSUBReportListAllowed.Columns.Add("Select", GetType(Boolean)).DefaultValue = False
         SetColumns(_BenefitClassDataTable, False, "Value", "Description")
         SetColumns(_SubjectDataTable, True, "Code", "Name", "Dist")
         SetColumns(_CredentialDataTable, True, "Code", "Name")
@@ -466,7 +468,7 @@ Partial Module EntryPoint
         For Each strRec As String In ReplyRecords(MH, "04", "03")
             SetupDataTables()
             Dim objCycle As PERPAY.PYH_M_REP_CYCLE = New PERPAY.PYH_M_REP_CYCLE().FromString(strRec, _MySocketProxy.ServerDataType)
-            _ReportCycleDataTable.Rows.Add(CStr(objCycle.PyrcReportCycle).Trim, CStr(objCycle.PyrcName).Trim, objCycle.PyrcDiRepCycle, "")
+            _ReportCycleDataTable.Rows.Add(CStr(objCycle.PyrcReportCycle).Trim, CStr(objCycle.PyrcName).Trim, "change", "")
         Next
     End Sub
 

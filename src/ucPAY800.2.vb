@@ -114,6 +114,8 @@ Partial Public Class ucPAY800
 
         ' The columns are rebuilt here so the table has exactly the "Value" and "Desc" columns
         ' before any rows are added.
+        ' A second PAY800 panel in the session finds the shared table already keyed and filled.
+        dtPAY800Selections.Reset()
         dtPAY800Selections.Columns.Clear()
         dtPAY800Selections.Columns.Add(dc1Select)
         dtPAY800Selections.Columns.Add(dc2Select)

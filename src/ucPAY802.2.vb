@@ -141,6 +141,7 @@ Partial Public Class ucPAY802
 
         ' Columns are rebuilt on every load, so the shared table always has the same two-column
         ' layout.
+        dtPAY800Selections.Reset()
         dtPAY800Selections.Columns.Clear()
         dtPAY800Selections.Columns.Add(Value)
         dtPAY800Selections.Columns.Add(Desc)

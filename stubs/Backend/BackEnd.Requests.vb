@@ -237,7 +237,7 @@ Namespace StandIn
         End Function
 
         ''' <summary>HRPHMN: report cycles (04/03, 05/02 save, 06/02 delete), cycle rules (04/04; 05/03-05/05)
-        ''' and payroll lists (04/05; 05/06-05/08).</summary>
+        ''' payroll lists (04/05; 05/06-05/08) and cycle reports (12/11 all, 12/12 allowed).</summary>
         Private Function PayHistory(ByVal cmd As String, ByVal opt As String, ByVal data As String) As List(Of Message)
             Const RC As String = "PERPAY.PYH_M_REP_CYCLE", PR As String = "PERPAY.PYH_D_PAY_REP", SR As String = "PERPAY.PYH_D_SAVE_REP"
             Select Case cmd & "/" & opt
@@ -250,6 +250,7 @@ Namespace StandIn
                 Case "05/02", "06/02"
                     Dim row As Dictionary(Of String, String) = Parsed(RC, data)
                     If cmd = "06" AndAlso Not Table(RC).Any(Function(r) Matches(r, True, {"PyrcReportCycle", row("PyrcReportCycle")})) Then Return Fail(cmd, opt, "report cycle " & row("PyrcReportCycle") & " not found")
+                    If cmd = "06" AndAlso (Table(PR).Any(Function(r) Matches(r, True, {"PyprReportCycle", row("PyrcReportCycle")})) OrElse Table(SR).Any(Function(r) Matches(r, True, {"PysrReportCycle", row("PyrcReportCycle")}))) Then Return Fail(cmd, opt, "report cycle " & row("PyrcReportCycle") & " is in use")
                     Replace(RC, If(cmd = "05", RowList(row), RowList()), "PyrcReportCycle", row("PyrcReportCycle"))
                     Return Done(cmd, opt)
                 Case "05/03"
@@ -264,6 +265,8 @@ Namespace StandIn
                     Return Stage(cmd, opt, data, SR)
                 Case "05/05", "05/08"
                     Return Commit(cmd, opt)
+                Case "12/11", "12/12" ' cycle reports, all (11) or allowed (12): code 8, name 30
+                    Return Answer(cmd, opt, Table("HRPHMN.REPORT").Where(Function(r) opt = "11" OrElse V(r, "Allowed") = "Y").Select(Function(r) Fixed(V(r, "Code"), 8) & Fixed(V(r, "Name"), 30)).ToList(), "no reports")
             End Select
             Return Nothing
         End Function

@@ -236,6 +236,33 @@ Namespace TELTANORSystem.GUI.Controls
             MyBase.OnColumnHeaderMouseClick(e)
         End Sub
 
+
+        Protected Overrides Sub OnRowsRemoved(ByVal e As DataGridViewRowsRemovedEventArgs)
+            ' Mono keeps the cell of a removed bound row as the current cell; the next focus change throws.
+            If CurrentCell IsNot Nothing AndAlso CurrentCell.DataGridView IsNot Me Then GetType(DataGridView).GetField("currentCell", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Me, Nothing)
+            MyBase.OnRowsRemoved(e)
+        End Sub
+
+        Private _rebinding As Boolean
+
+        Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
+            If _rebinding Then Return
+            ' A value set from code on the cell being edited shows in the editor, as on Windows.
+            If IsCurrentCellInEditMode AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex = e.RowIndex AndAlso CurrentCell.ColumnIndex = e.ColumnIndex AndAlso Not IsCurrentCellDirty Then RefreshEdit()
+            MyBase.OnCellValueChanged(e)
+        End Sub
+
+        Protected Overrides Sub OnColumnDataPropertyNameChanged(ByVal e As DataGridViewColumnEventArgs)
+            ' Mono binds a column only when the grid binds; forms name the column after setting DataSource.
+            MyBase.OnColumnDataPropertyNameChanged(e)
+            If DataSource IsNot Nothing Then
+                Dim source As Object = DataSource
+                _rebinding = True
+                DataSource = Nothing
+                DataSource = source
+                _rebinding = False
+            End If
+        End Sub
     End Class
 
 End Namespace

@@ -63,11 +63,17 @@ End Namespace
 
 Namespace TELTANORSystem.Databases.SYSCTL
     <Layout("McpgSysId 2, McpgSystemId 2, McpgProg 8, McpgDesc 30, McpgJcwName 8, McpgAutoSetFlag 1, McpgAuditId 8, McpgAuditDate 8, McpgAuditTime 8")>
-    Public Class D_PROGRAM : Inherits FixedRecord(Of D_PROGRAM)
+    Public Structure D_PROGRAM
         Public McpgSysId, McpgSystemId, McpgProg, McpgDesc, McpgJcwName, McpgAutoSetFlag, McpgAuditId As String
         Public McpgAuditDate As Date
         Public McpgAuditTime As Integer
-    End Class
+        Public Shared Function FromString(ByVal record As String, Optional ByVal serverDataType As String = "QDBI") As D_PROGRAM
+            Return CType(RecordLayout.Read(GetType(D_PROGRAM), record), D_PROGRAM)
+        End Function
+        Public Function AsString(Optional ByVal serverDataType As String = "QDBI") As String
+            Return RecordLayout.Write(Me)
+        End Function
+    End Structure
 
     <Layout("McrsRuleSet 1, McrsSysId 2, McrsProg 8, McrsRuleSet2 1, McrsSysId1 2, McrsSysId2 2, McrsSystemId 2, McrsProgName 30, McrsBeginDi 3, McrsEndDi 3, " &
             "McrsOutputFormat 1, McrsBanner 1, McrsSeparateDi 1, McrsDuplex 1, McrsDiPage 1, McrsPrnCopies 3, McrsPrnPri 2, McrsPrnDev 8, McrsPrnFile 8, McrsUser 8, McrsAcct 8, " &

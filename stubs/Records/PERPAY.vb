@@ -219,11 +219,17 @@ Namespace TELTANORSystem.Databases.PERPAY
     End Class
 
     <Layout("DiNo 3, FormatId 4, LineIdArea 1, LineIdNo 2, FieldName 20, FieldTitle 30, FieldSize 2, FieldDivider 1, FieldJustify 1")>
-    Public Class PHST_D_FORMAT : Inherits FixedRecord(Of PHST_D_FORMAT)
+    Public Structure PHST_D_FORMAT
         Public DiNo, FormatId, LineIdArea, LineIdNo, FieldName, FieldTitle As String
         Public FieldSize As Integer
         Public FieldDivider, FieldJustify As String
-    End Class
+        Public Shared Function FromString(ByVal record As String, Optional ByVal serverDataType As String = "QDBI") As PHST_D_FORMAT
+            Return CType(RecordLayout.Read(GetType(PHST_D_FORMAT), record), PHST_D_FORMAT)
+        End Function
+        Public Function AsString(Optional ByVal serverDataType As String = "QDBI") As String
+            Return RecordLayout.Write(Me)
+        End Function
+    End Structure
 
     <Layout("MdyYear 4, MdyAuditId 8, MdyAuditDate 8, MdyAuditTime 8")>
     Public Class PHST_M_DI_YEAR : Inherits FixedRecord(Of PHST_M_DI_YEAR)
@@ -243,7 +249,7 @@ Namespace TELTANORSystem.Databases.PERPAY
     End Class
 
     ' The pay-history rule records are structures: the program fills them without New.
-    <Layout("PyprDiNo 3, PyprDiRepCycle 3, PyprReportCycle 2, PyprPayName 6, PyprDateStart 8, PyprDateEnd 8, PyprType 1")>
+    <Layout("PyprDiNo 3, PyprDiRepCycle 3, PyprReportCycle 2, PyprPayName 6, PyprDateStart 8, PyprDateEnd 8, PyprType 4")>
     Public Structure PYH_D_PAY_REP
         Public PyprDiNo, PyprDiRepCycle, PyprReportCycle, PyprPayName As String
         Public PyprDateStart, PyprDateEnd As Date
@@ -256,7 +262,7 @@ Namespace TELTANORSystem.Databases.PERPAY
         End Function
     End Structure
 
-    <Layout("PysrDiPayName 3, PysrDiRepCycle 3, PysrReportCycle 2, PysrPayName 6, PysrSaveId 8, PysrDatePaid 8, PysrType 1")>
+    <Layout("PysrDiPayName 3, PysrDiRepCycle 3, PysrReportCycle 2, PysrPayName 6, PysrSaveId 8, PysrDatePaid 8, PysrType 4")>
     Public Structure PYH_D_SAVE_REP
         Public PysrDiPayName, PysrDiRepCycle, PysrReportCycle, PysrPayName, PysrSaveId As String
         Public PysrDatePaid As Date
