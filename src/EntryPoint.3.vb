@@ -277,6 +277,8 @@ Partial Module EntryPoint
         Dim comboCol As New DataColumn("ComboDescription")
         Dim hiCols(1) As DataColumn
         _PayScheduleDataTable.Clear()
+        ' A key column cannot be removed; the table is built afresh each time a form loads.
+        _PayScheduleDataTable.PrimaryKey = Nothing
         _PayScheduleDataTable.Columns.Clear()
         _PayScheduleDataTable.Columns.Add(keyCol)
         _PayScheduleDataTable.Columns.Add(descCol)

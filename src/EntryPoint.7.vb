@@ -232,7 +232,7 @@ Partial Module EntryPoint
     Private Sub SetColumns(ByVal dtTable As DataTable, ByVal booKey As Boolean, ByVal ParamArray strNames() As String)
         If dtTable.Columns.Count > 0 Then Exit Sub
         For Each strName As String In strNames
-            dtTable.Columns.Add(strName, If(strName = "District", GetType(Integer), GetType(String)))
+            dtTable.Columns.Add(strName, If(strName = "District", GetType(Integer), If(strName = "Print Banner", GetType(Boolean), GetType(String))))
         Next
         If booKey Then dtTable.PrimaryKey = New DataColumn() {dtTable.Columns(0)}
     End Sub
@@ -268,7 +268,7 @@ Partial Module EntryPoint
     Friend Sub SetupDataTables()
         SetColumns(dtID, False, "System ID", "Name", "Group", "Record Exists", "Record Changed", "Dropdown Desc")
         SetColumns(_dtMFProgram, False, "Program", "Description", "JCW Name", "Auto Set", "Record Changed", "AuditID", "AuditTime", "AuditDate")
-        SetColumns(_dtMFRuleSet, False, "Rule Set", "System ID", "Program", "IDProgramKey", "RecordKey")
+        SetColumns(_dtMFRuleSet, False, "Rule Set", "System ID", "Program", "IDProgramKey", "RecordKey", "District From", "District To", "Output Format", "Print Banner", "Separate Districts", "Duplex", "Page 1", "Copies", "Priority", "Device", "File", "User", "Account", "Group", "Banner Name", "Forms", "Environment File", "Record Exists", "AuditID", "AuditTime", "AuditDate", "Record Changed")
         SetColumns(_OtherAssignmentDataTable, True, "Value", "Description", "Abbreviation", "AddChange", "RowChanged")
         SetColumns(_FormatDataTable, False, "Value", "Description", "District")
         SetColumns(_JobCategoryDataTable, False, "Value", "Description", "District")
@@ -335,6 +335,10 @@ Partial Module EntryPoint
     Friend Function GetRules(ByRef SearchSocket As TELTANORSocketProxy, ByVal drSystem As DataRow) As String
         SetupDataTables()
         strReadDistrict = drSystem("System ID").ToString.PadRight(2)
+        ' The ID's rule sets are read afresh: callers reload after saves, and forms open again.
+        For Each drOld As DataRow In _dtMFRuleSet.Select("[System ID] = '" & strReadDistrict & "'")
+            _dtMFRuleSet.Rows.Remove(drOld)
+        Next
         _HRSCB.Caching = HRSocketCallBack.CACHING_MODE.CACHE_RECORDS
         _HRSCB.ResetRecords()
         AddHandler _HRSCB.NotifyReceiveComplete, AddressOf ProcessRuleRecord
@@ -345,7 +349,11 @@ Partial Module EntryPoint
     Private Sub ProcessRuleRecord(ByVal sender As Object, ByRef MH As MessageHeaderNET, ByVal strInfo As String, ByVal ServerReqStatus As ServerRequestStatus)
         For Each strRec As String In ReplyRecords(MH, "05", "01")
             Dim dR As SYSCTL.D_RULE_SET = New SYSCTL.D_RULE_SET().FromString(strRec, _MySocketProxy.ServerDataType)
-            _dtMFRuleSet.Rows.Add(dR.McrsRuleSet, strReadDistrict, dR.McrsProg, strReadDistrict & dR.McrsProg, strReadDistrict & dR.McrsProg & dR.McrsRuleSet)
+            ' The rule columns as frmPDR010's own read fills them: zero copies or priority show blank.
+            _dtMFRuleSet.Rows.Add(dR.McrsRuleSet, strReadDistrict, dR.McrsProg, strReadDistrict & dR.McrsProg, strReadDistrict & dR.McrsProg & dR.McrsRuleSet,
+                                  dR.McrsBeginDi, dR.McrsEndDi, dR.McrsOutputFormat, dR.McrsBanner = "Y", dR.McrsSeparateDi, dR.McrsDuplex, dR.McrsDiPage,
+                                  If(Val(dR.McrsPrnCopies) = 0, "", dR.McrsPrnCopies), If(Val(dR.McrsPrnPri) = 0, "", dR.McrsPrnPri), dR.McrsPrnDev, dR.McrsPrnFile,
+                                  dR.McrsUser, dR.McrsAcct, dR.McrsGroupName, dR.McrsBannerName, dR.McrsPrnForms, dR.McrsPrnEnv, "Y", dR.McrsAuditId, dR.McrsAuditTime, dR.McrsAuditDate, "N")
         Next
     End Sub
 

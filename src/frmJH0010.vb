@@ -67,7 +67,7 @@ Partial Public Class frmJH0010
     ''' </summary>
     Private Shared _IsProcessing As Boolean
     Private _SSManager As TELTANORStatusStripManager
-    Private _SaveDIFormat As PHST_M_DI_FORMAT
+    Private _SaveDIFormat As New PHST_M_DI_FORMAT
     Private _ReadDIFormat As PHST_M_DI_FORMAT
     ''' <summary>
     ''' Like the line-length arrays, this stays Nothing until it is sized or assigned.

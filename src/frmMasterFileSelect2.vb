@@ -456,6 +456,7 @@ Public Class frmMasterFileSelect2
     End Sub
 
     Public Sub PopulatePaySchedule()
+        If EntryPoint._PayScheduleDataTable.Columns.Count = 0 Then GetPayScheduleRecords(EntryPoint._MySocketProxy)
         For Each r As DataRow In EntryPoint._PayScheduleDataTable.Rows
             Dim Code As String = PadKeyCode(r.Item("KeyCol").ToString)
             Dim Description As String = r.Item("Description").ToString

@@ -1959,7 +1959,7 @@ Public Class frmPYB010
                 strOption = "22"
             ' Opening a new batch builds a fresh record from the grid row and sends it as an add,
             ' with no action prefix.
-            Case "Open"
+            Case "Open", _strNewLiteral
                 MasterFile.PbcRefDist = UserDiNo
                 MasterFile.PbcRefYear = UserYear
                 MasterFile.PbcStatus = "O"

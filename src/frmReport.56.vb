@@ -34,7 +34,7 @@ Partial Public Class frmReport
                 For r As Integer = 0 To grd.Rows.Count - 1
                     For c As Integer = 0 To grd.Columns.Count - 1
                         If Not grd.Columns(c).ReadOnly AndAlso Not grd.Rows(r).IsNewRow Then
-                            Preset.AddBulkTagValue(tag & "_" & r & "_" & c, CStr(IIf(grd.Rows(r).Cells(c).Value Is Nothing, "", grd.Rows(r).Cells(c).Value)), False)
+                            Preset.AddBulkTagValue(tag & "_" & r & "_" & c, Convert.ToString(grd.Rows(r).Cells(c).Value), False)
                         End If
                     Next
                 Next

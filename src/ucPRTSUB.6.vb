@@ -490,7 +490,6 @@ Partial Public Class ucPRTSUB
     End Sub
     Private Sub FormatFileGrid()
         With qgrdFiles
-            .CurrentCell = Nothing
             .Columns.Clear()
             .Rows.Clear()
             .ClearGrid()

@@ -69,6 +69,21 @@ Public Class ProgramFixture
         Return text
     End Function
 
+    ''' <summary>Runs a step that shows message boxes one after another; answers each with the next of the
+    ''' answers (as pressing that button does) and gives the boxes' texts.</summary>
+    Friend Function UiAnswers(ByVal work As Action, ByVal ParamArray answers() As DialogResult) As String()
+        Dim running As IAsyncResult = MainForm.BeginInvoke(work)
+        Dim texts As New List(Of String), last As Form = Nothing
+        For Each answer As DialogResult In answers
+            Dim box As Form = CType(WaitFor(Function() Application.OpenForms.Cast(Of Form).ToArray.FirstOrDefault(Function(f) f.GetType.Name = "MessageBoxForm" AndAlso f IsNot last)), Form)
+            texts.Add(CStr(box.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+            Ui(Sub() box.DialogResult = answer)
+            last = box
+        Next
+        MainForm.EndInvoke(running)
+        Return texts.ToArray
+    End Function
+
     ''' <summary>Runs a step that opens a window of type T and gives the window once it shows and the step
     ''' has finished (a modal window: once it shows; the step finishes when it closes).</summary>
     Friend Function OpenWindow(Of T As Form)(ByVal work As Action) As T

@@ -181,8 +181,6 @@ Namespace TELTANORSystem.GUI.Controls
 
         Public Sub SetCellValue(ByVal col As Integer, ByVal row As Integer, ByVal value As Object)
             Me(col, row).Value = value
-            ' A cell being edited shows the new value, so ending the edit keeps it.
-            If IsCurrentCellInEditMode AndAlso CurrentCell Is Me(col, row) Then RefreshEdit()
         End Sub
 
         ''' <summary>Adds an empty row and returns its index.</summary>
