@@ -196,6 +196,8 @@ Partial Public Class frmReport
             PAY802.ClearField()
         ElseIf selTree = "pay910" Then
             PAY910.ClearField()
+        ElseIf selTree = "pay580" Then
+            PAY580.Clearfield()
         ElseIf selTree = "pyc010" Then
             PYC010.ClearField()
         ElseIf selTree = "pycftd" Then

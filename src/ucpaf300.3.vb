@@ -3,7 +3,7 @@ Imports TELTANORSystem.TELTANORNetBase
 Partial Public Class ucpaf300
     Inherits System.Windows.Forms.UserControl
 
-    Private Sub ucpaf300_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ucpaf300_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         qdateFrom.ClearDate()
         qdateTo.ClearDate()
         qdateEffectiveDate.ClearDate()
@@ -20,7 +20,7 @@ Partial Public Class ucpaf300
         Dim sWarning2 As String = ""
         Dim sEmpPos As String = ""
 
-        If EntryPoint.RunProgram.Contains("paf300") = True Then
+        If frmReport.selTree.Contains("paf300") = True Then
             ' StartsWith matches a prefix, so any PRMODE value that begins with "PPO" counts as
             ' Enhanced Payroll.
             If EntryPoint._SecuritySettings("PRMODE").StartsWith("PPO") = True Then
@@ -70,7 +70,7 @@ Partial Public Class ucpaf300
 
         ' If RunProgram contains both names, this block runs second and overwrites sMsg, sEmpPos
         ' and the warnings. If it contains neither, the caption holds only blank lines.
-        If EntryPoint.RunProgram.Contains("paf302") = True Then
+        If frmReport.selTree.Contains("paf302") = True Then
             If EntryPoint._SecuritySettings("PRMODE").StartsWith("PPO") = True Then
                 If EntryPoint._MySocketProxy.ServerDataType = "MPE" Then
                     sEmpPos = "d-emp-position"
@@ -288,7 +288,7 @@ Partial Public Class ucpaf300
         ' Both job codes are 30 characters including the trailing spaces. Keep them the same
         ' length so the data offset does not depend on which program is running.
         Dim fileCode As String = "paf300st.!pjsch.!pact         "
-        If EntryPoint.RunProgram.Contains("paf302") = True Then
+        If frmReport.selTree.Contains("paf302") = True Then
             fileCode = "paf302st.!pjsch.!pact         "
         End If
 

@@ -32,16 +32,15 @@ Public Class StartTests
     <Fact>
     Public Sub EveryReportNodeOpensItsReportThroughFileSelectForm()
         Dim faults As New List(Of String)
-        ' PAY800ld, opened after PAY800sd, fails in ucPAY800.LoadSelectionDatatable (Columns.Clear of a
-        ' table with a primary key): left out until that is fixed.
-        For Each tag As String In TreeTags().Except(FormPrograms).Except({"PAY800ld"})
+        For Each tag As String In TreeTags().Except(FormPrograms)
             Dim report As Form = Open(tag, F.MainForm.SelectFormToolStripMenuItem, faults)
             If report Is Nothing Then Continue For
             If frmReport.selTree <> tag.ToLower OrElse F.Ui(Function() report.Text) = "" Then faults.Add(tag & ": opened " & frmReport.selTree)
             F.Ui(Sub() report.Close())
         Next
-        ' The stand-in's USERSEC gives PRD010 rights to PRD120 only: PRD100 and PRD110 are refused.
-        Assert.Equal({"PRD100: You are not authorized to use this program!", "PRD100: nothing opened", "PRD110: You are not authorized to use this program!", "PRD110: nothing opened"}, faults)
+        ' PAF302 warns that the job is for standard positions (PRMODE PPO); the stand-in's USERSEC gives
+        ' PRD010 rights to PRD120 only: PRD100 and PRD110 are refused.
+        Assert.Equal({"PAF302: WARNING: This job is for Standard Position Control(PO) and you are configured as Enhanced Position Control(EA).Please use PAF305 to calculate salaries and update employee assignments.", "PRD100: You are not authorized to use this program!", "PRD100: nothing opened", "PRD110: You are not authorized to use this program!", "PRD110: nothing opened"}, faults)
     End Sub
 
     <Fact>

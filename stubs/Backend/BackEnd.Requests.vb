@@ -490,11 +490,11 @@ Namespace StandIn
         End Function
 
         ''' <summary>Checks the 50-char header against the session, takes the program from the
-        ''' "&lt;prog&gt;st.!pjsch" token (legacy 02 without the token, e.g. ABT400, PYRREQ: code + tag list;
+        ''' "&lt;prog&gt;[st].!pjsch" token (legacy 02 without the token, e.g. ABT400, PYRREQ: code + tag list;
         ''' the paysub family sends 02 with the token), numbers the job, logs the command
         ''' and replies 01, the job-script lines, 03 "#J&lt;n&gt; &lt;PROG&gt; submitted".</summary>
         Private Function Submit(ByVal cmd As String, ByVal opt As String, ByVal data As String, ByVal s As Dictionary(Of String, String)) As List(Of Message)
-            Dim legacy As Boolean = (cmd = "02" AndAlso InStr(Mid(data, 51, 30), "st.!pjsch") = 0)
+            Dim legacy As Boolean = (cmd = "02" AndAlso InStr(Mid(data, 51, 30), ".!pjsch") = 0)
             Dim di As String = If(legacy, Mid(data, 3, 2), Mid(data, 3, 3))
             Dim yr As String = If(legacy, Mid(data, 5, 2), Mid(data, 6, 4))
             Dim site As String = If(legacy, Mid(data, 7, 4), Mid(data, 10, 4))
@@ -502,8 +502,9 @@ Namespace StandIn
             If legacy Then
                 prog = Left(data, 2) & "/" & Trim(Mid(data, 11, 40))
             Else
-                Dim p As Integer = InStr(Mid(data, 51, 30), "st.!pjsch")
+                Dim p As Integer = InStr(Mid(data, 51, 30), ".!pjsch")
                 prog = If(p > 1, Left(Mid(data, 51, 30), p - 1), "")
+                If prog.EndsWith("st") Then prog = Left(prog, Len(prog) - 2)
             End If
             Dim reason As String = ""
             If Len(data) < 50 Then
