@@ -127,8 +127,10 @@ Public Class PickerTests
         Dim report As frmReport = F.OpenReport("jh0200")
         Pick(Of frmMasterFileSelect)(report, Sub() report.JH0200.UcMFFormat1.btnPayCodeSelections.PerformClick(),
             Sub(picker)
-                Assert.Equal({"0001   - ASSIGNMENT HISTORY", "0002   - SALARY HISTORY"}, Items(picker.qlstBxFrom))
-                picker.qlstBxFrom.SetSelected(1, True)
+                ' Other tests may add formats to the district, so the two of the data are looked for.
+                Dim listed As String() = Items(picker.qlstBxFrom)
+                Assert.Contains("0001   - ASSIGNMENT HISTORY", listed)
+                picker.qlstBxFrom.SetSelected(Array.IndexOf(listed, "0002   - SALARY HISTORY"), True)
                 picker.qbttnAdd.PerformClick()
                 picker.tlStrpBttnReturn.PerformClick()
                 Assert.Equal("0002", report.JH0200.UcMFFormat1.qtbCode1.Text.Trim)
