@@ -243,8 +243,17 @@ Namespace TELTANORSystem.GUI.Controls
 
         Private _rebinding As Boolean
 
+        Private _cleanCommit As Boolean
+
+        Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+            ' Leaving the grid, Mono commits an editor nobody changed and raises CellValueChanged; Windows does not.
+            _cleanCommit = IsCurrentCellInEditMode AndAlso Not IsCurrentCellDirty
+            MyBase.OnLeave(e)
+            _cleanCommit = False
+        End Sub
+
         Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
-            If _rebinding Then Return
+            If _rebinding OrElse _cleanCommit Then Return
             ' A value set from code on the cell being edited shows in the editor, as on Windows.
             If IsCurrentCellInEditMode AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex = e.RowIndex AndAlso CurrentCell.ColumnIndex = e.ColumnIndex AndAlso Not IsCurrentCellDirty Then RefreshEdit()
             MyBase.OnCellValueChanged(e)
