@@ -468,6 +468,25 @@ Public Class PositionPanelTests
     End Sub
 
     <Fact>
+    Public Sub PycsubSendsTheTickedReports()
+        ' What the start loads for input-file=pycsub: cycles, all reports, the allowed ones (the grid).
+        F.Ui(Sub() EntryPoint.LoadProgram("pycsub"))
+        Dim report As frmReport = Open("pycsub")
+        Dim p As ucPYCSUB = report.PYCSUB
+        F.Ui(Sub()
+                 p.qtxtBxRepTitle.Text = "CYCLE JOBS"
+                 p.qcmbRepCycle.SelectedIndex = p.qcmbRepCycle.Items.Count - 1
+                 p.qgrdReports.Item(0, 1).Value = True
+             End Sub)
+        Dim cycle As String = F.Ui(Function() CStr(p.qcmbRepCycle.SelectedValue))
+        ' One flag per report of the full list; the second allowed report is the second of all.
+        Assert.StartsWith("NYN".PadRight(50) & "CYCLE JOBS".PadRight(30) & cycle.PadRight(12), Submit(report, "PYCSUB"))
+        ' The ticks live in the loaded list, so they stay for the next opening unless cleared.
+        F.Ui(Sub() report.tlStrpBttnClear.PerformClick())
+        Close(report)
+    End Sub
+
+    <Fact>
     Public Sub PyreptSendsTitleDatesAndSorts()
         Dim report As frmReport = Open("pyrept")
         Dim p As ucPYREPT = report.PYREPT

@@ -255,7 +255,7 @@ Namespace TELTANORSystem.GUI.Controls
         Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
             If _rebinding OrElse _cleanCommit Then Return
             ' A value set from code on the cell being edited shows in the editor, as on Windows.
-            If IsCurrentCellInEditMode AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex = e.RowIndex AndAlso CurrentCell.ColumnIndex = e.ColumnIndex AndAlso Not IsCurrentCellDirty Then RefreshEdit()
+            If IsCurrentCellInEditMode AndAlso EditingControl IsNot Nothing AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex = e.RowIndex AndAlso CurrentCell.ColumnIndex = e.ColumnIndex AndAlso Not IsCurrentCellDirty Then RefreshEdit()
             MyBase.OnCellValueChanged(e)
         End Sub
 
