@@ -349,9 +349,10 @@ Partial Module EntryPoint
     Private Sub ProcessRuleRecord(ByVal sender As Object, ByRef MH As MessageHeaderNET, ByVal strInfo As String, ByVal ServerReqStatus As ServerRequestStatus)
         For Each strRec As String In ReplyRecords(MH, "05", "01")
             Dim dR As SYSCTL.D_RULE_SET = New SYSCTL.D_RULE_SET().FromString(strRec, _MySocketProxy.ServerDataType)
-            ' The rule columns as frmPDR010's own read fills them: zero copies or priority show blank.
+            ' The rule columns as frmPDR010's own read fills them: Y/N flags as the ticks its save reads
+            ' with CBool, zero copies or priority blank.
             _dtMFRuleSet.Rows.Add(dR.McrsRuleSet, strReadDistrict, dR.McrsProg, strReadDistrict & dR.McrsProg, strReadDistrict & dR.McrsProg & dR.McrsRuleSet,
-                                  dR.McrsBeginDi, dR.McrsEndDi, dR.McrsOutputFormat, dR.McrsBanner = "Y", dR.McrsSeparateDi, dR.McrsDuplex, dR.McrsDiPage,
+                                  dR.McrsBeginDi, dR.McrsEndDi, dR.McrsOutputFormat, dR.McrsBanner = "Y", dR.McrsSeparateDi = "Y", dR.McrsDuplex = "Y", dR.McrsDiPage = "Y",
                                   If(Val(dR.McrsPrnCopies) = 0, "", dR.McrsPrnCopies), If(Val(dR.McrsPrnPri) = 0, "", dR.McrsPrnPri), dR.McrsPrnDev, dR.McrsPrnFile,
                                   dR.McrsUser, dR.McrsAcct, dR.McrsGroupName, dR.McrsBannerName, dR.McrsPrnForms, dR.McrsPrnEnv, "Y", dR.McrsAuditId, dR.McrsAuditTime, dR.McrsAuditDate, "N")
         Next

@@ -329,9 +329,9 @@ Partial Public Class frmPDR010
                                             ' Only "Y" checks the banner box. Anything else leaves
                                             ' it unchecked.
                                             drLocal("Print Banner") = IIf(dR.McrsBanner = "Y", True, False)
-                                            drLocal("Separate Districts") = dR.McrsSeparateDi
-                                            drLocal("Duplex") = dR.McrsDuplex
-                                            drLocal("Page 1") = dR.McrsDiPage
+                                            drLocal("Separate Districts") = IIf(dR.McrsSeparateDi = "Y", True, False)
+                                            drLocal("Duplex") = IIf(dR.McrsDuplex = "Y", True, False)
+                                            drLocal("Page 1") = IIf(dR.McrsDiPage = "Y", True, False)
                                             ' Zero copies or priority is shown as a blank cell. A
                                             ' blank or non-numeric value makes CInt throw, and the
                                             ' Catch then drops the whole rule row.

@@ -16,7 +16,8 @@ Partial Public Class ucPaysub
 
     ''' <summary>
     ''' Fills the district list (the districts CHGDI allows, else the logon district), the district
-    ''' action and range combos, and the pay name combo's placeholder. PAYSLP has no district tab.
+    ''' action and range combos, and the pay name combo's placeholder, and clears the dates (the designer
+    ''' leaves sample dates in them). PAYSLP has no district tab.
     ''' </summary>
     Private Sub ucPaysub_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         userSec = _SecuritySettings("CHGDI").ToString
@@ -51,8 +52,9 @@ Partial Public Class ucPaysub
         qcmbBxPayName.Items.Add("Select One ...")
         qcmbBxPayName.SelectedIndex = 0
         qcmbBxSsnMask.SelectedIndex = 0
-        qdtpPayDate.ClearDate()
-        qdtpEndDate.ClearDate()
+        For Each picker As TELTANORDateTimePicker2 In {qdtpPayDate, qdtpEndDate, qdtScreenAudit, qdtCompareDate, qdtTmPckrArFrom, qdtTmPckrArTo, qdtTmPckrSer310F, qdtTmPckrSer310T, qdtTmPckrCmtFrom, qdtTmPckrCmtTo}
+            picker.ClearDate()
+        Next
         qlblScheduleDisplayed.Text = "N/A"
         For Each b As Button In {qbttnCtrlGp, qbttnPayLocation, qbttnPayCode, qbttnRetSys, qbttnPayType, qbttnCmnType}
             b.Image = TELTANORGlobal.GetTELTANORIcon("icoCHARTOFACCOUNTS16").ToBitmap
@@ -293,6 +295,7 @@ Partial Public Class ucPaysub
             sb.Append(ComboCode(qcmbBx500Sort))
             sb.Append(If(qchkReportZero.Checked, "Y", "N"))
             AppendTexts(sb, qgrpBoxOption)
+            msgSend = sb.ToString
             Return
         End If
 

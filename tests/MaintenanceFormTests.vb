@@ -496,4 +496,156 @@ Public Class MaintenanceFormTests
         End Sub)
     End Sub
 
+    Private Shared Function RuleRows(ByVal ruleSet As String) As String()
+        Return StandIn.BackEnd.Table("SYSCTL.D_RULE_SET").Where(Function(r) r("McrsSysId") = "PY" AndAlso r("McrsProg").Trim = "PAY021" AndAlso r("McrsRuleSet") = ruleSet).Select(Function(r) r("McrsEndDi") & " " & r("McrsBanner") & r("McrsSeparateDi") & r("McrsDuplex") & r("McrsDiPage") & " " & r("McrsPrnDev").Trim).ToArray
+    End Function
+
+    ''' <summary>Opens prd010 on its rules tab with PY's PAY021 and the rule set chosen.</summary>
+    Private Function StartRules(ByVal ruleSet As String) As frmPDR010
+        Dim form As frmPDR010 = Start(Of frmPDR010)("prd010")
+        UiNoPrompt(Sub()
+                       form.qgrdID.CancelEdit()
+                       form.tabctrlReports.SelectedTab = form.tbRules
+                   End Sub)
+        UiNoPrompt(Sub()
+                       form.qcmbSystemIDRS.SelectedValue = "PY"
+                       form.qcmbProgram.SelectedIndex = form.qcmbProgram.FindString("PAY021")
+                       form.UcMFRuleSet1.Controls("qtbCode1").Focus()
+                       form.UcMFRuleSet1.Controls("qtbCode1").Text = ruleSet
+                       form.qcmbProgram.Focus()
+                   End Sub)
+        Return form
+    End Function
+
+    <Fact>
+    Public Sub Prd010SavesTheRulesItRead()
+        AsUser("PRD010", "Y113Y", Sub()
+            Dim before As String() = RuleRows("2")
+            Dim form As frmPDR010 = StartRules("2")
+            F.Ui(Sub()
+                     form.tlStrpBttnGetRules.PerformClick()
+                     form.qgrdRules.CurrentCell = form.qgrdRules.Rows(0).Cells("Device")
+                     form.qgrdRules.Rows(0).Cells("Device").Value = "LP7"
+                 End Sub)
+            Assert.True(F.Ui(Function() form.tlStrpBttnSave.Enabled))
+            F.Ui(Sub() form.tlStrpBttnSave.PerformClick())
+            Assert.Contains("Record update complete", F.StatusMessage(form))
+            Assert.Equal(before.Select(Function(r, i) If(i = 0, Left(r, r.Length - 3) & "LP7", r)), RuleRows("2"))
+            Assert.NotEmpty(RuleRows("1"))
+            F.Ui(Sub() form.Close())
+        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Prd010CopiesRulesAndSavesThemUnderANewRuleSetThenGoesToTheNextProgram()
+        AsUser("PRD010", "Y113Y", Sub()
+            Dim form As frmPDR010 = StartRules("3")
+            F.Ui(Sub()
+                     form.qcmbSystemIDRSCopy.SelectedValue = "PY"
+                     form.qcmbProgramCopy.SelectedIndex = form.qcmbProgramCopy.FindString("PAY021")
+                     form.qcmbRuleSet.SelectedValue = "1"
+                     form.tlStrpBttnCopyRules.PerformClick()
+                 End Sub)
+            Assert.True(F.Ui(Function() form.tsbSaveAndNext.Enabled))
+            F.Ui(Sub() form.tsbSaveAndNext.PerformClick())
+            Assert.Equal(RuleRows("1"), RuleRows("3"))
+            Assert.Equal("PAY320", F.Ui(Function() CStr(form.qcmbProgram.SelectedValue).Trim))
+            F.Ui(Sub() form.Close())
+        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Prd010OpensTheReportOfItsTabWhichSubmits()
+        AsUser("PRD010", "Y111Y", Sub()
+            Dim form As frmPDR010 = Start(Of frmPDR010)("prd010")
+            UiNoPrompt(Sub()
+                           form.qgrdID.CancelEdit()
+                           form.tabctrlReports.SelectedTab = form.tbPrograms
+                       End Sub)
+            Dim report As frmReport = F.OpenWindow(Of frmReport)(Sub() form.tlsbReport.PerformClick())
+            Assert.Equal("prd110", frmReport.selTree)
+            Assert.Contains("( PRD110 )", F.Ui(Function() report.Text))
+            F.Ui(Sub() report.PRD100.qtxtBxRpTitle.Text = "T17 DISTRIBUTION")
+            Assert.Contains("T17 DISTRIBUTION", PanelSteps.Submit(F, report))
+            F.Ui(Sub()
+                     report.Close()
+                     form.Close()
+                 End Sub)
+        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Prd010WritesTheShownGridOut()
+        AsUser("PRD010", "Y111Y", Sub()
+            Dim form As frmPDR010 = Start(Of frmPDR010)("prd010")
+            Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "qgrdID.txt")
+            IO.File.Delete(file)
+            F.Ui(Sub() form.tsbGridoutput.PerformClick())
+            Dim lines As String() = IO.File.ReadAllLines(file)
+            Assert.Equal(SystemIds().Length + 1, lines.Length)
+            For Each id As String In SystemIds()
+                Assert.Contains(lines, Function(l) l.StartsWith(id.Substring(0, 2) & vbTab))
+            Next
+            F.Ui(Sub() form.Close())
+        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Jh0010SavesAFieldMovedUp()
+        Dim form As frmJH0010 = Start(Of frmJH0010)("jh0010")
+        Dim before As String() = FormatFields("0001")
+        F.Ui(Sub()
+                 form.qtxtFormatID.Text = "0001"
+                 form.tlStrpBttnGetFormat.PerformClick()
+                 form.qgrdFields.CurrentCell = form.qgrdFields.Rows(1).Cells(0)
+                 form.btnMoveUp.PerformClick()
+                 form.tlStrpBttnSave.PerformClick()
+             End Sub)
+        Assert.Equal({before(1), before(0)}.Concat(before.Skip(2)), FormatFields("0001"))
+        F.Ui(Sub() form.Close())
+    End Sub
+
+    <Fact>
+    Public Sub Jh0010SavesANewFormatCopiedFromAnother()
+        Dim form As frmJH0010 = Start(Of frmJH0010)("jh0010")
+        F.Ui(Sub()
+                 form.qtxtFormatID.Text = "0018"
+                 form.qtxtCopyFrom.Text = "0001"
+                 form.tlStrpBttnRetrieve.PerformClick()
+                 form.qtxtDescription.Text = "T17 COPY"
+                 form.tlStrpBttnSave.PerformClick()
+             End Sub)
+        Assert.Equal("T17 COPY", StandIn.BackEnd.Table("PERPAY.PHST_M_DI_FORMAT").Single(Function(r) r("FormatId") = "0018")("FormatName").Trim)
+        Assert.Equal(FormatFields("0001"), FormatFields("0018"))
+        F.Ui(Sub() form.Close())
+    End Sub
+
+    <Fact>
+    Public Sub Pyb010ReopensAClosedBatch()
+        Assert.Equal("C", Batch("0001")("PbcStatus"))
+        Dim form As frmPYB010 = Start(Of frmPYB010)("pyb010")
+        F.Ui(Sub()
+                 form.mnuProfile3.PerformClick()
+                 form.qgrdBatches.CurrentCell = form.qgrdBatches.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("PbcNo").Value) = "0001").Cells("PbcDesc")
+                 form.mnuActionReOpen.PerformClick()
+             End Sub)
+        Assert.Equal("O", Batch("0001")("PbcStatus"))
+        F.Ui(Sub() form.Close())
+    End Sub
+
+    <Fact>
+    Public Sub Pyb010ReleasesABatchAndAllItsSites()
+        Dim form As frmPYB010 = Start(Of frmPYB010)("pyb010")
+        F.Ui(Sub()
+                 form.mnuProfile3.PerformClick()
+                 form.qgrdBatches.CurrentCell = form.qgrdBatches.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("PbcNo").Value) = "0002").Cells("PbcDesc")
+                 form.mnuActionReleaseAll.PerformClick()
+             End Sub)
+        Assert.Equal("R", Batch("0002")("PbcStatus"))
+        Dim sites = StandIn.BackEnd.Table("PERPAY.D_PAY_BATCH_SITE").Where(Function(r) r("PbsRefDist") = "05" AndAlso r("PbsNo") = "0002").Select(Function(r) r("PbsStatus")).ToArray
+        Assert.NotEmpty(sites)
+        Assert.All(sites, Sub(s) Assert.Equal("R", s))
+        F.Ui(Sub() form.Close())
+    End Sub
+
 End Class

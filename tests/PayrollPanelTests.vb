@@ -432,6 +432,55 @@ Public Class PayrollPanelTests
     End Sub
 
     <Fact>
+    Public Sub Pay021SendsTheTitleAndCodes()
+        Dim report As frmReport = Open("pay021", "PAY021", False)
+        Dim job As String = Submit(report, Sub()
+                                               report.PAY021.txtReportTitle.Text = "ACH MULTI DD"
+                                               report.PAY021.TxtBU1.Text = "CT"
+                                           End Sub)
+        Assert.Contains("pay021st.!pjsch.!pact         ACH MULTI DD", job)
+        Assert.Contains("CT", job)
+        Assert.Equal("ACH MULTI DD", PresetRoundTrip(report, Function() report.PAY021.txtReportTitle.Text.Trim))
+        Close(report)
+    End Sub
+
+    ''' <summary>The pre-list family: the district, year, pay name, pay date and a checked report go out.</summary>
+    <Theory>
+    <InlineData("PAYSUB", "PAYSUB1")>
+    <InlineData("PAYSHC", "PAYSHC")>
+    <InlineData("PAY500", "PAY500")>
+    <InlineData("PAYSLP", "PAYSLP")>
+    Public Sub PrelistReportsSendThePayrollAndReports(ByVal key As String, ByVal panelName As String)
+        Dim report As frmReport = Open(key, panelName)
+        Dim panel As ucPaysub = CType(PanelOf(report, panelName), ucPaysub)
+        Refused(report, If(key = "PAYSLP", "Invalid year", "Please select a district"), Sub() panel.qtxtBxYr.Text = "")
+        Dim job As String = Submit(report, Sub()
+                                               If key <> "PAYSLP" Then panel.qcmbBxAction.SelectedIndex = 4
+                                               panel.qtbCntrlPaySub1.SelectedIndex = 1
+                                               panel.qtxtBxYr.Focus()
+                                               panel.qtxtBxYr.Text = "24"
+                                               panel.qcmbBxPayName.Focus()
+                                               panel.qcmbBxPayName.SelectedIndex = 1
+                                               panel.qdtpPayDate.Value = Day1
+                                               panel.qtbCntrlPaySub1.SelectedIndex = 2
+                                               If key = "PAY500" Then
+                                                   panel.qcmbBx500Sort.SelectedIndex = 1
+                                                   panel.qcmbPAY500SSNMask.SelectedIndex = 1
+                                                   panel.qtxtBxRpTitle500.Text = "RATE WORKSHEET"
+                                               Else
+                                                   panel.qgrdNtLstRpt.Item(0, 0).Value = True
+                                                   panel.qcmbBxSsnMask.SelectedIndex = 1
+                                                   panel.qtxtBxRepTitle3.Text = "PRE-LIST"
+                                               End If
+                                           End Sub)
+        Assert.Contains(key.ToLower & "st.!pjsch.!pact", job)
+        Assert.Contains("24REG01 07012024", job)
+        Assert.Contains(If(key = "PAY500", "RATE WORKSHEET", "PRE-LIST"), job)
+        Close(report)
+    End Sub
+
+    ''' <summary>An all-districts user may not check a report the list fixes to the selected district.</summary>
+    <Fact>
     Public Sub PyrreqLoadsTheReprintableReportsOfTheId()
         Dim report As frmReport = Open("PYRREQ", "PYRREQ")
         Refused(report, "A file must be loaded before the job can be submitted.", Sub() report.PYRREQ.qtxtBxId.Text = "A0731")
@@ -441,6 +490,26 @@ Public Class PayrollPanelTests
                                    End Function)
         Assert.True(rows >= 3)
         Refused(report, "Invalid year", Sub() report.PYRREQ.qtxtBxYear.Text = "")
+        Refused(report, "When District is All Districts, all selected reports must also be for All Districts.", Sub()
+                                                                                                                   report.PYRREQ.qtxtBxYear.Text = "24"
+                                                                                                                   report.PYRREQ.qgrdNtPayrollList.Item(0, 1).Value = True
+                                                                                                               End Sub)
+        Close(report)
+    End Sub
+
+    <Fact>
+    Public Sub BnrreqSendsTheCheckedReport()
+        Dim report As frmReport = Open("BNRREQ", "BNRREQ")
+        Dim job As String = Submit(report, Sub()
+                                               report.BNRREQ.qtxtBxId.Text = "A0731"
+                                               report.BNRREQ.qbttnLoad.PerformClick()
+                                               report.BNRREQ.qtxtBxYear.Text = "24"
+                                               report.BNRREQ.qtxtBxTitle.Text = "BEN REPRINT"
+                                               report.BNRREQ.qgrdNtPayrollList.Item(0, 0).Value = True
+                                           End Sub)
+        Assert.Contains("QMB1B2", job)
+        Assert.Contains("BEN REPRINT", job)
+        Assert.Contains("A0731", job)
         Close(report)
     End Sub
 

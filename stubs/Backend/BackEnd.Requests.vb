@@ -353,7 +353,13 @@ Namespace StandIn
                         r("PbcStatus") = "R"
                         Stamp(r, "Pbc", "Released", user)
                     Next
+                    ' The batch and all its sites.
+                    For Each r As Dictionary(Of String, String) In Find(BS, "PbsRefDist", dist, "PbsRefYear", year, "PbsNo", Mid(data, 8))
+                        r("PbsStatus") = "R"
+                        Stamp(r, "Pbs", "Released", user)
+                    Next
                     SaveTable(PB)
+                    SaveTable(BS)
                     Return Done(cmd, opt)
                 Case "12/02"
                     Return Answer(cmd, opt, Recs(BS, Find(BS, "PbsRefDist", dist, "PbsRefYear", year)), "no batch sites")
@@ -410,7 +416,7 @@ Namespace StandIn
                             Dim id As String = Left(data, 2)
                             If cmd = "04" Then Return Begin(cmd, opt, Sub(rows) Replace(PG, rows, "McpgSystemId", id))
                             Dim prog As String = Mid(data, 9, 8)
-                            Return Begin(cmd, opt, Sub(rows) Replace(RS, rows, "McrsSysId", id, "McrsProg", prog))
+                            Return Begin(cmd, opt, Sub(rows) Replace(RS, rows, "McrsSysId", id, "McrsRuleSet", Mid(data, 3, 6), "McrsProg", prog))
                         Case "02"
                             Return Stage(cmd, opt, data, If(cmd = "04", PG, RS))
                         Case "03"
