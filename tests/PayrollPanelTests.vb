@@ -401,11 +401,6 @@ Public Class PayrollPanelTests
                                                                                 Ctl(panel, "qtxtFiscalYear").Text = "2025"
                                                                                 Ctl(panel, "qdateControlDate").Value = New Date(2023, 1, 15)
                                                                             End Sub)
-        ' The stand-in back end does not yet take the "payheamr." / "paygccsc." job codes (no "st").
-        If key <> "paygcc" Then
-            Close(report)
-            Return
-        End If
         Dim job As String = Submit(report, Sub() Ctl(panel, "qdateControlDate").Value = New Date(2024, 9, 15))
         Assert.Contains(key.ToLower, job)
         Assert.Contains("2025", job)
