@@ -489,6 +489,14 @@ Public Class PayrollPanelTests
                                                                                                                    report.PYRREQ.qtxtBxYear.Text = "24"
                                                                                                                    report.PYRREQ.qgrdNtPayrollList.Item(0, 1).Value = True
                                                                                                                End Sub)
+        Refused(report, "Select Summary Only", Sub()
+                                                    report.PYRREQ.qgrdNtPayrollList.Item(0, 1).Value = False
+                                                    report.PYRREQ.qgrdNtPayrollList.Item(0, 0).Value = True
+                                                End Sub)
+        Dim job As String = Submit(report, Sub() report.PYRREQ.qrdBttnSumY.Checked = True)
+        Assert.Contains("QMA1A2A3A4A5A6", job)
+        Assert.Contains("YNNN", job)
+        Assert.Contains("A0731", job)
         Close(report)
     End Sub
 
