@@ -14,16 +14,9 @@ Public Class PositionPanelTests
 
 #Region " Helpers "
 
-    ''' <summary>
-    ''' Opens the program from frmMain's tree when it has a node, else as the command line does
-    ''' (closing first a window an earlier failed test left open).
-    ''' </summary>
+    ''' <summary>Opens the program as a user does (PanelSteps.Open).</summary>
     Private Function Open(ByVal key As String) As frmReport
-        F.Ui(Sub() Application.OpenForms.OfType(Of frmReport).ToList.ForEach(Sub(w) w.Close()))
-        Dim inTree As Boolean = F.Ui(Function() F.MainForm.tvHRX.Nodes(0).Nodes.Cast(Of TreeNode).Any(Function(n) CStr(n.Tag) = key.ToUpper))
-        Dim report As frmReport = If(inTree, F.OpenFromTree(key.ToUpper), F.OpenReport(key))
-        Assert.Equal(key, frmReport.selTree)
-        Return report
+        Return PanelSteps.Open(F, key)
     End Function
 
     ''' <summary>Save Preset, Clear (the probe must then be blank) and Retrieve Preset, as a user presses them.</summary>
@@ -38,30 +31,18 @@ Public Class PositionPanelTests
 
     ''' <summary>Presses Submit; gives the panel's data (after the 80-character header) of the job it sent.</summary>
     Private Function Submit(ByVal report As frmReport, ByVal program As String) As String
-        Dim before As Integer = F.JobLog.Length
-        F.Ui(Sub() report.tlStrpBttnSubmit.PerformClick())
-        Dim log() As String = F.JobLog
-        Assert.True(log.Length > before, "Nothing was sent: " & F.StatusMessage(report))
-        Dim job() As String = log.Last.Split(ControlChars.Tab)
-        Assert.Equal(program, job(1))
-        Return job(2).Substring(80)
+        Dim job() As String = PanelSteps.Submit(F, report).Split(ControlChars.Tab)
+        Assert.Equal(program, job(0))
+        Return job(1).Substring(80)
     End Function
 
     ''' <summary>Makes a change, presses Submit, asserts that nothing was sent and gives the status message.</summary>
     Private Function Refused(ByVal report As frmReport, ByVal change As Action) As String
-        Dim before As Integer = F.JobLog.Length
-        Dim message As String = F.Ui(Function()
-                                         report.DisplayMsg("")
-                                         change()
-                                         report.tlStrpBttnSubmit.PerformClick()
-                                         Return F.StatusMessage(report)
-                                     End Function)
-        Assert.Equal(before, F.JobLog.Length)
-        Return message
+        Return PanelSteps.Refused(F, report, change)
     End Function
 
     Private Sub Close(ByVal report As frmReport)
-        F.Ui(Sub() report.Close())
+        PanelSteps.Close(F, report)
     End Sub
 
 #End Region

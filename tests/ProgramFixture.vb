@@ -109,3 +109,59 @@ End Class
 Public Class ProgramCollection
     Implements ICollectionFixture(Of ProgramFixture)
 End Class
+
+''' <summary>The steps the panel tests share, each as a user takes it.</summary>
+Friend Module PanelSteps
+
+    ''' <summary>Opens the program from frmMain's tree when it has a node, else as the command line does.</summary>
+    Friend Function Open(ByVal F As ProgramFixture, ByVal key As String) As frmReport
+        F.Ui(Sub() Application.OpenForms.OfType(Of frmReport).ToList.ForEach(Sub(w) w.Close()))
+        Dim inTree As Boolean = F.Ui(Function() F.MainForm.tvHRX.Nodes(0).Nodes.Cast(Of TreeNode).Any(Function(n) CStr(n.Tag) = key.ToUpper))
+        Dim report As frmReport = If(inTree, F.OpenFromTree(key.ToUpper), F.OpenReport(key))
+        Assert.Equal(key, frmReport.selTree)
+        Return report
+    End Function
+
+    ''' <summary>Presses Submit; gives the job the back end logged (program, tab, command).</summary>
+    Friend Function Submit(ByVal F As ProgramFixture, ByVal report As frmReport) As String
+        Dim before As Integer = F.JobLog.Length
+        F.Ui(Sub() report.tlStrpBttnSubmit.PerformClick())
+        Dim log() As String = F.JobLog
+        Assert.True(log.Length > before, "Nothing was sent: " & F.StatusMessage(report))
+        Return log.Last.Substring(log.Last.IndexOf(ControlChars.Tab) + 1)
+    End Function
+
+    ''' <summary>Makes a change, presses Submit, asserts that nothing was sent and gives the status message.</summary>
+    Friend Function Refused(ByVal F As ProgramFixture, ByVal report As frmReport, ByVal change As Action) As String
+        Dim before As Integer = F.JobLog.Length
+        Dim message As String = F.Ui(Function()
+                                         report.DisplayMsg("")
+                                         change()
+                                         report.tlStrpBttnSubmit.PerformClick()
+                                         Return F.StatusMessage(report)
+                                     End Function)
+        Assert.Equal(before, F.JobLog.Length)
+        Return message
+    End Function
+
+    ''' <summary>Enters the value, presses Save Preset, changes it and presses Retrieve Preset: the value must come back.</summary>
+    Friend Sub Preset(ByVal F As ProgramFixture, ByVal report As frmReport, ByVal probe As Control, ByVal value As String)
+        Assert.Equal(value, F.Ui(Function()
+                                     probe.Text = value
+                                     report.tlStrpBttnSave.PerformClick()
+                                     probe.Text = ""
+                                     report.tlStrpBttnRetrieve.PerformClick()
+                                     Return probe.Text
+                                 End Function))
+    End Sub
+
+    ''' <summary>The panel's control of that name.</summary>
+    Friend Function Find(ByVal report As frmReport, ByVal name As String) As Control
+        Return report.Controls.Find(name, True).First
+    End Function
+
+    Friend Sub Close(ByVal F As ProgramFixture, ByVal report As frmReport)
+        F.Ui(Sub() report.Close())
+    End Sub
+
+End Module
