@@ -33,6 +33,7 @@ Partial Public Class frmPYC010
         ' that order: "0" or blank removes the tab, "1" makes it read-only, and any other value
         ' leaves it editable.
         strMode = _SecuritySettings("PYC010").ToString
+        usersecPYC010 = strMode
 
         ' Only an exact "000" or three blanks closes the form here; any other mix is handled tab
         ' by tab below.

@@ -112,7 +112,7 @@ Partial Public Class frmJH0010
         BuildScreen(_ReadDIFormat)
         GetFields(EntryPoint._MySocketProxy, strDistrict & qtxtCopyFrom.Text.ToUpper)
 
-        booLoadingFormat = True
+        booLoadingFormat = False
     End Sub
 
     Protected Friend Function GetFormat(ByRef SearchSocket As TELTANORSystem.TELTANORNetBase.TELTANORSocketProxy, ByVal key As String) As String

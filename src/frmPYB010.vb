@@ -979,7 +979,7 @@ Public Class frmPYB010
 
         Select Case _CurrentProfile
             Case "0", "1"
-                VerifyData0()
+                If VerifyData0() = False Then Exit Sub
 
                 ' Only rows with status New are sent, one request per row.
                 For i As Integer = 0 To qgrdBatches.RowCount - 1
@@ -1334,7 +1334,7 @@ Public Class frmPYB010
             Case 5
                 'PAY cmd 5 add record
                 Select Case CInt(MH.strOption)
-                    Case 22
+                    Case 22, 23
                         Select Case CInt(MH.strStatus)
                             Case TELTANORSocketProxy.ServerRequestStatus.RequestProcessSuccessful
                                 _IsProcessing = True

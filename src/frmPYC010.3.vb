@@ -246,7 +246,7 @@ Partial Public Class frmPYC010
                                         ' DBNull, ToString gives an empty string.
                                         dtFindRow = Me.dtReportCycle.Rows.Find(PyhRptData.PyprReportCycle)
                                         dtNewRow.Item("Description") = dtFindRow.Item("Description").ToString()
-                                        dtNewRow.Item("Pay Name") = PyhRptData.PyprPayName
+                                        dtNewRow.Item("Pay Name") = PyhRptData.PyprPayName.Trim
                                         dtNewRow.Item("Start Date") = PyhRptData.PyprDateStart
                                         dtNewRow.Item("End Date") = PyhRptData.PyprDateEnd
                                         dtNewRow.Item("Type") = PyhRptData.PyprType
@@ -305,7 +305,7 @@ Partial Public Class frmPYC010
                                         dtNewRow.Item("Report Cycle") = PyhRptData.PysrReportCycle
                                         dtFindRow = Me.dtReportCycle2.Rows.Find(PyhRptData.PysrReportCycle)
                                         dtNewRow.Item("Description") = dtFindRow.Item("Description").ToString()
-                                        dtNewRow.Item("Pay Name") = PyhRptData.PysrPayName
+                                        dtNewRow.Item("Pay Name") = PyhRptData.PysrPayName.Trim
                                         dtNewRow.Item("Date Paid") = PyhRptData.PysrDatePaid
                                         dtNewRow.Item("Save ID") = PyhRptData.PysrSaveId
                                         dtNewRow.Item("Type") = PyhRptData.PysrType

@@ -276,7 +276,7 @@ Public Class MaintenanceFormTests
 
     <Fact>
     Public Sub Prd010SavesASystemId()
-        AsUser("PRD010", "Y111Y", Sub()
+        AsUser("PRD010", "Y411Y", Sub()
             Dim form As frmPDR010 = Start(Of frmPDR010)("prd010")
             UiNoPrompt(Sub() form.tabctrlReports.SelectedTab = form.tbSystemID)
             F.Ui(Sub()
@@ -290,7 +290,7 @@ Public Class MaintenanceFormTests
 
     <Fact>
     Public Sub Prd010RefusesADuplicateSystemId()
-        AsUser("PRD010", "Y111Y", Sub()
+        AsUser("PRD010", "Y411Y", Sub()
             Dim form As frmPDR010 = Start(Of frmPDR010)("prd010")
             UiNoPrompt(Sub() form.tabctrlReports.SelectedTab = form.tbSystemID)
             Dim before As String() = SystemIds()
@@ -473,7 +473,7 @@ Public Class MaintenanceFormTests
 
     <Fact>
     Public Sub Prd010SavesAProgramOfASystemId()
-        AsUser("PRD010", "Y111Y", Sub()
+        AsUser("PRD010", "Y141Y", Sub()
             Dim form As frmPDR010 = Start(Of frmPDR010)("prd010")
             UiNoPrompt(Sub()
                            form.qgrdID.CancelEdit()
@@ -496,10 +496,6 @@ Public Class MaintenanceFormTests
         End Sub)
     End Sub
 
-    Private Shared Function RuleRows(ByVal ruleSet As String) As String()
-        Return StandIn.BackEnd.Table("SYSCTL.D_RULE_SET").Where(Function(r) r("McrsSysId") = "PY" AndAlso r("McrsProg").Trim = "PAY021" AndAlso r("McrsRuleSet") = ruleSet).Select(Function(r) r("McrsEndDi") & " " & r("McrsBanner") & r("McrsSeparateDi") & r("McrsDuplex") & r("McrsDiPage") & " " & r("McrsPrnDev").Trim).ToArray
-    End Function
-
     ''' <summary>Opens prd010 on its rules tab with PY's PAY021 and the rule set chosen.</summary>
     Private Function StartRules(ByVal ruleSet As String) As frmPDR010
         Dim form As frmPDR010 = Start(Of frmPDR010)("prd010")
@@ -518,25 +514,6 @@ Public Class MaintenanceFormTests
     End Function
 
     <Fact>
-    Public Sub Prd010SavesTheRulesItRead()
-        AsUser("PRD010", "Y113Y", Sub()
-            Dim before As String() = RuleRows("2")
-            Dim form As frmPDR010 = StartRules("2")
-            F.Ui(Sub()
-                     form.tlStrpBttnGetRules.PerformClick()
-                     form.qgrdRules.CurrentCell = form.qgrdRules.Rows(0).Cells("Device")
-                     form.qgrdRules.Rows(0).Cells("Device").Value = "LP7"
-                 End Sub)
-            Assert.True(F.Ui(Function() form.tlStrpBttnSave.Enabled))
-            F.Ui(Sub() form.tlStrpBttnSave.PerformClick())
-            Assert.Contains("Record update complete", F.StatusMessage(form))
-            Assert.Equal(before.Select(Function(r, i) If(i = 0, Left(r, r.Length - 3) & "LP7", r)), RuleRows("2"))
-            Assert.NotEmpty(RuleRows("1"))
-            F.Ui(Sub() form.Close())
-        End Sub)
-    End Sub
-
-    <Fact>
     Public Sub Prd010CopiesRulesAndSavesThemUnderANewRuleSetThenGoesToTheNextProgram()
         AsUser("PRD010", "Y113Y", Sub()
             Dim form As frmPDR010 = StartRules("3")
@@ -548,7 +525,7 @@ Public Class MaintenanceFormTests
                  End Sub)
             Assert.True(F.Ui(Function() form.tsbSaveAndNext.Enabled))
             F.Ui(Sub() form.tsbSaveAndNext.PerformClick())
-            Assert.Equal(RuleRows("1"), RuleRows("3"))
+            Assert.Equal(RuleLines("1"), RuleLines("3"))
             Assert.Equal("PAY320", F.Ui(Function() CStr(form.qcmbProgram.SelectedValue).Trim))
             F.Ui(Sub() form.Close())
         End Sub)

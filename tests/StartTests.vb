@@ -46,8 +46,7 @@ Public Class StartTests
     <Fact>
     Public Sub FormNodesOpenTheirOwnFormsThroughTheToolbarSelect()
         Dim faults As New List(Of String)
-        ' PRD010 fails in frmPDR010.SetupGridSettings (a Nothing cell value): left out until that is fixed.
-        For Each tag As String In FormPrograms.Except({"PRD010"})
+        For Each tag As String In FormPrograms
             Dim form As Form = Open(tag, F.MainForm.tlStrpBttnSelect, faults)
             If form Is Nothing Then Continue For
             If form.GetType.Name <> "frm" & tag.Replace("CRDISP", "CRISP").Replace("PRD", "PDR") Then faults.Add(tag & ": opened " & form.GetType.Name)

@@ -287,6 +287,8 @@ Namespace StandIn
                 Case "04/12"
                     Return Answer(cmd, opt, Recs("PERPAY.M_CRED_MASTERS", Table("PERPAY.M_CRED_MASTERS")), "no credential masters")
                 Case "04/13"
+                    ' A 10-character staff ID (SEID) stands for the SSN it is on file under.
+                    If Len(Trim(Mid(data, 4))) = 10 Then ssn = Find("HRPXMN.EMPLOYMENT", "AltId", Mid(data, 4)).Select(Function(r) V(r, "Ssn")).DefaultIfEmpty(Mid(data, 4)).First()
                     Return Answer(cmd, opt, Recs("PERPAY.D_EMP_CRED_MAIN", Find("PERPAY.D_EMP_CRED_MAIN", "EcrmSsn", ssn)), "employee " & ssn & " not in the assign file")
                 Case "04/14"
                     Return Answer(cmd, opt, Recs("PERPAY.D_EMP_CRED", Find("PERPAY.D_EMP_CRED", "EcrdSsn", ssn)), "no credentials for " & ssn)
@@ -366,6 +368,9 @@ Namespace StandIn
                 Case "05/23", "04/23"
                     Dim row As Dictionary(Of String, String) = Parsed(BS, If(cmd = "04", Mid(data, 11), data))
                     Dim key() As String = {"PbsRefDist", row("PbsRefDist"), "PbsRefYear", row("PbsRefYear"), "PbsNo", row("PbsNo"), "PbsSite", row("PbsSite")}
+                    Dim exists As Boolean = Table(BS).Any(Function(r) Matches(r, True, key))
+                    If cmd = "05" AndAlso exists Then Return Fail(cmd, opt, "site " & row("PbsSite") & " of batch " & row("PbsNo") & " already exists")
+                    If cmd = "04" AndAlso Not exists Then Return Fail(cmd, opt, "site " & row("PbsSite") & " of batch " & row("PbsNo") & " not found")
                     If cmd = "04" Then row("PbsStatus") = Left(data, 1)
                     Stamp(row, "Pbs", If(row("PbsStatus") = "C", "Closed", "Open"), user)
                     Replace(BS, {row}, key)
@@ -392,9 +397,11 @@ Namespace StandIn
                     Dim row As Dictionary(Of String, String) = Parsed(SI, data)
                     Replace(SI, {row}, "McsySystemId", row("McsySystemId"))
                     Return Done(cmd, opt)
-                Case "03/03"
+                Case "03/03" ' the ID with its programs and rule sets (the form's confirm says so)
                     If Not Table(SI).Any(Function(r) Matches(r, True, {"McsySystemId", data})) Then Return Fail(cmd, opt, "system ID " & data & " not found")
                     Replace(SI, RowList(), "McsySystemId", data)
+                    Replace(PG, RowList(), "McpgSystemId", data)
+                    Replace(RS, RowList(), "McrsSysId", data)
                     Return Done(cmd, opt)
                 Case "03/04", "12/01" ' each entry echoed with a flag: Y known, N unknown group (62) / user (32)
                     Dim width As Integer = If(cmd = "03", 62, 32)

@@ -57,8 +57,12 @@ Namespace TELTANORSystem.TELTANORNetBase
             ' on before the terminal message of the same reply has been handled.
             TELTANORGlobal.Post(Sub()
                                     For Each msg As StandIn.Message In replies
-                                        Deliver(msg)
-                                        If msg.Timeout Then TimedOut()
+                                        ' A request the back end doesn't know times out even when its reply upsets the handler.
+                                        Try
+                                            Deliver(msg)
+                                        Finally
+                                            If msg.Timeout Then TimedOut()
+                                        End Try
                                     Next
                                 End Sub)
         End Sub

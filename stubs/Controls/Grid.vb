@@ -189,7 +189,10 @@ Namespace TELTANORSystem.GUI.Controls
         End Function
 
         Public Sub RemoveRow(ByVal index As Integer)
-            If index >= 0 AndAlso index < Rows.Count AndAlso Not Rows(index).IsNewRow Then Rows.RemoveAt(index)
+            If index < 0 OrElse index >= Rows.Count OrElse Rows(index).IsNewRow Then Exit Sub
+            ' The edit ends first, as on Windows; Mono's open editor would write into the next row.
+            If IsCurrentCellInEditMode Then EndEdit()
+            Rows.RemoveAt(index)
         End Sub
 
         Public Sub RemoveRow(ByVal row As DataGridViewRow)
@@ -252,7 +255,31 @@ Namespace TELTANORSystem.GUI.Controls
             _cleanCommit = False
         End Sub
 
+        Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+            ' Creating its window, Mono rebinds and commits an editor nobody changed, raising CellValueChanged; Windows does not.
+            _cleanCommit = IsCurrentCellInEditMode AndAlso Not IsCurrentCellDirty
+            MyBase.OnHandleCreated(e)
+            _cleanCommit = False
+        End Sub
+
+        Protected Overrides Sub OnEditingControlShowing(ByVal e As DataGridViewEditingControlShowingEventArgs)
+            MyBase.OnEditingControlShowing(e)
+            ' Mono shows a bound combo editor on its first item; Windows on the cell's value.
+            Dim editor As ComboBox = TryCast(e.Control, ComboBox)
+            If editor IsNot Nothing AndAlso editor.DataSource IsNot Nothing AndAlso editor.ValueMember <> "" AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.Value IsNot Nothing Then editor.SelectedValue = CurrentCell.Value
+        End Sub
+
         Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
+            ' Mono commits a bound combo editor's shown text as the cell's value; Windows the item's value.
+            Dim combo As DataGridViewComboBoxColumn = If(e.ColumnIndex >= 0 AndAlso e.RowIndex >= 0, TryCast(Columns(e.ColumnIndex), DataGridViewComboBoxColumn), Nothing)
+            If combo IsNot Nothing AndAlso TypeOf combo.DataSource Is DataTable AndAlso combo.ValueMember <> "" AndAlso combo.DisplayMember <> combo.ValueMember Then
+                Dim shown As Object = Me(e.ColumnIndex, e.RowIndex).Value
+                Dim item As DataRow = CType(combo.DataSource, DataTable).Rows.Cast(Of DataRow).FirstOrDefault(Function(r) Equals(r(combo.DisplayMember), shown) AndAlso Not Equals(r(combo.ValueMember), shown))
+                If item IsNot Nothing Then
+                    Me(e.ColumnIndex, e.RowIndex).Value = item(combo.ValueMember)
+                    Return
+                End If
+            End If
             If _rebinding OrElse _cleanCommit Then Return
             ' A value set from code on the cell being edited shows in the editor, as on Windows.
             If IsCurrentCellInEditMode AndAlso EditingControl IsNot Nothing AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex = e.RowIndex AndAlso CurrentCell.ColumnIndex = e.ColumnIndex AndAlso Not IsCurrentCellDirty Then RefreshEdit()

@@ -75,7 +75,7 @@ Namespace TELTANORSystem.Databases.SYSCTL
         End Function
     End Structure
 
-    <Layout("McrsRuleSet 1, McrsSysId 2, McrsProg 8, McrsRuleSet2 1, McrsSysId1 2, McrsSysId2 2, McrsSystemId 2, McrsProgName 30, McrsBeginDi 3, McrsEndDi 3, " &
+    <Layout("McrsRuleSet 1, McrsSysId 2, McrsProg 8, McrsRuleSet2 1, McrsSysId1 2, McrsSysId2 2, McrsSystemId 2, McrsProgName 30, McrsBeginDi 2, McrsEndDi 2, " &
             "McrsOutputFormat 1, McrsBanner 1, McrsSeparateDi 1, McrsDuplex 1, McrsDiPage 1, McrsPrnCopies 3, McrsPrnPri 2, McrsPrnDev 8, McrsPrnFile 8, McrsUser 8, McrsAcct 8, " &
             "McrsGroupName 8, McrsBannerName 20, McrsPrnForms 8, McrsPrnEnv 8, McrsAuditId 8, McrsAuditDate 8, McrsAuditTime 8")>
     Public Class D_RULE_SET : Inherits FixedRecord(Of D_RULE_SET)
