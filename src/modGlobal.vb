@@ -165,6 +165,31 @@ Public Module modGlobal
     End Function
 
     ''' <summary>
+    ''' Lists in the combo the districts the user may select ("No - Name") and selects the logon
+    ''' district, adding it when security leaves it out.
+    ''' </summary>
+    Public Sub LoadAllowedDistricts(ByVal combo As ComboBox)
+        Dim holdLDistrictName As String = ""
+        With combo
+            .Items.Clear()
+            For Each r As KeyValuePair(Of String, IMasterfileRetriever) In _DistrictDictionary
+                Dim dist As TELTANORSystem.Databases.PERPAY.DISTRICT = DirectCast(r.Value, TELTANORSystem.Databases.PERPAY.DISTRICT)
+                If dist.No = TELTANORClass.UserDiNo Then holdLDistrictName = dist.Name
+                If IsDistrictAllowed(dist.No) AndAlso Not .Items.Contains(dist.No & " - " & dist.Name) Then
+                    .Items.Add(dist.No & " - " & dist.Name)
+                End If
+            Next
+            For i As Integer = 0 To .Items.Count - 1
+                If CStr(.Items(i)).Substring(0, 2) = TELTANORClass.UserDiNo Then
+                    .SelectedIndex = i
+                    Exit Sub
+                End If
+            Next
+            .SelectedIndex = .Items.Add(TELTANORClass.UserDiNo & " - " & holdLDistrictName)
+        End With
+    End Sub
+
+    ''' <summary>
     ''' Pads a numeric entry with leading zeros to the box's MaxLength (e.g. "5" in a 2-character box
     ''' becomes "05") and returns the box's text. Other entries are left as typed.
     ''' </summary>

@@ -11,12 +11,11 @@ Imports TELTANORSystem.Databases.PERPAY
 Public Class ucPAY832
 
     Friend retrieve As String = ""
-    Private holdLDistrictName As String = ""
     Private intDistDef As Integer
     Private dtSummaryType As New DataTable("SummaryType")
 
     Private Sub ucPAY832_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        LoadDistrictDropdown()
+        LoadAllowedDistricts(qcmbDistrict)
         If frmReport.selTree = "pay832ld" Then
             qcmbDistrict.Enabled = False
         End If
@@ -24,30 +23,6 @@ Public Class ucPAY832
         qdateDatePaidTo.ClearDate()
         LoadSummaryTypes()
         intDistDef = qcmbDistrict.SelectedIndex
-    End Sub
-
-    ''' <summary>
-    ''' Lists the districts the user may select ("No - Name") and selects the logon district,
-    ''' adding it when security leaves it out.
-    ''' </summary>
-    Private Sub LoadDistrictDropdown()
-        With qcmbDistrict
-            .Items.Clear()
-            For Each r As KeyValuePair(Of String, IMasterfileRetriever) In _DistrictDictionary
-                Dim dist As DISTRICT = DirectCast(r.Value, DISTRICT)
-                If dist.No = TELTANORClass.UserDiNo Then holdLDistrictName = dist.Name
-                If IsDistrictAllowed(dist.No) AndAlso Not .Items.Contains(dist.No & " - " & dist.Name) Then
-                    .Items.Add(dist.No & " - " & dist.Name)
-                End If
-            Next
-            For i As Integer = 0 To .Items.Count - 1
-                If CStr(.Items(i)).Substring(0, 2) = TELTANORClass.UserDiNo Then
-                    .SelectedIndex = i
-                    Exit Sub
-                End If
-            Next
-            .SelectedIndex = .Items.Add(TELTANORClass.UserDiNo & " - " & holdLDistrictName)
-        End With
     End Sub
 
     ''' <summary>
