@@ -1503,81 +1503,51 @@ Partial Public Class frmReport
     End Sub
 
     Private Sub RetrievePcn300()
-        If Preset.GetBulkTags(PresetSystem, "PCN300", "00", "0001") Then
-            With PCN300
-                .mskFirstSSN.Text = Preset.BulkTagsValue("FirstSSN", "")
-                .qtxtYear.Text = Preset.BulkTagsValue("Year", "")
-                SetIndexFromTag(.qcmbRequest, "Request")
-                SetDateFromTag(.qdtpEffective, "EffDate")
-                SetIndexFromTag(.qcmbFormat, "Format")
-                SetIndexFromTag(.qcmbPayEvents, "PayEvent")
-                SetIndexFromTag(.qcmbSelectionOption, "SelOpt")
-                SetIndexFromTag(.qcmbPayInterface, "PayInter")
-                SetIndexFromTag(.qcmbSortOption, "SortOpt")
-                SetIndexFromTag(.qcmbAddressing, "Address")
-                SetIndexFromTag(.qcmbPrinter, "Printer")
-                .qtxtPayrollNumber.Text = Preset.BulkTagsValue("PayNum", "")
-                SetIndexFromTag(.qcmbNewContract, "NewCont")
-                SetTextsFromTags(PCN300, "qtxtContractType", "CtType", 10)
-                SetTextsFromTags(PCN300, "qtxtPayCode", "PayCode", 10, "PayCode0")
-                SetTextsFromTags(PCN300, "qtxtSalSched", "SalSch", 10)
-                SetTextsFromTags(PCN300, "qtxtWorkCal", "WrkCal", 10)
-                SetTextsFromTags(PCN300, "qtxtPaySched", "PaySch", 20)
-                SetTextsFromTags(PCN300, "mskSSN", "SSN", 5)
-                SetIndexFromTag(.qcmbBxSsnMask, "SSNMask")
-            End With
-        End If
+        If Preset.GetBulkTags(PresetSystem, "PCN300", "00", "0001") Then RetrievePcn300Tags(PCN300, True)
     End Sub
 
     Private Sub RetrievePcn300EG()
         If Preset.GetBulkTags(PresetSystem, "PCN300EG", "00", "0001") Then
-            With PCN300EG
-                .mskFirstSSN.Text = Preset.BulkTagsValue("FirstSSN", "")
-                .qtxtYear.Text = Preset.BulkTagsValue("Year", "")
-                SetIndexFromTag(.qcmbRequest, "Request")
-                SetDateFromTag(.qdtpEffective, "EffDate")
-                SetIndexFromTag(.qcmbFormat, "Format")
-                SetIndexFromTag(.qcmbPayEvents, "PayEvent")
-                SetIndexFromTag(.qcmbSelectionOption, "SelOpt")
-                SetIndexFromTag(.qcmbPayInterface, "PayInter")
-                SetIndexFromTag(.qcmbSortOption, "SortOpt")
-                SetIndexFromTag(.qcmbAddressing, "Address")
-                SetIndexFromTag(.qcmbPrinter, "Printer")
-                .qtxtPayrollNumber.Text = Preset.BulkTagsValue("PayNum", "")
-                SetIndexFromTag(.qcmbNewContract, "NewCont")
-                SetTextsFromTags(PCN300EG, "qtxtContractType", "CtType", 10)
-                SetTextsFromTags(PCN300EG, "qtxtPayCode", "PayCode", 10, "PayCode0")
-                SetTextsFromTags(PCN300EG, "qtxtSalSched", "SalSch", 10)
-                SetTextsFromTags(PCN300EG, "qtxtWorkCal", "WrkCal", 10)
-                SetTextsFromTags(PCN300EG, "qtxtPaySched", "PaySch", 20)
-                SetTextsFromTags(PCN300EG, "mskSSN", "SSN", 5)
-                SetIndexFromTag(.qcmbBxSsnMask, "SSNMask")
-                .qchkBackAddress.Checked = (Preset.BulkTagsValue("AddrChk", "") = "True")
-            End With
+            RetrievePcn300Tags(PCN300EG, True)
+            PCN300EG.qchkBackAddress.Checked = (Preset.BulkTagsValue("AddrChk", "") = "True")
         End If
     End Sub
 
     Private Sub RetrievePcn310EG()
         If Preset.GetBulkTags(PresetSystem, "PCN310EG", "00", "0001") Then
-            With PCN300EG
-                .mskFirstSSN.Text = Preset.BulkTagsValue("FirstSSN", "")
-                .qtxtYear.Text = Preset.BulkTagsValue("Year", "")
-                SetIndexFromTag(.qcmbRequest, "Request")
-                SetDateFromTag(.qdtpEffective, "EffDate")
-                SetIndexFromTag(.qcmbFormat, "Format")
-                SetIndexFromTag(.qcmbPayEvents, "PayEvent")
-                SetIndexFromTag(.qcmbSelectionOption, "SelOpt")
-                SetIndexFromTag(.qcmbPayInterface, "PayInter")
-                SetIndexFromTag(.qcmbSortOption, "SortOpt")
-                SetIndexFromTag(.qcmbAddressing, "Address")
-                SetIndexFromTag(.qcmbPrinter, "Printer")
-                .qtxtPayrollNumber.Text = Preset.BulkTagsValue("PayNum", "")
-                SetIndexFromTag(.qcmbNewContract, "NewCont")
-                SetTextsFromTags(PCN300EG, "mskSSN", "SSN", 5)
-                SetIndexFromTag(.qcmbBxSsnMask, "SSNMask")
-                .qchkBackAddress.Checked = (Preset.BulkTagsValue("AddrChk", "") = "True")
-            End With
+            RetrievePcn300Tags(PCN300EG, False)
+            PCN300EG.qchkBackAddress.Checked = (Preset.BulkTagsValue("AddrChk", "") = "True")
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Reads the retrieved tags into a PCN300 or PCN300EG panel (the two share their control
+    ''' names); withCodes also the contract type, pay code, schedule and work calendar lists.
+    ''' </summary>
+    Private Sub RetrievePcn300Tags(ByVal panel As Control, ByVal withCodes As Boolean)
+        Dim combo As Func(Of String, ComboBox) = Function(name) CType(FindControl(panel, name), ComboBox)
+        FindControl(panel, "mskFirstSSN").Text = Preset.BulkTagsValue("FirstSSN", "")
+        FindControl(panel, "qtxtYear").Text = Preset.BulkTagsValue("Year", "")
+        SetIndexFromTag(combo("qcmbRequest"), "Request")
+        SetDateFromTag(CType(FindControl(panel, "qdtpEffective"), TELTANORDateTimePicker2), "EffDate")
+        SetIndexFromTag(combo("qcmbFormat"), "Format")
+        SetIndexFromTag(combo("qcmbPayEvents"), "PayEvent")
+        SetIndexFromTag(combo("qcmbSelectionOption"), "SelOpt")
+        SetIndexFromTag(combo("qcmbPayInterface"), "PayInter")
+        SetIndexFromTag(combo("qcmbSortOption"), "SortOpt")
+        SetIndexFromTag(combo("qcmbAddressing"), "Address")
+        SetIndexFromTag(combo("qcmbPrinter"), "Printer")
+        FindControl(panel, "qtxtPayrollNumber").Text = Preset.BulkTagsValue("PayNum", "")
+        SetIndexFromTag(combo("qcmbNewContract"), "NewCont")
+        If withCodes Then
+            SetTextsFromTags(panel, "qtxtContractType", "CtType", 10)
+            SetTextsFromTags(panel, "qtxtPayCode", "PayCode", 10, "PayCode0")
+            SetTextsFromTags(panel, "qtxtSalSched", "SalSch", 10)
+            SetTextsFromTags(panel, "qtxtWorkCal", "WrkCal", 10)
+            SetTextsFromTags(panel, "qtxtPaySched", "PaySch", 20)
+        End If
+        SetTextsFromTags(panel, "mskSSN", "SSN", 5)
+        SetIndexFromTag(combo("qcmbBxSsnMask"), "SSNMask")
     End Sub
 
 #End Region
