@@ -165,6 +165,23 @@ Public Module modGlobal
     End Function
 
     ''' <summary>
+    ''' Binds cmb to Key/Description pairs so the preset can store and restore SelectedValue; the
+    ''' first key is selected.
+    ''' </summary>
+    Public Sub BindCombo(ByVal cmb As TELTANORComboBox, ByVal ParamArray keyDesc() As String)
+        Dim dt As New DataTable(cmb.Name)
+        dt.Columns.Add("Key", GetType(String))
+        dt.Columns.Add("Description", GetType(String))
+        For i As Integer = 0 To keyDesc.Length - 1 Step 2
+            dt.Rows.Add(keyDesc(i), keyDesc(i + 1))
+        Next
+        cmb.DataSource = dt
+        cmb.ValueMember = "Key"
+        cmb.DisplayMember = "Description"
+        cmb.SelectedValue = keyDesc(0)
+    End Sub
+
+    ''' <summary>
     ''' Lists in the combo the districts the user may select ("No - Name") and selects the logon
     ''' district, adding it when security leaves it out.
     ''' </summary>

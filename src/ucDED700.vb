@@ -22,23 +22,6 @@ Public Class ucDED700
     End Sub
 
     ''' <summary>
-    ''' Binds cmb to Key/Description pairs so the preset can store and restore SelectedValue; the
-    ''' first key is selected.
-    ''' </summary>
-    Private Shared Sub BindCombo(cmb As TELTANORComboBox, ParamArray keyDesc() As String)
-        Dim dt As New DataTable(cmb.Name)
-        dt.Columns.Add("Key", GetType(String))
-        dt.Columns.Add("Description", GetType(String))
-        For i As Integer = 0 To keyDesc.Length - 1 Step 2
-            dt.Rows.Add(keyDesc(i), keyDesc(i + 1))
-        Next
-        cmb.DataSource = dt
-        cmb.ValueMember = "Key"
-        cmb.DisplayMember = "Description"
-        cmb.SelectedValue = keyDesc(0)
-    End Sub
-
-    ''' <summary>
     ''' Per group (certificated, classified, management, retiree, COBRA): print flag 1 and ten
     ''' employee types of 2; then blank lines 2 (zero-filled), sort 1, SSN/EXTREF 1, skip prime 1,
     ''' skip zero vol-deds 1 (Y/N) and the file name 30. Read from frmReport.DED700.

@@ -12,7 +12,6 @@ Public Class ucPAY832
 
     Friend retrieve As String = ""
     Private intDistDef As Integer
-    Private dtSummaryType As New DataTable("SummaryType")
 
     Private Sub ucPAY832_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LoadAllowedDistricts(qcmbDistrict)
@@ -30,21 +29,7 @@ Public Class ucPAY832
     ''' SelectedValue. 1 is the default.
     ''' </summary>
     Private Sub LoadSummaryTypes()
-        With dtSummaryType
-            .Columns.Clear()
-            .Rows.Clear()
-            .Columns.Add("Key", GetType(String))
-            .Columns.Add("Description", GetType(String))
-            For i As Integer = 1 To 10
-                .Rows.Add(i.ToString, i.ToString)
-            Next
-        End With
-        With qcmbSummaryType
-            .DataSource = dtSummaryType
-            .ValueMember = "Key"
-            .DisplayMember = "Description"
-            .SelectedValue = "1"
-        End With
+        BindCombo(qcmbSummaryType, "1", "1", "2", "2", "3", "3", "4", "4", "5", "5", "6", "6", "7", "7", "8", "8", "9", "9", "10", "10")
     End Sub
 
     ''' <summary>

@@ -18,23 +18,6 @@ Public Class ucPAY910
     End Sub
 
     ''' <summary>
-    ''' Binds cmb to Key/Description pairs so the preset can store and restore SelectedValue; the
-    ''' first key is selected.
-    ''' </summary>
-    Private Shared Sub BindCombo(cmb As TELTANORComboBox, ParamArray keyDesc() As String)
-        Dim dt As New DataTable(cmb.Name)
-        dt.Columns.Add("Key", GetType(String))
-        dt.Columns.Add("Description", GetType(String))
-        For i As Integer = 0 To keyDesc.Length - 1 Step 2
-            dt.Rows.Add(keyDesc(i), keyDesc(i + 1))
-        Next
-        cmb.DataSource = dt
-        cmb.ValueMember = "Key"
-        cmb.DisplayMember = "Description"
-        cmb.SelectedValue = keyDesc(0)
-    End Sub
-
-    ''' <summary>
     ''' Year 2 (zero-filled), title 30, sort 1, report/update 1, include terminated Y/N, ten
     ''' salary schedules of 2 and ten bonus codes of 2, read from frmReport.PAY910.
     ''' </summary>

@@ -25,16 +25,7 @@ Public Class ucPAYGCC
         qdateDateTo.ClearDate()
 
         ' SSN mask keys 0-9, L and R, as on PAYGCCSC; "0" is the default.
-        Dim dtSSN As New DataTable("SSN")
-        dtSSN.Columns.Add("Key", GetType(String))
-        dtSSN.Columns.Add("Description", GetType(String))
-        For Each key As String In New String() {"0", "1", "2", "3", "4", "5", "6", "7", "8", "9", "L", "R"}
-            dtSSN.Rows.Add(key, key)
-        Next
-        qcmbBxSsnMask.DataSource = dtSSN
-        qcmbBxSsnMask.ValueMember = "Key"
-        qcmbBxSsnMask.DisplayMember = "Description"
-        qcmbBxSsnMask.SelectedValue = "0"
+        BindCombo(qcmbBxSsnMask, "0", "0", "1", "1", "2", "2", "3", "3", "4", "4", "5", "5", "6", "6", "7", "7", "8", "8", "9", "9", "L", "L", "R", "R")
     End Sub
 
     ''' <summary>

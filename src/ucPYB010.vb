@@ -30,18 +30,7 @@ Public Class ucPYB010
 
     Private Sub ucPYB010_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         qtxtBxYr.Text = TELTANORClass.UserYear
-        Dim dtMode As New DataTable("Mode")
-        dtMode.Columns.Add("Key", GetType(String))
-        dtMode.Columns.Add("Description", GetType(String))
-        dtMode.Rows.Add("A", "All Batches")
-        dtMode.Rows.Add("O", "Open")
-        dtMode.Rows.Add("C", "Closed")
-        dtMode.Rows.Add("R", "Released")
-        dtMode.Rows.Add("P", "Processed")
-        qcmbMode.DataSource = dtMode
-        qcmbMode.ValueMember = "Key"
-        qcmbMode.DisplayMember = "Description"
-        qcmbMode.SelectedValue = "A"
+        BindCombo(qcmbMode, "A", "All Batches", "O", "Open", "C", "Closed", "R", "Released", "P", "Processed")
     End Sub
 
     ''' <summary>

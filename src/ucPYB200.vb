@@ -24,19 +24,6 @@ Public Class ucPYB200
         BindCombo(qcmbOption, "A", "All Transactions", "U", "Unprocessed Only", "P", "Processed Only")
     End Sub
 
-    Private Shared Sub BindCombo(cmb As TELTANORSystem.GUI.Controls.TELTANORComboBox, ParamArray keyDesc() As String)
-        Dim dt As New DataTable(cmb.Name)
-        dt.Columns.Add("Key", GetType(String))
-        dt.Columns.Add("Description", GetType(String))
-        For i As Integer = 0 To keyDesc.Length - 1 Step 2
-            dt.Rows.Add(keyDesc(i), keyDesc(i + 1))
-        Next
-        cmb.DataSource = dt
-        cmb.ValueMember = "Key"
-        cmb.DisplayMember = "Description"
-        cmb.SelectedValue = keyDesc(0)
-    End Sub
-
     ''' <summary>
     ''' Title 30, fiscal year 2, sort 1, batch from/to 4 each, transaction dates from/to MMDDCCYY
     ''' 8 each (blank when not set), ten codes of 2, option 1 and the 96 sites of 4, read from

@@ -13,15 +13,7 @@ Public Class ucPYB400
 
     Private Sub ucPYB400_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         txtFiscalYear.Text = TELTANORClass.UserYear
-        Dim dtLoad As New DataTable("LoadOption")
-        dtLoad.Columns.Add("Key", GetType(String))
-        dtLoad.Columns.Add("Description", GetType(String))
-        dtLoad.Rows.Add("1", "Report Only")
-        dtLoad.Rows.Add("2", "Report and Update")
-        qcmbLoadOption.DataSource = dtLoad
-        qcmbLoadOption.ValueMember = "Key"
-        qcmbLoadOption.DisplayMember = "Description"
-        qcmbLoadOption.SelectedValue = "1"
+        BindCombo(qcmbLoadOption, "1", "Report Only", "2", "Report and Update")
         ' The startup adds a blank first row for pyb400, so "no schedule" can be selected.
         qcmbPaySchedule.DataSource = _PayScheduleDataTable
         qcmbPaySchedule.ValueMember = "KeyCol"
