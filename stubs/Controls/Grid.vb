@@ -248,18 +248,20 @@ Namespace TELTANORSystem.GUI.Controls
 
         Private _cleanCommit As Boolean
 
-        Protected Overrides Sub OnLeave(ByVal e As EventArgs)
-            ' Leaving the grid, Mono commits an editor nobody changed and raises CellValueChanged; Windows does not.
+        ''' <summary>Runs a step in which Mono commits an editor nobody changed and raises CellValueChanged; Windows does not.</summary>
+        Private Sub IgnoringCleanCommit(ByVal baseStep As Action)
             _cleanCommit = IsCurrentCellInEditMode AndAlso Not IsCurrentCellDirty
-            MyBase.OnLeave(e)
+            baseStep()
             _cleanCommit = False
         End Sub
 
+        Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+            IgnoringCleanCommit(Sub() MyBase.OnLeave(e))
+        End Sub
+
         Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
-            ' Creating its window, Mono rebinds and commits an editor nobody changed, raising CellValueChanged; Windows does not.
-            _cleanCommit = IsCurrentCellInEditMode AndAlso Not IsCurrentCellDirty
-            MyBase.OnHandleCreated(e)
-            _cleanCommit = False
+            ' Creating its window, Mono also rebinds first.
+            IgnoringCleanCommit(Sub() MyBase.OnHandleCreated(e))
         End Sub
 
         Protected Overrides Sub OnEditingControlShowing(ByVal e As DataGridViewEditingControlShowingEventArgs)
