@@ -98,6 +98,19 @@ Public Class ucMFCodeBoxes
         End Set
     End Property
 
+    ''' <summary>
+    ''' The caption shown before the boxes.
+    ''' </summary>
+    <System.ComponentModel.Browsable(True), System.ComponentModel.Category("Custom")>
+    Public Property lblEmp() As String
+        Get
+            Return lblEmployer.Text
+        End Get
+        Set(ByVal value As String)
+            lblEmployer.Text = value
+        End Set
+    End Property
+
     Protected Function CodeBox(ByVal i As Integer) As TELTANORTextBox
         Return CType(Me.Controls("qtbCode" & i.ToString), TELTANORTextBox)
     End Function

@@ -12,19 +12,6 @@ Public Class ucMFVolDed
     End Sub
 
     ''' <summary>
-    ''' The caption shown before the boxes.
-    ''' </summary>
-    <System.ComponentModel.Browsable(True), System.ComponentModel.Category("Custom")>
-    Public Property lblEmp() As String
-        Get
-            Return lblEmployer.Text
-        End Get
-        Set(ByVal value As String)
-            lblEmployer.Text = value
-        End Set
-    End Property
-
-    ''' <summary>
     ''' True when the boxes hold from/to pairs of deductions (box 1 to box 2, box 3 to box 4, ...).
     ''' </summary>
     <System.ComponentModel.Browsable(True), System.ComponentModel.Category("Custom"), System.ComponentModel.DefaultValue(False)>

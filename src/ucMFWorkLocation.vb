@@ -9,19 +9,6 @@ Public Class ucMFWorkLocation
         MyBase.New(4, "Pay Location:", "pay location", 20)
     End Sub
 
-    ''' <summary>
-    ''' The caption shown before the boxes.
-    ''' </summary>
-    <System.ComponentModel.Browsable(True), System.ComponentModel.Category("Custom")>
-    Public Property lblEmp() As String
-        Get
-            Return lblEmployer.Text
-        End Get
-        Set(ByVal value As String)
-            lblEmployer.Text = value
-        End Set
-    End Property
-
     Protected Overrides Sub JoinSelector(ByVal selector As frmMasterFileSelect)
         selector._UCWorkLocation = Me
     End Sub
