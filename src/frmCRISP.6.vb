@@ -380,6 +380,7 @@ Partial Public Class frmCRISP
 
     Private Sub tsbViewExpDesc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbViewExpDesc.Click
 
+        TabControl1.SelectedTab = TabPage2
 
     End Sub
     Public ReadOnly Property EmployeeStatusStripLabel As System.Windows.Forms.ToolStripStatusLabel Implements IEmployeeStatusContainer.EmployeeStatusStripLabel

@@ -1209,7 +1209,10 @@ Public Class frmPAT030
     End Sub
 
     Private Sub tsmAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmAbout.Click
-
+        Try
+            TELTANORSystem.GUI.GlobalDialogs.TELTANORAbout.LaunchAbout()
+        Catch ex As Exception
+        End Try
     End Sub
 
 #End Region

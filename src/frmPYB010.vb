@@ -1737,6 +1737,8 @@ Public Class frmPYB010
 
     Private Sub tsbGridoutput_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbGridoutput.Click, tsmPrintGrid.Click
 
+        qgrdBatches.OutputGrid()
+
     End Sub
 
     Public Function GetOdometer(ByRef SearchSocket As TELTANORSocketProxy) As String
@@ -1957,6 +1959,12 @@ Public Class frmPYB010
                 strSearch = "O" & Space(9) & MasterFile.AsString(_MySocketProxy.ServerDataType)
                 strCommand = "04" 'Updating record 
                 strOption = "22"
+            Case _strReleaseLiteral
+                MasterFile = MasterFile.FromString(qgrdBatches.Item("PbcRecord", intRowIndex).Value.ToString, _MySocketProxy.ServerDataType)
+                MasterFile.PbcStatus = "R"
+                strSearch = "R" & Space(9) & MasterFile.AsString(_MySocketProxy.ServerDataType)
+                strCommand = "04" 'Updating record 
+                strOption = "22"
             ' Opening a new batch builds a fresh record from the grid row and sends it as an add,
             ' with no action prefix.
             Case "Open", _strNewLiteral
@@ -2027,6 +2035,10 @@ Public Class frmPYB010
                 MasterFile = MasterFile.FromString(qgrdBatches.Item("PbsRecord", qgrdBatches.RowIndex).Value.ToString, _MySocketProxy.ServerDataType)
                 MasterFile.PbsStatus = "O"
                 strSearch = "O" & Space(9) & MasterFile.AsString(_MySocketProxy.ServerDataType)
+            Case _strReleaseLiteral
+                MasterFile = MasterFile.FromString(qgrdBatches.Item("PbsRecord", qgrdBatches.RowIndex).Value.ToString, _MySocketProxy.ServerDataType)
+                MasterFile.PbsStatus = "R"
+                strSearch = "R" & Space(9) & MasterFile.AsString(_MySocketProxy.ServerDataType)
         End Select
 
         _HRSCB.Caching = HRSocketCallBack.CACHING_MODE.CACHE_RECORDS

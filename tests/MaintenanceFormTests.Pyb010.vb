@@ -41,6 +41,26 @@ Partial Public Class MaintenanceFormTests
     End Sub
 
     <Fact>
+    Public Sub Pyb010ReleasesABatchAndASite()
+        Dim form As frmPYB010 = Start(Of frmPYB010)("pyb010")
+        F.Ui(Sub()
+                 form.mnuProfile3.PerformClick()
+                 form.qgrdBatches.CurrentCell = form.qgrdBatches.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("PbcNo").Value) = "0002").Cells("PbcDesc")
+                 form.mnuActionRelease.PerformClick()
+             End Sub)
+        Assert.Contains("0002 Released", F.Ui(Function() Shown(form.qgrdBatches, "PbcNo", "PbcStatus")))
+        F.Ui(Sub()
+                 form.mnuProfile1.PerformClick()
+                 form.qgrdBatches.CurrentCell = form.qgrdBatches.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("PbsNo").Value).StartsWith("0001") AndAlso CStr(r.Cells("PbsSite").Value) = "0001").Cells("PbsNo")
+                 form.mnuActionRelease.PerformClick()
+             End Sub)
+        Assert.Contains("0001 0001 Released", F.Ui(Function() Shown(form.qgrdBatches, "PbsNo", "PbsSite", "PbsStatus")))
+        Dim site = StandIn.BackEnd.Table("PERPAY.D_PAY_BATCH_SITE").Single(Function(r) r("PbsRefDist") = "05" AndAlso r("PbsNo") = "0001" AndAlso r("PbsSite") = "0001")
+        Assert.Equal({"R", "R"}, {Batch("0002")("PbcStatus"), site("PbsStatus")})
+        F.Ui(Sub() form.Close())
+    End Sub
+
+    <Fact>
     Public Sub Pyb010AddsTheUsersSiteToABatch()
         Dim form As frmPYB010 = Start(Of frmPYB010)("pyb010")
         Assert.DoesNotContain("0002 0001", BatchSites("0001"))

@@ -372,7 +372,7 @@ Namespace StandIn
                     If cmd = "05" AndAlso exists Then Return Fail(cmd, opt, "site " & row("PbsSite") & " of batch " & row("PbsNo") & " already exists")
                     If cmd = "04" AndAlso Not exists Then Return Fail(cmd, opt, "site " & row("PbsSite") & " of batch " & row("PbsNo") & " not found")
                     If cmd = "04" Then row("PbsStatus") = Left(data, 1)
-                    Stamp(row, "Pbs", If(row("PbsStatus") = "C", "Closed", "Open"), user)
+                    Stamp(row, "Pbs", If(row("PbsStatus") = "C", "Closed", If(row("PbsStatus") = "R", "Released", "Open")), user)
                     Replace(BS, {row}, key)
                     Return Done(cmd, opt)
             End Select
