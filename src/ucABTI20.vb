@@ -144,6 +144,15 @@ Public Class ucABTI20
     End Function
 
     Public Sub ClearField()
-
+        qtxtBxRpTitle.Text = ""
+        qcmbMode.SelectedValue = "1"
+        qtxtDataFile.Text = ""
+        qdateArchive.ClearDate()
+        qdateSkipDates.ClearDate()
+        For ctr As Int32 = 1 To 9
+            GroupBox1.Controls("qtxtExt" & ctr.ToString).Text = ""
+            GroupBox1.Controls("qtxtMain" & ctr.ToString).Text = ""
+        Next ctr
+        UcMFWorkLocation1.ClearField()
     End Sub
 End Class

@@ -7,7 +7,7 @@ Partial Public Class ucBM0900
     ''' Sets button icons, clears the record date, fills the fixed drop-downs, then applies the
     ''' orphaned-deduction default from the user's security settings.
     ''' </summary>
-    Private Sub ucBM0200_Load(sender As Object, e As EventArgs)
+    Private Sub ucBM0200_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         usersecBM0900 = _SecuritySettings.Item("BM0900").ToString
         qbttnBU.Image = TELTANORNetBase.TELTANORGlobal.GetTELTANORIcon("icoCHARTOFACCOUNTS16").ToBitmap()
         qbttnPaySched.Image = TELTANORNetBase.TELTANORGlobal.GetTELTANORIcon("icoCHARTOFACCOUNTS16").ToBitmap()

@@ -161,6 +161,22 @@ Public Class BenefitsPanelTests
     End Sub
 
     <Fact>
+    Public Sub Abti20ClearEmptiesItsFields()
+        Dim report As frmReport = PanelSteps.Open(F, "abti20")
+        Dim p As ucABTI20 = report.ABTI20
+        F.Ui(Sub()
+                 p.qtxtBxRpTitle.Text = "ABTI20 TITLE"
+                 p.qtxtDataFile.Text = "UPLOAD1"
+                 p.qtxtMain1.Text = "01"
+                 p.qtxtExt9.Text = "02"
+                 p.UcMFWorkLocation1.qtbCode1.Text = "0012"
+                 report.tlStrpBttnClear.PerformClick()
+             End Sub)
+        Assert.Equal("", F.Ui(Function() p.qtxtBxRpTitle.Text & p.qtxtDataFile.Text & p.qtxtMain1.Text & p.qtxtExt9.Text & p.UcMFWorkLocation1.qtbCode1.Text))
+        PanelSteps.Close(F, report)
+    End Sub
+
+    <Fact>
     Public Sub Aca100NeedsAReportAndKeepsItsDates()
         Dim report As frmReport = PanelSteps.Open(F, "aca100")
         Dim p As ucACA100 = report.ACA100
@@ -340,6 +356,21 @@ Public Class BenefitsPanelTests
         Assert.Contains("If Plan Level is entered, Plan Code must be entered.", PanelSteps.Refused(F, report, Sub() PanelSteps.Find(report, level).Text = "A"))
         F.Ui(Sub() PanelSteps.Find(report, plan).Text = "P7")
         Assert.Contains("P7", PanelSteps.Submit(F, report))
+        PanelSteps.Close(F, report)
+    End Sub
+
+    <Fact>
+    Public Sub Bm0900SendsTheChosenSortRunModeAndOrphanCode()
+        Dim report As frmReport = PanelSteps.Open(F, "bm0900")
+        Dim p As ucBM0900 = report.BM0900
+        F.Ui(Sub()
+                 p.qtxtBxRpTitle.Text = "BM0900 TITLE"
+                 p.qcmbBxSort.SelectedIndex = 1
+                 p.qcmbBxRunMode.SelectedIndex = 0
+                 p.qtxtFiscalYear.Text = "24"
+                 p.qcmbOrphanedDed.SelectedIndex = 1
+             End Sub)
+        Assert.Contains("BM0900 TITLE".PadRight(30) & "2NN124" & Space(10) & "D", PanelSteps.Submit(F, report))
         PanelSteps.Close(F, report)
     End Sub
 

@@ -162,6 +162,28 @@ Public Class PersonnelPanelTests
     End Sub
 
     <Fact>
+    Public Sub DedcsdPresetComesBackAfterClear()
+        Dim report As frmReport = PanelSteps.Open(F, "dedcsdld")
+        Dim p As ucDEDCSD = report.DEDCSD
+        Dim shown As Func(Of String) = Function() String.Join("|", p.qtxtFrom.Text, p.qtxtTo.Text, p.qcboOption.SelectedIndex, p.qcboZero.SelectedIndex, p.qcboReportOpt.SelectedIndex, p.qtxtBU10.Text, p.qtxtReportName.Text)
+        F.Ui(Sub()
+                 p.qtxtFrom.Text = "0101"
+                 p.qtxtTo.Text = "0102"
+                 p.qcboOption.SelectedIndex = 1
+                 p.qcboZero.SelectedIndex = 1
+                 p.qcboReportOpt.SelectedIndex = 1
+                 p.qtxtBU10.Text = "CE"
+                 p.qtxtReportName.Text = "DEDCSD NAME"
+                 report.tlStrpBttnSave.PerformClick()
+                 report.tlStrpBttnClear.PerformClick()
+             End Sub)
+        Assert.Equal("||0|0|0||", F.Ui(shown))
+        F.Ui(Sub() report.tlStrpBttnRetrieve.PerformClick())
+        Assert.Equal("0101|0102|1|1|1|CE|DEDCSD NAME", F.Ui(shown))
+        PanelSteps.Close(F, report)
+    End Sub
+
+    <Fact>
     Public Sub Jh0100NeedsAFormatAndKeepsTheChosenOne()
         ' The formats the start loads for input-file=jh0100 (the fixture starts with no program).
         F.Ui(Sub() EntryPoint.GetFormatList(EntryPoint._MySocketProxy, "005"))
