@@ -482,7 +482,7 @@ Partial Friend Module EntryPoint
 
     End Function
 
-    Private Function GetWorkCalendarRecords(ByRef SearchSocket As TELTANORSocketProxy, ByVal District As String, ByVal Year As String) As String
+    Friend Function GetWorkCalendarRecords(ByRef SearchSocket As TELTANORSocketProxy, ByVal District As String, ByVal Year As String) As String
 
         _HRSCB.Caching = HRSocketCallBack.CACHING_MODE.CACHE_RECORDS
         _HRSCB.ResetRecords()

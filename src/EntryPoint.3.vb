@@ -68,7 +68,7 @@ Partial Module EntryPoint
     ''' <summary>
     ''' JobCode is not used in the request; only the district is sent.
     ''' </summary>
-    Private Function GetPayCodeRecords(ByRef SearchSocket As TELTANORSocketProxy, ByVal District As String, Optional ByVal JobCode As String = "") As String
+    Friend Function GetPayCodeRecords(ByRef SearchSocket As TELTANORSocketProxy, ByVal District As String, Optional ByVal JobCode As String = "") As String
         _HRSCB.Caching = HRSocketCallBack.CACHING_MODE.CACHE_RECORDS
         _HRSCB.ResetRecords()
         Dim keyCol As New DataColumn("KeyCol")
@@ -156,7 +156,7 @@ Partial Module EntryPoint
 
     End Sub
 
-    Private Function GetSalaryScheduleRecords(ByRef SearchSocket As TELTANORSocketProxy) As String
+    Friend Function GetSalaryScheduleRecords(ByRef SearchSocket As TELTANORSocketProxy) As String
         _HRSCB.Caching = HRSocketCallBack.CACHING_MODE.CACHE_RECORDS
         _HRSCB.ResetRecords()
         Dim keyCol As New DataColumn("KeyCol")

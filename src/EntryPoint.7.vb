@@ -383,7 +383,7 @@ Partial Module EntryPoint
 
     Private Sub ProcessJobCategoryRecord(ByVal sender As Object, ByRef MH As MessageHeaderNET, ByVal strInfo As String, ByVal ServerReqStatus As ServerRequestStatus)
         For Each strRec As String In ReplyRecords(MH, "12", "13")
-            _JobCategoryDataTable.Rows.Add(Left(strRec, 4).Trim, Mid(strRec, 5, 30).Trim, CInt(Val(strReadDistrict)))
+            _JobCategoryDataTable.Rows.Add(Left(strRec, 4).Trim, Left(strRec, 4) & " - " & Mid(strRec, 5, 30).Trim, CInt(Val(strReadDistrict)))
         Next
     End Sub
 
@@ -401,7 +401,7 @@ Partial Module EntryPoint
         For Each strRec As String In ReplyRecords(MH, "12", "03")
             SetupDataTables()
             lstPositions.Add(New PERPAY.D_PC_POSITION().FromString(strRec, _MySocketProxy.ServerDataType))
-            _PositionsDataTable.Rows.Add(CStr(lstPositions.Last.Code).Trim, CStr(lstPositions.Last.Name).Trim, CInt(Val(strReadDistrict)))
+            _PositionsDataTable.Rows.Add(CStr(lstPositions.Last.Code).Trim, CStr(lstPositions.Last.Code).PadRight(6) & " - " & CStr(lstPositions.Last.Name).Trim, CInt(Val(strReadDistrict)))
         Next
         holdPositions = lstPositions.ToArray
     End Sub

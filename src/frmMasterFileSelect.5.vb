@@ -15,6 +15,7 @@ Partial Public Class frmMasterFileSelect
         ' Plan code controls are hidden first. This list uses only the plain selected list, not
         ' positional slots.
         HidePlanCodes()
+        If _PositionsDataTable.Rows.Count = 0 Then GetPositions(_MySocketProxy, strDistrict)
 
         ' Callers are identified by exact lowercase strings. An unrecognised caller sets no slots
         ' and loads no rows.
@@ -69,6 +70,7 @@ Partial Public Class frmMasterFileSelect
         Dim isJobCategory As DataRow() = Nothing
 
         HidePlanCodes()
+        If _JobCategoryDataTable.Rows.Count = 0 Then GetJobCategoryRecords(_MySocketProxy, TELTANORClass.UserDiNo)
 
         Select Case strCallingForm
             Case "pps810"

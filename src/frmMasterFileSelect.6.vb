@@ -282,6 +282,7 @@ Partial Public Class frmMasterFileSelect
 
         End Select
 
+        If _SalaryScheduleDataTable.Columns.Count = 0 Then GetSalaryScheduleRecords(_MySocketProxy)
         With qlstBxFrom
             For Each dr As DataRow In _SalaryScheduleDataTable.Rows
                 ' Unlike pay lines, the description is padded only to 2, so descriptions do not

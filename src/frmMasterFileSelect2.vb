@@ -420,6 +420,7 @@ Public Class frmMasterFileSelect2
     Public Sub PopulatePayCode()
         ' These rows are listed without a district check, as are the other DataTable lists and the
         ' work calendars.
+        If EntryPoint._PayCodeDataTable.Columns.Count = 0 Then GetPayCodeRecords(EntryPoint._MySocketProxy, _District)
         For Each r As DataRow In EntryPoint._PayCodeDataTable.Rows
             Dim Code As String = PadKeyCode(r.Item("KeyCol").ToString)
             Dim Description As String = r.Item("Description").ToString
@@ -438,6 +439,7 @@ Public Class frmMasterFileSelect2
     End Sub
 
     Public Sub PopulateSalarySchedule()
+        If EntryPoint._SalaryScheduleDataTable.Columns.Count = 0 Then GetSalaryScheduleRecords(EntryPoint._MySocketProxy)
         For Each r As DataRow In EntryPoint._SalaryScheduleDataTable.Rows
             Dim Code As String = PadKeyCode(r.Item("KeyCol").ToString)
             Dim Description As String = r.Item("Description").ToString
@@ -447,6 +449,7 @@ Public Class frmMasterFileSelect2
     End Sub
 
     Public Sub PopulateWorkCalendar()
+        If EntryPoint._WorkCalendar Is Nothing Then GetWorkCalendarRecords(EntryPoint._MySocketProxy, _District, getFullYear(TELTANORClass.UserYear))
         For I As Integer = 0 To UBound(EntryPoint._WorkCalendar)
             Dim Code As String = PadKeyCode(EntryPoint._WorkCalendar(I).Calendar)
             Dim Name As String = EntryPoint._WorkCalendar(I).Name

@@ -104,6 +104,62 @@ Public Class PickerTests
     End Sub
 
     <Fact>
+    Public Sub NewerPickerReadsTheSalarySchedulesItLists()
+        F.Ui(Sub() EntryPoint._SalaryScheduleDataTable.Reset()) ' as the start leaves it: not read
+        Dim report As frmReport = F.OpenReport("pcn300eg")
+        Pick(Of frmMasterFileSelect2)(report, Sub() report.PCN300EG.qbttnSalarySchedule.PerformClick(),
+            Sub(picker)
+                Assert.Equal({"01 - CERTIFICATED TEACHERS", "02 - CLASSIFIED HOURLY", "03 - MANAGEMENT"}, Items(picker.qlstBxFrom))
+                picker.qlstBxFrom.SetSelected(0, True)
+                picker.qlstBxFrom.SetSelected(2, True)
+                picker.BtnAdd.PerformClick()
+                picker.TsbReturn.PerformClick()
+                Assert.Equal({"01", "03", ""}, {report.PCN300EG.qtxtSalSched1.Text, report.PCN300EG.qtxtSalSched2.Text, report.PCN300EG.qtxtSalSched3.Text})
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub JobCategoryAndPositionSelectorsOfAProgramOpenedFromTheTreeReadTheirCodes()
+        F.Ui(Sub() Array.ForEach({EntryPoint._JobCategoryDataTable, EntryPoint._PositionsDataTable}, Sub(t) t.Clear())) ' as JH0100's start leaves them
+        Dim report As frmReport = F.OpenFromTree("JH0100")
+        Pick(Of frmMasterFileSelect)(report, Sub() report.JH0100.UcMFJobCategory1.btnPayCodeSelections.PerformClick(),
+            Sub(picker)
+                Assert.Equal({"CERT - CERTIFICATED", "CLAS - CLASSIFIED", "MGMT - MANAGEMENT"}, Items(picker.qlstBxFrom))
+                picker.qlstBxFrom.SetSelected(0, True)
+                picker.qlstBxFrom.SetSelected(2, True)
+                picker.qbttnAdd.PerformClick()
+                picker.tlStrpBttnReturn.PerformClick()
+                Assert.Equal({"CERT", "MGMT"}, report.JH0100.UcMFJobCategory1.GetValues(False).Take(2))
+            End Sub)
+        report = F.OpenFromTree("JH0100")
+        Pick(Of frmMasterFileSelect)(report, Sub() report.JH0100.UcMFPositions1.btnPayCodeSelections.PerformClick(),
+            Sub(picker)
+                Assert.Equal({"000101 - ENGLISH TEACHER - LINCOLN", "000102 - MATH TEACHER - LINCOLN", "000201 - INSTRUCTIONAL AIDE"}, Items(picker.qlstBxFrom))
+                picker.qlstBxFrom.SetSelected(1, True)
+                picker.qlstBxFrom.SetSelected(2, True)
+                picker.qbttnAdd.PerformClick()
+                picker.tlStrpBttnReturn.PerformClick()
+                Assert.Equal({"000102", "000201"}, report.JH0100.UcMFPositions1.GetValues(False).Take(2))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SalaryScheduleSelectorReadsTheSchedulesAndTheJobTakesTwo()
+        F.Ui(Sub() EntryPoint._SalaryScheduleDataTable.Reset())
+        Dim report As frmReport = F.OpenReport("pay910")
+        Pick(Of frmMasterFileSelect)(report, Sub() report.PAY910.UcMFSalarySchedule1.btnPayCodeSelections.PerformClick(),
+            Sub(picker)
+                Assert.Equal({"01 - CERTIFICATED TEACHERS", "02 - CLASSIFIED HOURLY", "03 - MANAGEMENT"}, Items(picker.qlstBxFrom))
+                picker.qlstBxFrom.SetSelected(1, True)
+                picker.qlstBxFrom.SetSelected(2, True)
+                picker.qbttnAdd.PerformClick()
+                picker.tlStrpBttnReturn.PerformClick()
+                report.tlStrpBttnSubmit.PerformClick()
+            End Sub)
+        Assert.Matches("pay910st.*N0203 {16}", F.JobLog.Last)
+    End Sub
+
+    <Fact>
     Public Sub SelectorPicksAPayScheduleTheStartDidNotLoad()
         Dim report As frmReport = F.OpenReport("pay9sb")
         Pick(Of frmMasterFileSelect)(report, Sub() report.PAY9SB.UcMFPaySchedules1.btnPayCodeSelections.PerformClick(),

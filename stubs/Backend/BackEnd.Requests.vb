@@ -27,6 +27,7 @@ Namespace StandIn
                 Case "PRDMNT" : reply = ReportDistribution(cmd, opt, level, data)
                 Case "HRBMMN" : reply = Receivables(cmd, opt, data)
                 Case "HRXSUB" : reply = Submission(cmd, opt, flag, data)
+                Case "PCTSUB" : reply = SalarySchedules(cmd, opt, data)
             End Select
             If reply Is Nothing Then
                 reply = New List(Of Message) From {Msg(cmd, opt, "04", 0, 0, "unsupported " & modul & " " & cmd & "/" & opt)}
@@ -143,6 +144,14 @@ Namespace StandIn
                     Return Answer(cmd, opt, Find("HRMFMN2.JOBCAT", "Dist", Left(data, 2), "Code", Mid(data, 3, 4)).Select(Function(r) Fixed(V(r, "Code"), 4) & Fixed(V(r, "Name"), 30)).ToList(), "no job categories")
             End Select
             Return Nothing
+        End Function
+
+        ''' <summary>PCTSUB 12/01: district(2) + year(2) + position-control flag(1) -> salary schedules:
+        ''' district(2) + year(2) + schedule(2) + 2 blanks + name(30).</summary>
+        Private Function SalarySchedules(ByVal cmd As String, ByVal opt As String, ByVal data As String) As List(Of Message)
+            If cmd & "/" & opt <> "12/01" Then Return Nothing
+            Return Answer(cmd, opt, Find("PCTSUB.SALSCHED", "Dist", Left(data, 2), "Year", Mid(data, 3, 2)).Select(Function(r) Fixed(V(r, "Dist"), 2) & Fixed(V(r, "Year"), 2) & Fixed(V(r, "Code"), 2) & Space(2) & Fixed(V(r, "Name"), 30)).ToList(),
+                          "no salary schedules for district " & Left(data, 2))
         End Function
 
         ''' <summary>HRJHMN: field names, formats and their fields, district years, positions; format save
