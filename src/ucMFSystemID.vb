@@ -9,6 +9,18 @@ Public Class ucMFSystemID
         MyBase.New(2, "System ID:", "system id")
     End Sub
 
+    ''' <summary>
+    ''' The ten codes the presets read: those of the first Count boxes, then blanks.
+    ''' </summary>
+    Public Shadows Function GetValues(Optional ByVal padvalues As Boolean = True) As String()
+        Dim values() As String = MyBase.GetValues(padvalues)
+        ReDim Preserve values(9)
+        For i As Integer = Count To 9
+            values(i) = If(padvalues, Space(2), "")
+        Next
+        Return values
+    End Function
+
     Protected Overrides Sub JoinSelector(ByVal selector As frmMasterFileSelect)
         selector._UCSystemID = Me
     End Sub

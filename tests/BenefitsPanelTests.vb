@@ -244,6 +244,29 @@ Public Class BenefitsPanelTests
     End Sub
 
     <Fact>
+    Public Sub BensubLoadsTheBenefitSchedulesAndSendsThePickedPayroll()
+        Dim report As frmReport = PanelSteps.Open(F, "bensub")
+        Dim p As ucBENSUB = report.BENSUB
+        Dim onGrid As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Assert.Contains("CERT10 CERTIFICATED 10 MONTH", F.Ui(Function()
+                                                                 p.qtxtBxYr.Text = "24"
+                                                                 p.LoadPayNameField()
+                                                                 p.qcmbBxPayName.SelectedItem = "BEN01 "
+                                                                 p.qdtpPayDate.DateOnScreen = Today
+                                                                 p.qbttnLoad.PerformClick()
+                                                                 Return CStr(p.qgrdNtPayroll.Item(0, 0).Value)
+                                                             End Function))
+        ' The user double-clicks the schedule, then its first payroll.
+        F.Ui(Sub()
+                 GetType(DataGridView).GetMethod("OnCellDoubleClick", onGrid).Invoke(p.qgrdNtPayroll, {New DataGridViewCellEventArgs(0, 0)})
+                 GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", onGrid).Invoke(p.qgrdPaySchedules, {New DataGridViewCellMouseEventArgs(0, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))})
+                 p.qchkPAY600.Checked = True
+             End Sub)
+        Assert.Contains("24BEN01 07312024", PanelSteps.Submit(F, report))
+        PanelSteps.Close(F, report)
+    End Sub
+
+    <Fact>
     Public Sub Bm0200NeedsAPlanForALevel()
         Dim report As frmReport = PanelSteps.Open(F, "bm0200")
         Dim p As uctBM0200 = report.BM0200

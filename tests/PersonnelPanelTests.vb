@@ -357,4 +357,25 @@ Public Class PersonnelPanelTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Prd100PresetKeepsItsSystemIds()
+        Dim own As String = EntryPoint._SecuritySettings("PRD010")
+        EntryPoint._SecuritySettings("PRD010") = "Y111Y"
+        Try
+            Dim report As frmReport = PanelSteps.Open(F, "prd100")
+            Dim ids As ucMFSystemID = report.PRD100.UcMFSystemID1
+            Assert.Equal("PYHR", F.Ui(Function()
+                                          ids.qtbCode1.Text = "PY"
+                                          ids.qtbCode2.Text = "HR"
+                                          report.tlStrpBttnSave.PerformClick()
+                                          report.tlStrpBttnClear.PerformClick()
+                                          report.tlStrpBttnRetrieve.PerformClick()
+                                          Return ids.qtbCode1.Text & ids.qtbCode2.Text
+                                      End Function))
+            PanelSteps.Close(F, report)
+        Finally
+            EntryPoint._SecuritySettings("PRD010") = own
+        End Try
+    End Sub
+
 End Class
