@@ -104,8 +104,9 @@ Public Class PickerTests
     End Sub
 
     <Fact>
-    Public Sub NewerPickerReadsTheSalarySchedulesItLists()
-        F.Ui(Sub() EntryPoint._SalaryScheduleDataTable.Reset()) ' as the start leaves it: not read
+    Public Sub NewerPickerReadsThePayCodesSalarySchedulesAndWorkCalendarsItLists()
+        F.Ui(Sub() EntryPoint._WorkCalendar = Nothing) ' as the start leaves them: not read
+        F.Ui(Sub() Array.ForEach({EntryPoint._SalaryScheduleDataTable, EntryPoint._PayCodeDataTable}, Sub(t) t.Reset()))
         Dim report As frmReport = F.OpenReport("pcn300eg")
         Pick(Of frmMasterFileSelect2)(report, Sub() report.PCN300EG.qbttnSalarySchedule.PerformClick(),
             Sub(picker)
@@ -116,6 +117,12 @@ Public Class PickerTests
                 picker.TsbReturn.PerformClick()
                 Assert.Equal({"01", "03", ""}, {report.PCN300EG.qtxtSalSched1.Text, report.PCN300EG.qtxtSalSched2.Text, report.PCN300EG.qtxtSalSched3.Text})
             End Sub)
+        report = F.OpenReport("pcn300eg")
+        Pick(Of frmMasterFileSelect2)(report, Sub() report.PCN300EG.qbttnPayCode.PerformClick(),
+            Sub(picker) Assert.Equal({"01 - REGULAR", "02 - OVERTIME", "03 - STIPEND"}, Items(picker.qlstBxFrom)))
+        report = F.OpenReport("pcn300eg")
+        Pick(Of frmMasterFileSelect2)(report, Sub() report.PCN300EG.qbttnWorkCal.PerformClick(),
+            Sub(picker) Assert.Equal({"0180 - 180-DAY TEACHER", "0203 - 203-DAY CLASSIFIED", "0260 - 260-DAY TWELVE MONTH"}, Items(picker.qlstBxFrom)))
     End Sub
 
     <Fact>

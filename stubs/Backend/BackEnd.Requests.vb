@@ -133,7 +133,7 @@ Namespace StandIn
             Return Nothing
         End Function
 
-        ''' <summary>HRMFMN2: 12/12 district(2)+job(6) job codes, 12/21 pay schedules.</summary>
+        ''' <summary>HRMFMN2: 12/12 district(2)+job(6) job codes, 12/21 pay schedules, 12/19 district(3)+year(4) work calendars.</summary>
         Private Function MasterFileMaintenance2(ByVal cmd As String, ByVal opt As String, ByVal data As String) As List(Of Message)
             Select Case cmd & "/" & opt
                 Case "12/12"
@@ -142,6 +142,8 @@ Namespace StandIn
                     Return Answer(cmd, opt, Recs("PERPAY.M_PAY_SCHEDULE", Table("PERPAY.M_PAY_SCHEDULE")), "no pay schedules")
                 Case "12/13" ' district(2) + category(4): code(4) + name(30)
                     Return Answer(cmd, opt, Find("HRMFMN2.JOBCAT", "Dist", Left(data, 2), "Code", Mid(data, 3, 4)).Select(Function(r) Fixed(V(r, "Code"), 4) & Fixed(V(r, "Name"), 30)).ToList(), "no job categories")
+                Case "12/19" ' district(3) + year(4): the district's work calendars of the year
+                    Return Answer(cmd, opt, Recs("PERPAY.D_CALENDAR", Find("PERPAY.D_CALENDAR", "Dist", Left(data, 3), "Year", Mid(data, 4, 4))), "no work calendars for district " & Left(data, 3))
             End Select
             Return Nothing
         End Function
@@ -280,10 +282,15 @@ Namespace StandIn
             Return Nothing
         End Function
 
-        ''' <summary>HRPPMN 03/01: district(2)+program(8) -> program options.</summary>
+        ''' <summary>HRPPMN 03/01: district(2)+program(8) -> program options; 12/15 district(2) -> pay codes.</summary>
         Private Function ProgramOptions(ByVal cmd As String, ByVal opt As String, ByVal data As String) As List(Of Message)
-            If cmd & "/" & opt <> "03/01" Then Return Nothing
-            Return Answer(cmd, opt, Recs("PERPAY.PROG_OPTION", Table("PERPAY.PROG_OPTION").Where(Function(r) Matches(r, True, {"DiNo", Left(data, 2), "Prog", Mid(data, 3, 8)}))), "no options for " & Trim(Mid(data, 3, 8)))
+            Select Case cmd & "/" & opt
+                Case "03/01"
+                    Return Answer(cmd, opt, Recs("PERPAY.PROG_OPTION", Table("PERPAY.PROG_OPTION").Where(Function(r) Matches(r, True, {"DiNo", Left(data, 2), "Prog", Mid(data, 3, 8)}))), "no options for " & Trim(Mid(data, 3, 8)))
+                Case "12/15" ' district(2): the district's pay codes
+                    Return Answer(cmd, opt, Recs("PERPAY.M_PAY_CODE", Find("PERPAY.M_PAY_CODE", "Dist", Left(data, 2))), "no pay codes for district " & Left(data, 2))
+            End Select
+            Return Nothing
         End Function
 
         ''' <summary>HRPXMN: credential masters, an employee's credentials by "000"+SSN(+sequence),
