@@ -474,6 +474,37 @@ Public Class PayrollPanelTests
         Close(report)
     End Sub
 
+    ''' <summary>PAYSUB ticks PAY510 and PAY512; both go out with their sorts, and one the user unticks stays out.</summary>
+    <Fact>
+    Public Sub PaysubSendsTheTickedReportsOnly()
+        Dim report As frmReport = Open("PAYSUB", "PAYSUB1")
+        Dim panel As ucPaysub = report.PAYSUB1
+        F.Ui(Sub()
+                 panel.qcmbBxAction.SelectedIndex = 1
+                 panel.qtbCntrlPaySub1.SelectedIndex = 1
+                 panel.qtxtBxYr.Focus()
+                 panel.qtxtBxYr.Text = "24"
+                 panel.qcmbBxPayName.Focus()
+                 panel.qcmbBxPayName.SelectedIndex = 1
+                 panel.qdtpPayDate.Value = Day1
+             End Sub)
+        F.Ui(Sub() panel.qtbCntrlPaySub1.SelectedIndex = 2)
+        Dim job As String = Submit(report, Sub()
+                                               panel.qcmbBxSsnMask.SelectedIndex = 1
+                                               panel.qtbCntrlPaySub1.SelectedIndex = 3
+                                               panel.qcmbBx510Sort.SelectedIndex = 1
+                                               panel.qcmbBx512Sort.SelectedIndex = 1
+                                           End Sub)
+        Assert.Contains("0101N0201N ", job)
+        job = Submit(report, Sub()
+                                 panel.qtbCntrlPaySub1.SelectedIndex = 2
+                                 panel.qgrdNtLstRpt.Item(0, 0).Value = False
+                             End Sub)
+        Assert.Contains("0201N ", job)
+        Assert.DoesNotContain("0101N", job)
+        Close(report)
+    End Sub
+
     ''' <summary>An all-districts user may not check a report the list fixes to the selected district.</summary>
     <Fact>
     Public Sub PyrreqLoadsTheReprintableReportsOfTheId()

@@ -244,6 +244,12 @@ Namespace TELTANORSystem.GUI.Controls
             MyBase.OnRowsRemoved(e)
         End Sub
 
+        Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCellAddress As Boolean, ByVal throughMouseClick As Boolean) As Boolean
+            ' Mono commits the edit of a row its list has dropped; that fails and leaves the editor open. Windows cancels it.
+            If columnIndex < 0 AndAlso IsCurrentCellInEditMode AndAlso Not EndEdit() Then CancelEdit()
+            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCellAddress, throughMouseClick)
+        End Function
+
         Private _rebinding As Boolean
 
         Private _cleanCommit As Boolean
@@ -283,8 +289,10 @@ Namespace TELTANORSystem.GUI.Controls
                 End If
             End If
             If _rebinding OrElse _cleanCommit Then Return
-            ' A value set from code on the cell being edited shows in the editor, as on Windows.
-            If IsCurrentCellInEditMode AndAlso EditingControl IsNot Nothing AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex = e.RowIndex AndAlso CurrentCell.ColumnIndex = e.ColumnIndex AndAlso Not IsCurrentCellDirty Then RefreshEdit()
+            ' A value set from code on the cell being edited shows in the editor (a check box cell is its own), as on Windows.
+            If IsCurrentCellInEditMode AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex = e.RowIndex AndAlso CurrentCell.ColumnIndex = e.ColumnIndex AndAlso Not IsCurrentCellDirty Then
+                If EditingControl IsNot Nothing Then RefreshEdit() Else If TypeOf CurrentCell Is IDataGridViewEditingCell Then CType(CurrentCell, IDataGridViewEditingCell).PrepareEditingCellForEdit(False)
+            End If
             MyBase.OnCellValueChanged(e)
         End Sub
 
