@@ -376,6 +376,7 @@ Partial Public Class frmMasterFileSelect
         Dim intDictCounter As Integer
 
         HidePlanCodes()
+        If _WorkCalendar Is Nothing Then GetWorkCalendarRecords(_MySocketProxy, TELTANORClass.UserDiNo, getFullYear(TELTANORClass.UserYear))
 
         Select Case strCallingForm
             Case "pcn300"

@@ -123,6 +123,10 @@ Public Class PickerTests
         report = F.OpenReport("pcn300eg")
         Pick(Of frmMasterFileSelect2)(report, Sub() report.PCN300EG.qbttnWorkCal.PerformClick(),
             Sub(picker) Assert.Equal({"0180 - 180-DAY TEACHER", "0203 - 203-DAY CLASSIFIED", "0260 - 260-DAY TWELVE MONTH"}, Items(picker.qlstBxFrom)))
+        F.Ui(Sub() EntryPoint._WorkCalendar = Nothing) ' the older picker of PCN300 reads them too
+        report = F.OpenReport("pcn300")
+        Pick(Of frmMasterFileSelect)(report, Sub() report.PCN300.qbttnWorkCal.PerformClick(),
+            Sub(picker) Assert.Equal({"0180 - 180-DAY TEACHER", "0203 - 203-DAY CLASSIFIED", "0260 - 260-DAY TWELVE MONTH"}, Items(picker.qlstBxFrom)))
     End Sub
 
     <Fact>
