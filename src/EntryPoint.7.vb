@@ -179,7 +179,8 @@ Partial Module EntryPoint
 
     ''' <summary>
     ''' Opens from the program tree a program that has a form of its own: loads what the command
-    ''' line loads for it, then shows the form Main would run for it.
+    ''' line loads for it, then shows the form Main would run for it. For a report program it only
+    ''' loads, and frmReport shows the program.
     ''' </summary>
     Friend Sub LoadProgram(ByVal strProgram As String)
         booSimulateProgram = True

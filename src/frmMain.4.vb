@@ -263,6 +263,8 @@ Partial Public Class frmMain
             EntryPoint.LoadProgram(selectTree)
             Exit Sub
         End If
+        ' These report programs load lists of their own, as the command line does for them.
+        If {"pycsub", "jh0100", "prd100", "prd110", "prd120"}.Contains(selectTree) Then EntryPoint.LoadProgram(selectTree)
         ' LoadSelection runs before Show so the report screen is already set to the chosen report
         ' when it appears.
         frmReport.LoadSelection(selectTree)

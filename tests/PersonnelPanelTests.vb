@@ -185,8 +185,6 @@ Public Class PersonnelPanelTests
 
     <Fact>
     Public Sub Jh0100NeedsAFormatAndKeepsTheChosenOne()
-        ' The formats the start loads for input-file=jh0100 (the fixture starts with no program).
-        F.Ui(Sub() EntryPoint.GetFormatList(EntryPoint._MySocketProxy, "005"))
         Dim report As frmReport = PanelSteps.Open(F, "jh0100")
         Dim p As ucJH0100 = report.JH0100
         Assert.Contains("Format ID is required.", PanelSteps.Refused(F, report, Sub() p.qcmbFormat.SelectedValue = "      "))

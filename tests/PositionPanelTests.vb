@@ -435,8 +435,6 @@ Public Class PositionPanelTests
 
     <Fact>
     Public Sub PycsubNeedsACycleAndAReportAndKeepsItsPreset()
-        ' The report cycles the start loads for input-file=pyc010.
-        F.Ui(Sub() EntryPoint.GetReportCycles(EntryPoint._MySocketProxy))
         Dim report As frmReport = Open("pycsub")
         Dim p As ucPYCSUB = report.PYCSUB
         Assert.Contains("Please select a report cycle", Refused(report, Sub() p.qcmbRepCycle.SelectedIndex = -1))
@@ -445,25 +443,6 @@ Public Class PositionPanelTests
         Assert.Contains("You must select at least one (1) report", Refused(report, Sub() p.qtxtBxRepTitle.Text = "CYCLE JOBS"))
         PresetRoundTrip(report, p.qtxtBxRepTitle)
         Assert.Equal("CYCLE JOBS" & cycle, F.Ui(Function() p.qtxtBxRepTitle.Text & CStr(p.qcmbRepCycle.SelectedValue)))
-        Close(report)
-    End Sub
-
-    <Fact>
-    Public Sub PycsubSendsTheTickedReports()
-        ' What the start loads for input-file=pycsub: cycles, all reports, the allowed ones (the grid).
-        F.Ui(Sub() EntryPoint.LoadProgram("pycsub"))
-        Dim report As frmReport = Open("pycsub")
-        Dim p As ucPYCSUB = report.PYCSUB
-        F.Ui(Sub()
-                 p.qtxtBxRepTitle.Text = "CYCLE JOBS"
-                 p.qcmbRepCycle.SelectedIndex = p.qcmbRepCycle.Items.Count - 1
-                 p.qgrdReports.Item(0, 1).Value = True
-             End Sub)
-        Dim cycle As String = F.Ui(Function() CStr(p.qcmbRepCycle.SelectedValue))
-        ' One flag per report of the full list; the second allowed report is the second of all.
-        Assert.StartsWith("NYN".PadRight(50) & "CYCLE JOBS".PadRight(30) & cycle.PadRight(12), Submit(report, "PYCSUB"))
-        ' The ticks live in the loaded list, so they stay for the next opening unless cleared.
-        F.Ui(Sub() report.tlStrpBttnClear.PerformClick())
         Close(report)
     End Sub
 

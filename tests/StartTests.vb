@@ -56,6 +56,27 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub ReportProgramsFromTheTreeLoadTheListsTheirCommandLineLoads()
+        ' The fixture starts with no program, so nothing else has loaded these lists.
+        F.Ui(Sub() Array.ForEach({_ReportCycleDataTable, _PYCSUBReportList, _PYCSUBReportListAllowed, _FormatDataTable}, Sub(t) t.Clear()))
+        Dim report As frmReport = F.OpenFromTree("PYCSUB")
+        Dim cycle As String = F.Ui(Function()
+                                       report.PYCSUB.qtxtBxRepTitle.Text = "CYCLE JOBS"
+                                       report.PYCSUB.qcmbRepCycle.SelectedIndex = report.PYCSUB.qcmbRepCycle.Items.Count - 1
+                                       report.PYCSUB.qgrdReports.Item(0, 1).Value = True
+                                       Return CStr(report.PYCSUB.qcmbRepCycle.SelectedValue)
+                                   End Function)
+        ' One flag per report of the full list; the second allowed report is the second of all.
+        Assert.Contains("NYN".PadRight(50) & "CYCLE JOBS".PadRight(30) & cycle.PadRight(12), PanelSteps.Submit(F, report))
+        ' The ticks live in the loaded list, so they stay for the next opening unless cleared.
+        F.Ui(Sub() report.tlStrpBttnClear.PerformClick())
+        PanelSteps.Close(F, report)
+        report = F.OpenFromTree("JH0100")
+        Assert.Equal({0, 1}, F.Ui(Function() {report.JH0100.qcmbFormat.FindString("0001"), report.JH0100.qcmbFormat.FindString("0002")}))
+        PanelSteps.Close(F, report)
+    End Sub
+
+    <Fact>
     Public Sub AboutOpens()
         Assert.Matches("\d+\.\d+", F.UiMessage(Sub() F.MainForm.tsmAbout.PerformClick()))
     End Sub
