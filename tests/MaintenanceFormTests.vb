@@ -161,6 +161,22 @@ Public Class MaintenanceFormTests
         F.Ui(Sub() form.Close())
     End Sub
 
+    <Fact>
+    Public Sub Pat040GetsTwoCodesInARowWithoutTouchingTheGrid()
+        Dim form As frmPAT040 = Start(Of frmPAT040)("pat040")
+        Dim shown As String() = F.Ui(Function()
+                                         form.qcmbType.Text = "Assignment"
+                                         form.qcmbCode.SelectedItem = form.qcmbCode.Items.Cast(Of String).First(Function(i) i.StartsWith("ENG101"))
+                                         form.tsbGetPreset.PerformClick()
+                                         form.qcmbType.Text = "Position Number"
+                                         form.qcmbCode.SelectedItem = form.qcmbCode.Items.Cast(Of String).First(Function(i) i.StartsWith("000101"))
+                                         form.tsbGetPreset.PerformClick()
+                                         Return form.qgrdCrossRef.Rows.Cast(Of DataGridViewRow).Select(Function(r) Trim(Left(CStr(r.Cells("Code").Value), 8)) & Left(CStr(r.Cells("Flag").Value), 1)).OrderBy(Function(c) c).ToArray
+                                     End Function)
+        Assert.Equal(Requirements("X", "000101  P"), shown)
+        F.Ui(Sub() form.Close())
+    End Sub
+
     Private Shared Function FormatFields(ByVal format As String) As String()
         Return StandIn.BackEnd.Table("PERPAY.PHST_D_FORMAT").Where(Function(r) Val(r("DiNo")) = 5 AndAlso r("FormatId") = format).Select(Function(r) r("LineIdArea") & r("LineIdNo").Trim & " " & r("FieldName").Trim).ToArray
     End Function

@@ -247,6 +247,8 @@ Namespace TELTANORSystem.GUI.Controls
         Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCellAddress As Boolean, ByVal throughMouseClick As Boolean) As Boolean
             ' Mono commits the edit of a row its list has dropped; that fails and leaves the editor open. Windows cancels it.
             If columnIndex < 0 AndAlso IsCurrentCellInEditMode AndAlso Not EndEdit() Then CancelEdit()
+            ' Adding a column, Mono swaps the current cell for a fresh one and keeps the old one's editor; new column items would refill it.
+            If columnIndex < 0 AndAlso EditingControl IsNot Nothing AndAlso Not IsCurrentCellInEditMode Then GetType(DataGridView).GetProperty("EditingControlInternal", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Me, Nothing)
             Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCellAddress, throughMouseClick)
         End Function
 
