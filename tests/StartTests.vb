@@ -67,7 +67,9 @@ Public Class StartTests
                                        Return CStr(report.PYCSUB.qcmbRepCycle.SelectedValue)
                                    End Function)
         ' One flag per report of the full list; the second allowed report is the second of all.
-        Assert.Contains("NYN".PadRight(50) & "CYCLE JOBS".PadRight(30) & cycle.PadRight(12), PanelSteps.Submit(F, report))
+        Dim job() As String = PanelSteps.Submit(F, report).Split(ControlChars.Tab)
+        Assert.Equal("PYCSUB", job(0))
+        Assert.StartsWith("NYN".PadRight(50) & "CYCLE JOBS".PadRight(30) & cycle.PadRight(12), job(1).Substring(80))
         ' The ticks live in the loaded list, so they stay for the next opening unless cleared.
         F.Ui(Sub() report.tlStrpBttnClear.PerformClick())
         PanelSteps.Close(F, report)
