@@ -282,6 +282,8 @@ Friend Module Declarations
         Private Sub SetDefaults()
             _theBuffer = Nothing
             _DisplayPPDates = False
+            _NoSubjectDescEdit = False
+            _TurnOffDoubleEdit = False
         End Sub
         Private Sub FromString(ByVal theString As String)
             _theBuffer = theString
