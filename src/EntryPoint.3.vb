@@ -179,7 +179,7 @@ Partial Module EntryPoint
             ' lowercase program names compared elsewhere.
             If booSimulateProgram Then
                 RunProgram = programToSim
-            ElseIf Command().Contains("input-file") Then
+            ElseIf Command().Contains("input-file") AndAlso TELTANORGlobal.CmdLineDictionary.ContainsKey("input-file") Then
                 RunProgram = TELTANORGlobal.CmdLineDictionary("input-file").ToLower
             End If
             ' Only the first two characters of POSCTL matter. A missing key or a value shorter
@@ -266,7 +266,7 @@ Partial Module EntryPoint
         If booSimulateProgram Then
             strSource = programToSim
             RunProgram = strSource
-        ElseIf Command().Contains("input-file") Then
+        ElseIf Command().Contains("input-file") AndAlso TELTANORGlobal.CmdLineDictionary.ContainsKey("input-file") Then
             strSource = TELTANORGlobal.CmdLineDictionary("input-file").ToLower
             RunProgram = strSource
         End If
@@ -324,7 +324,7 @@ Partial Module EntryPoint
             Dim strRecords() As String
             strRecords = _HRSCB.Records
             If strRecords(LBound(strRecords)) Is Nothing Then
-                ReDim _JobCodes(0)
+                RemDatabaseEventHandles()
                 _IsProcessing = False
                 Exit Sub
             End If
@@ -414,14 +414,14 @@ Partial Module EntryPoint
                             strTempCode = strTempCode.FromString(strTemp, _MySocketProxy.ServerDataType)
                             ' Only records of type SU become subjects; all other credential master
                             ' types are dropped.
-                            If strTempCode.CrmType = "SU" Then
+                            If strTempCode.CrmType = "SU" AndAlso Not _SubjectDataTable.Rows.Contains(strTempCode.CrmCode) Then
                                 drNewRow = _SubjectDataTable.NewRow
                                 drNewRow.Item("Code") = strTempCode.CrmCode
                                 drNewRow.Item("Name") = strTempCode.CrmName
                                 ' The district is widened to 3 digits, e.g. "7" becomes "007".
                                 drNewRow.Item("Dist") = TELTANORClass.UserDiNo.PadLeft(3, "0")
-                                ' Code is the primary key, so a repeated code throws to the outer
-                                ' catch and the remaining records are not loaded.
+                                ' Code is the primary key, so a repeated code is skipped and the
+                                ' first one is kept.
                                 _SubjectDataTable.Rows.Add(drNewRow)
                             End If
                         Next
@@ -432,7 +432,7 @@ Partial Module EntryPoint
                         RemDatabaseEventHandles()
                 End Select
             Catch ex As Exception
-                ReDim _JobCodes(0)
+                RemDatabaseEventHandles()
             End Try
             _IsProcessing = False
         End If
@@ -538,12 +538,15 @@ Partial Module EntryPoint
     ''' </summary>
     Private Sub HandleTimeout(sender As Object)
         Try
-            ' Which receive handler is detached depends on source.
+            ' The source-specific receive handler is detached, along with the employee-list and
+            ' pay-code handlers.
             If source = "masterfile" Then
                 RemoveHandler _HRSCB.NotifyReceiveComplete, AddressOf ProcessMasterFile
             Else
                 RemoveHandler _HRSCB.NotifyReceiveComplete, AddressOf ProcessInit
             End If
+            RemoveHandler _HRSCB.NotifyReceiveComplete, AddressOf ProcessGetEmployeeList
+            RemoveHandler _HRSCB.NotifyReceiveComplete, AddressOf ProcessPayCodeRecord
         Catch ex As Exception
 
         End Try
