@@ -84,11 +84,13 @@ Partial Public Class frmPYC010
 
         Call SetupDataTables()
 
-        ' Any failure while setting up the cycle grid is swallowed, and loading goes on with the
-        ' grid only partly set up.
+        ' Any failure while setting up the cycle grid is shown to the user, and loading goes on
+        ' with the grid only partly set up.
         Try
             Call SetCycleGrid()
         Catch eXCEPT As Exception
+            MessageBox.Show("The cycle grid could not be set up: " & eXCEPT.Message, _
+                            "Cycle Grid", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
         ' Save IDs are 8 characters for a QDBI server and 6 otherwise. Keep this the same as the
