@@ -178,9 +178,8 @@ Public Class QuickPeekManager
                     Case "X" : .OverrideFlag = QuikPeekOverrideFlag.NeverAllow
                     Case Else : .OverrideFlag = QuikPeekOverrideFlag.UseSourceFormSecurity
                 End Select
-                ' RFU starts at offset 79, so characters 21 through 78 are not stored in any
-                ' field.
-                .RFU = theString.Substring(79)
+                ' RFU starts at offset 21 and holds the remaining characters.
+                .RFU = theString.Substring(21)
             End With
 
             Return RetVal
@@ -492,6 +491,7 @@ Public Class QuickPeekManager
         ' ignored and the wait only ends on timeout.
         Dim cmdInfo As New ServerCommandInfo(_SearchSocket.TaskInfo, "12", "11", "00", "N", CMD)
 
+        _QuickPeekDetail = Nothing
         _IsProcessing = True
         With _SearchSocket
             .CommandInfo = cmdInfo
@@ -629,6 +629,7 @@ Public Class QuickPeekManager
     End Sub
     Public Shared Sub QuickPeekRequestHandler(ByVal callerForm As Form, ByVal sender As Object, ByVal e As System.EventArgs, ByVal emp As Employee.EMP_DATA)
         Try
+            If _IsProcessing Then Exit Sub
             _SortColumn = -1
 
             Dim menuItem As ToolStripMenuItem = TryCast(sender, ToolStripMenuItem)
@@ -686,6 +687,7 @@ Public Class QuickPeekManager
     ''' </summary>
     Public Shared Sub QuickPeekRequestHandler(ByVal callerForm As Form, ByVal sender As Object, ByVal e As System.EventArgs, ByVal dist As String)
         Try
+            If _IsProcessing Then Exit Sub
             _SortColumn = -1
 
             Dim menuItem As ToolStripMenuItem = TryCast(sender, ToolStripMenuItem)
@@ -706,7 +708,7 @@ Public Class QuickPeekManager
             Dim genericArea As String = GetGenericParmsForQuickPeek(theQuikPeek.ID)
             Dim aQPRB As New QUICKPEEK_REQUESTBUFFER(theQuikPeek.ID, dist, "000000000", TELTANORNetBase.TELTANORClass.UserYear, genericArea)
             Dim qpDetail As QUICKPEEK_DETAIL = GetQuickPeekDetails(EntryPoint._MySocketProxy, aQPRB)
-            DisplayQuickPickDetails(callerForm, theQuikPeek, qpDetail, menuItem.Text, distPrompt)
+            DisplayQuickPickDetails(callerForm, theQuikPeek, qpDetail, qpText, distPrompt)
         Catch ex As Exception
 
         End Try
@@ -717,6 +719,7 @@ Public Class QuickPeekManager
     ''' </summary>
     Public Shared Sub QuickPeekRequestHandler(ByVal callerForm As Object, ByVal dist As String, ByVal fy As String, ByVal site As String, ByVal desc As String, ByVal width As Integer, ByVal height As Integer, ByVal SortColumn As Integer)
         Try
+            If _IsProcessing Then Exit Sub
             _SortColumn = SortColumn
             Const size As Integer = 31
             Dim searchKey As String = Space(size)
@@ -827,6 +830,10 @@ Public Class QuickPeekManager
     ''' </summary>
     Private Shared Sub HandleTimeOut(ByVal sender As Object)
         Try : RemoveHandler EntryPoint._HRSCB.NotifyReceiveComplete, AddressOf ProcessGetQuickPeeks
+        Catch ex As Exception
+        End Try
+
+        Try : RemoveHandler EntryPoint._HRSCB.NotifyReceiveComplete, AddressOf ProcessGetQuickPeekDetails
         Catch ex As Exception
         End Try
 
