@@ -169,7 +169,7 @@ Partial Module EntryPoint
         If booSimulateProgram Then
             strRunProgram = programToSim
             RunProgram = strRunProgram
-        ElseIf Command.Contains("input-file") Then
+        ElseIf Command.Contains("input-file") AndAlso CmdLineDictionary.ContainsKey("input-file") Then
             strRunProgram = CmdLineDictionary("input-file").ToLower
             RunProgram = strRunProgram
 
@@ -354,11 +354,12 @@ Partial Module EntryPoint
                     Exit Select
                 End If
                 ' LoadSelection runs before the progress window is closed. If it fails, a message
-                ' is shown and frmReport is still run.
+                ' is shown and frmReport is not run.
                 Try
                     frmReport.LoadSelection(strRunProgram)
                 Catch ex As Exception
                     MsgBox("problem setting up frmreport")
+                    Exit Select
                 End Try
                 Try
                     TELTANORGlobal.CloseProgress()
