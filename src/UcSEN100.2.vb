@@ -331,12 +331,13 @@ Partial Public Class UcSEN100
             TxtSSNMask.Text = "0"
 
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
 
     Private Sub BtnBargUnit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnBargUnit.Click
+        Dim prevLookupType As String = _LookupType
         Try
 
             ' Ten slots, indexes 0 to 9, map to TxtBU1 to TxtBU10 through i - 1. The count 10
@@ -360,7 +361,8 @@ Partial Public Class UcSEN100
             MasterFileLookup.Show()
 
         Catch ex As Exception
-
+            _LookupType = prevLookupType
+            Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
 
