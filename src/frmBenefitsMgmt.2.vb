@@ -424,6 +424,7 @@ Partial Public Class frmBenefitsMgmt
                 frmReport.BM0920.retrieve = "plan range" Or
                 frmReport.BMI010.retrieve = "plan range" Or
                 frmReport.BM0810.retrieve = "plan code from" Or
+                frmReport.BMI010.retrieve = "plan code from" Or
                 frmReport.BM0830.retrieve = "plan code from" Or
                 frmReport.BM0850.retrieve = "plan range" Then
             ' The plan range selections go through the same fill as plan code. Their difference
@@ -439,6 +440,7 @@ Partial Public Class frmBenefitsMgmt
                 frmReport.BM0250.retrieve = "level code" Or
                 frmReport.BM0260.retrieve = "level code" Or
                 frmReport.BM0270.retrieve = "level code" Or
+                frmReport.BM0800.retrieve = "level code" Or
                 frmReport.BM0850.retrieve = "level code" Or
                 frmReport.BM0900.retrieve = "level code" Or
                 frmReport.BM0920.retrieve = "level code" Or
