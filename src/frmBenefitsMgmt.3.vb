@@ -113,11 +113,11 @@ Partial Public Class frmBenefitsMgmt
             qlblColHeading.Text = "Plan Code"
 
         ElseIf frmReport.BMI010.retrieve = "level code" Then
-            qlblPlan1.Text = frmReport.BM0230.qtxtPlan1.Text
-            qlblPlan2.Text = frmReport.BM0230.qtxtPlan2.Text
-            qlblPlan3.Text = frmReport.BM0230.qtxtPlan3.Text
-            qlblPlan4.Text = frmReport.BM0230.qtxtPlan4.Text
-            qlblPlan5.Text = frmReport.BM0230.qtxtPlan5.Text
+            qlblPlan1.Text = frmReport.BMI010.qtxtPlan1.Text
+            qlblPlan2.Text = frmReport.BMI010.qtxtPlan2.Text
+            qlblPlan3.Text = frmReport.BMI010.qtxtPlan3.Text
+            qlblPlan4.Text = frmReport.BMI010.qtxtPlan4.Text
+            qlblPlan5.Text = frmReport.BMI010.qtxtPlan5.Text
             qlblColHeading.Text = "Plan Code"
 
         ElseIf frmReport.BM0800.retrieve = "package level code" Then
