@@ -105,11 +105,11 @@ Partial Public Class frmBenefitsMgmt
         ElseIf frmReport.BMI010.retrieve = "package code" Then
             Width = 684
             qlblColHeading2.Text = "Level Code"
-            qlblLevel1.Text = frmReport.BM0850.qtxtPackageLevel1.Text
-            qlblLevel2.Text = frmReport.BM0850.qtxtPackageLevel2.Text
-            qlblLevel3.Text = frmReport.BM0850.qtxtPackageLevel3.Text
-            qlblLevel4.Text = frmReport.BM0850.qtxtPackageLevel4.Text
-            qlblLevel5.Text = frmReport.BM0850.qtxtPackageLevel5.Text
+            qlblLevel1.Text = frmReport.BMI010.qtxtPackageLevel1.Text
+            qlblLevel2.Text = frmReport.BMI010.qtxtPackageLevel2.Text
+            qlblLevel3.Text = frmReport.BMI010.qtxtPackageLevel3.Text
+            qlblLevel4.Text = frmReport.BMI010.qtxtPackageLevel4.Text
+            qlblLevel5.Text = frmReport.BMI010.qtxtPackageLevel5.Text
             ''END BM0850
 
             ''START BM0800
