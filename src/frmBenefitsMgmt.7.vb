@@ -36,6 +36,8 @@ Partial Public Class frmBenefitsMgmt
          Or (frmReport.BM0850.retrieve = "level code") _
          Or (frmReport.BM0900.retrieve = "level code") _
          Or (frmReport.BM0810.retrieve = "plan code new") _
+         Or (frmReport.BM0230.retrieve = "plan code") _
+         Or (frmReport.BM0230.retrieve = "level code") _
          Or (frmReport.BM0830.retrieve = "plan code add") Then
             ' Only the lowest-numbered slot with a selection is blanked. Selections in any other
             ' slot stay as they are.
@@ -76,16 +78,6 @@ Partial Public Class frmBenefitsMgmt
         Else
             ' Every slot with a selection loses its selected item, so several codes can be removed
             ' at once. Reorder then moves the remaining codes up.
-            qlstbx0.Items.Remove(qlstbx0.SelectedItem)
-            qlstbx1.Items.Remove(qlstbx1.SelectedItem)
-            qlstbx2.Items.Remove(qlstbx2.SelectedItem)
-            qlstbx3.Items.Remove(qlstbx3.SelectedItem)
-            qlstbx4.Items.Remove(qlstbx4.SelectedItem)
-            qlstbx5.Items.Remove(qlstbx5.SelectedItem)
-            qlstbx6.Items.Remove(qlstbx6.SelectedItem)
-            qlstbx7.Items.Remove(qlstbx7.SelectedItem)
-            qlstbx8.Items.Remove(qlstbx8.SelectedItem)
-            qlstbx9.Items.Remove(qlstbx9.SelectedItem)
             ' qlstbx11 to qlstbx19 are used only in this branch. They are paired with the
             ' selections of slots 1 to 9.
             qlstbx0.Items.Remove(qlstbx0.SelectedItem)
@@ -98,6 +90,16 @@ Partial Public Class frmBenefitsMgmt
             qlstbx17.Items.Remove(qlstbx7.SelectedItem)
             qlstbx18.Items.Remove(qlstbx8.SelectedItem)
             qlstbx19.Items.Remove(qlstbx9.SelectedItem)
+            qlstbx0.Items.Remove(qlstbx0.SelectedItem)
+            qlstbx1.Items.Remove(qlstbx1.SelectedItem)
+            qlstbx2.Items.Remove(qlstbx2.SelectedItem)
+            qlstbx3.Items.Remove(qlstbx3.SelectedItem)
+            qlstbx4.Items.Remove(qlstbx4.SelectedItem)
+            qlstbx5.Items.Remove(qlstbx5.SelectedItem)
+            qlstbx6.Items.Remove(qlstbx6.SelectedItem)
+            qlstbx7.Items.Remove(qlstbx7.SelectedItem)
+            qlstbx8.Items.Remove(qlstbx8.SelectedItem)
+            qlstbx9.Items.Remove(qlstbx9.SelectedItem)
 
             Reorder()
 
@@ -317,7 +319,7 @@ Partial Public Class frmBenefitsMgmt
             Or (frmReport.BM0240.retrieve = "level code") _
             Or (frmReport.BM0260.retrieve = "level code") _
             Or (frmReport.BM0270.retrieve = "level code") _
-            Or (frmReport.BM0220.retrieve = "level code") _
+            Or (frmReport.BM0250.retrieve = "level code") _
             Or (frmReport.BM0800.retrieve = "level code") _
             Or (frmReport.BM0900.retrieve = "level code") _
             Or (frmReport.BMI010.retrieve = "level code") _
