@@ -53,6 +53,8 @@ Partial Public Class frmCRISP
         Dim exists As Boolean
         Dim tempcodestring As String
         Dim CredCodeDesc As String
+        Dim AuthRowIdx As Integer = -1
+        Dim RenRowIdx As Integer = -1
 
         'initalize values
         GetDisplayCodes = ""
@@ -67,20 +69,21 @@ Partial Public Class frmCRISP
         For i = 0 To 11
             If _EmpCredData(CodeSeq).EcrdAuthCode(i) <> "" Then
                 grdAuthorization.AddRow()
-                grdAuthorization(0, i).Value = _EmpCredData(CodeSeq).EcrdAuthCode(i)
+                AuthRowIdx = AuthRowIdx + 1
+                grdAuthorization(0, AuthRowIdx).Value = _EmpCredData(CodeSeq).EcrdAuthCode(i)
                 exists = False
                 'Retrieve Description
                 getCredExpDesc(_MySocketProxy, "AU", _EmpCredData(CodeSeq).EcrdAuthCode(i))
                 tempcodestring = ""
                 CredCodeDesc = ""
-                grdAuthorization(1, i).Value = tempcodestring
-                grdAuthorization(1, i).ToolTipText = CredCodeDesc
+                grdAuthorization(1, AuthRowIdx).Value = tempcodestring
+                grdAuthorization(1, AuthRowIdx).ToolTipText = CredCodeDesc
                 Me.grdAuthorization.Columns(1).DefaultCellStyle.WrapMode = DataGridViewTriState.True
 
                 ''Try expanded Desc from Codes
                 If tempcodestring <> "" Then
                     exists = True
-                    grdAuthorization.Rows(i).Height = 30 ' increase height to show full name
+                    grdAuthorization.Rows(AuthRowIdx).Height = 30 ' increase height to show full name
                 Else
                     Try
                         Dim strFilter As String
@@ -93,7 +96,7 @@ Partial Public Class frmCRISP
                         ' If several rows share the code, the last match's Name wins.
                         For Each row As DataRow In dv.ToTable.Rows
                             tempcodestring = row("Name").ToString
-                            grdAuthorization(1, i).Value = tempcodestring
+                            grdAuthorization(1, AuthRowIdx).Value = tempcodestring
                             exists = True
                         Next
                     Catch ex As Exception
@@ -102,25 +105,26 @@ Partial Public Class frmCRISP
 
                 ' exists stays False only when no description came from either source.
                 If exists = False Then
-                    grdAuthorization(1, i).Value = "Not on File"
+                    grdAuthorization(1, AuthRowIdx).Value = "Not on File"
                 End If
             End If
 
             If _EmpCredData(CodeSeq).EcrdRenewCode(i) <> "" Then
                 grdRenewalCodes.AddRow()
-                grdRenewalCodes(0, i).Value = _EmpCredData(CodeSeq).EcrdRenewCode(i)
+                RenRowIdx = RenRowIdx + 1
+                grdRenewalCodes(0, RenRowIdx).Value = _EmpCredData(CodeSeq).EcrdRenewCode(i)
                 'Change to From DV
                 If _EmpCredData(CodeSeq).EcrdRenewCode(i) <> "" Then
                     getCredExpDesc(_MySocketProxy, "RE", _EmpCredData(CodeSeq).EcrdRenewCode(i))
                     tempcodestring = ""
                     CredCodeDesc = ""
-                    grdRenewalCodes(1, i).Value = tempcodestring
-                    grdRenewalCodes(1, i).ToolTipText = CredCodeDesc
+                    grdRenewalCodes(1, RenRowIdx).Value = tempcodestring
+                    grdRenewalCodes(1, RenRowIdx).ToolTipText = CredCodeDesc
                     Me.grdRenewalCodes.Columns(1).DefaultCellStyle.WrapMode = DataGridViewTriState.True
 
                     If tempcodestring <> "" Then
                         exists = True
-                        grdRenewalCodes.Rows(i).Height = 30 'increase height to show full name
+                        grdRenewalCodes.Rows(RenRowIdx).Height = 30 'increase height to show full name
                     Else
                         Try
                             Dim strFilter As String
@@ -128,7 +132,7 @@ Partial Public Class frmCRISP
                             Dim dv = New DataView(_CredRenewalDataTable, strFilter, "", DataViewRowState.CurrentRows)
                             For Each row As DataRow In dv.ToTable.Rows
                                 tempcodestring = row("Name").ToString
-                                grdRenewalCodes(1, i).Value = tempcodestring
+                                grdRenewalCodes(1, RenRowIdx).Value = tempcodestring
                                 exists = True
                             Next
                         Catch ex As Exception
@@ -140,8 +144,8 @@ Partial Public Class frmCRISP
                 End If
                 ' Renewal rows test the cell text instead of the exists flag, so an empty Name
                 ' from the table also shows as "Not on File".
-                If grdRenewalCodes(1, i).Value.ToString = "" Then
-                    grdRenewalCodes(1, i).Value = "Not on File"
+                If grdRenewalCodes(1, RenRowIdx).Value.ToString = "" Then
+                    grdRenewalCodes(1, RenRowIdx).Value = "Not on File"
                 End If
 
 
@@ -250,8 +254,9 @@ Partial Public Class frmCRISP
         End Try
 
         Try
-            ' The renewal table is in column 12; FoundSubjects is not reset before this block.
+            ' The renewal table is in column 12; FoundSubjects is reset so its heading is written.
             TempRen = row.Item(12)
+            FoundSubjects = False
             For Each RenRow In TempRen.Rows
                 getCredExpDesc(_MySocketProxy, "RE", (RenRow("Code").ToString))
                 For i = 0 To _CredExpDesc.GetUpperBound(0) - 1

@@ -141,7 +141,7 @@ Partial Public Class MaintenanceFormTests
         Assert.Equal({"01/SELF-CONTAINED CLASSROOMS", "02/ENGLISH LEARNER INSTRUCTION"}, F.Ui(Function() CrdispGrid(form.grdAuthorization, 0, 1)))
         Assert.Equal({"08/15/2005 RENEWAL PAPERWORK RECEIVED", "08/15/2021 RENEWED ONLINE"}, F.Ui(Function() CrdispList(form.lstComments)))
         Assert.Equal({"Subjects", "0101   ENGLISH", "0301   SCIENCE", "Authorization Codes", "01     AUTHORIZES TEACHING IN SELF-CONTAINED CLASSROOMS",
-                      "02     AUTHORIZES ENGLISH LEARNER INSTRUCTION", "01     RENEW EVERY FIVE YEARS"}, F.Ui(Function() CrdispList(form.lstExpDesc)))
+                      "02     AUTHORIZES ENGLISH LEARNER INSTRUCTION", "Renewal Codes", "01     RENEW EVERY FIVE YEARS"}, F.Ui(Function() CrdispList(form.lstExpDesc)))
         Dim districts As String() = F.Ui(Function() CrdispList(form.lstDistricts))
         Assert.Equal(3, districts.Length)
         Assert.Matches("^005 GARCIA, MARIA L +08/15/2005 +01-PERM +06/30/2024$", districts(1))
@@ -151,7 +151,7 @@ Partial Public Class MaintenanceFormTests
         Assert.Empty(F.Ui(Function() CrdispGrid(form.grdSubject, 2, 3)))
         Assert.Empty(F.Ui(Function() CrdispList(form.lstComments)))
         Assert.Equal({"03/DEPARTMENTALIZED CLASSES"}, F.Ui(Function() CrdispGrid(form.grdAuthorization, 0, 1)))
-        Assert.Equal({"Authorization Codes", "03     AUTHORIZES DEPARTMENTALIZED CLASSES", "02     NOT RENEWABLE"}, F.Ui(Function() CrdispList(form.lstExpDesc)))
+        Assert.Equal({"Authorization Codes", "03     AUTHORIZES DEPARTMENTALIZED CLASSES", "Renewal Codes", "02     NOT RENEWABLE"}, F.Ui(Function() CrdispList(form.lstExpDesc)))
         F.Ui(Sub() form.Close())
     End Sub
 
