@@ -100,7 +100,7 @@ Partial Public Class frmCRISP
     End Function
     Private Sub HandleTimeout(ByVal sender As Object)
         Try
-            RemoveHandler _HRSCB.NotifyReceiveComplete, AddressOf ProcessDatabaseReturn
+            RemoveHandler _HRSCB.NotifyProcessCommand, AddressOf ProcessDatabaseReturn
         Catch ex As Exception
         End Try
         Try
