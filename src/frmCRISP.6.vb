@@ -206,8 +206,8 @@ Partial Public Class frmCRISP
         Dim SubjKeyCol As New DataColumn("SubjKeyCol")
         Dim SubjCredential As New DataColumn("SubjCredential")
 
+        dtSubject = New DataTable("dtSubject")
         With dtSubject
-            dtSubject = New DataTable("dtSubject")
             .Columns.Add(strType1)
             .Columns.Add(strType2)
             .Columns.Add(strSubjectCode)
@@ -372,6 +372,8 @@ Partial Public Class frmCRISP
 
             End If
 
+            Me.Enabled = True
+
             Return strReturn
         End If
 
@@ -527,6 +529,7 @@ Partial Public Class frmCRISP
         While _IsProcessing = True
             System.Windows.Forms.Application.DoEvents()
         End While
+        RemoveHandler EntryPoint._HRSCB.NotifyReceiveComplete, AddressOf ProcessNewSubjectRecord
 
         Return ""
     End Function
@@ -544,8 +547,9 @@ Partial Public Class frmCRISP
             ' If the first element of the arrayname.records is nothing then no records were found
             Dim aryRawRecords() As String = EntryPoint._HRSCB.Records
             ' An empty first slot means the server returned no records. The wait ends here without
-            ' parsing anything and without removing the event handlers.
+            ' parsing anything, after removing the timeout handler.
             If aryRawRecords(LBound(aryRawRecords, 1)) Is Nothing Then
+                Call remDatabaseEventHandles()
                 ' Set the variable static class variable to false to kill loop
                 _IsProcessing = False
                 Exit Sub
@@ -625,7 +629,7 @@ Partial Public Class frmCRISP
                     Case "05"
                         Call remDatabaseEventHandles()
                     Case Else
-
+                        Call remDatabaseEventHandles()
                 End Select
             Catch ex As Exception
             End Try
