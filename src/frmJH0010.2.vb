@@ -190,7 +190,7 @@ Partial Public Class frmJH0010
             Next
 
             'MONEY (this if-statement inserted for MoneyRoutines)
-            If .Items.Count = 0 Then
+            If .Items.Count = 1 Then
                 .Items.Add(TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo & " - " & holdLDistrictName)
             End If
 
@@ -215,6 +215,7 @@ Partial Public Class frmJH0010
 
         If booRecordFound = False Then
             Call DisplayMsg("No records found for the entered Format")
+            booLoadingFormat = False
             Exit Sub
         End If
 
@@ -281,16 +282,19 @@ Partial Public Class frmJH0010
             Dim dataRow As System.Data.DataRow = rowView.Row
 
             ' Once intCurrentRow reaches the grid's row count, the remaining selected items are
-            ' dropped, and the line-length recalculation and flag reset at the end are skipped.
+            ' dropped, and the line-length recalculation and flag reset at the end still run.
             If intCurrentRow = qgrdFields.RowCount() Then
-                Exit Sub
+                Exit For
             End If
 
             ' Skip rows whose field-number cell already holds a value, so new fields fill the
             ' first empty row at or after intCurrentRow.
-            While qgrdFields.Item(0, intCurrentRow).Value IsNot Nothing
+            While intCurrentRow < qgrdFields.RowCount() AndAlso qgrdFields.Item(0, intCurrentRow).Value IsNot Nothing
                 intCurrentRow = intCurrentRow + 1
             End While
+            If intCurrentRow = qgrdFields.RowCount() Then
+                Exit For
+            End If
 
             qgrdFields.Item(0, intCurrentRow).Value = dataRow.Item("FldNum").ToString()
             ' The list's Value column is split: characters 1 to 20 go to column 1 and characters
