@@ -404,8 +404,8 @@ Partial Public Class frmJH0010
             ' The number goes unquoted into the Select filter, so only numeric text is looked up;
             ' it is padded again, giving "FldNum = 007" for 7.
             If IsNumeric(qgrdFields.Item(e.ColumnIndex, e.RowIndex).Value.ToString.Trim) Then
-                drwFindValue = _FieldNameDataTable.Select("FldNum = " & qgrdFields.Item(e.ColumnIndex, e.RowIndex).Value.ToString.PadLeft(3, "0"c))
                 Try
+                    drwFindValue = _FieldNameDataTable.Select("FldNum = " & qgrdFields.Item(e.ColumnIndex, e.RowIndex).Value.ToString.PadLeft(3, "0"c))
                     ' With no matching field row, indexing (0) throws before any cell changes, and
                     ' the Catch leaves the row as it was.
                     qgrdFields.Item(1, e.RowIndex).Value = Mid(drwFindValue(0).Item("Value").ToString, 1, 20)
