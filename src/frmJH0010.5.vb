@@ -145,7 +145,7 @@ Partial Public Class frmJH0010
 								.LineIdArea = "B"
 							Case "D", "d"
 								.LineIdArea = "D"
-							Case " "
+							Case "F", "f"
 								.LineIdArea = "F"
 						End Select
 						' The second character of Line, which EditFieldRow limited to 1 - 9,
@@ -156,6 +156,13 @@ Partial Public Class frmJH0010
 					End With
 				End If
 			Catch ex As Exception
+				If loChangeFlag AndAlso _SaveDFormat.Length > loFormatCtr Then
+					ReDim Preserve _SaveDFormat(loFormatCtr - 1)
+					DisplayMsg("The entered line could not be read.")
+					qgrdFields.Focus()
+					qgrdFields.CurrentCell = qgrdFields.Item(0, loCount)
+					Return False
+				End If
 			End Try
 		Next loCount
 
@@ -242,6 +249,12 @@ Partial Public Class frmJH0010
 					Return False
 			End Select
 		Catch ex As Exception
+			If qgrdFields.Item(3, intRow).Value Is Nothing Then
+				DisplayMsg("The entered line has missing fields.")
+				qgrdFields.Focus()
+				qgrdFields.CurrentCell = qgrdFields.Item(3, intRow)
+				Return False
+			End If
 		End Try
 
 		Try
@@ -258,6 +271,10 @@ Partial Public Class frmJH0010
 				Return False
 			End If
 		Catch ex As Exception
+			DisplayMsg("The entered line has missing fields.")
+			qgrdFields.Focus()
+			qgrdFields.CurrentCell = qgrdFields.Item(4, intRow)
+			Return False
 		End Try
 
 		Return True

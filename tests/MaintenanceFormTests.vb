@@ -214,11 +214,12 @@ Public Class MaintenanceFormTests
                  form.qtxtFormatID.Text = "0017"
                  form.qtxtDescription.Text = "T17 FORMAT"
                  AddField(form, "EMP-NAME", "D1")
+                 AddField(form, "HIRE-DATE", "F1")
                  form.tlStrpBttnSave.PerformClick()
              End Sub)
         Dim header = StandIn.BackEnd.Table("PERPAY.PHST_M_DI_FORMAT").Single(Function(r) r("FormatId") = "0017")
         Assert.Equal("T17 FORMAT", header("FormatName").Trim)
-        Assert.Equal({"D1 EMP-NAME"}, FormatFields("0017"))
+        Assert.Equal({"D1 EMP-NAME", "F1 HIRE-DATE"}, FormatFields("0017"))
         F.Ui(Sub() form.Close())
     End Sub
 
