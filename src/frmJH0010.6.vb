@@ -45,12 +45,13 @@ Partial Public Class frmJH0010
                 If TypeOf (objRowView) Is System.Data.DataRowView Then
                     Dim RowView As DataRowView = CType(objRowView, DataRowView)
                     ' Stops placing items once the pointer reaches the end of the grid.
-                    If intCurrentRow = qgrdFields.RowCount Then Exit Sub
+                    If intCurrentRow = qgrdFields.RowCount Then Exit For
                     ' Skips rows that are already filled, so items go into the next empty rows in
                     ' turn.
-                    Do Until qgrdFields.Item(0, intCurrentRow).Value Is Nothing
+                    Do Until intCurrentRow = qgrdFields.RowCount OrElse qgrdFields.Item(0, intCurrentRow).Value Is Nothing
                         intCurrentRow += 1
                     Loop
+                    If intCurrentRow = qgrdFields.RowCount Then Exit For
                     qgrdFields.Item(0, intCurrentRow).Value = RowView("FldNum").ToString
                     ' Characters 1-20 of the list item's Value hold the description, and
                     ' characters 21-22 hold the width (column 4).
