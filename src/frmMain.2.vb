@@ -156,6 +156,7 @@ Partial Public Class frmMain
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
+        MyBase.Dispose(disposing)
     End Sub
 
 End Class
