@@ -261,6 +261,7 @@ EOP:
         RemoveHandler _SSCB.StartProgress, AddressOf StartProgressInStatusBar
 
         AddHandler _SSCB.Progress, AddressOf UpdateProgressinStatusBar
+        AddHandler _SSCB.CloseProgress, AddressOf Me.CloseProgressInStatusBar
 
         tspStatus.Visible = True
 
