@@ -182,9 +182,9 @@ Partial Public Class frmMasterFileSelect
                     ' The code is padded to two characters before the name, so "A" becomes "A  -
                     ' Name"; longer codes are kept whole.
                     .Items.Add(strPackage.ToString.PadRight(2, " ") & " - " & CType(aPackage.Value, M_PACKAGE_CODE).BpkName)
-                    ' Slots 0 to 14 are always read, so each of them must hold a string, not
-                    ' Nothing, even on screens that fill only one or five.
-                    For iCount = 0 To 14
+                    ' Slots 0 to 14 (0 to 19 for bm0900) are always read, so each of them must
+                    ' hold a string, not Nothing, even on screens that fill only one or five.
+                    For iCount = 0 To If(strCallingForm = "bm0900", 19, 14)
                         ' Both sides are trimmed, so "A " typed on the screen matches package "A".
                         If arrayEntryValue(iCount).ToString.Trim = strPackage.ToString.Trim Then
                             arrayEntryFound(iCount) = True
