@@ -437,7 +437,7 @@ Partial Public Class frmMasterFileSelect
                     .Items.Add(barg.ToString.PadRight(2, " ") & " - " & DirectCast(kvp.Value, M_BARG_UNIT).Name)
 
                     'at this point we must go to the array of entries and determine if any exist
-                    For j = 0 To 14
+                    For j = 0 To 19
                         ' Both sides are trimmed, so an entry typed with leading or trailing
                         ' spaces still matches the unit code. If the same code was typed in two
                         ' slots, both slots are marked found and AddTo runs once for each.
