@@ -527,11 +527,10 @@ Partial Public Class frmMasterFileSelect
                             FillBox(.qtxtFormatID, qlstbx0, 6)
                             'Need to refresh data from JH0100 MF selection, only if selection is different than current
                             If strOldFormat <> .qtxtFormatID.Text Then
-                                ' ReadFormat receives the code that was in the box before this
-                                ' pick, not the new one. With old "A1" and new "B2", the call is
-                                ' ReadFormat("A1"). Picking the format already shown leaves the
-                                ' text equal, so no reload happens.
-                                .ReadFormat(strOldFormat)
+                                ' ReadFormat receives the newly picked code. With old "A1" and
+                                ' new "B2", the call is ReadFormat("B2"). Picking the format
+                                ' already shown leaves the text equal, so no reload happens.
+                                .ReadFormat(.qtxtFormatID.Text)
                             End If
                         ' "format copy" fills only the copy-from box with the first pick and skips
                         ' the reload step used for "format".
