@@ -125,10 +125,9 @@ Partial Public Class frmMasterFileSelect
                 For index = 0 To 10
                     If arrayEntryValue(index).ToString.Trim = row.Item("TransactionCode").ToString.Trim Then
                         arrayEntryFound(index) = True
-                        ' AddTo receives only the padded code without the site, so the
-                        ' pre-selected text differs from the matching list entry, which reads
-                        ' "code - site".
-                        AddTo(row.Item("TransactionCode").ToString.PadRight(4, " "c))
+                        ' AddTo receives the same "code - site" text as the matching list
+                        ' entry.
+                        AddTo(row.Item("TransactionCode").ToString.PadRight(4, " "c) & " - " & row.Item("Site").ToString.PadRight(4, " "c))
                     End If
                 Next
 
