@@ -171,7 +171,7 @@ Partial Public Class frmMasterFileSelect
 
                     Case "format copy"
                         'Call the below function if the data does not exist in the Merged DataTable
-                        isFormatID = _FormatDataTable.Select("District = " & strDistrict)
+                        isFormatID = If(strDistrict.Trim = "", New DataRow() {}, _FormatDataTable.Select("District = " & strDistrict))
                         ' Formats for a district other than the user's own are fetched once when
                         ' none are cached, then reselected. The user's district is compared
                         ' zero-padded to three characters, so a UserDiNo of "7" matches "007". A
