@@ -377,7 +377,7 @@ Partial Public Class frmMasterFileSelect
             ' Every five-slot form is listed here and gets the position-based fill; bm0900, with
             ' ten slots, and any unlisted form fall through to FillTo. A new calling form must be
             ' added both to the first Select Case and here, or it gets the plain fill.
-            Case "bm0200", "bm0210", "bm0220", "bm0240", "bm0260", "bm0270", "bm0800", "bm0850", "bm0920", "bmi010", "bmi100"
+            Case "bm0200", "bm0210", "bm0220", "bm0230", "bm0240", "bm0260", "bm0270", "bm0800", "bm0850", "bm0920", "bmi010", "bmi100"
                 Me.FillToPos()
             Case Else
                 Me.FillTo()
