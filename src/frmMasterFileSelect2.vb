@@ -377,10 +377,10 @@ Public Class frmMasterFileSelect2
             Dim District As String = EntryPoint._JobCodes(I).Dist.PadLeft(2, "0"c)
             Dim Name As String = EntryPoint._JobCodes(I).Name
 
-            ' This list is filtered on TELTANORClass.UserDiNo, not on _District. There is no Try
+            ' This list is filtered on _District, like the other district lists. There is no Try
             ' here, so an error reaches the Load handler, which then skips the remaining load
             ' steps.
-            If District = TELTANORClass.UserDiNo Then
+            If District = _District Then
                 qlstBxFrom.Items.Add(Code & " - " & Name)
                 UpdateArrayWithFullName(Code, Name)
             End If
