@@ -219,10 +219,10 @@ Public Class frmPAT030
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub tsbSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmSave.Click, tsbSave.Click
-        ' _IsDirty is cleared once SaveData returns, whatever the server replied.
+        ' _IsDirty is cleared once SaveData returns, only when the save went through.
         If DataValidation() = False Then
             SaveData(Nothing)
-            _IsDirty = False
+            _IsDirty = Not _IsSaved
         End If
     End Sub
 
@@ -234,7 +234,7 @@ Public Class frmPAT030
     Private Sub tsbSaveClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmSaveClose.Click, tsbSaveClose.Click
         If DataValidation() = False Then
             SaveData(Nothing)
-            _IsDirty = False
+            _IsDirty = Not _IsSaved
             Me.Close()
         End If
     End Sub
@@ -255,9 +255,13 @@ Public Class frmPAT030
                 NewRow.Item("Code") = ""
                 .Rows.Add(NewRow)
 
-                ' The new row is taken as the last grid row, which is where the bound table's
-                ' added row appears.
-                With CType(qgrdPresets.Rows(qgrdPresets.RowCount - 1).Cells("Code"), DataGridViewComboBoxCell)
+                ' The new row is looked up by its bound data row, since a sorted grid places the
+                ' added row at its sorted position rather than last.
+                Dim newGridRow As DataGridViewRow = Nothing
+                For Each gridRow As DataGridViewRow In qgrdPresets.Rows
+                    If TypeOf gridRow.DataBoundItem Is DataRowView AndAlso CType(gridRow.DataBoundItem, DataRowView).Row Is NewRow Then newGridRow = gridRow
+                Next
+                With CType(newGridRow.Cells("Code"), DataGridViewComboBoxCell)
                     .Items.AddRange(arrayCredentials)
                 End With
 
@@ -321,11 +325,12 @@ Public Class frmPAT030
                 Exit Sub
 
             ElseIf msgRes = Windows.Forms.DialogResult.Yes Then
+                _IsSaved = False
                 If DataValidation() = False Then
                     SaveData(Nothing)
                 End If
                 ' Closing continues only when _IsSaved is set; a failed validation leaves it
-                ' unchanged.
+                ' cleared.
                 If _IsSaved = False Then
                     e.Cancel = True
                     _CloseCancelled = True
@@ -547,6 +552,10 @@ Public Class frmPAT030
 
     Public Sub SaveData(ByVal data As Object)
 
+        ' Set before the three calls; a failed reply, a timeout or a send error clears it. The
+        ' close and retrieve prompts decide whether to continue from this flag.
+        _IsSaved = True
+
         ' Pushes the value of a cell still being edited into the bound table before the rows are
         ' read for saving.
         Me.qgrdPresets.CommitEdit(DataGridViewDataErrorContexts.CurrentCellChange)
@@ -557,10 +566,6 @@ Public Class frmPAT030
         ' or timeout before the next is sent.
         SaveDataSecondCall(EntryPoint._MySocketProxy)
         SaveDataThirdCall(EntryPoint._MySocketProxy)
-
-        ' Set after all three calls whatever the server replied; the close and retrieve prompts
-        ' decide whether to continue from this flag.
-        _IsSaved = True
 
     End Sub
 
@@ -627,6 +632,8 @@ Public Class frmPAT030
             Application.DoEvents()
         Loop
 
+        RemoveHandler EntryPoint._HRSCB.NotifyServerTimeout, AddressOf Me.HandleTimeout
+
         ' Rows added through the DataTable have empty Code item lists; SetupGrid rebuilds the
         ' columns and loads each row's items to match its Flag.
         SetupGrid()
@@ -672,12 +679,14 @@ Public Class frmPAT030
         EntryPoint._MySocketProxy.TaskInfo = New ServerTaskInfo("HRE", "HRPAT", "GENERAL")
 
         Try
-            ' A send failure is swallowed here, so the wait loop below ends only through a
-            ' callback or HandleTimeout.
+            ' A send failure ends this call at once and marks the save as not done.
             EntryPoint._MySocketProxy.SendCommand(New ServerCommandInfo(EntryPoint._MySocketProxy.TaskInfo, "05", "02", "01", "Y", strSearchPrefix))
 
         Catch ex As Exception
-
+            remDatabaseEventHandles()
+            _IsSaved = False
+            DisplayStatus("Update failed")
+            Return RecordToProcess
         End Try
 
         _IsProcessing = True
@@ -939,6 +948,7 @@ Public Class frmPAT030
 
                             Case 4 'failed
                                 remDatabaseEventHandles()
+                                _IsSaved = False
                                 _IsProcessing = False
                                 DisplayStatus("Update failed")
 
@@ -984,6 +994,7 @@ Public Class frmPAT030
         remDatabaseEventHandles()
 
         ' Clearing both flags releases whichever wait loop is running, read or save.
+        _IsSaved = False
         _IsSearching = False
         _IsProcessing = False
 
@@ -1243,6 +1254,7 @@ Public Class frmPAT030
                 Exit Sub
             ElseIf msgRes = Windows.Forms.DialogResult.Yes Then
 
+                _IsSaved = False
                 If DataValidation() = False Then
                     SaveData(Nothing)
                 End If
