@@ -25,8 +25,8 @@ Partial Public Class frmPDR010
 
                 ' RecordKey must hold system ID, program and rule set joined with no separator,
                 ' e.g. system "A1", program "B2" and rule set "R3" give "A1B2R3".
-                strFilter = "RecordKey = '" & (CType(qcmbSystemIDRS, ListControl)).SelectedValue.ToString & _
-                    (CType(qcmbProgram, ListControl)).SelectedValue.ToString & strCurrentRuleSetRS & "'"
+                strFilter = "RecordKey = '" & (Convert.ToString((CType(qcmbSystemIDRS, ListControl)).SelectedValue) & _
+                    Convert.ToString((CType(qcmbProgram, ListControl)).SelectedValue) & strCurrentRuleSetRS).Replace("'", "''") & "'"
 
                 dtr = EntryPoint._dtMFRuleSet.Select(strFilter)
                 If Not dtr Is Nothing And dtr.Length > 0 Then
