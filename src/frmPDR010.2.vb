@@ -24,8 +24,8 @@ Partial Public Class frmPDR010
     Private Sub ucJH0010_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         usersecPRD010 = _SecuritySettings("PRD010").ToString
         ' Access requires a "Y" in the first position, and at least one of positions 2 to 4 must
-        ' differ from "0". Otherwise the form closes before any setup runs.
-        If Mid(usersecPRD010, 1, 1).ToUpper <> "Y" Or Mid(usersecPRD010, 2, 3).ToUpper = "000" Then
+        ' be neither "0" nor a blank. Otherwise the form closes before any setup runs.
+        If Mid(usersecPRD010, 1, 1).ToUpper <> "Y" Or Mid(usersecPRD010, 2, 3).ToUpper.Replace(" ", "0") = "000" Then
             MessageBox.Show("You are not authorized to use this program!", "Production Report Distribution", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Me.Close()
             Exit Sub
