@@ -351,7 +351,7 @@ Partial Public Class frmPDR010
             End Try
 
             dtProgramRSCopy = dtProgram.Clone
-            Dim dv2 As New DataView(dtProgramRSCopy)
+            Dim dv2 As New DataView(dtProgram)
             dv2.Sort = "Program"
             dtProgramRSCopy = dv2.ToTable
             With qcmbProgramCopy
