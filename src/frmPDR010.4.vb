@@ -117,6 +117,7 @@ Partial Public Class frmPDR010
                 ' server.
                 If _UpdateFailed Then
                     DisplayMsg("Update Failed")
+                    Enabled = True
                     Return ""
                 End If
 
@@ -540,7 +541,7 @@ Partial Public Class frmPDR010
         End While
         '------------------------------
         'Update Grid Count
-        intTotalRowsSent += intCount
+        intTotalRowsSent += iCurrentRows
         Return booNext
     End Function
 
