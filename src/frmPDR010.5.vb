@@ -16,7 +16,7 @@ Partial Public Class frmPDR010
         qgrdRules.EndEdit()
 
         If Not ValidateChildren() Then
-            Return True
+            Return False
         End If
 
         ' Commits the edits so the loops over dtRules.Rows below see them, and removes deleted
@@ -601,7 +601,7 @@ Partial Public Class frmPDR010
         End While
         ' Advances only after the server wait ends, so the next batch starts at the first row not
         ' yet sent.
-        intTotalRowsSent += intRowCount
+        intTotalRowsSent += intRowsToSend
         Return booContinue
 
     End Function
