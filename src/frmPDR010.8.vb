@@ -19,7 +19,7 @@ Partial Public Class frmPDR010
             If Me.tabctrlReports.SelectedTab.Name = "tbSystemID" Then
                 ' Rows already stored on the server are deleted through DeleteID. Rows that exist
                 ' only in the grid are just removed. If there is no current row, the lookup throws
-                ' and the empty Catch ends the click with no message.
+                ' and the Catch reports the error to the user.
                 If Me.qgrdID.CurrentRow.Cells("Record Exists").Value.ToString = "Y" Then
                     DeleteID(_MySocketProxy)
                 Else
@@ -36,7 +36,7 @@ Partial Public Class frmPDR010
             End If
 
         Catch ex As Exception
-
+            MsgBox("The row could not be deleted: " & ex.Message)
         End Try
     End Sub
 
@@ -222,8 +222,8 @@ Partial Public Class frmPDR010
             e.Cancel = True
             Exit Sub
         ElseIf IntButtonWasClicked = DialogResult.Yes Then
-            ' This saves the tab being left, not e.TabPage. When a save goes through, the Else
-            ' branch does not run, so the tab being entered is not reloaded on this switch.
+            ' This saves the tab being left, not e.TabPage. When a save goes through, the tab
+            ' being entered is then loaded below, as on a "No" answer.
             Dim strPreviousTab As String = strCurrentTab
             Select Case strPreviousTab
                 Case "tbSystemID"
@@ -254,7 +254,8 @@ Partial Public Class frmPDR010
                     End If
                     DisplayMsg("Record update complete")
             End Select
-        Else
+        End If
+        If Not e.Cancel Then
 
             strCurrTab = e.TabPage.Name
 
@@ -270,7 +271,7 @@ Partial Public Class frmPDR010
                         ' Remembers which ID the Programs grid was loaded for.
                         strCurrentID = Me.qcmbSystemID.SelectedValue.ToString
 
-                        ' CheckButtonSecurity runs at the end of this handler and resets these
+                        ' CheckButtonSecurity runs once this switch completes and resets these
                         ' buttons, so the user's rights decide their final state.
                         tsbDeleteRow.Enabled = True
                         tsmDeleteRow.Enabled = True
@@ -411,7 +412,7 @@ Partial Public Class frmPDR010
         ' new tab starts clean.
         strCurrentTab = e.TabPage.Name
         _IsDirty = False
-        CheckButtonSecurity()
+        Me.BeginInvoke(New MethodInvoker(AddressOf CheckButtonSecurity))
 
     End Sub
 
@@ -512,6 +513,8 @@ Partial Public Class frmPDR010
 
                     Case "2"
                         'can't delete anything
+                        Me.tsbDeleteRow.Enabled = False
+                        Me.tsmDeleteRow.Enabled = False
                         Me.tsmDelete.Enabled = False
                         Me.tlStrpBttnDelete.Enabled = False
 
@@ -698,7 +701,7 @@ Partial Public Class frmPDR010
         'combobox to choose a program there won't be an item actually selected.
         'so this automatically highlights the top item in the combobox so that 
         'it will always have a value.
-        qcmb.SelectedItem = Mid(qcmb.Text.PadRight(8, " "c).ToUpper, 1, 8)
+        qcmb.SelectedIndex = qcmb.FindStringExact(Mid(qcmb.Text.PadRight(8, " "c).ToUpper, 1, 8))
         Try
             If qcmb.SelectedItem Is Nothing Then
                 qcmb.SelectedIndex = 0

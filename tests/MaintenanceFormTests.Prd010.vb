@@ -104,6 +104,15 @@ Partial Public Class MaintenanceFormTests
     End Sub
 
     <Fact>
+    Public Sub Prd010LetsARulesUserWhoMayNotDeleteSaveButNotDeleteRows()
+        AsPrd010User("Y112Y", Sub()
+            Dim form As frmPDR010 = StartRules("2")
+            F.Ui(Sub() form.tlStrpBttnGetRules.PerformClick())
+            Assert.Equal({False, False, True}, F.Ui(Function() {form.tsbDeleteRow.Enabled, form.tsmDeleteRow.Enabled, form.tlStrpBttnSave.Enabled}))
+        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Prd010DeletesARuleSet()
         StandIn.BackEnd.Table("SYSCTL.D_RULE_SET").Add(TableRow("McrsRuleSet", "5", "McrsSysId", "PY", "McrsProg", "PAY021", "McrsBeginDi", "05", "McrsEndDi", "12", "McrsOutputFormat", "P", "McrsPrnCopies", "001", "McrsPrnPri", "08", "McrsPrnDev", "LP5"))
         AsPrd010User("Y114Y", Sub()
