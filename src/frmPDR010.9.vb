@@ -168,7 +168,12 @@ Partial Public Class frmPDR010
                     AddHandler qcmbSystemIDRS.SelectedValueChanged, AddressOf qcmbSystemIDRS_SelectedValueChanged
                     Exit Sub
                 Else
-                    UpdateRules()
+                    If UpdateRules() = False Then
+                        RemoveHandler qcmbSystemIDRS.SelectedValueChanged, AddressOf qcmbSystemIDRS_SelectedValueChanged
+                        qcmbSystemIDRS.SelectedValue = strCurrentIDRS
+                        AddHandler qcmbSystemIDRS.SelectedValueChanged, AddressOf qcmbSystemIDRS_SelectedValueChanged
+                        Exit Sub
+                    End If
                 End If
             End If
         End If
@@ -519,10 +524,6 @@ Partial Public Class frmPDR010
                 booRecordRead = False
                 booRecordExists = False
 
-                'Clear out the data in the grid.  The data will be loaded when Retrieve Data is clicked
-                dtRules.Rows.Clear()
-                SetupRuleGrid()
-
                 Dim strValues() As String = UcMFRuleSet1.GetValues(True)
 
                 ' The prompt appears only when the rule set value itself changed, not for every
@@ -553,6 +554,10 @@ Partial Public Class frmPDR010
                         End If
                     End If
                 End If
+                'Clear out the data in the grid.  The data will be loaded when Retrieve Data is clicked
+                dtRules.Rows.Clear()
+                SetupRuleGrid()
+
                 _IsDirty = False
                 .FieldChanged = False
 
@@ -626,6 +631,7 @@ Partial Public Class frmPDR010
             Case 7, 8, 14
                 Dim TextBox As System.Windows.Forms.TextBox = CType(e.Control, System.Windows.Forms.TextBox)
                 ' Add the event handler.
+                RemoveHandler TextBox.KeyPress, AddressOf qgrdRules_KeyPress
                 AddHandler TextBox.KeyPress, AddressOf qgrdRules_KeyPress
         End Select
     End Sub
