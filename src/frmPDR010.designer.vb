@@ -126,7 +126,7 @@ Partial Class frmPDR010
         'tsmDelete
         '
         Me.tsmDelete.Name = "tsmDelete"
-        Me.tsmDelete.ShortcutKeys = CType((System.Windows.Forms.Keys.Shift Or System.Windows.Forms.Keys.F2), System.Windows.Forms.Keys)
+        Me.tsmDelete.ShortcutKeys = System.Windows.Forms.Keys.None
         Me.tsmDelete.Size = New System.Drawing.Size(256, 22)
         Me.tsmDelete.Text = "Delete"
         '
