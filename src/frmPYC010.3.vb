@@ -295,7 +295,7 @@ Partial Public Class frmPYC010
                                             ' after it are skipped too. The payroll row for this
                                             ' record is still built below.
                                             Try
-                                                Me.dtPayName.Rows.Add(New Object() {PyhRptData.PysrPayName})
+                                                Me.dtPayName2.Rows.Add(New Object() {PyhRptData.PysrPayName})
                                                 _dgrdcmbPayName.Items.Add(PyhRptData.PysrPayName)
                                                 _dgrdcmbPayName2.Items.Add(PyhRptData.PysrPayName)
                                             Catch ex As Exception
