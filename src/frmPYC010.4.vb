@@ -273,7 +273,7 @@ Partial Public Class frmPYC010
 
             ' #12/31/1899# is the date a new payroll row starts with, so a date the user never
             ' changed counts as missing.
-            If rowcheck.Cells(3).Value.ToString.Trim = "" Or
+            If rowcheck.Cells(3).Value.ToString.Trim = "" OrElse
                 CDate(rowcheck.Cells(3).Value.ToString) = #12/31/1899# Then
 
                 Me.DisplayMsg("Date Paid is required.")
@@ -472,6 +472,7 @@ Partial Public Class frmPYC010
                     qgrdPayrolls.RemoveRow(qgrdPayrolls.RowIndex)
             End Select
         Catch ex As Exception
+            Me.DisplayMsg("Record could not be deleted: " & ex.Message)
         End Try
 
     End Sub

@@ -76,8 +76,15 @@ Partial Public Class MaintenanceFormTests
                                           End Function)
             Assert.Contains("Save ID is required.", message)
             Assert.Equal(before, SaveIds("02"))
+            message = F.Ui(Function()
+                               LastRow(form.qgrdPayrolls).Cells("Save ID").Value = "B1031"
+                               LastRow(form.qgrdPayrolls).Cells("Date Paid").Value = DBNull.Value
+                               form.tlStrpBttnSave.PerformClick()
+                               Return F.StatusMessage(form)
+                           End Function)
+            Assert.Contains("Date Paid is required.", message)
             F.Ui(Sub()
-                     LastRow(form.qgrdPayrolls).Cells("Save ID").Value = "B1031"
+                     LastRow(form.qgrdPayrolls).Cells("Date Paid").Value = #10/31/2024#
                      form.tlStrpBttnSave.PerformClick()
                  End Sub)
             Assert.Equal(before.Concat({"B1031"}).OrderBy(Function(s) s), SaveIds("02"))
