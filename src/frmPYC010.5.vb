@@ -429,6 +429,7 @@ Partial Public Class frmPYC010
                                 SetRulesGrid()
                                 DisplayMsg("Record update complete")
                             Else
+                                e.Cancel = True
                                 Exit Sub
                             End If
                         Case "tbPayrollList"
@@ -449,14 +450,21 @@ Partial Public Class frmPYC010
                                 SetPayrollGrid()
                                 DisplayMsg("Record update complete")
                             Else
+                                e.Cancel = True
                                 Exit Sub
                             End If
                     End Select
                 Case Else
-                    Exit Sub
+                    'No: discard the edits and set up the new tab
             End Select
         End If
 
+        ' Save and add are turned back on for the tab being entered; its read-only case below
+        ' turns them off again.
+        tlStrpBttnSave.Enabled = True
+        tsmSave.Enabled = True
+        tlStrpBttnAdd.Enabled = True
+        tsmAddRow.Enabled = True
         strTab = e.TabPage.Name
         Select Case strTab
             Case "tbCycle"
@@ -480,7 +488,7 @@ Partial Public Class frmPYC010
                         tlStrpBttnDelete.Enabled = False
                         tsbDeleteRow.Enabled = False
                     Case Else
-                        'no access other than selection
+                        'any other value: read and write
                 End Select
             Case "tbRules"
                 'Rules
@@ -501,7 +509,7 @@ Partial Public Class frmPYC010
                         tsmDelete.Enabled = False
                         tlStrpBttnDelete.Enabled = False
                     Case Else
-                        'no access other than selection
+                        'any other value: read and write
                 End Select
             Case "tbPayrollList"
                 'Payrolls
@@ -522,7 +530,7 @@ Partial Public Class frmPYC010
                         tsmDelete.Enabled = False
                         tlStrpBttnDelete.Enabled = False
                     Case Else
-                        'no access other than selection
+                        'any other value: read and write
                 End Select
         End Select
 

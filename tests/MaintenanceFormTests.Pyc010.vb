@@ -114,7 +114,8 @@ Partial Public Class MaintenanceFormTests
              End Sub)
     End Sub
 
-    ''' <summary>Each tab keeps its own rights: cycles editable, rules read only.</summary>
+    ''' <summary>Each tab keeps its own rights: cycles editable, rules read only, payroll lists
+    ''' editable again.</summary>
     <Fact>
     Public Sub Pyc010RulesTabIsReadOnlyUnderItsOwnRights()
         AsUser("PYC010", "313", Sub()
@@ -122,6 +123,8 @@ Partial Public Class MaintenanceFormTests
             Assert.True(F.Ui(Function() form.tlStrpBttnSave.Enabled))
             UiNoPrompt(Sub() form.tabctrlReports.SelectedTab = form.tbRules)
             Assert.Equal({False, False}, F.Ui(Function() {form.tlStrpBttnSave.Enabled, form.tlStrpBttnAdd.Enabled}))
+            UiNoPrompt(Sub() form.tabctrlReports.SelectedTab = form.tbPayrollList)
+            Assert.Equal({True, True}, F.Ui(Function() {form.tlStrpBttnSave.Enabled, form.tlStrpBttnAdd.Enabled}))
             F.Ui(Sub() form.Close())
         End Sub)
     End Sub
