@@ -74,7 +74,7 @@ Partial Public Class frmReport
                 ' Detach so that the next InvalidPayNumbers call, which adds the handler again,
                 ' does not run it twice for one reply.
                 RemoveHandler _HRSCB.NotifyProcessCommand, AddressOf ProcessPayrolls
-                RemoveHandler _HRSCB.NotifyServerTimeout, AddressOf HandleTimeout
+                RemoveHandler _HRSCB.NotifyServerTimeout, AddressOf HandleTimeoutFiles
 
                 ' The result is stored before the flags are cleared, because clearing them ends
                 ' the caller's wait.
@@ -83,7 +83,7 @@ Partial Public Class frmReport
                 _IsSearching = False
             Case "04"
                 RemoveHandler _HRSCB.NotifyProcessCommand, AddressOf ProcessPayrolls
-                RemoveHandler _HRSCB.NotifyServerTimeout, AddressOf HandleTimeout
+                RemoveHandler _HRSCB.NotifyServerTimeout, AddressOf HandleTimeoutFiles
 
                 booPayrollInvalid = True
                 DisplayMsg(strInfo)
@@ -414,22 +414,27 @@ Partial Public Class frmReport
 
                 If Not booFound Then
                     DisplayMsg("Invalid Sort value")
-                    .tabctrlReports.TabIndex = 1
+                    .tabctrlReports.SelectedIndex = 1
                     Field.Focus()
                     Return False
                 ElseIf RangeFrom.Text.Length > CInt(PYREPT._dtFieldData.Rows(intCntr).Item("Length").ToString) Or RangeFrom.Text.Length = 0 Then
                     DisplayMsg("Range From must be entered and may not be greater than " & PYREPT._dtFieldData.Rows(intCntr).Item("Length").ToString & " digits.")
-                    .tabctrlReports.TabIndex = 1
+                    .tabctrlReports.SelectedIndex = 1
                     RangeFrom.Focus()
                     Return False
                 ElseIf RangeTo.Text.Length > CInt(PYREPT._dtFieldData.Rows(intCntr).Item("Length").ToString) Or RangeTo.Text.Length = 0 Then
                     DisplayMsg("Range To must be entered may not be greater than " & PYREPT._dtFieldData.Rows(intCntr).Item("Length").ToString & " digits.")
-                    .tabctrlReports.TabIndex = 1
+                    .tabctrlReports.SelectedIndex = 1
                     RangeTo.Focus()
+                    Return False
+                ElseIf Not IsNumeric(RangeFrom.Text) Or Not IsNumeric(RangeTo.Text) Then
+                    DisplayMsg("Range From and Range To must be numeric.")
+                    .tabctrlReports.SelectedIndex = 1
+                    RangeFrom.Focus()
                     Return False
                 ElseIf CInt(RangeFrom.Text) > CInt(RangeTo.Text) Then
                     DisplayMsg("Range From may not be greater than Range To.")
-                    .tabctrlReports.TabIndex = 1
+                    .tabctrlReports.SelectedIndex = 1
                     RangeFrom.Focus()
                     Return False
                 Else
