@@ -217,6 +217,21 @@ Partial Public Class frmReport
                 Exit Function
             End If
 
+            For Each txtLayout As Control In New Control() {.qtxtFirstline1, .qtxtFirstline2, .qtxtFirstline3,
+                .qtxtFirstline4, .qtxtFirstline5, .qtxtFirstline6, .qtxtFirstline7, .qtxtFirstline8, .qtxtFirstline9,
+                .qtxtSecondLine1, .qtxtSecondLine2, .qtxtSecondLine3, .qtxtSecondLine4, .qtxtSecondLine5,
+                .qtxtSecondLine6, .qtxtSecondLine7, .qtxtSecondLine8, .qtxtSecondLine9,
+                .qtxtThirdLine1, .qtxtThirdLine2, .qtxtThirdLine3, .qtxtThirdLine4, .qtxtThirdLine5,
+                .qtxtThirdLine6, .qtxtThirdLine7, .qtxtThirdLine8, .qtxtThirdLine9}
+                If Trim(txtLayout.Text) <> "" AndAlso
+                    dtPAY800Selections.Rows.Contains(CType(txtLayout.Text.ToUpper, String)) = False Then
+                    DisplayMsg("Invalid value")
+                    txtLayout.Focus()
+                    CheckPAY800 = True
+                    Exit Function
+                End If
+            Next
+
             ' Selections 1 to 6 are checked one after another, and the first failure ends the
             ' method. A From or To entry beside a blank selection is never looked at. The same
             ' code may appear in more than one selection; nothing here rejects duplicates.

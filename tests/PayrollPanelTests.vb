@@ -281,7 +281,11 @@ Public Class PayrollPanelTests
         Dim report As frmReport = Open("PAY800sd", "PAY800")
         Refused(report, "At least one field must be entered.", Sub() report.PAY800.qtxtBxRpTitle.Text = "CTD TOTALS")
         Refused(report, "Invalid value", Sub() report.PAY800.qtxtFirstline1.Text = "ZZ")
-        Dim job As String = Submit(report, Sub() report.PAY800.qtxtFirstline1.Text = "GR")
+        Refused(report, "Invalid value", Sub()
+                                             report.PAY800.qtxtFirstline1.Text = "GR"
+                                             report.PAY800.qtxtSecondLine1.Text = "ZZ"
+                                         End Sub)
+        Dim job As String = Submit(report, Sub() report.PAY800.qtxtSecondLine1.Text = "")
         Assert.Contains("pay800st.!pjsch.!pact", job)
         Assert.Contains("CTD TOTALS", job)
         Assert.Contains("GR", job)
