@@ -297,7 +297,11 @@ Public Class PayrollPanelTests
     Public Sub Pay802SendsTheSelectionsOfASecondCtdPanel()
         Dim report As frmReport = Open("pay802ld", "PAY802", False)
         Refused(report, "At least one field must be entered.", Sub() report.PAY802.qtxtBxRpTitle.Text = "CTD 802")
-        Dim job As String = Submit(report, Sub() report.PAY802.qtxtFirstline1.Text = "TG")
+        Refused(report, "Invalid value", Sub()
+                                             report.PAY802.qtxtFirstline1.Text = "TG"
+                                             report.PAY802.qtxtThirdLine9.Text = "ZZ"
+                                         End Sub)
+        Dim job As String = Submit(report, Sub() report.PAY802.qtxtThirdLine9.Text = "")
         Assert.Contains("pay802st.!pjsch.!pact", job)
         Assert.Contains("CTD 802", job)
         Assert.Contains("TG", job)
