@@ -16,7 +16,7 @@ Partial Public Class frmReport
         With ABT500
             Preset.AddBulkTagValue("Title", CStr(.qtxtBxRpTitle.Text), False)
             Preset.AddBulkTagValue("DateFrom", .qdateDateFrom.DateOnScreen.ToString(), False)
-            Preset.AddBulkTagValue("DateTo", .qdateDateFrom.DateOnScreen.ToString(), False)
+            Preset.AddBulkTagValue("DateTo", .qdateDateTo.DateOnScreen.ToString(), False)
             ' Checked.ToString stores "True" or "False".
             Preset.AddBulkTagValue("InclTerm", .qchkIncludeTerm.Checked.ToString(), False)
             ' SelectedValue.ToString throws NullReferenceException when nothing is selected. Every

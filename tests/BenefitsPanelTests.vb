@@ -88,6 +88,7 @@ Public Class BenefitsPanelTests
                  p.qdateDateTo.DateOnScreen = Today
              End Sub)
         Assert.Contains(Today.AddDays(-7).ToString("MMddyyyy") & "  " & Today.ToString("MMddyyyy"), PanelSteps.Submit(F, report))
+        PanelSteps.Preset(F, report, p.qdateDateTo, Today.AddDays(-1).ToString("MM/dd/yyyy"))
         PanelSteps.Close(F, report)
     End Sub
 
