@@ -121,12 +121,12 @@ Partial Public Class frmReport
 
             ' These keys are "Acct0" to "Acct9": they start at zero and are not padded, unlike
             ' "Field1" above and "Main00" in SavePAY328. Rows 0 to 9 of grdMain must exist, and
-            ' column 1 must hold a value in each.
+            ' an empty cell in column 1 is stored as an empty string.
             For iIndex As Integer = 0 To 9
                 'These are currently not hooked up
                 ' to the UcMFAccountFields control so,
                 ' they use loops from 0 to 9
-                Preset.AddBulkTagValue("Acct" & iIndex, .grdMain.Item(1, iIndex).Value.ToString, False)
+                Preset.AddBulkTagValue("Acct" & iIndex, Convert.ToString(.grdMain.Item(1, iIndex).Value), False)
             Next
 
             Preset.AddBulkTagValue("ExtRef", .qtxtExtRefLength.Text, False)
@@ -240,10 +240,10 @@ Partial Public Class frmReport
             Preset.AddBulkTagValue("SSN8", .mskSSN8.Text, False)
             Preset.AddBulkTagValue("SSN9", .mskSSN9.Text, False)
             Preset.AddBulkTagValue("SSN10", .mskSSN10.Text, False)
-            ' This writes "Main00" to "Main09" from column 1 of the first ten rows. Each of those
-            ' cells needs a non-null value, or ToString throws.
+            ' This writes "Main00" to "Main09" from column 1 of the first ten rows. An empty cell
+            ' is stored as an empty string.
             For i = 0 To 9
-                Preset.AddBulkTagValue("Main" & i.ToString.PadLeft(2, "0"), .grdMain.Item(1, i).Value.ToString, False)
+                Preset.AddBulkTagValue("Main" & i.ToString.PadLeft(2, "0"), Convert.ToString(.grdMain.Item(1, i).Value), False)
             Next
             Preset.AddBulkTagValue("Bene1", .qcmbBenefit1.SelectedValue.ToString, False)
             Preset.AddBulkTagValue("Bene2", .qcmbBenefit2.SelectedValue.ToString, False)
