@@ -8,11 +8,12 @@ Partial Public Class frmReport
 #Region "SEN200"
     ''' <summary>
     ''' Queues each option with AddBulkTagValue and then writes them all in one SaveBulkTags call.
-    ''' Every tag must be added before that call. Unlike the other methods, this one does not call
+    ''' Every tag must be added before that call. Like the other methods, this one calls
     ''' ValidateChildren first, and it files under the fixed key "SEN200" rather than selTree.
     ''' </summary>
     Public Sub SaveSEN200()
         With SEN200
+            ValidateChildren()
             ' GetValues replaces this array below, so the declared size of 10 sets no limit. The
             ' loop needs GetValues to return at least 10 entries, none of them Nothing, or
             ' indexing or ToString throws.
