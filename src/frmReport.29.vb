@@ -100,26 +100,33 @@ Partial Public Class frmReport
             SaveFields(SaveFieldCount) = ControlIN.Text
             SaveFieldCount += 1
         ElseIf TypeOf (ControlIN) Is ComboBox Then
-            SaveFields(SaveFieldCount) = ControlIN.ToString
+            SaveFields(SaveFieldCount) = ControlIN.Text
             SaveFieldCount += 1
         End If
     End Sub
 
     Sub RetrieveFieldsNewWay(ByVal IncomingUC As Control)
         Dim RetrieveCount As Integer = 0
-        ' Only direct children of IncomingUC are visited. Nested tab pages are not searched.
+        ' Tab containers are searched to the same depth as in SaveFieldsNewWay.
         For Each ctrl As System.Windows.Forms.Control In IncomingUC.Controls
-            If TypeOf (ctrl) Is TextBox Then
-                ' RetrieveData is called again for each TextBox, and its result is indexed by
-                ' RetrieveCount.
-                ctrl.Text = frmMain.RetrieveData()(RetrieveCount)
-            ElseIf TypeOf (ctrl) Is CheckBox Then
-            End If
-
-            ' The index advances for every direct child, whatever its type, so a value's position
-            ' here follows the child's position in Controls.
-            RetrieveCount += 1
+            RetrieveField(ctrl, RetrieveCount, 1)
         Next
+    End Sub
+    Private Sub RetrieveField(ByVal ctrl As Control, ByRef RetrieveCount As Integer, ByVal Depth As Integer)
+        If Depth < 5 AndAlso ((TypeOf (ctrl) Is TabControl) Or (TypeOf (ctrl) Is TabPage)) Then
+            For Each child As System.Windows.Forms.Control In ctrl.Controls
+                RetrieveField(child, RetrieveCount, Depth + 1)
+            Next
+        ElseIf TypeOf (ctrl) Is TextBox Then
+            ' RetrieveData is called again for each TextBox, and its result is indexed by
+            ' RetrieveCount.
+            ctrl.Text = frmMain.RetrieveData()(RetrieveCount)
+            RetrieveCount += 1
+        ElseIf (TypeOf (ctrl) Is CheckBox) Or (TypeOf (ctrl) Is MaskedTextBox) Or _
+               (TypeOf (ctrl) Is TELTANORSystem.GUI.Controls.TELTANORComboBox) Or (TypeOf (ctrl) Is ComboBox) Then
+            ' These types also take a slot in ProcessField, so the index advances past them.
+            RetrieveCount += 1
+        End If
     End Sub
     ''' <summary>
     ''' Unlike SaveSBFUPL and SavePYB400, this does not call ValidateChildren, so it saves whatever
