@@ -14,17 +14,17 @@ Partial Public Class frmReport
     Inherits Form
 
     Private Sub TlStrpBttnSubmit_Click(sender As System.Object, e As System.EventArgs) Handles tlStrpBttnSubmit.Click, SubmitToolStripMenuItem.Click
+        ' The wait cursor doubles as the busy flag, so a second click from the button or menu
+        ' item during a submission returns without submitting again.
+        If Cursor = Cursors.WaitCursor Then Return
         Try
-            ' The wait cursor doubles as the busy flag, so a second click from the button or menu
-            ' item during a submission returns without submitting again.
-            If Cursor = Cursors.WaitCursor Then Return
 
             Cursor = Cursors.WaitCursor
 
             Submit()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             Cursor = Cursors.Default
         End Try
