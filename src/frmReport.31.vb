@@ -218,8 +218,8 @@ Partial Public Class frmReport
         End With
     End Sub
     Public Sub SaveCVRP20()
-        ' Any exception ends the method quietly. Tags not yet added are skipped, SaveBulkTags is
-        ' not reached, and the caller gets no signal.
+        ' Any exception ends the method and is shown to the user in a message. Tags not yet added
+        ' are skipped and SaveBulkTags is not reached.
         Try
             With CVRP20
                 ' The title is padded to at least 30 characters. "Payroll" (7) gets 23 trailing
@@ -236,7 +236,7 @@ Partial Public Class frmReport
                 Call Preset.SaveBulkTags(PresetSystem, "CVRP20", "00", "0001")
             End With
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Sub
 
