@@ -8,8 +8,8 @@ Partial Public Class frmReport
 
   ''' <summary>
   ''' Saves the SEN100 selections as fixed-width tags and then stores them under SEN100. Any
-  ''' exception inside the With block lands in the empty Catch before SaveBulkTags runs, so that
-  ''' call stores nothing and reports nothing.
+  ''' exception inside the With block is shown to the user in a message before SaveBulkTags runs,
+  ''' so that call stores nothing.
   ''' </summary>
   Sub SaveSEN100()
 
@@ -102,7 +102,7 @@ Partial Public Class frmReport
         Preset.SaveBulkTags(PresetSystem, "SEN100", "00", "0001")
       End With
     Catch ex As Exception
-
+      MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
     End Try
 
   End Sub
@@ -176,7 +176,7 @@ Partial Public Class frmReport
         Preset.SaveBulkTags(PresetSystem, "PAY021", "00", "0001")
       End With
     Catch ex As Exception
-
+      MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
     End Try
 
   End Sub
