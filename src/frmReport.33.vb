@@ -9,7 +9,7 @@ Partial Public Class frmReport
     ''' </summary>
     Private Sub TlStrpBttnRetrieve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlStrpBttnRetrieve.Click, RetrievePresetsToolStripMenuItem.Click
 
-' Any exception from any loader is discarded here with no message. Whatever a loader changed
+' Any exception from any loader is reported here in a message. Whatever a loader changed
 ' before it threw stays in place.
 Try
             ' Codes are matched by whole-string equality, and the first match wins, so a code
@@ -316,6 +316,7 @@ Try
                 RetrieveSBFUPL()
             End If
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, "Retrieve", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         End Try
        
     End Sub
