@@ -136,7 +136,7 @@ Partial Public Class frmReport
             PAY833.qtxtCtrlGrp7.Text = Preset.BulkTagsValue("CtrlGrp7")
             PAY833.qtxtCtrlGrp8.Text = Preset.BulkTagsValue("CtrlGrp8")
             PAY833.qtxtCtrlGrp9.Text = Preset.BulkTagsValue("CtrlGrp9")
-            PAY833.qtxtCtrlGrp10.Text = Preset.BulkTagsValue("CtrlGrp1")
+            PAY833.qtxtCtrlGrp10.Text = Preset.BulkTagsValue("CtrlGrp0")
             'PayType Filter Fields
             PAY833.qtxtPayType1.Text = Preset.BulkTagsValue("PayType1")
             PAY833.qtxtPayType2.Text = Preset.BulkTagsValue("PayType2")

@@ -253,7 +253,12 @@ Public Class PayrollPanelTests
         Assert.Contains("pay833st.!pjsch.!pact", job)
         Assert.Contains("PAY HISTORY", job)
         Assert.Contains("RG", job)
+        F.Ui(Sub()
+                 report.PAY833.qtxtCtrlGrp1.Text = "01"
+                 report.PAY833.qtxtCtrlGrp10.Text = "10"
+             End Sub)
         Assert.Equal("RG", PresetRoundTrip(report, Function() report.PAY833.qtxtPayCode1.Text))
+        Assert.Equal("10", F.Ui(Function() report.PAY833.qtxtCtrlGrp10.Text))
         Close(report)
     End Sub
 
