@@ -91,7 +91,12 @@ Partial Public Class frmReport
                 .qtxtVendor5.Text = Preset.BulkTagsValue("Vendor5", "")
 
                 'Control qdatePlanCutoff
-                .qdatePlanCutoff.Value = CDate(Preset.BulkTagsValue("PlanCO", ""))
+                Try
+                    ' Works like PlanDate in BM0220: an empty, unparseable or out-of-range date
+                    ' keeps the current value.
+                    .qdatePlanCutoff.Value = CDate(Preset.BulkTagsValue("PlanCO", ""))
+                Catch e As Exception
+                End Try
 
                 'Control qcmbSection125
                 Try
