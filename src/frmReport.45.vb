@@ -51,7 +51,10 @@ Partial Public Class frmReport
 				.qtxtLevel3.Text = Preset.BulkTagsValue("Level3", "")
 				.qtxtLevel4.Text = Preset.BulkTagsValue("Level4", "")
 				.qtxtLevel5.Text = Preset.BulkTagsValue("Level5", "")
-				.qdateStart.Value = CDate(Preset.BulkTagsValue("DateStrt", ""))
+				Try
+					.qdateStart.Value = CDate(Preset.BulkTagsValue("DateStrt", ""))
+				Catch ex As Exception
+				End Try
 				Try
 					.qcmbPkgPlanDetail.SelectedIndex = CInt(Preset.BulkTagsValue("PlanDtl", ""))
 				Catch ex As Exception
