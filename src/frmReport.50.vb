@@ -131,7 +131,8 @@ Partial Public Class frmReport
                 .qtxtEmployerAmtTo.Text = Preset.BulkTagsValue("RAmtTo", "")
 
                 ' VB sizes this array by its upper bound, so SearchList(20) has 21 slots, 0 to 20.
-                ' The array is reused for every search control below.
+                ' The array is reused for the search controls below; the range control gets a
+                ' fresh one, so no deduction codes carry over into it.
                 Dim SearchList(20) As String
                 'PayLocation 
                 SearchList(0) = Preset.BulkTagsValue("PayLoc1", "")
@@ -165,6 +166,7 @@ Partial Public Class frmReport
                 .UcMFVolDed1.SetValues(SearchList)
 
                 'VolDedRange 
+                ReDim SearchList(20)
                 For i As Integer = 0 To 1
                     SearchList(i) = Preset.BulkTagsValue("VDRng" & i.ToString(), "")
                 Next
