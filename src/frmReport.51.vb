@@ -13,9 +13,9 @@ Partial Public Class frmReport
 
 
     ''' <summary>
-    ''' The whole body sits in one Try with an empty Catch. The first failing assignment silently
-    ''' leaves every later field at its current value, so the order of steps decides what survives a
-    ''' bad preset.
+    ''' The whole body sits in one Try whose Catch warns the user. A failing assignment outside the
+    ''' date blocks leaves every later field at its current value, so the order of steps decides what
+    ''' survives a bad preset.
     ''' </summary>
     Private Sub RetrievePPTERM()
 
@@ -29,14 +29,22 @@ Partial Public Class frmReport
 
                     .TxtReportTitle.Text = Preset.BulkTagsValue("ReportTitle")
                     ' An invalid or empty date is skipped and the picker keeps its value. A
-                    ' parseable date outside the picker's MinDate/MaxDate throws and, through the
-                    ' outer Catch, skips the remaining fields.
-                    If IsDate(Preset.BulkTagsValue("Activity")) Then
-                        .dtpActivityDate.Value = Preset.BulkTagsValue("Activity")
-                    End If
-                    If IsDate(Preset.BulkTagsValue("TermDate")) Then
-                        .dtpTermDate.Value = Preset.BulkTagsValue("TermDate")
-                    End If
+                    ' parseable date outside the picker's MinDate/MaxDate throws; the user is
+                    ' warned and the remaining fields still load.
+                    Try
+                        If IsDate(Preset.BulkTagsValue("Activity")) Then
+                            .dtpActivityDate.Value = Preset.BulkTagsValue("Activity")
+                        End If
+                    Catch ex As Exception
+                        MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    End Try
+                    Try
+                        If IsDate(Preset.BulkTagsValue("TermDate")) Then
+                            .dtpTermDate.Value = Preset.BulkTagsValue("TermDate")
+                        End If
+                    Catch ex As Exception
+                        MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    End Try
 
                     .cboTermCode.SelectedValue = Preset.BulkTagsValue("TermCode")
                     .cboUpdate.SelectedValue = Preset.BulkTagsValue("Update")
@@ -46,7 +54,7 @@ Partial Public Class frmReport
             End With
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Sub
 
