@@ -43,6 +43,7 @@ Partial Public Class frmReport
                 Catch ex As Exception
                     .qcmbBxSsnMask.SelectedItem = Preset.BulkTagsValue("SSNMask")
                 End Try
+                SetDistrictCombo(.qcmbSSNDi1, "Dist1")
                 SetDistrictCombo(.qcmbSSNDi2, "Dist2")
                 SetDistrictCombo(.qcmbSSNDi3, "Dist3")
                 SetDistrictCombo(.qcmbSSNDi4, "Dist4")

@@ -440,6 +440,18 @@ Public Class PayrollPanelTests
     End Sub
 
     <Fact>
+    Public Sub Pay328PresetKeepsTheFirstSsnDistrict()
+        Dim report As frmReport = Open("PAY328SD", "PAY328")
+        Dim chosen As String = F.Ui(Function()
+                                        report.PAY328.tabctrlReports.SelectedTab = report.PAY328.tabSSN
+                                        report.PAY328.qcmbSSNDi1.SelectedIndex = If(report.PAY328.qcmbSSNDi1.SelectedIndex = 0, 1, 0)
+                                        Return report.PAY328.qcmbSSNDi1.Text
+                                    End Function)
+        Assert.Equal(chosen, PresetRoundTrip(report, Function() report.PAY328.qcmbSSNDi1.Text))
+        Close(report)
+    End Sub
+
+    <Fact>
     Public Sub Pay021SendsTheTitleAndCodes()
         Dim report As frmReport = Open("pay021", "PAY021", False)
         Dim job As String = Submit(report, Sub()
