@@ -11,6 +11,7 @@ Partial Public Class frmReport
         Dim strRecType As String = ""
         Dim strCmd As String = ""
 
+        booValidFile = False
         strCmdStatus = "12"
         strRecType = "12"
 
@@ -29,6 +30,7 @@ Partial Public Class frmReport
         _IsSearching = True
         AddHandler _HRSCB.NotifyProcessCommand, AddressOf ProcessFileCheckQDBI
         AddHandler _HRSCB.NotifyReceiveComplete, AddressOf ProcessFileCheckQDBI
+        RemoveHandler _HRSCB.NotifyServerTimeout, AddressOf HandleTimeout
         AddHandler _HRSCB.NotifyServerTimeout, AddressOf HandleTimeout
 
         _IsSearching = True
@@ -90,6 +92,7 @@ Partial Public Class frmReport
         _IsSearching = True
         AddHandler _HRSCB.NotifyProcessCommand, AddressOf ProcessFileCheckQDBI
         AddHandler _HRSCB.NotifyReceiveComplete, AddressOf ProcessFileCheckQDBI
+        RemoveHandler _HRSCB.NotifyServerTimeout, AddressOf HandleTimeout
         AddHandler _HRSCB.NotifyServerTimeout, AddressOf HandleTimeout
 
         _IsSearching = True
@@ -180,7 +183,7 @@ Partial Public Class frmReport
             Case "pyrreq"
                 QSSXDSProxy.AddSettingsUpdate("GENERAL", "PYRREQChk", PYRREQ.qchkInterpretDate.Checked.ToString, "PYRREQChk", False)
             Case "bnrreq"
-                QSSXDSProxy.AddSettingsUpdate("GENERAL", "BNRREQChk", BNRREQ.qchkInterpretDate.Checked.ToString, "PYRREQChk", False)
+                QSSXDSProxy.AddSettingsUpdate("GENERAL", "BNRREQChk", BNRREQ.qchkInterpretDate.Checked.ToString, "BNRREQChk", False)
             Case Else
                 '--Do Nothing
         End Select
