@@ -62,7 +62,7 @@ Partial Public Class frmReport
                 Exit Function
             End If
 
-            If .qtxtFiscalYear.Text = UserYear Then
+            If getFullYear(.qtxtFiscalYear.Text) = getFullYear(UserYear) Then
                 ' The district number is padded to three digits, for example "7" becomes "007". A
                 ' non-Nothing MdyYear afterwards means a load for this year is already recorded.
                 GetDiYear(_MySocketProxy, UserDiNo.PadLeft(3, "0"c), .qtxtFiscalYear.Text)
@@ -95,7 +95,7 @@ Partial Public Class frmReport
 
             ' Same confirmation flow as the current-year branch above. Keep both branches in step
             ' when changing either one.
-            If .qtxtFiscalYear.Text < UserYear Then
+            If getFullYear(.qtxtFiscalYear.Text) < getFullYear(UserYear) Then
                 GetDiYear(_MySocketProxy, UserDiNo.PadLeft(3, "0"c), .qtxtFiscalYear.Text)
                 If Not _DiFY.MdyYear Is Nothing Then
                     If MsgBox("Records were already loaded for Year: " & .qtxtFiscalYear.Text & ". They were loaded by: " &
