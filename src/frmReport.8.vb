@@ -267,7 +267,7 @@ Partial Public Class frmReport
                     Exit For
                 ElseIf strOld(intctr) = strOld(intctr2) And Trim(strOld(intctr)) <> "" Then
                     CheckBm0810 = True
-                    DisplayMsg("Already changed plan " & strNew(intctr) & ", duplicates are not allowed.")
+                    DisplayMsg("Already changed plan " & strOld(intctr) & ", duplicates are not allowed.")
                     Exit For
                 End If
 

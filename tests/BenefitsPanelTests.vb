@@ -406,6 +406,10 @@ Public Class BenefitsPanelTests
         Assert.Contains("New Plan may not be equal to Old Plan.", PanelSteps.Refused(F, report, Sub() p.qtxtPlan1.Text = "P2"))
         F.Ui(Sub() p.qtxtPlan1.Text = "P1")
         Assert.Contains("P1", PanelSteps.Submit(F, report))
+        Assert.Contains("Already changed plan P1, duplicates are not allowed.", PanelSteps.Refused(F, report, Sub()
+                                                                                                                  p.qtxtPlan2.Text = "P1"
+                                                                                                                  p.qtxtPlanTo2.Text = "P3"
+                                                                                                              End Sub))
         report = PanelSteps.Open(F, "bm0830")
         Dim q As ucBM0830 = report.BM0830
         Assert.Contains("If Plan Add is entered, Plan Have must be entered.", PanelSteps.Refused(F, report, Sub() q.qtxtPlanTo1.Text = "P2"))
