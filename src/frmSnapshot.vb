@@ -61,6 +61,7 @@ Public Class frmSnapshot
     Public Sub ProcessPageSnapshot(ByVal sender As Object, ByRef MH As TELTANORSocketProxy.MessageHeaderNET, ByVal strInfo As String, ByVal ServerReqStatus As TELTANORSocketProxy.ServerRequestStatus)
         'retrieve new record
         RemoveHandler EntryPoint._HRSCB.NotifyReceiveComplete, AddressOf ProcessPageSnapshot
+        RemoveHandler EntryPoint._HRSCB.NotifyServerTimeout, AddressOf HandleTimeout
         ' Set _IsProcessing before clearing _IsSearching so GetData moves straight into its second
         ' wait loop and does not return before the list is filled.
         _IsProcessing = True
