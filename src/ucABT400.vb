@@ -317,7 +317,8 @@ Public Class ucABT400
         endDate = Me.qdtpEndDate.Value
 
         terminateEmp = IIf(Me.qchckBxTerm.Checked, "Y", "N").ToString
-        ' With repTitle still empty, this gives the 30-space title slot the 4M record expects.
+        ' Starting from an empty repTitle, this gives the 30-space title slot the 4M record expects.
+        repTitle = ""
         For i = 1 To 30
             repTitle += " "
         Next
@@ -377,7 +378,11 @@ Public Class ucABT400
             Else
                 monthL = (Me.qcmbBxMonthL.SelectedIndex + 1).ToString
             End If
-            codeRoll = Me.qcmbBxRollCode.SelectedItem.ToString.Substring(0, 2)
+            If Me.qcmbBxRollCode.SelectedIndex > 0 Then
+                codeRoll = Me.qcmbBxRollCode.SelectedItem.ToString.Substring(0, 2)
+            Else
+                codeRoll = "  "
+            End If
 
             ' Fields of the inactive mode are set to blanks of their full width, so the record
             ' columns do not move.
@@ -403,7 +408,11 @@ Public Class ucABT400
                 monthS = (Me.qcmbBxMonthA.SelectedIndex + 1).ToString
             End If
 
-            codeSch = Me.qcmbBxSdlCode.SelectedItem.ToString.Substring(0, 2)
+            If Me.qcmbBxSdlCode.SelectedIndex > 0 Then
+                codeSch = Me.qcmbBxSdlCode.SelectedItem.ToString.Substring(0, 2)
+            Else
+                codeSch = "  "
+            End If
             monthL = "  "
             codeRoll = "  "
             ' No include/exclude flag applies when processing by schedule. A single space keeps
