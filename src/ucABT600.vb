@@ -140,6 +140,7 @@ Public Class ucABT600
     Public Sub ClearField()
         qtxtBxRpTitle.Clear()
         qcmbBxReport.SelectedIndex = 0
+        qcmbSortOption.SelectedIndex = 0
         qtxtLeaveGrp1.Clear()
         qtxtLeaveGrp2.Clear()
         qtxtLeaveGrp3.Clear()
