@@ -25,6 +25,8 @@ Partial Public Class ucABT910
         newLvCode = qcmbBxNew.SelectedItem.ToString.Substring(0, 2).Trim
 
         NewGpClear()
+        Me.qtxtBxHrDayN.Clear()
+        newHrDay = " "
         ' Ten empty names keep every map box from being enabled here when no group matches.
         Dim newNames() As String = {"", "", "", "", "", "", "", "", "", ""}
         For Each ppLvCode As KeyValuePair(Of String, IMasterfileRetriever) In EntryPoint._LvCodeDictionary
@@ -248,9 +250,9 @@ Partial Public Class ucABT910
         ' The mode value goes in at whatever width its ToString gives, with no padding.
         Dim msgModeFilter As String = qcmbMode.SelectedValue.ToString
         Dim msgDateAccum As String = ""
-        ' The end date comes first, then the start date, 10 characters each. In a .NET custom
-        ' format, the slash is the current culture's date separator.
-        msgDateAccum = Me.qdateEnd.DateOnScreen.ToString("MM/dd/yyyy") + Me.qdateStart.DateOnScreen.ToString("MM/dd/yyyy")
+        ' The end date comes first, then the start date, 10 characters each. The slashes are
+        ' quoted so they stay literal under any culture.
+        msgDateAccum = Me.qdateEnd.DateOnScreen.ToString("MM'/'dd'/'yyyy") + Me.qdateStart.DateOnScreen.ToString("MM'/'dd'/'yyyy")
 
         ' Two spaces plus the 20 added by the loop make 22 spaces.
         Dim msgFill2 As String = "  "
@@ -277,11 +279,11 @@ Partial Public Class ucABT910
     End Sub
     ''' <summary>
     ''' Zero and numbers above CurrentBucketSize are wiped, and accepted entries are zero-padded.
-    ''' With CurrentBucketSize 6, "7" and "0" are cleared and "3" becomes "03". CInt throws on text
-    ''' that is not numeric.
+    ''' With CurrentBucketSize 6, "7" and "0" are cleared and "3" becomes "03". Text that is not
+    ''' a whole number is cleared as well.
     ''' </summary>
     Private Sub qtxtBxMap0_Leave(sender As Object, e As EventArgs) Handles qtxtBxMap0.Leave
-        If Not String.IsNullOrEmpty(qtxtBxMap0.Text) AndAlso (CInt(qtxtBxMap0.Text) > CurrentBucketSize Or CInt(qtxtBxMap0.Text) = 0) Then
+        If Not String.IsNullOrEmpty(qtxtBxMap0.Text) AndAlso MapEntryInvalid(qtxtBxMap0.Text) Then
             qtxtBxMap0.Clear()
         Else
             If qtxtBxMap0.Text.Length > 0 Then
@@ -294,7 +296,7 @@ Partial Public Class ucABT910
     ''' Same rule as qtxtBxMap0_Leave.
     ''' </summary>
     Private Sub qtxtBxMap1_Leave(sender As Object, e As EventArgs) Handles qtxtBxMap1.Leave
-        If Not String.IsNullOrEmpty(qtxtBxMap1.Text) AndAlso (CInt(qtxtBxMap1.Text) > CurrentBucketSize Or CInt(qtxtBxMap1.Text) = 0) Then
+        If Not String.IsNullOrEmpty(qtxtBxMap1.Text) AndAlso MapEntryInvalid(qtxtBxMap1.Text) Then
             qtxtBxMap1.Clear()
         Else
             If qtxtBxMap1.Text.Length > 0 Then
@@ -305,7 +307,7 @@ Partial Public Class ucABT910
     End Sub
 
     Private Sub qtxtBxMap2_Leave(sender As Object, e As EventArgs) Handles qtxtBxMap2.Leave
-        If Not String.IsNullOrEmpty(qtxtBxMap2.Text) AndAlso (CInt(qtxtBxMap2.Text) > CurrentBucketSize Or CInt(qtxtBxMap2.Text) = 0) Then
+        If Not String.IsNullOrEmpty(qtxtBxMap2.Text) AndAlso MapEntryInvalid(qtxtBxMap2.Text) Then
             qtxtBxMap2.Clear()
         Else
             If qtxtBxMap2.Text.Length > 0 Then
@@ -316,7 +318,7 @@ Partial Public Class ucABT910
     End Sub
 
     Private Sub qtxtBxMap3_Leave(sender As Object, e As EventArgs) Handles qtxtBxMap3.Leave
-        If Not String.IsNullOrEmpty(qtxtBxMap3.Text) AndAlso (CInt(qtxtBxMap3.Text) > CurrentBucketSize Or CInt(qtxtBxMap3.Text) = 0) Then
+        If Not String.IsNullOrEmpty(qtxtBxMap3.Text) AndAlso MapEntryInvalid(qtxtBxMap3.Text) Then
             qtxtBxMap3.Clear()
         Else
             If qtxtBxMap3.Text.Length > 0 Then
@@ -327,7 +329,7 @@ Partial Public Class ucABT910
     End Sub
 
     Private Sub qtxtBxMap4_Leave(sender As Object, e As EventArgs) Handles qtxtBxMap4.Leave
-        If Not String.IsNullOrEmpty(qtxtBxMap4.Text) AndAlso (CInt(qtxtBxMap4.Text) > CurrentBucketSize Or CInt(qtxtBxMap4.Text) = 0) Then
+        If Not String.IsNullOrEmpty(qtxtBxMap4.Text) AndAlso MapEntryInvalid(qtxtBxMap4.Text) Then
             qtxtBxMap4.Clear()
         Else
             If qtxtBxMap4.Text.Length > 0 Then
@@ -338,7 +340,7 @@ Partial Public Class ucABT910
     End Sub
 
     Private Sub qtxtBxMap5_Leave(sender As Object, e As EventArgs) Handles qtxtBxMap5.Leave
-        If Not String.IsNullOrEmpty(qtxtBxMap5.Text) AndAlso (CInt(qtxtBxMap5.Text) > CurrentBucketSize Or CInt(qtxtBxMap5.Text) = 0) Then
+        If Not String.IsNullOrEmpty(qtxtBxMap5.Text) AndAlso MapEntryInvalid(qtxtBxMap5.Text) Then
             qtxtBxMap5.Clear()
         Else
             If qtxtBxMap5.Text.Length > 0 Then
@@ -349,7 +351,7 @@ Partial Public Class ucABT910
     End Sub
 
     Private Sub qtxtBxMap6_Leave(sender As Object, e As EventArgs) Handles qtxtBxMap6.Leave
-        If Not String.IsNullOrEmpty(qtxtBxMap6.Text) AndAlso (CInt(qtxtBxMap6.Text) > CurrentBucketSize Or CInt(qtxtBxMap6.Text) = 0) Then
+        If Not String.IsNullOrEmpty(qtxtBxMap6.Text) AndAlso MapEntryInvalid(qtxtBxMap6.Text) Then
             qtxtBxMap6.Clear()
         Else
             If qtxtBxMap6.Text.Length > 0 Then
@@ -360,7 +362,7 @@ Partial Public Class ucABT910
     End Sub
 
     Private Sub qtxtBxMap7_Leave(sender As Object, e As EventArgs) Handles qtxtBxMap7.Leave
-        If Not String.IsNullOrEmpty(qtxtBxMap7.Text) AndAlso (CInt(qtxtBxMap7.Text) > CurrentBucketSize Or CInt(qtxtBxMap7.Text) = 0) Then
+        If Not String.IsNullOrEmpty(qtxtBxMap7.Text) AndAlso MapEntryInvalid(qtxtBxMap7.Text) Then
             qtxtBxMap7.Clear()
         Else
             If qtxtBxMap7.Text.Length > 0 Then
@@ -371,7 +373,7 @@ Partial Public Class ucABT910
     End Sub
 
     Private Sub qtxtBxMap8_Leave(sender As Object, e As EventArgs) Handles qtxtBxMap8.Leave
-        If Not String.IsNullOrEmpty(qtxtBxMap8.Text) AndAlso (CInt(qtxtBxMap8.Text) > CurrentBucketSize Or CInt(qtxtBxMap8.Text) = 0) Then
+        If Not String.IsNullOrEmpty(qtxtBxMap8.Text) AndAlso MapEntryInvalid(qtxtBxMap8.Text) Then
             qtxtBxMap8.Clear()
         Else
             If qtxtBxMap8.Text.Length > 0 Then
@@ -382,7 +384,7 @@ Partial Public Class ucABT910
     End Sub
 
     Private Sub qtxtBxMap9_Leave(sender As Object, e As EventArgs) Handles qtxtBxMap9.Leave
-        If Not String.IsNullOrEmpty(qtxtBxMap9.Text) AndAlso (CInt(qtxtBxMap9.Text) > CurrentBucketSize Or CInt(qtxtBxMap9.Text) = 0) Then
+        If Not String.IsNullOrEmpty(qtxtBxMap9.Text) AndAlso MapEntryInvalid(qtxtBxMap9.Text) Then
             qtxtBxMap9.Clear()
         Else
             If qtxtBxMap9.Text.Length > 0 Then
@@ -391,6 +393,11 @@ Partial Public Class ucABT910
         End If
 
     End Sub
+
+    Private Function MapEntryInvalid(text As String) As Boolean
+        Dim n As Integer
+        Return Not Integer.TryParse(text, n) OrElse n > CurrentBucketSize OrElse n = 0
+    End Function
 
     Private Sub qrdBttnN_CheckedChanged(sender As Object, e As EventArgs) Handles qrdBttnN.CheckedChanged
         ' Only the convert-balance prompt is removed, so any other error stays on screen. This
