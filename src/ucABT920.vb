@@ -460,15 +460,15 @@ Public Class ucABT920
 	End Sub
 
 	Private Sub qrdBttnResetCodeM_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles qrdBttnResetCodeM.CheckedChanged
-		resetCode = "M"
+		If qrdBttnResetCodeM.Checked Then resetCode = "M"
 	End Sub
 
 	Private Sub qrdBttnResetCodeE_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles qrdBttnResetCodeE.CheckedChanged
-		resetCode = "E"
+		If qrdBttnResetCodeE.Checked Then resetCode = "E"
 	End Sub
 
 	Private Sub qrdBttnResetCodeB_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles qrdBttnResetCodeB.CheckedChanged
-		resetCode = "B"
+		If qrdBttnResetCodeB.Checked Then resetCode = "B"
 	End Sub
 
 	Private Sub qdtpDeleteDate_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles qdtpDeleteDate.ValueChanged
@@ -490,6 +490,7 @@ Public Class ucABT920
 		qrdBttnResetCodeM.Checked = False
 		qrdBttnResetCodeE.Checked = False
 		qrdBttnResetCodeB.Checked = False
+		resetCode = " "
 		qchckBxTerm.Checked = False
 
 		qrdBttnCreateN.Checked = True
