@@ -103,8 +103,8 @@ Public Class ucABT990
             Dim found As Integer = -1
 
             For index3 As Integer = 0 To .Items.Count() - 1
-                ' This matches on the first two characters of each entry against UserDiNo.
-                If CStr(.Items(index3)).Substring(0, 2) = TELTANORNetBase.TELTANORClass.UserDiNo Then
+                ' This matches the code before the " - " separator of each entry against UserDiNo.
+                If CStr(.Items(index3)).StartsWith(TELTANORNetBase.TELTANORClass.UserDiNo & " - ", System.StringComparison.Ordinal) Then
                     .SelectedIndex = index3
                     found = index3
                     ' ClearField goes back to this index.
@@ -117,7 +117,7 @@ Public Class ucABT990
             If found < 0 Then
                 .Items.Add(TELTANORNetBase.TELTANORClass.UserDiNo + " - " + holdLDistrictName)
                 For index4 As Integer = 0 To .Items.Count() - 1
-                    If CStr(.Items(index4)).Substring(0, 2) = TELTANORNetBase.TELTANORClass.UserDiNo Then
+                    If CStr(.Items(index4)).StartsWith(TELTANORNetBase.TELTANORClass.UserDiNo & " - ", System.StringComparison.Ordinal) Then
                         .SelectedIndex = index4
                         found = index4
                         holdDistIndex = index4
@@ -233,7 +233,7 @@ Public Class ucABT990
                 If IsNumeric(ctrl.Text.ToString.Trim) Then
                     field(idx) = TELTANORNetBase.CoreRoutines.GetFixedLengthString(ctrl.Text.ToString.Trim, 2, "0"c, False)
                 Else
-                    field(idx) = TELTANORNetBase.CoreRoutines.GetFixedLengthString(ctrl.Text.ToString.ToUpper, 2, " "c, True)
+                    field(idx) = TELTANORNetBase.CoreRoutines.GetFixedLengthString(ctrl.Text.ToString.Trim.ToUpper, 2, " "c, True)
                 End If
 
             End If
@@ -251,7 +251,7 @@ Public Class ucABT990
             Else
                 build.Append(TELTANORNetBase.CoreRoutines.GetFixedLengthString(.qcmbDistrict.SelectedItem.ToString.Substring(0, 2), 2, " "c, False))
             End If
-            build.Append(field(0)) 'leave grp 1
+            build.Append(If(field(0), "  ")) 'leave grp 1
 
             build.Append(TELTANORNetBase.CoreRoutines.GetFixedLengthString(.qcmbUpdate.SelectedValue.ToString, 1, " "c, True))
             build.Append(TELTANORNetBase.CoreRoutines.GetFixedLengthString(.qtxtBxRpTitle.Text.ToString, 30, " "c, True))

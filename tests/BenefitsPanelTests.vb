@@ -119,8 +119,14 @@ Public Class BenefitsPanelTests
                                                                                                                            q.qdateStart.DateOnScreen = Today
                                                                                                                            q.qdateEnd.DateOnScreen = Today.AddDays(-1)
                                                                                                                        End Sub))
-        F.Ui(Sub() q.qdateEnd.DateOnScreen = Today)
-        Assert.Contains(Today.ToString("MMddyyyy") & Today.ToString("MMddyyyy"), PanelSteps.Submit(F, report))
+        F.Ui(Sub()
+                 q.qdateEnd.DateOnScreen = Today
+                 q.qtxtBxRpTitle.Text = "T990"
+             End Sub)
+        Dim job As String = PanelSteps.Submit(F, report)
+        Assert.Contains(Today.ToString("MMddyyyy") & Today.ToString("MMddyyyy"), job)
+        ' With every leave group blank, the first group's two blank columns still stand before the update flag.
+        Assert.Contains("  " & F.Ui(Function() CStr(q.qcmbUpdate.SelectedValue)) & "T990", job)
         PanelSteps.Close(F, report)
     End Sub
 
