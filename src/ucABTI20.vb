@@ -127,10 +127,10 @@ Public Class ucABTI20
             strData.Append(Space(18))
             'File Layout for AI20
             If EntryPoint._MySocketProxy.ServerDataType <> "QDBI" Then
-                ' The non-QDBI layout is 17 characters, an 8-character name plus ".HISTORY". An
-                ' empty name sends 17 blanks so the width stays the same.
+                ' The non-QDBI layout is 17 characters, an 8-character name plus ".HISTORY" and a
+                ' trailing blank. An empty name sends 17 blanks so the width stays the same.
                 If Not .qtxtDataFile.Text Is Nothing AndAlso Trim(.qtxtDataFile.Text) <> "" Then
-                    strData.Append(.qtxtDataFile.Text.ToUpper.PadLeft(8, " "c) & ".HISTORY")
+                    strData.Append((.qtxtDataFile.Text.ToUpper.PadLeft(8, " "c) & ".HISTORY").PadRight(17, " "c))
                 Else
                     strData.Append(Space(17))
                 End If
