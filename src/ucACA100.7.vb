@@ -329,7 +329,7 @@ Done:
                     ' row, with an empty mnemonic.
                     If CurrentDistRecord.AcFieldId(intField).Trim <> "" Then
                         If dctMFieldMaster.ContainsKey(CurrentDistRecord.AcFieldId(intField).Trim) Then
-                            Dim _FieldMaster = dctMFieldMaster(CurrentDistRecord.AcFieldId(intField))
+                            Dim _FieldMaster = dctMFieldMaster(CurrentDistRecord.AcFieldId(intField).Trim)
                             Dim dctFieldMaster As Databases.GLDSYS.M_FIELD_MASTER
                             dctFieldMaster = _FieldMaster
                             strMnem = dctFieldMaster.FieldMnemonic
@@ -464,7 +464,7 @@ Done:
 
 #Region "ACCOUNT SCREEN"
     Private Sub grdMain_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles grdMain.Paint
-        Dim myFont As New Font("Courier New", 9)
+        Using myFont As New Font("Courier New", 9)
         Dim sz As New SizeF
         sz = e.Graphics.MeasureString(grdMain.Columns(1).HeaderText, myFont)
         ' The Account column stays at its 300 width unless the header title measures wider in the
@@ -474,24 +474,28 @@ Done:
             grdMain.Columns("Account").Width = CInt(sz.Width)
             grdMain.Width = grdMain.Columns(0).Width + grdMain.Columns(1).Width + grdMain.RowHeadersWidth + 2
         End If
+        End Using
     End Sub
 #End Region
 
 #Region "OTHER ACCOUNTS"
 
 
-    Private Sub qgrdClass_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs)
+    Private Sub qgrdClass_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles qgrdClass.CellValidating
         If e.ColumnIndex = 1 Then
             Try
                 ' Hours/Day is capped at 99.99. Text that is not a number fails CDbl and is
-                ' accepted here, because the catch ignores it.
+                ' refused in the catch, unless the cell is empty.
                 If CDbl(e.FormattedValue) > 99.99 Then
                     frmReport.DisplayMsg("Hours/Day may not be greater than 99.99.")
                     e.Cancel = True
                 End If
 
             Catch
-                'do nothing.
+                If e.FormattedValue IsNot Nothing AndAlso e.FormattedValue.ToString.Length > 0 Then
+                    frmReport.DisplayMsg("Hours/Day must be a number.")
+                    e.Cancel = True
+                End If
             End Try
         End If
     End Sub
@@ -519,6 +523,7 @@ Done:
             ' TryCast gives Nothing if the editor is not a TextBox, and the catch then ignores the
             ' failure.
             tb = TryCast(Me.qgrdClass.EditingControl, TextBox)
+            RemoveHandler tb.KeyPress, AddressOf Grid_KeyPress
             Select Case Me.qgrdClass.GetCurrentColumn
                 Case 0
                     ' Column 0 and column 2 allow 2 characters, which matches the two-digit
