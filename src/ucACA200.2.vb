@@ -43,10 +43,9 @@ Partial Public Class ucACA200
 
             intHoldLogonPos = -1
             For lintindex As Integer = 0 To (.Items.Count - 1)
-                ' Only the first two characters of the item are compared with UserDiNo, so
-                ' district codes are taken to be two characters. An item shorter than two
-                ' characters throws, and a longer UserDiNo never matches.
-                If CStr(.Items.Item(lintindex)).Substring(0, 2) = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo Then
+                ' The item's code, up to the " - " separator, is compared with UserDiNo, so
+                ' district codes of any length match only their own item.
+                If CStr(.Items.Item(lintindex)).StartsWith(TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo & " - ", System.StringComparison.Ordinal) Then
                     .SelectedIndex = lintindex
                     intHoldLogonPos = lintindex
                     ' This index is kept only when the user's district is found in the list.
@@ -57,12 +56,12 @@ Partial Public Class ucACA200
             'Temporary if the DISTRICT in User Profile is not listed or is discontinued
             If intHoldLogonPos < 0 Then
                 ' The user's district is added at the end when no listed item matched, so the
-                ' search below always finds it, provided UserDiNo is two characters.
+                ' search below always finds it.
                 ' holdLDistrictName stays Nothing if that district is missing from the dictionary,
                 ' and the item then reads as the code with an empty name.
                 .Items.Add(TELTANORClass.UserDiNo & " - " & holdLDistrictName)
                 For lintindex As Integer = 0 To (.Items.Count - 1)
-                    If CStr(.Items.Item(lintindex)).Substring(0, 2) = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo Then
+                    If CStr(.Items.Item(lintindex)).StartsWith(TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo & " - ", System.StringComparison.Ordinal) Then
                         .SelectedIndex = lintindex
                         intHoldLogonPos = lintindex
                         _intholdlogongdistpos = lintindex
