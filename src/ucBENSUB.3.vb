@@ -485,7 +485,12 @@ Partial Public Class ucBENSUB
         ' The grid cell must have at least nine characters. The year text must parse as a date
         ' after "01/01/". For example, year N and a cell "AB CDEFGH" give N's four-digit year
         ' followed by "CDEFGH".
-        Dim RequestedEnd As String = Date.Parse("01/01/" + qtxtBxYr.Text).Year.ToString() + variable.Substring(3, 6) 'Prepare the end date that was clicked on by adding the year from the page to the row end date obtained from the grid
+        Dim yearStart As Date
+        If Not Date.TryParse("01/01/" + qtxtBxYr.Text, yearStart) Then
+            Me.Enabled = True                                                'Unfreezes screen
+            Exit Sub
+        End If
+        Dim RequestedEnd As String = yearStart.Year.ToString() + variable.Substring(3, 6) 'Prepare the end date that was clicked on by adding the year from the page to the row end date obtained from the grid
 
         ' DateFound and PayrollNumberTable are read right after this call, so the time-4 reply
         ' must already have been handled when it returns.
