@@ -171,7 +171,11 @@ Public Class ucBM0400
             sbResult.Append(.qcmbMode.SelectedValue.ToString)
 
             '3. SSN mask               char(1) 
-            sbResult.Append(.qcmbBxSsnMask.SelectedItem)
+            If .qcmbBxSsnMask.SelectedIndex = 0 Then
+                sbResult.Append(" ")
+            Else
+                sbResult.Append(.qcmbBxSsnMask.SelectedItem)
+            End If
 
             '4. Election Date         char(8) ccyymmdd    
             sbResult.Append(getCCYYMMDDStringFromDate(.qdtpElectionDate.DateOnScreen))
