@@ -24,8 +24,8 @@ Partial Public Class ucBMI010
       ' Only the first 8 characters of the key are compared. If several keys match, the last one
       ' wins.
       If CoreRoutines.GetFixedLengthString(Trim(user.Key), 8, CChar(Space(1)), True).Trim() = "BMINVC" Then
-        ' The stored value is trimmed, so it can be shorter than 70 characters.
-        userSecBMINVC = CoreRoutines.GetFixedLengthString(Trim(DirectCast(user.Value, QSSCUSTM.USERSEC256).Parms), 70, CChar(Space(1)), True).Trim()
+        ' The stored value is trimmed and then padded back to 70 characters.
+        userSecBMINVC = CoreRoutines.GetFixedLengthString(Trim(DirectCast(user.Value, QSSCUSTM.USERSEC256).Parms), 70, CChar(Space(1)), True).Trim().PadRight(70)
       End If
     Next
 
@@ -34,16 +34,18 @@ Partial Public Class ucBMI010
 
   Private Sub ProcessACTRCVDepartment(ByVal sender As Object, ByRef MH As TELTANORSocketProxy.MessageHeaderNET, ByVal strInfo As String, ByVal ServerReqStatus As TELTANORSocketProxy.ServerRequestStatus)
 
-    ' Status "03" unhooks and still reads the records. "04" unhooks and stops without reading. For
-    ' any other status the handler stays attached.
+    ' Status "04" unhooks both handlers and stops without reading. Any other status unhooks both
+    ' handlers and still reads the records.
     Select Case MH.strStatus
-      Case "03"
-        RemoveHandler EntryPoint._HRSCB.NotifyReceiveComplete, AddressOf ProcessACTRCVDepartment
       Case "04"
         RemoveHandler EntryPoint._HRSCB.NotifyReceiveComplete, AddressOf ProcessACTRCVDepartment
+        RemoveHandler EntryPoint._HRSCB.NotifyServerTimeout, AddressOf HandleTimeoutDept
         _IsProcessing = False
         _IsSearching = False
         Return
+      Case Else
+        RemoveHandler EntryPoint._HRSCB.NotifyReceiveComplete, AddressOf ProcessACTRCVDepartment
+        RemoveHandler EntryPoint._HRSCB.NotifyServerTimeout, AddressOf HandleTimeoutDept
     End Select
 
     Dim rcRecords As String() = EntryPoint._HRSCB.Records
