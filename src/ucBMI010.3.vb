@@ -69,12 +69,12 @@ Partial Public Class ucBMI010
             ' Substring(9, 3) is "APR". Val of blank text is 0, which gives -2, and that is raised
             ' to 1, so a blank first month is sent as "JAN".
             intPos = CInt((Val(frmReport.BMI010.qtbMonthYear1.Text.ToString) - 1) * 3 + 1)
-            If intPos < 1 Then intPos = 1
+            If intPos < 1 Or intPos > strMonths.Length - 2 Then intPos = 1
             .Append(GetFixedLengthString(strMonths.Substring(intPos - 1, 3), 3, " "c, True))
             intPos = CInt((Val(frmReport.BMI010.qtbMonthYear3.Text) - 1) * 3 + 1)
-            ' The second month is optional. When it is blank or below 1, the field is sent as
+            ' The second month is optional. When it is blank, below 1 or above 12, the field is sent as
             ' three spaces so the later fields keep their offsets.
-            If intPos < 1 Or frmReport.BMI010.qtbMonthYear3.Text.Length = 0 Then
+            If intPos < 1 Or intPos > strMonths.Length - 2 Or frmReport.BMI010.qtbMonthYear3.Text.Length = 0 Then
                 .Append(" "c, 3)
             Else
                 .Append(GetFixedLengthString(strMonths.Substring(intPos - 1, 3), 3, " "c, True))
