@@ -33,45 +33,53 @@ Partial Public Class ucBMI010
                 CreateEndDate &= MonthFromAbbr(MonthCycles(11).MonthAbbr).ToString.PadLeft(2, "0"c)
                 CreateEndDate &= MonthCycles(11).EndDay.ToString.PadLeft(2, "0"c)
             Case "SA"
-                If MonthFromAbbr(MonthCycles(11).MonthAbbr) < MonthFromAbbr(MonthCycles(0).MonthAbbr) Then
-                    CreateEndDate = String.Format("{0:0000}", Val(StartDate.Substring(0, 4)) + 1)
-                Else
-                    CreateEndDate = String.Format("{0:0000}", Val(StartDate.Substring(0, 4)))
-                End If
-
                 For y = 0 To 11
-                    If MonthCycles(y).StartDay = frmReport.BMI010.qtbMonthYear1.Text Then Exit For
+                    If Val(MonthCycles(y).StartDay) = Val(StartDate.Substring(4, 2)) Then Exit For
                 Next
-                ' The half-year ends five entries after the start month found in qtbMonthYear1, so
-                ' that month must be entry 0 to 6. Entry 0 gives entry 5, the sixth month.
-                CreateEndDate &= MonthFromAbbr(MonthCycles(y + 5).MonthAbbr).ToString.PadLeft(2, "0"c)
-                CreateEndDate &= MonthCycles(y + 5).EndDay
+                ' The end year is one more when the period's end month comes before its start month.
+                If MonthFromAbbr(MonthCycles((y + 5) Mod 12).MonthAbbr) < MonthFromAbbr(MonthCycles(y).MonthAbbr) Then
+                    CreateEndDate = String.Format("{0:0000}", Val(StartDate.Substring(0, 4)) + 1)
+                Else
+                    CreateEndDate = String.Format("{0:0000}", Val(StartDate.Substring(0, 4)))
+                End If
+
+                ' The half-year ends five entries after the start month, counted round the year.
+                ' Entry 0 gives entry 5, the sixth month.
+                CreateEndDate &= MonthFromAbbr(MonthCycles((y + 5) Mod 12).MonthAbbr).ToString.PadLeft(2, "0"c)
+                CreateEndDate &= MonthCycles((y + 5) Mod 12).EndDay
             Case "QT"
-                If MonthFromAbbr(MonthCycles(11).MonthAbbr) < MonthFromAbbr(MonthCycles(0).MonthAbbr) Then
+                For y = 0 To 11
+                    If Val(MonthCycles(y).StartDay) = Val(StartDate.Substring(4, 2)) Then Exit For
+                Next
+                If MonthFromAbbr(MonthCycles((y + 2) Mod 12).MonthAbbr) < MonthFromAbbr(MonthCycles(y).MonthAbbr) Then
                     CreateEndDate = String.Format("{0:0000}", Val(StartDate.Substring(0, 4)) + 1)
                 Else
                     CreateEndDate = String.Format("{0:0000}", Val(StartDate.Substring(0, 4)))
                 End If
 
-                ' The month digits of StartDate index MonthCycles directly, so here they must be 0
-                ' to 10.
-                CreateEndDate &= MonthFromAbbr(MonthCycles(CInt(Val(StartDate.Substring(4, 2)) + 1)).MonthAbbr).ToString.PadLeft(2, "0"c)
-                CreateEndDate &= MonthCycles(CInt(Val(StartDate.Substring(4, 2)) + 1)).EndDay.ToString.PadLeft(2, "0"c)
+                ' The quarter ends two entries after the entry whose StartDay matches the month
+                ' digits of StartDate, counted round the year.
+                CreateEndDate &= MonthFromAbbr(MonthCycles((y + 2) Mod 12).MonthAbbr).ToString.PadLeft(2, "0"c)
+                CreateEndDate &= MonthCycles((y + 2) Mod 12).EndDay.ToString.PadLeft(2, "0"c)
             Case "BM"
-                If MonthFromAbbr(MonthCycles(11).MonthAbbr) < MonthFromAbbr(MonthCycles(0).MonthAbbr) Then
+                For y = 0 To 11
+                    If Val(MonthCycles(y).StartDay) = Val(StartDate.Substring(4, 2)) Then Exit For
+                Next
+                If MonthFromAbbr(MonthCycles((y + 1) Mod 12).MonthAbbr) < MonthFromAbbr(MonthCycles(y).MonthAbbr) Then
                     CreateEndDate = String.Format("{0:0000}", Val(StartDate.Substring(0, 4)) + 1)
                 Else
                     CreateEndDate = String.Format("{0:0000}", Val(StartDate.Substring(0, 4)))
                 End If
 
-                ' Here the month digits of StartDate must be 0 to 11.
-                CreateEndDate &= MonthFromAbbr(MonthCycles(CInt(Val(StartDate.Substring(4, 2)))).MonthAbbr).ToString.PadLeft(2, "0"c)
-                CreateEndDate &= MonthCycles(CInt(Val(StartDate.Substring(4, 2)))).EndDay.ToString.PadLeft(2, "0"c)
+                ' Here the period ends one entry after the entry matching the month digits of StartDate,
+                ' counted round the year.
+                CreateEndDate &= MonthFromAbbr(MonthCycles((y + 1) Mod 12).MonthAbbr).ToString.PadLeft(2, "0"c)
+                CreateEndDate &= MonthCycles((y + 1) Mod 12).EndDay.ToString.PadLeft(2, "0"c)
             Case "MO"
                 CreateEndDate = String.Format("{0:0000}", Val(StartDate.Substring(0, 4)))
-                ' A month of 1 to 11 uses that month with the end day of entry y found above. An
+                ' A month of 1 to 12 uses that month with the end day of entry y found above. An
                 ' empty box falls back to the month in qtbMonthYear1.
-                If Val(frmReport.BMI010.qtbMonthYear3.Text) > 0 And Val(frmReport.BMI010.qtbMonthYear3.Text) < 12 Then
+                If Val(frmReport.BMI010.qtbMonthYear3.Text) > 0 And Val(frmReport.BMI010.qtbMonthYear3.Text) < 13 Then
                     CreateEndDate &= frmReport.BMI010.qtbMonthYear3.Text.PadLeft(2, "0"c)
                     CreateEndDate &= MonthCycles(y).EndDay
                 Else

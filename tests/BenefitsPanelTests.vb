@@ -336,6 +336,13 @@ Public Class BenefitsPanelTests
                  p.qtbMonthYear2.Text = "24"
              End Sub)
         Assert.Contains("20240701", PanelSteps.Submit(F, report))
+        ' In the stand-in's July fiscal year, a quarter from January ends in March of the same year.
+        F.Ui(Sub()
+                 p.qcbInvCycle1.SelectedIndex = 2
+                 p.qtbMonthYear1.Text = "01"
+                 p.qtbMonthYear2.Text = "25"
+             End Sub)
+        Assert.Contains("QT2025010120250331", PanelSteps.Submit(F, report))
         PanelSteps.Close(F, report)
     End Sub
 
