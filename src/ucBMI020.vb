@@ -46,7 +46,7 @@ Public Class ucBMI020
 
         Dim nRecords() As String
 
-        ' Only status 03 and 04 detach this handler. Any status other than 04 goes on to read
+        ' Every status detaches this handler. Any status other than 04 goes on to read
         ' whatever records were cached.
         Select Case MH.strStatus
             Case "03"			'RECORDS AVAILABLE
@@ -57,7 +57,7 @@ Public Class ucBMI020
                 _IsSearching = False
                 Exit Sub
             Case Else			'ERROR STATUS
-
+                RemoveHandler _HRSCB.NotifyReceiveComplete, New HRSocketCallBack.NotifyReceiveCompleteEventHandler(AddressOf ProcessACTRCVTerms)
         End Select
 
 
@@ -601,7 +601,7 @@ Exit_Function:
         GLLookupWrapper.UserYR = TELTANORClass.UserYear
         GLLookupWrapper.UserSite = TELTANORClass.UserSite
 
-        GLLookupWrapper.DATAName = "AccountEntryList" & (TELTANORClass.UserDiNo & TELTANORClass.UserYear)
+        GLLookupWrapper.DATAName = qacCreditAccount.DataName
 
         Dim nReturn As Integer
         nReturn = GLLookupWrapper.InitLookup
@@ -659,7 +659,7 @@ exitme:
     End Sub
     Private Sub UpdateClipText(ByVal clipText As String)
 
-        qacCreditAccount.ClipText = GLLookupWrapper.AccountReturned
+        qacCreditAccount.ClipText = clipText
 
     End Sub
 
@@ -685,8 +685,7 @@ exitme:
             .AcctTitle = Districtin.AcctTitle
             .AllowLookUp = True
             ' District and year are zero-padded to two digits each. For example, district 5 and
-            ' year 24 give "AccountEntryList0524". LaunchAccountLookup joins the same values
-            ' without padding.
+            ' year 24 give "AccountEntryList0524". LaunchAccountLookup uses this same name.
             .DataName = "AccountEntryList" & String.Format("{0:00}", CInt(Districtin.No)) & String.Format("{0:00}", CInt(TELTANORClass.UserYear))
 
             .Setup()
