@@ -195,7 +195,7 @@ Public Class ucDE6SUB
                     End If
                 End If
             Next
-            If .Items.Count = 0 Then .Items.Add(TELTANORClass.UserDiNo & " - " & holdLDistrictName)
+            If .Items.Count = 1 Then .Items.Add(TELTANORClass.UserDiNo & " - " & holdLDistrictName)
 
             Dim lnIndex As Integer
             lnIndex = -1
@@ -374,7 +374,7 @@ Public Class ucDE6SUB
         mskSSN5.Text = ""
         qtxtTaxYear.Text = ""
         qcmbWorkSite.SelectedIndex = 0
-        qtxtFiscalYear.Text = ""
+        qtxtFiscalYear.Text = TELTANORClass.UserYear
         qdtpControlDate.ClearDate()
 
 
