@@ -195,7 +195,7 @@ Public Class ucDE9PRE
                 End If
             Next
 
-            If .Items.Count = 0 Then
+            If .Items.Count = 1 Then
                 .Items.Add(TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo & " - " & holdLDistrictName)
             End If
 
