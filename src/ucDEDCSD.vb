@@ -132,19 +132,19 @@ Public Class ucDEDCSD
                     refDistrictRow = refDistrictTable.NewRow()
                     refDistrictRow(0) = arrayDisName(counter)
                     refDistrictTable.Rows.Add(refDistrictRow)
-                ElseIf qcmbBxAction.SelectedIndex = 2 And ((arrayDisName(counter).Substring(0, 2)) >= startNum And (arrayDisName(counter).Substring(0, 2)) <= endNum) Then
+                ElseIf qcmbBxAction.SelectedIndex = 2 AndAlso qcmbBxFrom.SelectedIndex > 0 AndAlso qcmbBxTo.SelectedIndex > 0 AndAlso (DisNameNum(arrayDisName(counter)) >= CInt(startNum) And DisNameNum(arrayDisName(counter)) <= CInt(endNum)) Then
                     If qcmbBxFrom.SelectedIndex > 0 And qcmbBxTo.SelectedIndex > 0 Then
                         refDistrictRow = refDistrictTable.NewRow()
                         refDistrictRow(0) = arrayDisName(counter)
                         refDistrictTable.Rows.Add(refDistrictRow)
                     End If
-                ElseIf qcmbBxAction.SelectedIndex = 3 And ((arrayDisName(counter).Substring(0, 2)) < startNum Or (arrayDisName(counter).Substring(0, 2)) > endNum) Then
+                ElseIf qcmbBxAction.SelectedIndex = 3 AndAlso qcmbBxFrom.SelectedIndex > 0 AndAlso qcmbBxTo.SelectedIndex > 0 AndAlso (DisNameNum(arrayDisName(counter)) < CInt(startNum) Or DisNameNum(arrayDisName(counter)) > CInt(endNum)) Then
                     If qcmbBxFrom.SelectedIndex > 0 And qcmbBxTo.SelectedIndex > 0 Then
                         refDistrictRow = refDistrictTable.NewRow()
                         refDistrictRow(0) = arrayDisName(counter)
                         refDistrictTable.Rows.Add(refDistrictRow)
                     End If
-                ElseIf qcmbBxAction.SelectedIndex = 4 And (arrayDisName(counter).Substring(0, 2) = TELTANORNetBase.TELTANORClass.UserDiNo) Then
+                ElseIf qcmbBxAction.SelectedIndex = 4 AndAlso (DisNameNum(arrayDisName(counter)) = CInt(TELTANORNetBase.TELTANORClass.UserDiNo)) Then
                     refDistrictRow = refDistrictTable.NewRow()
                     refDistrictRow(0) = arrayDisName(counter)
                     refDistrictTable.Rows.Add(refDistrictRow)
@@ -155,6 +155,10 @@ Public Class ucDEDCSD
         qgrdNtDistrict.DataSource = refDistrictTable
         qgrdNtDistrict.Columns(0).Width = 280
     End Sub
+
+    Private Function DisNameNum(ByVal disName As String) As Integer
+        Return CInt(disName.Substring(0, disName.IndexOf(" - ")))
+    End Function
 
     Private Sub PopulateDisNo()
         Dim counter As Integer = 0
