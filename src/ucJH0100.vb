@@ -257,8 +257,8 @@ Public Class ucJH0100
 
     Public Sub ClearField()
         qcmbFormat.SelectedValue = "      "
-        qcmbInactive.SelectedIndex = 0
-        qcmbSortOrder.SelectedValue = 0
+        qcmbInactive.SelectedIndex = 1
+        qcmbSortOrder.SelectedIndex = 0
         qchkInclTerm.Checked = False
         qtxtBxRpTitle.Clear()
         qtxtFromYear.Clear()

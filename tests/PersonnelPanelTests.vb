@@ -193,6 +193,14 @@ Public Class PersonnelPanelTests
                  p.qcmbFormat.SelectedIndex = p.qcmbFormat.FindString("0002")
              End Sub)
         Assert.Contains("0002  ", PanelSteps.Submit(F, report))
+        F.Ui(Sub()
+                 report.tlStrpBttnClear.PerformClick()
+                 p.qcmbFormat.Focus()
+                 p.qcmbFormat.SelectedIndex = p.qcmbFormat.FindString("0002")
+             End Sub)
+        ' A cleared panel sends what a fresh one does: no sort order, inactive formats left out.
+        Assert.Equal({"No", " "}, F.Ui(Function() {p.qcmbInactive.Text, p.qcmbSortOrder.Text}))
+        Assert.Matches("0002 {40}. {8} NO ", PanelSteps.Submit(F, report))
         PanelSteps.Close(F, report)
     End Sub
 
