@@ -66,6 +66,7 @@ Public Class ucMFDistrict
                     Me.Width = qcmbSSNDi10.Left + qcmbSSNDi10.Width + 1
                 Case Else
                     _Count = 10
+                    Me.Width = qcmbSSNDi10.Left + qcmbSSNDi10.Width + 1
 
             End Select
 
@@ -232,7 +233,7 @@ Public Class ucMFDistrict
         Next
 
 
-        If qcmbSSNDi1.Items.Count = 0 Then
+        If qcmbSSNDi1.Items.Count <= 1 Then
             qcmbSSNDi1.Items.Add(TELTANORNetBase.TELTANORClass.UserDiNo & " - " & holdLDistrictName)
             qcmbSSNDi2.Items.Add(TELTANORNetBase.TELTANORClass.UserDiNo & " - " & holdLDistrictName)
             qcmbSSNDi3.Items.Add(TELTANORNetBase.TELTANORClass.UserDiNo & " - " & holdLDistrictName)
