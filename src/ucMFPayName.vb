@@ -47,6 +47,7 @@ Public Class ucMFPayName
                     Me.Width = qtbCode5.Left + qtbCode5.Width + 1
                 Case Else
                     _Count = 10
+                    Me.Width = qtbCode5.Left + qtbCode5.Width + 1
             End Select
 
 
