@@ -28,7 +28,7 @@ Public Class ucMFPayType
         End Get
         Set(value As Integer)
             ' _Count is stored before validation, so an out-of-range value is replaced by 10
-            ' below. The Width is then left unchanged for that value.
+            ' below. The Width is then set as for ten boxes.
             _Count = value
             ' Select Case 
             Select Case value
@@ -56,6 +56,7 @@ Public Class ucMFPayType
                     Me.Width = Me.qtbCode10.Left + Me.qtbCode10.Width + 1
                 Case Else
                     _Count = 10
+                    Me.Width = Me.qtbCode10.Left + Me.qtbCode10.Width + 1
             End Select
             ' From here on, any error in the show/hide loops is skipped and the loop continues.
             On Error Resume Next
@@ -239,7 +240,7 @@ Public Class ucMFPayType
                 .Show()
             End With
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message, _lblPayType, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         End Try
 
     End Sub
