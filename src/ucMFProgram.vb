@@ -69,6 +69,7 @@ Public Class ucMFProgram
                     Me.Width = Me.qtbCode10.Left + Me.qtbCode10.Width + 1
                 Case Else
                     _Count = 10
+                    Me.Width = Me.qtbCode10.Left + Me.qtbCode10.Width + 1
             End Select
 
             On Error Resume Next 'Suppress errors 
