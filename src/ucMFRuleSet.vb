@@ -48,7 +48,7 @@ Public Class ucMFRuleSet
         End Get
         Set(ByVal value As Integer)
             ' Count 3 gives a width of 280 + 72 + 1 = 353, ending just past the third box. Values
-            ' outside 1 to 10 store 10 but leave the width unchanged.
+            ' outside 1 to 10 store 10 and take the width of ten boxes.
             _Count = value
             Select Case value
                 Case 1
@@ -73,6 +73,7 @@ Public Class ucMFRuleSet
                     Me.Width = qtbCode10.Left + qtbCode10.Width + 1
                 Case Else
                     _Count = 10
+                    Me.Width = qtbCode10.Left + qtbCode10.Width + 1
             End Select
             On Error Resume Next
             If value <= 0 OrElse value > 10 Then
@@ -227,6 +228,7 @@ Public Class ucMFRuleSet
             Dim tbName As String = "qtbCode" & i.ToString
             If Me.Controls.ContainsKey(tbName) Then
                 Dim qtb As Controls.TELTANORTextBox = CType(Me.Controls(tbName), Controls.TELTANORTextBox)
+                s(i - 1) = qtb.Text
             End If
         Next
     End Sub
@@ -261,6 +263,7 @@ Public Class ucMFRuleSet
                 ._frmReport = frmReport
                 ._UCRuleSet = Me
                 .ShowDialog()
+                .Dispose()
             End With
             ' Runs only after the dialog closes. With no parent form the check throws, and the
             ' Catch swallows it.
