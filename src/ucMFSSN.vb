@@ -30,8 +30,8 @@ Public Class ucMFSSN
 
             'to eliminate the blue highlight when you change the value
             Me.Height = 54
-            ' Only 1 to 10, 15 and 20 resize the control. Any other value is stored as 10 and
-            ' keeps the earlier width. For 3 boxes the width is 288 + 94 + 1 = 383.
+            ' Only 15 and 20 add rows. Any value other than 1 to 10, 15 and 20 is stored as 10 and
+            ' takes the width of ten boxes. For 3 boxes the width is 288 + 94 + 1 = 383.
             Select Case value
                 Case 1
                     Me.Width = qtxtSSN1.Left + qtxtSSN1.Width + 1
@@ -63,6 +63,7 @@ Public Class ucMFSSN
                     Me.Height = 103
                 Case Else
                     _Count = 10
+                    Me.Width = qtxtSSN10.Left + qtxtSSN10.Width + 1
             End Select
 
             On Error Resume Next
@@ -97,7 +98,7 @@ Public Class ucMFSSN
     End Property
 
     <System.ComponentModel.Browsable(True)> _
-    <System.ComponentModel.DefaultValue(10)> _
+    <System.ComponentModel.DefaultValue(1)> _
     <System.ComponentModel.Category("Custom")> _
     Public Property SSNType() As Integer
         Get
