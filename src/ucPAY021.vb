@@ -180,7 +180,7 @@ Public Class ucPay021
             MasterFileLookup.Show()
 
         Catch ex As Exception
-
+            MessageBox.Show("Unable to open the lookup: " & ex.Message)
         End Try
     End Sub
 
@@ -201,7 +201,7 @@ Public Class ucPay021
             MasterFileLookup.Show()
 
         Catch ex As Exception
-
+            MessageBox.Show("Unable to open the lookup: " & ex.Message)
         End Try
     End Sub
 
@@ -222,7 +222,7 @@ Public Class ucPay021
             MasterFileLookup.Show()
 
         Catch ex As Exception
-
+            MessageBox.Show("Unable to open the lookup: " & ex.Message)
         End Try
     End Sub
 
@@ -243,7 +243,7 @@ Public Class ucPay021
             MasterFileLookup.Show()
 
         Catch ex As Exception
-
+            MessageBox.Show("Unable to open the lookup: " & ex.Message)
         End Try
     End Sub
 
