@@ -149,6 +149,8 @@ Partial Public Class ucPAY328
             resp1.ShowDialog()
         Catch ex As Exception
 
+        Finally
+            resp1.Dispose()
         End Try
     End Sub
 
