@@ -634,6 +634,7 @@ Public Class ucPAY329
     ''' </summary>
     Public Sub ClearField()
         qtxtBxRpTitle.Text = ""
+        qcmbBxSsnMask.SelectedIndex = 0
         If usersecBNRQST.Substring(0, 2) <> "  " Then
             qtxtFileMnemonic.Text = usersecBNRQST.Substring(0, 2)
         Else
@@ -651,7 +652,6 @@ Public Class ucPAY329
         qtxtHistoryFrom.Text = ""
         qtxtHistoryTo.Text = ""
         qcmbInterpretDate.SelectedIndex = 0
-        qcmbBxSsnMask.SelectedIndex = 0
         qcmbIncludeTransfers.SelectedIndex = 0
         qcmbSSNDi1.SelectedIndex = intLogonDist
         qcmbSSNDi2.SelectedIndex = intLogonDist
@@ -751,10 +751,11 @@ Public Class ucPAY329
                 ' third name is read from characters 17 to 24.
                 Dim max As Integer = CInt(MH.strNum_Recs)
                 ' Only 112 names fit the grid; the rest are dropped and the click handler warns.
-                If max > 112 Then
+                If _intFilesFound + max > 112 Then
                     _booFilesFound112 = True
-                    max = 112
+                    max = 112 - _intFilesFound
                 End If
+                _intFilesFound += max
                 ' Fills left to right and wraps after column 6, so the 8th name lands in row 1,
                 ' column 0. Row and column carry over between "02" messages.
                 For countRow = 1 To max
@@ -770,10 +771,12 @@ Public Class ucPAY329
             Case "03"
                 ' Unhooking here keeps a later listing from also running this handler.
                 RemoveHandler EntryPoint._HRSCB.NotifyProcessCommand, AddressOf ProcessFiles
+                RemoveHandler EntryPoint._HRSCB.NotifyServerTimeout, AddressOf HandleTimeout
                 _IsProcessing = False
                 _IsSearching = False
             Case "04"
                 RemoveHandler EntryPoint._HRSCB.NotifyProcessCommand, AddressOf ProcessFiles
+                RemoveHandler EntryPoint._HRSCB.NotifyServerTimeout, AddressOf HandleTimeout
                 MessageBox.Show(strInfo, "RalviDor")
                 _IsProcessing = False
                 _IsSearching = False

@@ -452,6 +452,17 @@ Public Class PayrollPanelTests
     End Sub
 
     <Fact>
+    Public Sub Pay329ClearKeepsTheUsersDefaultSsnMask()
+        Dim report As frmReport = Open("PAY329LD", "PAY329")
+        F.Ui(Sub()
+                 report.PAY329.qcmbBxSsnMask.SelectedIndex = 0
+                 report.tlStrpBttnClear.PerformClick()
+             End Sub)
+        Assert.Equal("L", F.Ui(Function() report.PAY329.qcmbBxSsnMask.Text))
+        Close(report)
+    End Sub
+
+    <Fact>
     Public Sub Pay021SendsTheTitleAndCodes()
         Dim report As frmReport = Open("pay021", "PAY021", False)
         Dim job As String = Submit(report, Sub()
