@@ -108,7 +108,7 @@ Public Class ucPAY698
         qtxtBxRpTitle.Text = ""
         qdtpFromDate.ClearDate()
         qdtpToDate.ClearDate()
-        qcmbMode.SelectedValue = "N"
+        qcmbMode.SelectedValue = "A"
         UcMFPayName1.ClearField()
         UcMFVolDed1.ClearField()
         qcmbSSNMask.SelectedIndex = 0
