@@ -134,7 +134,7 @@ Public Class ucPPR901
 
     Private Sub qcmbReportType_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles qcmbMode.Validated
         If qcmbMode.SelectedValue Is Nothing Then
-            qcmbMode.SelectedValue = "A"
+            qcmbMode.SelectedValue = "N"
         End If
     End Sub
 End Class
