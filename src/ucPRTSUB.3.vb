@@ -111,7 +111,7 @@ Partial Public Class ucPRTSUB
 
         ' Positions 5 and 6 hold the file mnemonic, so position 6 is both its second letter and
         ' the lowercase override flag read above.
-        If Mid(_usersecPRTSUB, 5, 2) <> "  " Then
+        If Mid(_usersecPRTSUB, 5, 2).Trim() <> "" Then
             qtxtFileMnemonic.Text = Mid(_usersecPRTSUB, 5, 2)
         Else
             qtxtFileMnemonic.Text = "PA"
@@ -255,8 +255,8 @@ Partial Public Class ucPRTSUB
 
         Try 'account#
             Call LaunchAccountLookup() 'look up account
-        Catch
-
+        Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
 
