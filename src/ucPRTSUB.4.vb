@@ -9,6 +9,7 @@ Partial Public Class ucPRTSUB
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
