@@ -162,7 +162,7 @@ Partial Public Class ucPRTSUB
                 strMnemonic = ""
                 If CurrentDistRecord.AcFieldId(intCount).Trim <> "" Then
                     If dctMFieldMaster.ContainsKey(CurrentDistRecord.AcFieldId(intCount).Trim) Then
-                        With CType(dctMFieldMaster(CurrentDistRecord.AcFieldId(intCount)), Databases.GLDSYS.M_FIELD_MASTER)
+                        With CType(dctMFieldMaster(CurrentDistRecord.AcFieldId(intCount).Trim), Databases.GLDSYS.M_FIELD_MASTER)
                             strMnemonic = .FieldMnemonic
                         End With
                     End If
@@ -230,9 +230,9 @@ Partial Public Class ucPRTSUB
             .GlobalAccountClass.FldCount = CurrentDistRecord.AcNoFields
             Dim strDefault As String = ""
 
-            ' The loop runs from 0 through AcNoFields inclusive. Each field adds one "?" per
-            ' character to _strDefaultAcct, the default account that LoadGrid shows.
-            For cntFlds = 0 To CurrentDistRecord.AcNoFields
+            ' The loop runs over the AcNoFields fields. Each field adds one "?" per character to
+            ' _strDefaultAcct, the default account that LoadGrid shows.
+            For cntFlds = 0 To CurrentDistRecord.AcNoFields - 1
                 grdMain.GlobalAccountClass.FldLen(cntFlds) = CurrentDistRecord.AcFieldLen(cntFlds)
                 For cntChars = 1 To CurrentDistRecord.AcFieldLen(cntFlds)
                     _strDefaultAcct = _strDefaultAcct & "?"
@@ -390,7 +390,7 @@ Partial Public Class ucPRTSUB
 
         _IsSearching = True
 
-        ' These handlers are attached on every click. ProcessFiles detaches itself on status 03 or
+        ' These handlers are attached on every click. ProcessFiles detaches both on status 03 or
         ' 04, and HandleTimeout detaches both.
         AddHandler _HRSCB.NotifyProcessCommand, AddressOf ProcessFiles
         AddHandler _HRSCB.NotifyServerTimeout, AddressOf HandleTimeout
@@ -444,6 +444,7 @@ Partial Public Class ucPRTSUB
                 ' entry size. The grid is filled left to right and wraps to a new row after the
                 ' seventh column.
                 For iCount = 1 To iNumRecsInMessage
+                    If _intRowCount > 14 Then Exit For
                     qgrdFiles.SetCellValue(_intColCount, _intRowCount, Mid(strInfo, iPos, iRepeatSections))
                     iPos = iPos + iRepeatSections
                     _intColCount += 1
@@ -456,12 +457,14 @@ Partial Public Class ucPRTSUB
             Case "03" 'Last message
 
                 RemoveHandler _HRSCB.NotifyProcessCommand, AddressOf ProcessFiles
+                RemoveHandler _HRSCB.NotifyServerTimeout, AddressOf HandleTimeout
                 _IsProcessing = False
                 _IsSearching = False
 
                 Exit Select
             Case "04" 'Error occured on server
                 RemoveHandler _HRSCB.NotifyProcessCommand, AddressOf ProcessFiles
+                RemoveHandler _HRSCB.NotifyServerTimeout, AddressOf HandleTimeout
                 MessageBox.Show(strInfo, "RalviDor")
 
                 _IsProcessing = False
@@ -580,7 +583,7 @@ Partial Public Class ucPRTSUB
 
     Private Sub qtxtRetroPct1_Leave(sender As Object, e As EventArgs) Handles qtxtRetroPct1.Leave
 
-        If qtxtRetroPct1.Text.Trim <> "" Then
+        If IsNumeric(qtxtRetroPct1.Text.Trim) Then
             ' Reformats to 2 decimal places on leave, with no leading zero and no grouping.
             qtxtRetroPct1.Text = FormatNumber(CDbl(qtxtRetroPct1.Text), 2, vbFalse, vbFalse, vbUseDefault)
         End If
