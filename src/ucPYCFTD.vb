@@ -7,6 +7,8 @@ Public Class ucPYCFTD
 
 
     Private holdLDistrictName As String
+    ' The district selected on load, which ClearField restores.
+    Private holdDistIndex As Integer
 
     ''' Flag to check if we are still sending a request to the RX environment
     Private _IsSearching As Boolean = False
@@ -31,6 +33,7 @@ Public Class ucPYCFTD
         ' Changed to not take in data from master file
         LoadHardCodedDropDowns()
         LoadDistrictDropdown()
+        holdDistIndex = qcmbDistrict.SelectedIndex
 
         ' This must run after LoadHardCodedDropDowns, because it selects "R" in the bound list.
         ProcessUsersec()
@@ -250,11 +253,11 @@ Public Class ucPYCFTD
 
     Public Sub ClearField()
 
-        qcmbDistrict.SelectedItem = 0
+        qcmbDistrict.SelectedIndex = holdDistIndex
         qchckBxTerm.Checked = False
         qdateDateFrom.ClearDate()
         qdateDateTo.ClearDate()
-        qcmbBxReport.SelectedItem = 0
+        qcmbBxReport.SelectedValue = "R"
         qtxtBxRpTitle.Text = ""
 
     End Sub

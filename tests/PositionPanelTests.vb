@@ -430,6 +430,16 @@ Public Class PositionPanelTests
         PresetRoundTrip(report, p.qtxtBxRpTitle)
         Assert.Equal("CANCELED".PadRight(30) & "05" & "08012024" & Space(2) & "08152024" & Space(2) & "RY", Submit(report, "PYCFTD"))
         Assert.Contains("Date To may not be less than Date From", Refused(report, Sub() p.qdateDateTo.DateOnScreen = #7/1/2024#))
+        ' Clear puts back the user's district and report-only mode.
+        F.Ui(Sub()
+                 p.qcmbDistrict.SelectedIndex = 0
+                 p.qcmbBxReport.SelectedValue = "U"
+                 report.tlStrpBttnClear.PerformClick()
+                 p.qtxtBxRpTitle.Text = "CANCELED"
+                 p.qdateDateFrom.DateOnScreen = #8/1/2024#
+                 p.qdateDateTo.DateOnScreen = #8/15/2024#
+             End Sub)
+        Assert.Equal("CANCELED".PadRight(30) & "05" & "08012024" & Space(2) & "08152024" & Space(2) & "RN", Submit(report, "PYCFTD"))
         Close(report)
     End Sub
 
