@@ -360,7 +360,7 @@ Public Class ucPYREPT
         Dim index As Integer
 
         For index = 0 To _dtFieldData.Rows.Count - 1
-            If entry = _dtFieldData.Rows(index).Item("Mnemonic").ToString Then
+            If entry <> "" AndAlso entry = _dtFieldData.Rows(index).Item("Mnemonic").ToString Then
                 ' The code is the row's place in _dtFieldData plus one, not its Position column.
                 ' Rows are only added for non-blank field ids, so the two differ once a field is
                 ' skipped.
@@ -377,7 +377,7 @@ Public Class ucPYREPT
         Dim index As Integer
 
         For index = 0 To _dtFieldData.Rows.Count - 1
-            If entry = _dtFieldData.Rows(index).Item("Mnemonic").ToString Then
+            If entry <> "" AndAlso entry = _dtFieldData.Rows(index).Item("Mnemonic").ToString Then
                 ' Each range is 18 characters: the two-digit field code, then from and to, each 8
                 ' wide. From and to are first zero-filled to the field's own length, so "5" in a
                 ' length-3 field becomes "005". A mnemonic that matches no row gives 18 spaces.
@@ -519,7 +519,7 @@ Public Class ucPYREPT
                     ' dctMFieldMaster still gets a row, with a blank mnemonic.
                     If Not CurrentDistRecord.AcFieldId(index).Trim = "" Then
                         If dctMFieldMaster.ContainsKey(CurrentDistRecord.AcFieldId(index).Trim) Then
-                            Dim ifieldmaster As IMasterfileRetriever = dctMFieldMaster.Item(CurrentDistRecord.AcFieldId(index))
+                            Dim ifieldmaster As IMasterfileRetriever = dctMFieldMaster.Item(CurrentDistRecord.AcFieldId(index).Trim)
                             Dim fieldmaster As TELTANORSystem.Databases.GLDSYS.M_FIELD_MASTER = CType(ifieldmaster, TELTANORSystem.Databases.GLDSYS.M_FIELD_MASTER)
                             mnemonic = fieldmaster.FieldMnemonic
                         End If
@@ -589,7 +589,7 @@ Public Class ucPYREPT
 
         ' _strDefaultAcct gets one '?' for every character of every field. This matches the '?'
         ' fill character set for each field.
-        For intIndex = 0 To CurrentDistRecord.AcNoFields
+        For intIndex = 0 To CurrentDistRecord.AcNoFields - 1
             Me.grdMain.GlobalAccountClass.FldLen(intIndex) = CurrentDistRecord.AcFieldLen(intIndex)
             For intJndex = 1 To CurrentDistRecord.AcFieldLen(intIndex)
                 _strDefaultAcct = _strDefaultAcct & "?"
@@ -637,6 +637,7 @@ Public Class ucPYREPT
         Dim TextFont As Font = New Font("Courier New", 9)
         Dim MeasureString As SizeF = New SizeF()
         MeasureString = e.Graphics.MeasureString(grdMain.Columns(CAccount).HeaderText, TextFont)
+        TextFont.Dispose()
         ' 300 is the account column width set in FormatMainGrid. The column only grows when the
         ' header text is wider than that.
         If CInt(MeasureString.Width) > 300 Then
