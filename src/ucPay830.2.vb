@@ -58,7 +58,7 @@ Partial Public Class ucPay830
             If CoreRoutines.GetFixedLengthString(Trim(key.Key), 8, CChar(Space(1)), True).Trim = "PAY830SB" Then
                 ' The trailing Trim can shorten the value. Mid then returns an empty string, not
                 ' an error, for columns past its end.
-                userSecPAY830SB = CoreRoutines.GetFixedLengthString(Trim(CType(key.Value, USERSEC256).Parms), 70, CChar(Space(1)), True).Trim()
+                userSecPAY830SB = CoreRoutines.GetFixedLengthString(RTrim(CType(key.Value, USERSEC256).Parms), 70, CChar(Space(1)), True).TrimEnd()
                 Exit For
             End If
         Next
