@@ -163,10 +163,9 @@ Partial Public Class ucPay830
     End Function
 
     Private Sub qtxtEffectiveYear_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles qtxtEffectiveYear.KeyDown
-        ' Keys outside this list are suppressed. Digits from both key rows, backspace, delete, the
-        ' left and right arrows, and space get through.
+        ' Keys outside this list are suppressed, as are the top-row digits pressed with shift.
+        ' Digits from both key rows, backspace, delete, and the left and right arrows get through.
         If Not (e.KeyCode = System.Windows.Forms.Keys.Back Or _
-            e.KeyCode = System.Windows.Forms.Keys.Space Or _
             e.KeyCode = System.Windows.Forms.Keys.Delete Or _
             e.KeyCode = System.Windows.Forms.Keys.Left Or _
             e.KeyCode = System.Windows.Forms.Keys.Right Or _
@@ -189,7 +188,8 @@ Partial Public Class ucPay830
             e.KeyCode = System.Windows.Forms.Keys.D6 Or _
             e.KeyCode = System.Windows.Forms.Keys.D7 Or _
             e.KeyCode = System.Windows.Forms.Keys.D8 Or _
-            e.KeyCode = System.Windows.Forms.Keys.D9) _
+            e.KeyCode = System.Windows.Forms.Keys.D9) Or _
+            (e.Shift And e.KeyCode >= System.Windows.Forms.Keys.D0 And e.KeyCode <= System.Windows.Forms.Keys.D9) _
             Then e.SuppressKeyPress = True
     End Sub
 
