@@ -92,10 +92,13 @@ Partial Public Class ucPaysub
                 End If
             ElseIf qcmbBxAction.SelectedIndex = 3 And _
                 (arrayDisName(counter).Substring(0, 2) < startNum Or arrayDisName(counter).Substring(0, 2) > endNum) Then
-                ' For Exclude, the rebuild adds no rows, so the grid starts empty. Only
-                ' booInitialExcl is cleared.
+                ' For Exclude, the rebuild adds the districts outside the range and clears
+                ' booInitialExcl.
                 If qcmbBxFrom.SelectedIndex > 0 And qcmbBxTo.SelectedIndex > 0 Then
                     booInitialExcl = False
+                    nwDr = nwDt.NewRow
+                    nwDr(0) = arrayDisName(counter)
+                    nwDt.Rows.Add(nwDr)
                     'At initial display we are showing all districts for exclusion,
                     'Hence we need to remove the districts grid once user selects
                     'from and to options. Added part of fix to bug 2849.
@@ -286,6 +289,7 @@ Partial Public Class ucPaysub
                 qgrdNtPayroll.Columns(3).Width = 180
             End If
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
 

@@ -541,6 +541,21 @@ Public Class PayrollPanelTests
         Close(report)
     End Sub
 
+    ''' <summary>PAYSUB's Exclude From - To, chosen first, lists the districts outside the range.</summary>
+    <Fact>
+    Public Sub PaysubExcludeListsTheDistrictsOutsideTheRange()
+        Dim report As frmReport = Open("PAYSUB", "PAYSUB1")
+        Dim panel As ucPaysub = report.PAYSUB1
+        Dim listed As String = F.Ui(Function()
+                                        panel.qcmbBxAction.SelectedIndex = 3
+                                        panel.qcmbBxFrom.SelectedIndex = 1
+                                        panel.qcmbBxTo.SelectedIndex = 1
+                                        Return String.Join(",", CType(panel.qgrdNtDistrict.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0)).Substring(0, 2)))
+                                    End Function)
+        Assert.Equal("12", listed)
+        Close(report)
+    End Sub
+
     ''' <summary>An all-districts user may not check a report the list fixes to the selected district.</summary>
     <Fact>
     Public Sub PyrreqLoadsTheReprintableReportsOfTheId()
