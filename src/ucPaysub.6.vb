@@ -85,7 +85,7 @@ Partial Public Class ucPaysub
                         ' and each rptListShown entry needs at least 8 characters, or Substring
                         ' throws.
                         For counter = 0 To rowCount - 1
-                            If Not .Item(0, counter).Value Is Nothing AndAlso CBool(.Item(0, counter).Value) = True Then
+                            If Not .Item(0, counter).Value Is Nothing AndAlso .Item(0, counter).Value.ToString <> "" AndAlso CBool(.Item(0, counter).Value) = True Then
 
                                 ' The report code is matched anywhere inside the first 8
                                 ' characters of the list entry, not only at its start.
@@ -144,6 +144,7 @@ Partial Public Class ucPaysub
                     selectRca320 = False
                     selectPay615 = False
                     selectPay232 = False
+                    selectPay520 = False
                     selectPay600 = False
                     selectSnapshot = False
 
