@@ -40,6 +40,11 @@ Partial Public Class ucPaysub
         ' first cell, so that cell must hold at least nine characters. Year "07" parses from
         ' "01/01/2007" to 2007, and a cell value "ABC123456" gives the key "2007123456". The year
         ' box keeps only 00 to 49, so the prefix lies between 2000 and 2049.
+        If qtxtBxYr.Text.Trim = "" Then
+            Me.Enabled = True
+            Me.ShowFYError("Please enter a FY between 0 and 49.")
+            Return
+        End If
         ReturnType = Date.Parse("01/01/20" + qtxtBxYr.Text).Year.ToString() + ReturnNumber.Substring(3, 6)
         GetServerData(ReturnType)
         qlblScheduleDisplayed.Text = ReturnNumber.Substring(3, 6)
@@ -191,7 +196,7 @@ Partial Public Class ucPaysub
             ' 49.
             strWork = qtxtBxYr.Text.Trim.PadLeft(2, "0")
             ' OK, AFAK length 2,num and range 0 - 49
-            If Not IsNumeric(strWork) Then
+            If Not Integer.TryParse(strWork, iWork) Then
                 Me.ShowFYError("Please enter a numeric FY")
                 qtxtBxYr.Clear()
                 ClearPayNames()
