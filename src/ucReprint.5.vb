@@ -162,6 +162,7 @@ Partial Public Class ucReprint
         ElseIf fromPage = 3 Then
             AddHandler _HRSCB.NotifyReceiveComplete, AddressOf ProcessPage3Retrieval
         End If
+        RemoveHandler _HRSCB.NotifyServerTimeout, AddressOf HandleTimeout
         AddHandler _HRSCB.NotifyServerTimeout, AddressOf HandleTimeout
         _HRSocketProxy.SendCommand(New ServerCommandInfo(_HRSocketProxy.TaskInfo, strCommand, strMajor, "00", "Y", strRetrieval))
         ' Pumps messages while waiting, so the UI keeps running until the callback or the timeout
@@ -345,6 +346,7 @@ Partial Public Class ucReprint
 
         ReDim rptDefaultFlagShown(rptsize)
         ReDim rptListShown(rptsize)
+        Dim rptDistFlagShown(rptsize) As String
 
         Dim Payroll2 As DataTable = New DataTable("Payroll2")
         Dim clm As DataColumn = New DataColumn("Reports")
@@ -358,12 +360,14 @@ Partial Public Class ucReprint
                 row.Item(0) = rptList(count - 1)
                 Payroll2.Rows.Add(row)
                 rptListShown(rowCount) = rptList(count - 1)
+                rptDistFlagShown(rowCount) = rptDefaultDistFlag(count - 1)
                 rowCount += 1
             ElseIf frmReport.selTree = "bnrreq" And rptBnFlag(count - 1) = "Y" Then
                 Dim row As DataRow = Payroll2.NewRow
                 row.Item(0) = rptList(count - 1)
                 Payroll2.Rows.Add(row)
                 rptListShown(rowCount) = rptList(count - 1)
+                rptDistFlagShown(rowCount) = rptDefaultDistFlag(count - 1)
                 rowCount += 1
             End If
         Next
@@ -393,10 +397,10 @@ Partial Public Class ucReprint
                 End If
                 ' "A" and "D" fix the district choice for that report and lock the cell. Otherwise
                 ' the default follows the user flag or the combo.
-                If rptDefaultDistFlag(count - 1) = "A" Then
+                If rptDistFlagShown(count - 1) = "A" Then
                     CType(qgrdNtPayrollList, DataGridView).Item(1, count - 1).Value = "All Districts"
                     CType(qgrdNtPayrollList, DataGridView).Item(1, count - 1).ReadOnly = True
-                ElseIf rptDefaultDistFlag(count - 1) = "D" Then
+                ElseIf rptDistFlagShown(count - 1) = "D" Then
                     CType(qgrdNtPayrollList, DataGridView).Item(1, count - 1).Value = "Selected District"
                     CType(qgrdNtPayrollList, DataGridView).Item(1, count - 1).ReadOnly = True
                 Else
