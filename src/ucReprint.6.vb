@@ -389,7 +389,7 @@ Partial Public Class ucReprint
         Next
     End Sub
 
-    Private Sub qgrdNtPayrollList_BeforeColumSort(ByVal ColumnNumber As Integer, ByVal Cancel As Boolean) Handles qgrdNtPayrollList.BeforeColumSort
+    Private Sub qgrdNtPayrollList_BeforeColumSort(ByVal ColumnNumber As Integer, ByRef Cancel As Boolean) Handles qgrdNtPayrollList.BeforeColumSort
         Cancel = True
     End Sub
 

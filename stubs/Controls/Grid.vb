@@ -40,7 +40,7 @@ Namespace TELTANORSystem.GUI.Controls
         End Enum
 
         ''' <summary>Raised when a column header is clicked, before the grid sorts by it.</summary>
-        Public Event BeforeColumSort(ByVal ColumnNumber As Integer, ByVal Cancel As Boolean)
+        Public Event BeforeColumSort(ByVal ColumnNumber As Integer, ByRef Cancel As Boolean)
 
         Private ReadOnly _accountClass As New TELTANORAccountClass
 
@@ -233,8 +233,9 @@ Namespace TELTANORSystem.GUI.Controls
         End Sub
 
         Protected Overrides Sub OnColumnHeaderMouseClick(ByVal e As DataGridViewCellMouseEventArgs)
-            RaiseEvent BeforeColumSort(e.ColumnIndex, False)
-            MyBase.OnColumnHeaderMouseClick(e)
+            Dim cancel As Boolean
+            RaiseEvent BeforeColumSort(e.ColumnIndex, cancel)
+            If Not cancel Then MyBase.OnColumnHeaderMouseClick(e)
         End Sub
 
 
