@@ -302,11 +302,11 @@ Partial Public Class ucpaf300
     End Sub
 
     ''' <summary>
-    ''' This tests the position in the list, not the run type code. Index 0 disables and clears the
-    ''' date range, and any other index enables it for entry.
+    ''' This tests the run type code, not the position in the list. Global Salary Change disables and
+    ''' clears the date range, and any other selection enables it for entry.
     ''' </summary>
     Private Sub qcmbSummaryLevel_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles qcmbRunType.SelectedIndexChanged
-        If qcmbRunType.SelectedIndex = 0 Then ' Global salary change
+        If qcmbRunType.SelectedIndex >= 0 AndAlso qcmbRunType.SelectedItem.ToString.StartsWith("1") Then ' Global salary change
             qdateTo.Enabled = False
             qdateTo.Editable = False
             qdateFrom.Enabled = False
