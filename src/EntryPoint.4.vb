@@ -21,7 +21,7 @@ Partial Module EntryPoint
             ' Command() is the whole raw command line, so this is a substring test. When it fails,
             ' strPgm stays "" and RunProgram is not assigned. The empty name then falls to Case
             ' Else, which requests the widest set of master files.
-            If Command().Contains("input-file") Then
+            If Command().Contains("input-file") AndAlso CmdLineDictionary.ContainsKey("input-file") Then
                 ' Lowered so the value matches the lowercase Case labels. For example, an argument
                 ' of "PAY500" selects the "pay500" case.
                 strPgm = TELTANORSystem.TELTANORNetBase.TELTANORGlobal.CmdLineDictionary("input-file").ToLower
