@@ -300,7 +300,7 @@ Partial Friend Module EntryPoint
 
         ' The blank row is added before the sort and the key, so it is ordered with the server
         ' rows and must not share a Value with any of them.
-        If CmdLineDictionary("input-file").ToLower = "pycsub" Then
+        If CmdLineDictionary.ContainsKey("input-file") AndAlso CmdLineDictionary("input-file").ToLower = "pycsub" Then
             _ReportCycleDataTable.Rows.Add(New Object() {" ", " ", "", ""})
         End If
         _ReportCycleDataTable.AcceptChanges()
