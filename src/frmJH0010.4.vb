@@ -48,6 +48,7 @@ Partial Public Class frmJH0010
             ' When nothing is found, the screen and the grid are left untouched.
             If booRecordFound = False Then
                 DisplayMsg("No records found for the entered Format")
+                booLoadingFormat = False
                 Exit Sub
             End If
 
@@ -106,6 +107,7 @@ Partial Public Class frmJH0010
 
         If booRecordFound = False Then
             DisplayMsg("Copy From format not found.")
+            booLoadingFormat = False
             Exit Sub
         End If
 

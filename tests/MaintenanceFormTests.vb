@@ -224,6 +224,24 @@ Public Class MaintenanceFormTests
     End Sub
 
     <Fact>
+    Public Sub Jh0010LooksUpAFieldNumberTypedAfterAFormatIsNotFound()
+        Dim form As frmJH0010 = Start(Of frmJH0010)("jh0010")
+        F.Ui(Sub()
+                 form.qtxtFormatID.Text = "0099"
+                 form.tlStrpBttnGetFormat.PerformClick()
+             End Sub)
+        Assert.Contains("No records found for the entered Format", F.StatusMessage(form))
+        Assert.Equal("PAY-RATE", F.Ui(Function()
+                                          Dim row As DataGridViewRow = form.qgrdFields.Rows(0)
+                                          form.qgrdFields.CurrentCell = row.Cells(0)
+                                          row.Cells(0).Value = "3"
+                                          form.qgrdFields.CurrentCell = row.Cells(2)
+                                          Return Trim(CStr(row.Cells(1).Value))
+                                      End Function))
+        F.Ui(Sub() form.Close())
+    End Sub
+
+    <Fact>
     Public Sub Jh0010RefusesAFormatWithoutIdOrDescriptionOrWithATakenId()
         Dim form As frmJH0010 = Start(Of frmJH0010)("jh0010")
         Dim before As Integer = StandIn.BackEnd.Table("PERPAY.PHST_M_DI_FORMAT").Count
