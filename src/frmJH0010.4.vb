@@ -352,7 +352,7 @@ Partial Public Class frmJH0010
                                             Case "D"
                                                 Me.qgrdFields.Item(3, intCurrentRow).Value = "D" & holdrecord.LineIdNo
                                             Case "F"
-                                                Me.qgrdFields.Item(3, intCurrentRow).Value = " " & holdrecord.LineIdNo
+                                                Me.qgrdFields.Item(3, intCurrentRow).Value = "F" & holdrecord.LineIdNo
                                         End Select
 
                                         'sets up the size
