@@ -144,9 +144,10 @@ Public Class ucXPIR10
             End If
             sbData.Append(.qcmbSort.SelectedValue.ToString())
             sbData.Append(.qcmbBxSsnMask.SelectedItem.ToString())
-            ' Each date takes 10 characters as MM/dd/yyyy.
-            sbData.Append(.qdtpPayDateFrom.DateOnScreen.ToString("MM/dd/yyyy"))
-            sbData.Append(.qdtpPayDateTo.DateOnScreen.ToString("MM/dd/yyyy"))
+            ' Each date takes 10 characters as MM/dd/yyyy. The slashes are quoted so they stay
+            ' literal under any culture.
+            sbData.Append(.qdtpPayDateFrom.DateOnScreen.ToString("MM'/'dd'/'yyyy"))
+            sbData.Append(.qdtpPayDateTo.DateOnScreen.ToString("MM'/'dd'/'yyyy"))
             sbData.Append(.UcMFSSN1.GetValuesAsString(True))
             sbData.Append(.qcmbReportType.SelectedValue.ToString())
         End With
