@@ -197,7 +197,7 @@ Public Module modGlobal
                 End If
             Next
             For i As Integer = 0 To .Items.Count - 1
-                If CStr(.Items(i)).Substring(0, 2) = TELTANORClass.UserDiNo Then
+                If CStr(.Items(i)).StartsWith(TELTANORClass.UserDiNo & " - ", System.StringComparison.Ordinal) Then
                     .SelectedIndex = i
                     Exit Sub
                 End If
