@@ -106,10 +106,9 @@ Partial Public Class ucACA100
         INValue = -1
         'allow default to set correct district that is logged onto rather than first in dropdown
         For I As Integer = 0 To cmbDistForRpts.Items.Count - 1
-            ' This compares only the first two characters of each entry with UserDiNo, so it
-            ' matches only when the district number in the entry text has exactly the length of
-            ' UserDiNo.
-            If CStr(cmbDistForRpts.Items.Item(I)).Substring(0, 2) = UserDiNo Then
+            ' This compares the district number before the " - " of each entry with UserDiNo, so
+            ' district numbers of any length match only their own entry.
+            If CStr(cmbDistForRpts.Items.Item(I)).StartsWith(UserDiNo & " - ", System.StringComparison.Ordinal) Then
                 cmbDistForRpts.SelectedIndex = I
                 INValue = I
                 _intholdlogongdistpos = I
@@ -122,7 +121,7 @@ Partial Public Class ucACA100
             cmbDistForRpts.Items.Add(UserDiNo & " - " & holdLDistrictName)
 
             For I As Integer = 0 To cmbDistForRpts.Items.Count - 1
-                If CStr(cmbDistForRpts.Items.Item(I)).Substring(0, 2) = UserDiNo Then
+                If CStr(cmbDistForRpts.Items.Item(I)).StartsWith(UserDiNo & " - ", System.StringComparison.Ordinal) Then
                     cmbDistForRpts.SelectedIndex = I
                     INValue = I
                     _intholdlogongdistpos = I
