@@ -41,7 +41,7 @@ Partial Public Class ucDED620
                 .SelectedIndex = .Items.IndexOf("All Districts")
             Else
                 For intPosInList As Int32 = 0 To .Items.Count - 1
-                    If CStr(.Items(intPosInList)).Substring(0, 2) = TELTANORClass.UserDiNo Then
+                    If CStr(.Items(intPosInList)).StartsWith(TELTANORClass.UserDiNo & " - ", System.StringComparison.Ordinal) Then
                         .SelectedIndex = intPosInList
                         Exit For
                     End If
