@@ -59,9 +59,9 @@ Public Class ucDED622
                 .SelectedIndex = 0
             Else
                 For intPosInList As Int32 = 0 To .Items.Count - 1
-                    ' The first two characters are the district number. If no item matches, the
+                    ' The text before " - " is the district number. If no item matches, the
                     ' selection is left as it was.
-                    If CStr(.Items(intPosInList)).Substring(0, 2) = TELTANORClass.UserDiNo Then
+                    If CStr(.Items(intPosInList)).StartsWith(TELTANORClass.UserDiNo & " - ", System.StringComparison.Ordinal) Then
                         .SelectedIndex = intPosInList
                         Exit Sub
                     End If
