@@ -142,10 +142,10 @@ Partial Public Class ucPAY328
                 If Not names.Contains(dist.No & " - " & dist.Name) Then names.Add(dist.No & " - " & dist.Name)
             End If
         Next
-        If Not names.Exists(Function(n) n.Substring(0, 2) = TELTANORClass.UserDiNo) Then
+        If Not names.Exists(Function(n) n.StartsWith(TELTANORClass.UserDiNo & " - ", System.StringComparison.Ordinal)) Then
             names.Add(TELTANORClass.UserDiNo & " - " & holdLDistrictName)
         End If
-        intLogonDist = If(frmReport.selTree = "pay328ld", names.FindIndex(Function(n) n.Substring(0, 2) = TELTANORClass.UserDiNo), 0)
+        intLogonDist = If(frmReport.selTree = "pay328ld", names.FindIndex(Function(n) n.StartsWith(TELTANORClass.UserDiNo & " - ", System.StringComparison.Ordinal)), 0)
         Dim lists As New List(Of TELTANORSystem.GUI.Controls.TELTANORComboBox) From {qcmbDistrict}
         For i As Integer = 1 To 10
             lists.Add(SSNDistrict(i))
