@@ -76,10 +76,9 @@ Partial Public Class ucPAY800
             ' selected.
             Dim intSelect As Integer = -1
             For intIndex As Integer = 0 To .Items.Count - 1
-                ' Items are matched on their first two characters, so this depends on district
-                ' numbers being two characters like UserDiNo. For example, "05 - North" matches
-                ' UserDiNo "05".
-                If CStr(.Items(intIndex)).Substring(0, 2) = TELTANORClass.UserDiNo Then
+                ' Items are matched on the district number before " - ". For example, "05 - North"
+                ' matches UserDiNo "05".
+                If CStr(.Items(intIndex)).StartsWith(TELTANORClass.UserDiNo & " - ", System.StringComparison.Ordinal) Then
                     .SelectedIndex = intIndex
                     intSelect = intIndex
                     Exit Sub
@@ -91,7 +90,7 @@ Partial Public Class ucPAY800
             If intSelect < 0 Then
                 .Items.Add(TELTANORClass.UserDiNo & " - " & holdLDistrictName)
                 For intIndex As Integer = 0 To .Items.Count - 1
-                    If CStr(.Items(intIndex)).Substring(0, 2) = TELTANORClass.UserDiNo Then
+                    If CStr(.Items(intIndex)).StartsWith(TELTANORClass.UserDiNo & " - ", System.StringComparison.Ordinal) Then
                         .SelectedIndex = intIndex
                         intSelect = intIndex
                         Exit Sub
