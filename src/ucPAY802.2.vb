@@ -98,10 +98,9 @@ Partial Public Class ucPAY802
             Dim defaultIndex As Integer = -1
             Dim i As Integer
             For i = 0 To .Items.Count - 1
-                ' Every item must begin with a two-character district number; an item shorter than
-                ' two characters makes Substring throw. A user number of "00" selects the
-                ' all-districts item.
-                If CStr(.Items(i)).Substring(0, 2) = TELTANORClass.UserDiNo Then
+                ' Every item begins with its district number and " - ". A user number of "00"
+                ' selects the all-districts item.
+                If CStr(.Items(i)).StartsWith(TELTANORClass.UserDiNo & " - ", System.StringComparison.Ordinal) Then
                     .SelectedIndex = i
                     defaultIndex = i
                     ' Leaves the whole procedure, so defaultIndex is only read when no item
@@ -114,7 +113,7 @@ Partial Public Class ucPAY802
             If defaultIndex < 0 Then
                 .Items.Add(TELTANORClass.UserDiNo & " - " & holdLDistrictName)
                 For i = 0 To .Items.Count - 1
-                    If CStr(.Items(i)).Substring(0, 2) = TELTANORClass.UserDiNo Then
+                    If CStr(.Items(i)).StartsWith(TELTANORClass.UserDiNo & " - ", System.StringComparison.Ordinal) Then
                         .SelectedIndex = i
                         defaultIndex = i
                         Exit Sub
