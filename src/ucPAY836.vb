@@ -70,9 +70,9 @@ Public Class ucPAY836
             Dim foundDist As Integer = -1
             'Selects the user's district in the combobox
             For i As Integer = 0 To .Items.Count - 1
-                ' The first two characters of each entry are the district number, as built in "No
-                ' - Name".
-                If CStr(.Items.Item(i)).Substring(0, 2) = QSSClass.UserDiNo Then
+                ' The text before " - " of each entry is the district number, as built in "No -
+                ' Name".
+                If CStr(.Items.Item(i)).StartsWith(QSSClass.UserDiNo & " - ", System.StringComparison.Ordinal) Then
                     .SelectedIndex = i
                     foundDist = i
                     Exit Sub
@@ -86,7 +86,7 @@ Public Class ucPAY836
 
                 'Shouldn't be needed
                 For i As Integer = 0 To .Items.Count - 1
-                    If CStr(.Items.Item(i)).Substring(0, 2) = QSSClass.UserDiNo Then
+                    If CStr(.Items.Item(i)).StartsWith(QSSClass.UserDiNo & " - ", System.StringComparison.Ordinal) Then
                         .SelectedIndex = i
                         foundDist = i
                         Exit Sub
