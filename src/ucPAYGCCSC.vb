@@ -140,7 +140,7 @@ Public Class ucPAYGCCSC
             .SelectedIndex = 0
             Dim i As Integer = -1
             For d As Integer = 0 To .Items.Count - 1
-                If CType(.Items.Item(d), String).Substring(0, 2) = UserDiNo Then
+                If CType(.Items.Item(d), String).StartsWith(UserDiNo & " - ", System.StringComparison.Ordinal) Then
                     .SelectedIndex = d
                     i = d
                     holdDistIndex = d
@@ -154,7 +154,7 @@ Public Class ucPAYGCCSC
                 'The user's District is not in the dropdown
                 .Items.Add(UserDiNo & " - " & holdLDistrictName)
                 For d As Integer = 0 To .Items.Count - 1
-                    If CType(.Items.Item(d), String).Substring(0, 2) = UserDiNo Then
+                    If CType(.Items.Item(d), String).StartsWith(UserDiNo & " - ", System.StringComparison.Ordinal) Then
                         .SelectedIndex = d
                         i = d
                         holdDistIndex = d
