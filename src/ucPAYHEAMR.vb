@@ -136,9 +136,9 @@ Public Class ucPAYHEAMR
             Dim index As Integer = -1
             For x As Integer = 0 To .Items.Count - 1
 
-                ' Matching uses the first two characters, so every item must start with a
-                ' two-character district number.
-                If CType(.Items(x), String).Substring(0, 2) = UserDiNo Then
+                ' Matching uses the district number before " - ", so every item must start with
+                ' a district number and " - ".
+                If CType(.Items(x), String).StartsWith(UserDiNo & " - ", System.StringComparison.Ordinal) Then
                     .SelectedIndex = x
                     index = x
                     holdDistIndex = x
@@ -151,7 +151,7 @@ Public Class ucPAYHEAMR
                 .Items.Add(UserDiNo & " - " & holdLDistrictName)
                 For x As Integer = 0 To .Items.Count - 1
 
-                    If CType(.Items(x), String).Substring(0, 2) = UserDiNo Then
+                    If CType(.Items(x), String).StartsWith(UserDiNo & " - ", System.StringComparison.Ordinal) Then
                         .SelectedIndex = x
                         index = x
                         holdDistIndex = x
