@@ -63,9 +63,9 @@ Public Class ucPDR100
             End If
             lDefaultPosition = -1
             For xx As Integer = 0 To .Items.Count - 1
-                ' The match uses the first two characters of the item text, so every item must
-                ' begin with the district number. The loop stops at the first match.
-                If CType(.Items(xx), String).Substring(0, 2) = UserDiNo Then
+                ' The match uses the item text before " - ", so every item must begin with the
+                ' district number. The loop stops at the first match.
+                If CType(.Items(xx), String).StartsWith(UserDiNo & " - ", System.StringComparison.Ordinal) Then
                     .SelectedIndex = xx
                     lDefaultPosition = xx
                     intDistrictDefault = xx
@@ -77,7 +77,7 @@ Public Class ucPDR100
             If lDefaultPosition < 0 Then
                 .Items.Add(UserDiNo & " - " & holdLDistrictName)
                 For xx As Integer = 0 To .Items.Count - 1
-                    If CType(.Items(xx), String).Substring(0, 2) = UserDiNo Then
+                    If CType(.Items(xx), String).StartsWith(UserDiNo & " - ", System.StringComparison.Ordinal) Then
                         .SelectedIndex = xx
                         lDefaultPosition = xx
                         intDistrictDefault = xx
