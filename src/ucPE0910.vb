@@ -117,7 +117,7 @@ Public Class ucPE0910
 
             intSelectedDistrict = -1
             For i = 0 To .Items.Count - 1
-                If CStr(.Items(i)).Substring(0, 2) = UserDiNo Then
+                If CStr(.Items(i)).StartsWith(UserDiNo & " - ", System.StringComparison.Ordinal) Then
                     .SelectedIndex = i
                     intSelectedDistrict = i
                     intDistrictDefault = i
@@ -130,7 +130,7 @@ Public Class ucPE0910
             If intSelectedDistrict < 0 Then
                 .Items.Add(UserDiNo & " - " & holdLDistrictName)
                 For i = 0 To .Items.Count - 1
-                    If CStr(.Items(i)).Substring(0, 2) = UserDiNo Then
+                    If CStr(.Items(i)).StartsWith(UserDiNo & " - ", System.StringComparison.Ordinal) Then
                         .SelectedIndex = i
                         intSelectedDistrict = i
                         intDistrictDefault = i
