@@ -206,7 +206,7 @@ Public Class ucDE6SUB
             If frmReport.selTree = "de6preld" Then
 
                 For i = 0 To .Items.Count - 1
-                    If CType(.Items(i), String).Substring(0, 2) = TELTANORClass.UserDiNo Then
+                    If CType(.Items(i), String).StartsWith(TELTANORClass.UserDiNo & " - ", System.StringComparison.Ordinal) Then
                         .SelectedIndex = i
                         lnIndex = i
                         Exit Sub
@@ -218,7 +218,7 @@ Public Class ucDE6SUB
                 If lnIndex < 0 Then
                     .Items.Add(TELTANORClass.UserDiNo & " - " & holdLDistrictName)
                     For i = 0 To .Items.Count - 1
-                        If CType(.Items(i), String).Substring(0, 2) = TELTANORClass.UserDiNo Then
+                        If CType(.Items(i), String).StartsWith(TELTANORClass.UserDiNo & " - ", System.StringComparison.Ordinal) Then
                             .SelectedIndex = i
                             lnIndex = i
                             Exit Sub
