@@ -204,9 +204,9 @@ Public Class ucDE9PRE
                 ' user's default district is selected
                 For i As Integer = 0 To .Items.Count - 1
 
-                    ' Items are written as "NN - Name", and both this match and GetData read the
-                    ' first two characters as the district number.
-                    If CStr(.Items.Item(i)).Substring(0, 2) = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo Then
+                    ' Items are written as "NN - Name"; this match reads the code up to " - ", and
+                    ' GetData reads the first two characters as the district number.
+                    If CStr(.Items.Item(i)).StartsWith(TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo & " - ", System.StringComparison.Ordinal) Then
                         .SelectedIndex = i
                         IndexLocaFound = i
                         Exit Sub
@@ -224,7 +224,7 @@ Public Class ucDE9PRE
 
                     For i As Integer = 0 To .Items.Count - 1
 
-                        If CStr(.Items.Item(i)).Substring(0, 2) = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo Then
+                        If CStr(.Items.Item(i)).StartsWith(TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo & " - ", System.StringComparison.Ordinal) Then
                             .SelectedIndex = i
                             IndexLocaFound = i
                             Exit Sub
