@@ -214,9 +214,9 @@ Partial Public Class ucPRTSUB
 
         intFoundPos = -1
         For Z As Integer = 0 To comboToLoad.Items.Count - 1
-            ' Items are matched on their first two characters, so a shorter item throws
-            ' ArgumentOutOfRangeException and UserDiNo must be exactly two characters to match.
-            If CType(comboToLoad.Items.Item(Z), String).Substring(0, 2) = TELTANORClass.UserDiNo Then
+            ' Items are matched on their code up to the " - " separator, so district codes of
+            ' any length match only their own item.
+            If CType(comboToLoad.Items.Item(Z), String).StartsWith(TELTANORClass.UserDiNo & " - ", System.StringComparison.Ordinal) Then
                 comboToLoad.SelectedIndex = Z
                 intFoundPos = Z
 
@@ -230,7 +230,7 @@ Partial Public Class ucPRTSUB
         If intFoundPos < 0 Then
             comboToLoad.Items.Add(TELTANORClass.UserDiNo & " - " & holdLDistrictName)
             For Z As Integer = 0 To comboToLoad.Items.Count - 1
-                If CType(comboToLoad.Items.Item(Z), String).Substring(0, 2) = TELTANORClass.UserDiNo Then
+                If CType(comboToLoad.Items.Item(Z), String).StartsWith(TELTANORClass.UserDiNo & " - ", System.StringComparison.Ordinal) Then
                     comboToLoad.SelectedIndex = Z
                     intFoundPos = Z
 
