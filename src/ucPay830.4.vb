@@ -72,10 +72,9 @@ Partial Public Class ucPay830
             End If
             Dim index As Integer = -1
             For i As Integer = 0 To .Items.Count - 1
-                ' Every entry contains " - ", so it is at least three characters long and
-                ' Substring(0, 2) cannot throw. A match depends on district numbers being exactly
-                ' two characters. When UserDiNo is "00", the 00 entry is the one selected.
-                If CStr(.Items(i)).Substring(0, 2) = UserDiNo Then
+                ' Every entry is "code - name", so the code up to " - " is matched whatever its
+                ' length. When UserDiNo is "00", the 00 entry is the one selected.
+                If CStr(.Items(i)).StartsWith(UserDiNo & " - ", System.StringComparison.Ordinal) Then
                     intdistrictdefault = i
                     .SelectedIndex = i
                     qcmbSSNDi1.SelectedIndex = i
@@ -109,7 +108,7 @@ Partial Public Class ucPay830
                 qcmbSSNDi9.Items.Add(UserDiNo & " - " & holdLDistrictName)
                 qcmbSSNDi10.Items.Add(UserDiNo & " - " & holdLDistrictName)
                 For i As Integer = 0 To .Items.Count - 1
-                    If CStr(.Items(i)).Substring(0, 2) = UserDiNo Then
+                    If CStr(.Items(i)).StartsWith(UserDiNo & " - ", System.StringComparison.Ordinal) Then
                         intdistrictdefault = i
                         .SelectedIndex = i
                         qcmbSSNDi1.SelectedIndex = i
