@@ -103,7 +103,7 @@ Partial Public Class ucPaysub
                     'Hence we need to remove the districts grid once user selects
                     'from and to options. Added part of fix to bug 2849.
                 End If
-            ElseIf qcmbBxAction.SelectedIndex = 4 And arrayDisName(counter).Substring(0, 2) = UserDiNo Then
+            ElseIf qcmbBxAction.SelectedIndex = 4 And arrayDisName(counter).StartsWith(UserDiNo & " - ", System.StringComparison.Ordinal) Then
                 booInitialExcl = False
                 nwDr = nwDt.NewRow
                 nwDr(0) = arrayDisName(counter)
@@ -213,7 +213,7 @@ Partial Public Class ucPaysub
         ' Adds the logon district unless its code is already listed, and stops at the first
         ' duplicate. Needs no From/To range and leaves the combos as they are.
         For counter = 0 To arrayDisName.Length - 1
-            If Not arrayDisName(counter) Is Nothing AndAlso (arrayDisName(counter).Substring(0, 2) = UserDiNo) Then
+            If Not arrayDisName(counter) Is Nothing AndAlso (arrayDisName(counter).StartsWith(UserDiNo & " - ", System.StringComparison.Ordinal)) Then
                 Dim duplicateFound As Boolean = False
                 For Each dRow As DataRow In dtDistrictExcl.Rows
                     If dRow("District").ToString.Substring(0, 2) = arrayDisName(counter).Substring(0, 2) Then
