@@ -399,7 +399,7 @@ Done:
             Dim intField As Integer
             ' _strDefaultAcct gets one "?" per character of each field. Lengths 2 and 4 give
             ' "??????", which LoadGrid formats into each empty row.
-            For intField = 0 To CurrentDistRecord.AcNoFields
+            For intField = 0 To CurrentDistRecord.AcNoFields - 1
                 .GlobalAccountClass.FldLen(intField) = CurrentDistRecord.AcFieldLen(intField)
                 Dim i As Integer
                 For i = 1 To CurrentDistRecord.AcFieldLen(intField)
