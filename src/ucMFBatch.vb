@@ -61,9 +61,10 @@ Public Class ucMFBatch
                     Me.Width = Me.qtbCode9.Left + Me.qtbCode9.Width + 1
                 Case 10
                     Me.Width = Me.qtbCode10.Left + Me.qtbCode10.Width + 1
-                ' Out-of-range counts fall back to ten boxes but leave Width as it was.
+                ' Out-of-range counts fall back to ten boxes and their width.
                 Case Else
                     _Count = 10
+                    Me.Width = Me.qtbCode10.Left + Me.qtbCode10.Width + 1
             End Select
             On Error Resume Next
             '***make visible
