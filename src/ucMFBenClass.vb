@@ -43,9 +43,10 @@ Public Class ucMFBenClass
                     Me.Width = Me.qtbCode9.Left + Me.qtbCode9.Width + 1
                 Case 10
                     Me.Width = Me.qtbCode10.Left + Me.qtbCode10.Width + 1
-                ' An out-of-range count falls back to 10 and leaves the width unchanged.
+                ' An out-of-range count falls back to 10 and the width of ten boxes.
                 Case Else
                     _Count = 10
+                    Me.Width = Me.qtbCode10.Left + Me.qtbCode10.Width + 1
             End Select
 
             On Error Resume Next
