@@ -27,8 +27,8 @@ Public Class ucMFEmpType
             Dim controlName As String
 
             ' For 1 to 10 the width ends one pixel past the last shown box. Count 3 gives 176 + 21
-            ' + 1 = 198, and Count 10 gives 408. Any other value resets the count to 10 and leaves
-            ' the width unchanged.
+            ' + 1 = 198, and Count 10 gives 408. Any other value resets the count to 10 and takes
+            ' the width of Count 10.
             _Count = value
             Select Case value
                 Case 1
@@ -53,6 +53,7 @@ Public Class ucMFEmpType
                     Me.Width = qtbCode10.Left + qtbCode10.Width + 1
                 Case Else
                     _Count = 10
+                    Me.Width = qtbCode10.Left + qtbCode10.Width + 1
             End Select
 
             On Error Resume Next
