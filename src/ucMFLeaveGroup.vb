@@ -79,8 +79,9 @@ Public Class ucMFLeaveGroup
                 Case 10
                     Me.Width = qtbCode10.Left + qtbCode10.Width + 1
                 Case Else
-                    ' Out-of-range counts fall back to ten boxes, and the width is left as it was.
+                    ' Out-of-range counts fall back to ten boxes and their width.
                     _Count = 10
+                    Me.Width = qtbCode10.Left + qtbCode10.Width + 1
             End Select
 
             'Sets the visibility of the code textboxes based on the number of codes requested.
