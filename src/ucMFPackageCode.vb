@@ -24,7 +24,7 @@ Public Class ucMFPackageCode
         Set(ByVal value As Integer)
             _Count = value
             ' The width ends one pixel past the last shown box, e.g. Count 3 gives 208 + 21 + 1 =
-            ' 230. Values outside 1 to 10 store 10 and leave the width as it was.
+            ' 230. Values outside 1 to 10 store 10 and take the width of ten boxes.
             Select Case value
                 Case 1
                     Me.Width = Me.qtbCode1.Left + Me.qtbCode1.Width + 1
@@ -48,6 +48,7 @@ Public Class ucMFPackageCode
                     Me.Width = Me.qtbCode10.Left + Me.qtbCode10.Width + 1
                 Case Else
                     _Count = 10
+                    Me.Width = Me.qtbCode10.Left + Me.qtbCode10.Width + 1
             End Select
             On Error Resume Next
             If (value <= 0 OrElse value > 10) Then
