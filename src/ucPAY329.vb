@@ -324,7 +324,7 @@ Public Class ucPAY329
                     End If
                 End If
             Next
-            If .Items.Count = 0 Then
+            If .Items.Count = 1 Then
                 .Items.Add(TELTANORClass.UserDiNo & " - " & holdLDistrictName)
                 qcmbSSNDi1.Items.Add(TELTANORClass.UserDiNo & " - " & holdLDistrictName)
                 qcmbSSNDi2.Items.Add(TELTANORClass.UserDiNo & " - " & holdLDistrictName)
