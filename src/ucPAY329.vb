@@ -346,7 +346,7 @@ Public Class ucPAY329
             ' then locks them. Exit Sub leaves the method on the first match.
             If frmReport.selTree = "pay329ld" Then
                 For Loopy As Integer = 0 To .Items.Count - 1
-                    If CType(.Items(Loopy), String).Substring(0, 2) = TELTANORClass.UserDiNo Then
+                    If CType(.Items(Loopy), String).StartsWith(TELTANORClass.UserDiNo & " - ", System.StringComparison.Ordinal) Then
                         .SelectedIndex = Loopy
                         qcmbSSNDi1.SelectedIndex = Loopy
                         qcmbSSNDi2.SelectedIndex = Loopy
@@ -367,7 +367,7 @@ Public Class ucPAY329
                     qcmbSSNDi4.Items.Add(TELTANORClass.UserDiNo & " - " & holdLDistrictName)
                     qcmbSSNDi5.Items.Add(TELTANORClass.UserDiNo & " - " & holdLDistrictName)
                     For Loopy As Integer = 0 To .Items.Count - 1
-                        If CType(.Items(Loopy), String).Substring(0, 2) = TELTANORClass.UserDiNo Then
+                        If CType(.Items(Loopy), String).StartsWith(TELTANORClass.UserDiNo & " - ", System.StringComparison.Ordinal) Then
                             .SelectedIndex = Loopy
                             qcmbSSNDi1.SelectedIndex = Loopy
                             qcmbSSNDi2.SelectedIndex = Loopy
