@@ -72,10 +72,9 @@ Partial Public Class ucPay830
             End If
             Dim index As Integer = -1
             For i As Integer = 0 To .Items.Count - 1
-                ' Every entry contains " - ", so it is at least three characters long and
-                ' Substring(0, 2) cannot throw. A match depends on district numbers being exactly
-                ' two characters. When UserDiNo is "00", the 00 entry is the one selected.
-                If CStr(.Items(i)).Substring(0, 2) = UserDiNo Then
+                ' Every entry is "code - name", so the code up to " - " is matched whatever its
+                ' length. When UserDiNo is "00", the 00 entry is the one selected.
+                If CStr(.Items(i)).StartsWith(UserDiNo & " - ", System.StringComparison.Ordinal) Then
                     intdistrictdefault = i
                     .SelectedIndex = i
                     qcmbSSNDi1.SelectedIndex = i
@@ -109,7 +108,7 @@ Partial Public Class ucPay830
                 qcmbSSNDi9.Items.Add(UserDiNo & " - " & holdLDistrictName)
                 qcmbSSNDi10.Items.Add(UserDiNo & " - " & holdLDistrictName)
                 For i As Integer = 0 To .Items.Count - 1
-                    If CStr(.Items(i)).Substring(0, 2) = UserDiNo Then
+                    If CStr(.Items(i)).StartsWith(UserDiNo & " - ", System.StringComparison.Ordinal) Then
                         intdistrictdefault = i
                         .SelectedIndex = i
                         qcmbSSNDi1.SelectedIndex = i
@@ -163,10 +162,9 @@ Partial Public Class ucPay830
     End Function
 
     Private Sub qtxtEffectiveYear_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles qtxtEffectiveYear.KeyDown
-        ' Keys outside this list are suppressed. Digits from both key rows, backspace, delete, the
-        ' left and right arrows, and space get through.
+        ' Keys outside this list are suppressed, as are the top-row digits pressed with shift.
+        ' Digits from both key rows, backspace, delete, and the left and right arrows get through.
         If Not (e.KeyCode = System.Windows.Forms.Keys.Back Or _
-            e.KeyCode = System.Windows.Forms.Keys.Space Or _
             e.KeyCode = System.Windows.Forms.Keys.Delete Or _
             e.KeyCode = System.Windows.Forms.Keys.Left Or _
             e.KeyCode = System.Windows.Forms.Keys.Right Or _
@@ -189,7 +187,8 @@ Partial Public Class ucPay830
             e.KeyCode = System.Windows.Forms.Keys.D6 Or _
             e.KeyCode = System.Windows.Forms.Keys.D7 Or _
             e.KeyCode = System.Windows.Forms.Keys.D8 Or _
-            e.KeyCode = System.Windows.Forms.Keys.D9) _
+            e.KeyCode = System.Windows.Forms.Keys.D9) Or _
+            (e.Shift And e.KeyCode >= System.Windows.Forms.Keys.D0 And e.KeyCode <= System.Windows.Forms.Keys.D9) _
             Then e.SuppressKeyPress = True
     End Sub
 

@@ -92,15 +92,18 @@ Partial Public Class ucPaysub
                 End If
             ElseIf qcmbBxAction.SelectedIndex = 3 And _
                 (arrayDisName(counter).Substring(0, 2) < startNum Or arrayDisName(counter).Substring(0, 2) > endNum) Then
-                ' For Exclude, the rebuild adds no rows, so the grid starts empty. Only
-                ' booInitialExcl is cleared.
+                ' For Exclude, the rebuild adds the districts outside the range and clears
+                ' booInitialExcl.
                 If qcmbBxFrom.SelectedIndex > 0 And qcmbBxTo.SelectedIndex > 0 Then
                     booInitialExcl = False
+                    nwDr = nwDt.NewRow
+                    nwDr(0) = arrayDisName(counter)
+                    nwDt.Rows.Add(nwDr)
                     'At initial display we are showing all districts for exclusion,
                     'Hence we need to remove the districts grid once user selects
                     'from and to options. Added part of fix to bug 2849.
                 End If
-            ElseIf qcmbBxAction.SelectedIndex = 4 And arrayDisName(counter).Substring(0, 2) = UserDiNo Then
+            ElseIf qcmbBxAction.SelectedIndex = 4 And arrayDisName(counter).StartsWith(UserDiNo & " - ", System.StringComparison.Ordinal) Then
                 booInitialExcl = False
                 nwDr = nwDt.NewRow
                 nwDr(0) = arrayDisName(counter)
@@ -210,7 +213,7 @@ Partial Public Class ucPaysub
         ' Adds the logon district unless its code is already listed, and stops at the first
         ' duplicate. Needs no From/To range and leaves the combos as they are.
         For counter = 0 To arrayDisName.Length - 1
-            If Not arrayDisName(counter) Is Nothing AndAlso (arrayDisName(counter).Substring(0, 2) = UserDiNo) Then
+            If Not arrayDisName(counter) Is Nothing AndAlso (arrayDisName(counter).StartsWith(UserDiNo & " - ", System.StringComparison.Ordinal)) Then
                 Dim duplicateFound As Boolean = False
                 For Each dRow As DataRow In dtDistrictExcl.Rows
                     If dRow("District").ToString.Substring(0, 2) = arrayDisName(counter).Substring(0, 2) Then
@@ -286,6 +289,7 @@ Partial Public Class ucPaysub
                 qgrdNtPayroll.Columns(3).Width = 180
             End If
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
 

@@ -88,6 +88,7 @@ Public Class BenefitsPanelTests
                  p.qdateDateTo.DateOnScreen = Today
              End Sub)
         Assert.Contains(Today.AddDays(-7).ToString("MMddyyyy") & "  " & Today.ToString("MMddyyyy"), PanelSteps.Submit(F, report))
+        PanelSteps.Preset(F, report, p.qdateDateTo, Today.AddDays(-1).ToString("MM/dd/yyyy"))
         PanelSteps.Close(F, report)
     End Sub
 
@@ -118,8 +119,14 @@ Public Class BenefitsPanelTests
                                                                                                                            q.qdateStart.DateOnScreen = Today
                                                                                                                            q.qdateEnd.DateOnScreen = Today.AddDays(-1)
                                                                                                                        End Sub))
-        F.Ui(Sub() q.qdateEnd.DateOnScreen = Today)
-        Assert.Contains(Today.ToString("MMddyyyy") & Today.ToString("MMddyyyy"), PanelSteps.Submit(F, report))
+        F.Ui(Sub()
+                 q.qdateEnd.DateOnScreen = Today
+                 q.qtxtBxRpTitle.Text = "T990"
+             End Sub)
+        Dim job As String = PanelSteps.Submit(F, report)
+        Assert.Contains(Today.ToString("MMddyyyy") & Today.ToString("MMddyyyy"), job)
+        ' With every leave group blank, the first group's two blank columns still stand before the update flag.
+        Assert.Contains("  " & F.Ui(Function() CStr(q.qcmbUpdate.SelectedValue)) & "T990", job)
         PanelSteps.Close(F, report)
     End Sub
 
@@ -329,6 +336,13 @@ Public Class BenefitsPanelTests
                  p.qtbMonthYear2.Text = "24"
              End Sub)
         Assert.Contains("20240701", PanelSteps.Submit(F, report))
+        ' In the stand-in's July fiscal year, a quarter from January ends in March of the same year.
+        F.Ui(Sub()
+                 p.qcbInvCycle1.SelectedIndex = 2
+                 p.qtbMonthYear1.Text = "01"
+                 p.qtbMonthYear2.Text = "25"
+             End Sub)
+        Assert.Contains("QT2025010120250331", PanelSteps.Submit(F, report))
         PanelSteps.Close(F, report)
     End Sub
 
@@ -405,6 +419,10 @@ Public Class BenefitsPanelTests
         Assert.Contains("New Plan may not be equal to Old Plan.", PanelSteps.Refused(F, report, Sub() p.qtxtPlan1.Text = "P2"))
         F.Ui(Sub() p.qtxtPlan1.Text = "P1")
         Assert.Contains("P1", PanelSteps.Submit(F, report))
+        Assert.Contains("Already changed plan P1, duplicates are not allowed.", PanelSteps.Refused(F, report, Sub()
+                                                                                                                  p.qtxtPlan2.Text = "P1"
+                                                                                                                  p.qtxtPlanTo2.Text = "P3"
+                                                                                                              End Sub))
         report = PanelSteps.Open(F, "bm0830")
         Dim q As ucBM0830 = report.BM0830
         Assert.Contains("If Plan Add is entered, Plan Have must be entered.", PanelSteps.Refused(F, report, Sub() q.qtxtPlanTo1.Text = "P2"))

@@ -76,8 +76,15 @@ Partial Public Class MaintenanceFormTests
                                           End Function)
             Assert.Contains("Save ID is required.", message)
             Assert.Equal(before, SaveIds("02"))
+            message = F.Ui(Function()
+                               LastRow(form.qgrdPayrolls).Cells("Save ID").Value = "B1031"
+                               LastRow(form.qgrdPayrolls).Cells("Date Paid").Value = DBNull.Value
+                               form.tlStrpBttnSave.PerformClick()
+                               Return F.StatusMessage(form)
+                           End Function)
+            Assert.Contains("Date Paid is required.", message)
             F.Ui(Sub()
-                     LastRow(form.qgrdPayrolls).Cells("Save ID").Value = "B1031"
+                     LastRow(form.qgrdPayrolls).Cells("Date Paid").Value = #10/31/2024#
                      form.tlStrpBttnSave.PerformClick()
                  End Sub)
             Assert.Equal(before.Concat({"B1031"}).OrderBy(Function(s) s), SaveIds("02"))
@@ -107,7 +114,8 @@ Partial Public Class MaintenanceFormTests
              End Sub)
     End Sub
 
-    ''' <summary>Each tab keeps its own rights: cycles editable, rules read only.</summary>
+    ''' <summary>Each tab keeps its own rights: cycles editable, rules read only, payroll lists
+    ''' editable again.</summary>
     <Fact>
     Public Sub Pyc010RulesTabIsReadOnlyUnderItsOwnRights()
         AsUser("PYC010", "313", Sub()
@@ -115,6 +123,8 @@ Partial Public Class MaintenanceFormTests
             Assert.True(F.Ui(Function() form.tlStrpBttnSave.Enabled))
             UiNoPrompt(Sub() form.tabctrlReports.SelectedTab = form.tbRules)
             Assert.Equal({False, False}, F.Ui(Function() {form.tlStrpBttnSave.Enabled, form.tlStrpBttnAdd.Enabled}))
+            UiNoPrompt(Sub() form.tabctrlReports.SelectedTab = form.tbPayrollList)
+            Assert.Equal({True, True}, F.Ui(Function() {form.tlStrpBttnSave.Enabled, form.tlStrpBttnAdd.Enabled}))
             F.Ui(Sub() form.Close())
         End Sub)
     End Sub

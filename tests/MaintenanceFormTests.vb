@@ -214,11 +214,30 @@ Public Class MaintenanceFormTests
                  form.qtxtFormatID.Text = "0017"
                  form.qtxtDescription.Text = "T17 FORMAT"
                  AddField(form, "EMP-NAME", "D1")
+                 AddField(form, "HIRE-DATE", "F1")
                  form.tlStrpBttnSave.PerformClick()
              End Sub)
         Dim header = StandIn.BackEnd.Table("PERPAY.PHST_M_DI_FORMAT").Single(Function(r) r("FormatId") = "0017")
         Assert.Equal("T17 FORMAT", header("FormatName").Trim)
-        Assert.Equal({"D1 EMP-NAME"}, FormatFields("0017"))
+        Assert.Equal({"D1 EMP-NAME", "F1 HIRE-DATE"}, FormatFields("0017"))
+        F.Ui(Sub() form.Close())
+    End Sub
+
+    <Fact>
+    Public Sub Jh0010LooksUpAFieldNumberTypedAfterAFormatIsNotFound()
+        Dim form As frmJH0010 = Start(Of frmJH0010)("jh0010")
+        F.Ui(Sub()
+                 form.qtxtFormatID.Text = "0099"
+                 form.tlStrpBttnGetFormat.PerformClick()
+             End Sub)
+        Assert.Contains("No records found for the entered Format", F.StatusMessage(form))
+        Assert.Equal("PAY-RATE", F.Ui(Function()
+                                          Dim row As DataGridViewRow = form.qgrdFields.Rows(0)
+                                          form.qgrdFields.CurrentCell = row.Cells(0)
+                                          row.Cells(0).Value = "3"
+                                          form.qgrdFields.CurrentCell = row.Cells(2)
+                                          Return Trim(CStr(row.Cells(1).Value))
+                                      End Function))
         F.Ui(Sub() form.Close())
     End Sub
 

@@ -253,7 +253,12 @@ Public Class PayrollPanelTests
         Assert.Contains("pay833st.!pjsch.!pact", job)
         Assert.Contains("PAY HISTORY", job)
         Assert.Contains("RG", job)
+        F.Ui(Sub()
+                 report.PAY833.qtxtCtrlGrp1.Text = "01"
+                 report.PAY833.qtxtCtrlGrp10.Text = "10"
+             End Sub)
         Assert.Equal("RG", PresetRoundTrip(report, Function() report.PAY833.qtxtPayCode1.Text))
+        Assert.Equal("10", F.Ui(Function() report.PAY833.qtxtCtrlGrp10.Text))
         Close(report)
     End Sub
 
@@ -281,7 +286,11 @@ Public Class PayrollPanelTests
         Dim report As frmReport = Open("PAY800sd", "PAY800")
         Refused(report, "At least one field must be entered.", Sub() report.PAY800.qtxtBxRpTitle.Text = "CTD TOTALS")
         Refused(report, "Invalid value", Sub() report.PAY800.qtxtFirstline1.Text = "ZZ")
-        Dim job As String = Submit(report, Sub() report.PAY800.qtxtFirstline1.Text = "GR")
+        Refused(report, "Invalid value", Sub()
+                                             report.PAY800.qtxtFirstline1.Text = "GR"
+                                             report.PAY800.qtxtSecondLine1.Text = "ZZ"
+                                         End Sub)
+        Dim job As String = Submit(report, Sub() report.PAY800.qtxtSecondLine1.Text = "")
         Assert.Contains("pay800st.!pjsch.!pact", job)
         Assert.Contains("CTD TOTALS", job)
         Assert.Contains("GR", job)
@@ -293,7 +302,11 @@ Public Class PayrollPanelTests
     Public Sub Pay802SendsTheSelectionsOfASecondCtdPanel()
         Dim report As frmReport = Open("pay802ld", "PAY802", False)
         Refused(report, "At least one field must be entered.", Sub() report.PAY802.qtxtBxRpTitle.Text = "CTD 802")
-        Dim job As String = Submit(report, Sub() report.PAY802.qtxtFirstline1.Text = "TG")
+        Refused(report, "Invalid value", Sub()
+                                             report.PAY802.qtxtFirstline1.Text = "TG"
+                                             report.PAY802.qtxtThirdLine9.Text = "ZZ"
+                                         End Sub)
+        Dim job As String = Submit(report, Sub() report.PAY802.qtxtThirdLine9.Text = "")
         Assert.Contains("pay802st.!pjsch.!pact", job)
         Assert.Contains("CTD 802", job)
         Assert.Contains("TG", job)
@@ -427,6 +440,29 @@ Public Class PayrollPanelTests
     End Sub
 
     <Fact>
+    Public Sub Pay328PresetKeepsTheFirstSsnDistrict()
+        Dim report As frmReport = Open("PAY328SD", "PAY328")
+        Dim chosen As String = F.Ui(Function()
+                                        report.PAY328.tabctrlReports.SelectedTab = report.PAY328.tabSSN
+                                        report.PAY328.qcmbSSNDi1.SelectedIndex = If(report.PAY328.qcmbSSNDi1.SelectedIndex = 0, 1, 0)
+                                        Return report.PAY328.qcmbSSNDi1.Text
+                                    End Function)
+        Assert.Equal(chosen, PresetRoundTrip(report, Function() report.PAY328.qcmbSSNDi1.Text))
+        Close(report)
+    End Sub
+
+    <Fact>
+    Public Sub Pay329ClearKeepsTheUsersDefaultSsnMask()
+        Dim report As frmReport = Open("PAY329LD", "PAY329")
+        F.Ui(Sub()
+                 report.PAY329.qcmbBxSsnMask.SelectedIndex = 0
+                 report.tlStrpBttnClear.PerformClick()
+             End Sub)
+        Assert.Equal("L", F.Ui(Function() report.PAY329.qcmbBxSsnMask.Text))
+        Close(report)
+    End Sub
+
+    <Fact>
     Public Sub Pay021SendsTheTitleAndCodes()
         Dim report As frmReport = Open("pay021", "PAY021", False)
         Dim job As String = Submit(report, Sub()
@@ -502,6 +538,21 @@ Public Class PayrollPanelTests
                              End Sub)
         Assert.Contains("0201N ", job)
         Assert.DoesNotContain("0101N", job)
+        Close(report)
+    End Sub
+
+    ''' <summary>PAYSUB's Exclude From - To, chosen first, lists the districts outside the range.</summary>
+    <Fact>
+    Public Sub PaysubExcludeListsTheDistrictsOutsideTheRange()
+        Dim report As frmReport = Open("PAYSUB", "PAYSUB1")
+        Dim panel As ucPaysub = report.PAYSUB1
+        Dim listed As String = F.Ui(Function()
+                                        panel.qcmbBxAction.SelectedIndex = 3
+                                        panel.qcmbBxFrom.SelectedIndex = 1
+                                        panel.qcmbBxTo.SelectedIndex = 1
+                                        Return String.Join(",", CType(panel.qgrdNtDistrict.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0)).Substring(0, 2)))
+                                    End Function)
+        Assert.Equal("12", listed)
         Close(report)
     End Sub
 
