@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 12's panels (absence tracking, ACA, APY, BEN, BM, BMI): each one opened as a user opens
+''' The benefits panels (absence tracking, ACA, APY, BEN, BM, BMI): each one opened as a user opens
 ''' it; a bad entry its check catches is refused with its message and nothing is sent; a good one
 ''' is sent with the values entered; a preset its Save/Retrieve routines keep comes back.
 ''' </summary>

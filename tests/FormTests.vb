@@ -1,6 +1,6 @@
 ''' <summary>
-''' Issue 9's forms, each opened from its caller with the data its startup preloads; the designers
-''' that read resources; issue 6's account lookup run from a panel.
+''' Smaller forms (hour rates, CMM, batch definitions), each opened from its caller with the data its startup preloads; the designers
+''' that read resources; the GL account lookup run from a panel.
 ''' </summary>
 <Collection("Program")>
 Public Class FormTests

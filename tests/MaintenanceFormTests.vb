@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 17's maintenance forms, each opened as the program opens them (EntryPoint.LoadProgram, or the
+''' The maintenance forms, each opened as the program opens them (EntryPoint.LoadProgram, or the
 ''' form Launch runs), entries made in the form, ending in the stand-in's data or the screen.
 ''' </summary>
 <Collection("Program")>

@@ -1,4 +1,4 @@
-''' <summary>Issue 14's panels (personnel actions, assignments, payroll, reprints) as a user opens and submits them.</summary>
+''' <summary>The payroll panels (personnel actions, assignments, payroll, reprints) as a user opens and submits them.</summary>
 <Collection("Program")>
 Public Class PayrollPanelTests
     Private ReadOnly F As ProgramFixture

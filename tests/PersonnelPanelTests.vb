@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 13's panels (credentials, deductions, history, personnel, production): each one opened
+''' The personnel panels (credentials, deductions, history, personnel, production): each one opened
 ''' as a user opens it; a bad entry its check catches is refused with its message and nothing is
 ''' sent; a good one is sent with the values entered; a preset its routines keep comes back.
 ''' </summary>

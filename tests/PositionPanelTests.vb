@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 15's panels (position control, PTA, payroll batching and cycles, STRS, seniority,
+''' The position panels (position control, PTA, payroll batching and cycles, STRS, seniority,
 ''' interfaces): each one opened as a user opens it, filled, its preset saved, cleared and brought
 ''' back, then submitted; the job the back end logged carries the entries. Then the checks' error
 ''' paths: a bad entry is refused with its message and nothing is sent.
