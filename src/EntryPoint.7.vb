@@ -439,8 +439,8 @@ Partial Module EntryPoint
         For Each strRec As String In ReplyRecords(MH, "04", "03")
             SetupDataTables()
             Dim objFormat As PERPAY.PHST_M_DI_FORMAT = New PERPAY.PHST_M_DI_FORMAT().FromString(strRec, _MySocketProxy.ServerDataType)
-            If _FormatDataTable.Select("District = " & CInt(Val(objFormat.DiNo)) & " AND Value = '" & CStr(objFormat.FormatId).Trim.PadRight(6) & "'").Length = 0 Then
-                _FormatDataTable.Rows.Add(CStr(objFormat.FormatId).Trim.PadRight(6), CStr(objFormat.FormatId).Trim.PadRight(6) & " - " & CStr(objFormat.FormatName).Trim, CInt(Val(objFormat.DiNo)))
+            If _FormatDataTable.Select("District = " & CInt(Val(objFormat.DiNo)) & " AND Value = '" & objFormat.FormatId.Trim.PadRight(6) & "'").Length = 0 Then
+                _FormatDataTable.Rows.Add(objFormat.FormatId.Trim.PadRight(6), objFormat.FormatId.Trim.PadRight(6) & " - " & objFormat.FormatName.Trim, CInt(Val(objFormat.DiNo)))
             End If
         Next
     End Sub
@@ -478,7 +478,7 @@ Partial Module EntryPoint
         For Each strRec As String In ReplyRecords(MH, "04", "03")
             SetupDataTables()
             Dim objCycle As PERPAY.PYH_M_REP_CYCLE = New PERPAY.PYH_M_REP_CYCLE().FromString(strRec, _MySocketProxy.ServerDataType)
-            _ReportCycleDataTable.Rows.Add(CStr(objCycle.PyrcReportCycle).Trim, CStr(objCycle.PyrcName).Trim, "change", "")
+            _ReportCycleDataTable.Rows.Add(objCycle.PyrcReportCycle.Trim, objCycle.PyrcName.Trim, "change", "")
         Next
     End Sub
 
@@ -489,7 +489,7 @@ Partial Module EntryPoint
         For Each strRec As String In ReplyRecords(MH, "04", "05")
             SetupDataTables()
             Dim objSave As PERPAY.PYH_D_SAVE_REP = New PERPAY.PYH_D_SAVE_REP().FromString(strRec, _MySocketProxy.ServerDataType)
-            If _SaveIDDataTable.Select("Key = '" & CStr(objSave.PysrSaveId).Trim & "'").Length = 0 Then _SaveIDDataTable.Rows.Add(CStr(objSave.PysrSaveId).Trim, CStr(objSave.PysrPayName).Trim)
+            If _SaveIDDataTable.Select("Key = '" & objSave.PysrSaveId.Trim & "'").Length = 0 Then _SaveIDDataTable.Rows.Add(objSave.PysrSaveId.Trim, objSave.PysrPayName.Trim)
         Next
     End Sub
 

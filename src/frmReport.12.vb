@@ -224,7 +224,7 @@ Partial Public Class frmReport
                 .qtxtThirdLine1, .qtxtThirdLine2, .qtxtThirdLine3, .qtxtThirdLine4, .qtxtThirdLine5,
                 .qtxtThirdLine6, .qtxtThirdLine7, .qtxtThirdLine8, .qtxtThirdLine9}
                 If Trim(txtLayout.Text) <> "" AndAlso
-                    dtPAY800Selections.Rows.Contains(CType(txtLayout.Text.ToUpper, String)) = False Then
+                    dtPAY800Selections.Rows.Contains(txtLayout.Text.ToUpper) = False Then
                     DisplayMsg("Invalid value")
                     txtLayout.Focus()
                     CheckPAY800 = True

@@ -350,18 +350,18 @@ Partial Public Class frmReport
 
     With DEDCSD
 
-      Preset.AddBulkTagValue("Action", CStr(.qcmbBxAction.SelectedIndex.ToString), False)
-      Preset.AddBulkTagValue("DistFrom", CStr(.qcmbBxFrom.Text), False)
-      Preset.AddBulkTagValue("DistTo", CStr(.qcmbBxTo.Text), False)
-      Preset.AddBulkTagValue("From", CStr(.qtxtFrom.Text), False)
-      Preset.AddBulkTagValue("To", CStr(.qtxtTo.Text), False)
-      Preset.AddBulkTagValue("Option", CStr(.qcboOption.SelectedIndex.ToString), False)
-      Preset.AddBulkTagValue("Zero", CStr(.qcboZero.SelectedIndex.ToString), False)
-      Preset.AddBulkTagValue("RptOpt", CStr(.qcboReportOpt.SelectedIndex.ToString), False)
+      Preset.AddBulkTagValue("Action", .qcmbBxAction.SelectedIndex.ToString, False)
+      Preset.AddBulkTagValue("DistFrom", .qcmbBxFrom.Text, False)
+      Preset.AddBulkTagValue("DistTo", .qcmbBxTo.Text, False)
+      Preset.AddBulkTagValue("From", .qtxtFrom.Text, False)
+      Preset.AddBulkTagValue("To", .qtxtTo.Text, False)
+      Preset.AddBulkTagValue("Option", .qcboOption.SelectedIndex.ToString, False)
+      Preset.AddBulkTagValue("Zero", .qcboZero.SelectedIndex.ToString, False)
+      Preset.AddBulkTagValue("RptOpt", .qcboReportOpt.SelectedIndex.ToString, False)
       For i As Integer = 1 To 10
-        Preset.AddBulkTagValue("BU" & i.ToString("00"), CStr(.Controls.Find("qtxtBU" & i.ToString("00"), True)(0).Text), False)
+        Preset.AddBulkTagValue("BU" & i.ToString("00"), .Controls.Find("qtxtBU" & i.ToString("00"), True)(0).Text, False)
       Next
-      Preset.AddBulkTagValue("Name", CStr(.qtxtReportName.Text), False)
+      Preset.AddBulkTagValue("Name", .qtxtReportName.Text, False)
       Preset.SaveBulkTags(PresetSystem, "DEDCSD", "00", "0001")
     End With
 

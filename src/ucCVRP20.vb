@@ -175,7 +175,7 @@ Public Class ucCVRP20
         RepData.Append(CoreRoutines.GetFixedLengthString(frmReport.CVRP20.txtReportTitle.Text.ToString, 30, " "c, True))
 
         ' DISTRICT
-        RepData.Append(CoreRoutines.GetFixedLengthString(CStr(Convert.ToString(frmReport.CVRP20.cboDistrict.SelectedValue)), 3, "0"c, False))
+        RepData.Append(CoreRoutines.GetFixedLengthString(Convert.ToString(frmReport.CVRP20.cboDistrict.SelectedValue), 3, "0"c, False))
 
         'ABSENCE REASON
         RepData.Append(CoreRoutines.GetFixedLengthString(frmReport.CVRP20.txtAbsenceReason.Text.ToString, 2, " "c, True))
