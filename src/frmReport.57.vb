@@ -947,9 +947,9 @@ Partial Public Class frmReport
                 Dt.Columns.Add("District")
                 Dim i As Integer = 0
                 Do
-                    Dim cont_ As String = Preset.BulkTagsValue("Dist" & i.ToString, "")
-                    If cont_ Is Nothing OrElse cont_.Trim = "" Then Exit Do
-                    Dt.Rows.Add(cont_)
+                    Dim district As String = Preset.BulkTagsValue("Dist" & i.ToString, "")
+                    If district Is Nothing OrElse district.Trim = "" Then Exit Do
+                    Dt.Rows.Add(district)
                     i += 1
                 Loop
                 .qgrdNtDistrict.DataSource = Dt
