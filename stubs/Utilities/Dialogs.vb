@@ -19,7 +19,7 @@ Namespace TELTANORSystem.SharedTELTANOR
         ''' <summary>Selects the combo's item whose tag is tag; leaves the selection alone when none has it.</summary>
         Public Sub SelectItemByTag(ByVal combo As TELTANORSystem.GUI.Controls.TELTANORComboBox, ByVal tag As String)
             For i As Integer = 0 To combo.Items.Count - 1
-                If CStr(combo.ListItemTag(i)) = tag Then
+                If combo.ListItemTag(i) = tag Then
                     combo.SelectedIndex = i
                     Exit Sub
                 End If
