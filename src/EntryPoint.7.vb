@@ -402,7 +402,7 @@ Partial Module EntryPoint
         For Each strRec As String In ReplyRecords(MH, "12", "03")
             SetupDataTables()
             lstPositions.Add(New PERPAY.D_PC_POSITION().FromString(strRec, _MySocketProxy.ServerDataType))
-            _PositionsDataTable.Rows.Add(CStr(lstPositions.Last.Code).Trim, CStr(lstPositions.Last.Code).PadRight(6) & " - " & CStr(lstPositions.Last.Name).Trim, CInt(Val(strReadDistrict)))
+            _PositionsDataTable.Rows.Add(lstPositions.Last.Code.Trim, lstPositions.Last.Code.PadRight(6) & " - " & lstPositions.Last.Name.Trim, CInt(Val(strReadDistrict)))
         Next
         holdPositions = lstPositions.ToArray
     End Sub
