@@ -703,7 +703,7 @@ Partial Public Class frmReport
 
 #End Region
 
-#Region "Presets of the issue 12 panels"
+#Region "ABT, ACA, APY, BEN and BM presets"
 
     ''' <summary>Saves every ABTI10 entry under the key "ABTI10"; RetrieveABTI10 reads it back.</summary>
     Private Sub SaveABTI10()
@@ -1321,7 +1321,7 @@ Partial Public Class frmReport
 
 #End Region
 
-#Region "Presets of the issue 13 panels"
+#Region "PL, PPR and PRT presets"
 
     ''' <summary>Reads the tags SavePL0620 stores under "PL0620".</summary>
     Private Sub RetrievePL0620()
