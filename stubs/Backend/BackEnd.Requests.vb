@@ -172,7 +172,7 @@ Namespace StandIn
                 Case "11/05"
                     Return Answer(cmd, opt, Recs(DF, Find(DF, "DiNo", Left(data, 3), "FormatId", Mid(data, 4))), "format " & Mid(data, 4) & " has no fields")
                 Case "11/06"
-                    ' No 01 here: the start's handler ends its wait on any status but 03 (EntryPoint.2.vb).
+                    ' No 01 here: the start's handler ends its wait on any status but 03 (EntryPoint.ServerCalls.vb).
                     Return Answer(cmd, opt, Recs("PERPAY.PHST_M_DI_YEAR", Find("PERPAY.PHST_M_DI_YEAR", "MdyDiNo", Left(data, 3), "MdyYear", Mid(data, 4, 4))), "year not loaded", begin:=False)
                 Case "11/07" ' only the terminal status: 03 positions exist, 04 none
                     Dim found As Boolean = Find("HRJHMN.POSITION", "Dist", Left(data, 3), "Year", Mid(data, 4, 4)).Count > 0
