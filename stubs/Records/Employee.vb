@@ -1,7 +1,7 @@
 ' Stands in for the maker's employee structures: TELTANORSystem.Employee (the employee a form shows),
 ' and the search structures of TELTANORSystem.GUI.Employee (search: EmployeeSearch.vb).
 ' One Employee name per calling file's Imports: the class sits in TELTANORSystem, the search in the
-' TELTANORSystem.GUI.Employee namespace (frmCRISP.3/.6 import TELTANORSystem.GUI, not TELTANORSystem).
+' TELTANORSystem.GUI.Employee namespace (frmCRISP.DisplayCodesAndToolbar.vb and frmCRISP.LoadAndSearch.vb import TELTANORSystem.GUI, not TELTANORSystem).
 
 Namespace TELTANORSystem
 
