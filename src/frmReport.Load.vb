@@ -391,7 +391,7 @@ Partial Public Class frmReport
             BM0400.AutoScrollMargin = New Size(0, 0)
             Me.Text = "Request Benefits Open Enrollment Coverage Update  ( BM0400 )"
         ElseIf selTree = "bmgafi" Then
-            ' No New here: the BMGAFI property (frmReport.2.Designer.vb) creates the panel on first
+            ' No New here: the BMGAFI property (frmReport.ClearMenuAndPanels.Designer.vb) creates the panel on first
             ' use, so setting .Left always has an instance.
             With BMGAFI
                 .Left = 40

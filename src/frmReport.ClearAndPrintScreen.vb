@@ -6,7 +6,7 @@ Partial Public Class frmReport
     'BMF Reports
 
     ''' <summary>
-    ''' Backing fields of the panel properties in frmReport.2.Designer.vb, which create each panel
+    ''' Backing fields of the panel properties in frmReport.ClearMenuAndPanels.Designer.vb, which create each panel
     ''' on first use.
     ''' </summary>
     Private _CRD005 As ucCRD005
