@@ -217,20 +217,15 @@ Partial Public Class frmReport
                 Exit Function
             End If
 
-            For Each txtLayout As Control In New Control() {.qtxtFirstline1, .qtxtFirstline2, .qtxtFirstline3,
+            If RefuseUnknownLineCode(.qtxtFirstline1, .qtxtFirstline2, .qtxtFirstline3,
                 .qtxtFirstline4, .qtxtFirstline5, .qtxtFirstline6, .qtxtFirstline7, .qtxtFirstline8, .qtxtFirstline9,
                 .qtxtSecondLine1, .qtxtSecondLine2, .qtxtSecondLine3, .qtxtSecondLine4, .qtxtSecondLine5,
                 .qtxtSecondLine6, .qtxtSecondLine7, .qtxtSecondLine8, .qtxtSecondLine9,
                 .qtxtThirdLine1, .qtxtThirdLine2, .qtxtThirdLine3, .qtxtThirdLine4, .qtxtThirdLine5,
-                .qtxtThirdLine6, .qtxtThirdLine7, .qtxtThirdLine8, .qtxtThirdLine9}
-                If Trim(txtLayout.Text) <> "" AndAlso
-                    dtPAY800Selections.Rows.Contains(txtLayout.Text.ToUpper) = False Then
-                    DisplayMsg("Invalid value")
-                    txtLayout.Focus()
-                    CheckPAY800 = True
-                    Exit Function
-                End If
-            Next
+                .qtxtThirdLine6, .qtxtThirdLine7, .qtxtThirdLine8, .qtxtThirdLine9) Then
+                CheckPAY800 = True
+                Exit Function
+            End If
 
             ' Selections 1 to 6 are checked one after another, and the first failure ends the
             ' method. A From or To entry beside a blank selection is never looked at. The same
@@ -393,6 +388,21 @@ Partial Public Class frmReport
             End If
         End With
 
+    End Function
+
+    ''' <summary>
+    ''' Every filled line box of PAY800 or PAY802 must hold a code of dtPAY800Selections. The first
+    ''' that doesn't gets "Invalid value" and the focus, and True is returned.
+    ''' </summary>
+    Private Function RefuseUnknownLineCode(ByVal ParamArray lines() As Control) As Boolean
+        For Each txtLine As Control In lines
+            If Trim(txtLine.Text) <> "" AndAlso dtPAY800Selections.Rows.Contains(txtLine.Text.ToUpper) = False Then
+                DisplayMsg("Invalid value")
+                txtLine.Focus()
+                Return True
+            End If
+        Next
+        Return False
     End Function
 
 End Class

@@ -263,22 +263,12 @@ Partial Public Class frmReport
             End If
 
             ' Every filled text line must hold a known code, not only the first filled one.
-            For Each txtLine As TextBox In New TextBox() {
-                CType(.qtxtFirstline1, TextBox), CType(.qtxtFirstline2, TextBox), CType(.qtxtFirstline3, TextBox),
-                CType(.qtxtFirstline4, TextBox), CType(.qtxtFirstline5, TextBox), CType(.qtxtFirstline6, TextBox),
-                CType(.qtxtFirstline7, TextBox), CType(.qtxtFirstline8, TextBox), CType(.qtxtFirstline9, TextBox),
-                CType(.qtxtSecondLine1, TextBox), CType(.qtxtSecondLine2, TextBox), CType(.qtxtSecondLine3, TextBox),
-                CType(.qtxtSecondLine4, TextBox), CType(.qtxtSecondLine5, TextBox), CType(.qtxtSecondLine6, TextBox),
-                CType(.qtxtSecondLine7, TextBox), CType(.qtxtSecondLine8, TextBox), CType(.qtxtSecondLine9, TextBox),
-                CType(.qtxtThirdLine1, TextBox), CType(.qtxtThirdLine2, TextBox), CType(.qtxtThirdLine3, TextBox),
-                CType(.qtxtThirdLine4, TextBox), CType(.qtxtThirdLine5, TextBox), CType(.qtxtThirdLine6, TextBox),
-                CType(.qtxtThirdLine7, TextBox), CType(.qtxtThirdLine8, TextBox), CType(.qtxtThirdLine9, TextBox)}
-                If Trim(txtLine.Text) <> "" AndAlso dtPAY800Selections.Rows.Contains(txtLine.Text.ToUpper) = False Then
-                    DisplayMsg("Invalid value")
-                    txtLine.Focus()
-                    Return True
-                End If
-            Next
+            If RefuseUnknownLineCode(.qtxtFirstline1, .qtxtFirstline2, .qtxtFirstline3,
+                .qtxtFirstline4, .qtxtFirstline5, .qtxtFirstline6, .qtxtFirstline7, .qtxtFirstline8, .qtxtFirstline9,
+                .qtxtSecondLine1, .qtxtSecondLine2, .qtxtSecondLine3, .qtxtSecondLine4, .qtxtSecondLine5,
+                .qtxtSecondLine6, .qtxtSecondLine7, .qtxtSecondLine8, .qtxtSecondLine9,
+                .qtxtThirdLine1, .qtxtThirdLine2, .qtxtThirdLine3, .qtxtThirdLine4, .qtxtThirdLine5,
+                .qtxtThirdLine6, .qtxtThirdLine7, .qtxtThirdLine8, .qtxtThirdLine9) Then Return True
 
             'Check if Selection field contains valid Selection field data
 
