@@ -584,10 +584,10 @@ Public Class frmPAT040
         Dim ErrorInfo As String = Nothing
         Dim strInfo As String = ""
 
-        ' The key is the district, the first 8 characters of the code text padded with spaces and
-        ' upper-cased, and the type letter. For example, district 7 with assignment "ab12" gives
-        ' "007AB12    A".
-        strInfo = TELTANORClass.UserDiNo.ToString.PadLeft(3, "0") & qcmbCode.Text.PadRight(8, " ").Substring(0, 8).ToUpper.PadRight(8, " ") _
+        ' The key is the district, the first 8 characters of the code text (6 for a job code or
+        ' position, as the read takes them) padded with spaces and upper-cased, and the type letter.
+        ' For example, district 7 with assignment "ab12" gives "007AB12    A".
+        strInfo = TELTANORClass.UserDiNo.ToString.PadLeft(3, "0") & qcmbCode.Text.PadRight(8, " ").Substring(0, If(qcmbType.Text = "Job Code" Or qcmbType.Text = "Position Number", 6, 8)).ToUpper.PadRight(8, " ") _
         & qcmbType.Text.Substring(0, 1)
 
         EntryPoint._HRSCB.Caching = HRSocketCallBack.CACHING_MODE.CACHE_RECORDS

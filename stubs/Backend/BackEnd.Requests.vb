@@ -196,9 +196,6 @@ Namespace StandIn
         Private Function Assignments(ByVal cmd As String, ByVal opt As String, ByVal level As String, ByVal data As String) As List(Of Message)
             Const AM As String = "PERPAY.M_ASSIGN_MASTER", REQ As String = "HRPAT.REQ"
             Dim kind As String = If(cmd = "05", "P", "X"), key As String = Mid(data, 4)
-            ' Job codes and positions (types J, P) are 6 digits; frmPAT040's save sends the first 8
-            ' characters of the shown "code - name", its read the code and 2 blanks.
-            If cmd = "06" AndAlso Mid(data, 12, 1) Like "[JP]" Then key = Mid(data, 4, 6) & Space(2) & Mid(data, 12)
             Select Case cmd & "/" & opt
                 Case "03/01"
                     Return Answer(cmd, opt, Recs(AM, Find(AM, "PatAmDist", Left(data, 3))), "no other assignments")
