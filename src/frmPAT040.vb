@@ -276,7 +276,7 @@ Public Class frmPAT040
         If DataValidation() = False Then
 
             SaveData(Nothing)
-            _IsDirty = False
+            _IsDirty = Not _IsSaved
 
         End If
 
@@ -287,7 +287,7 @@ Public Class frmPAT040
         If DataValidation() = False Then
 
             SaveData(Nothing)
-            _IsDirty = False
+            _IsDirty = Not _IsSaved
             Me.Close()
 
         End If
@@ -499,17 +499,18 @@ Public Class frmPAT040
 
 
     ''' <summary>
-    ''' The three commands always run in this order: header key, row list, closing call. Each one
-    ''' waits for the server before the next is sent. CommitEdit first pushes any cell still being
-    ''' edited into the grid so it is included.
+    ''' The three commands run in this order: header key, row list, closing call. Each one waits
+    ''' for the server before the next is sent, and a failed reply or a timeout clears _IsSaved so
+    ''' the calls after it are not sent. CommitEdit first pushes any cell still being edited into
+    ''' the grid so it is included.
     ''' </summary>
     Public Sub SaveData(ByVal data As Object)
 
+        _IsSaved = True
         qgrdCrossRef.CommitEdit(DataGridViewDataErrorContexts.CurrentCellChange)
         SaveDataFirstCall(EntryPoint._MySocketProxy)
-        SaveDataSecondCall(EntryPoint._MySocketProxy)
-        SaveDataThirdCall(EntryPoint._MySocketProxy)
-        _IsSaved = True
+        If _IsSaved Then SaveDataSecondCall(EntryPoint._MySocketProxy)
+        If _IsSaved Then SaveDataThirdCall(EntryPoint._MySocketProxy)
     End Sub
 
     Private Sub FillWindows()
@@ -743,7 +744,7 @@ Public Class frmPAT040
     End Sub
     ''' <summary>
     ''' Only command 6, option 2 is handled. Statuses 1 and 2 keep the save loop waiting. Statuses 3
-    ''' and 4 end the wait and detach the handlers.
+    ''' and 4 end the wait and detach the handlers; 4 also marks the save as not done.
     ''' </summary>
     Private Sub ProcessDatabaseReturn(ByVal sender As Object, ByRef MH As TELTANORSystem.TELTANORNetBase.TELTANORSocketProxy.MessageHeaderNET, strInfo As String, ByVal ServerReqStatus As TELTANORSystem.TELTANORNetBase.TELTANORSocketProxy.ServerRequestStatus)
         Dim recordSize As Integer = CInt(MH.strRec_Size)
@@ -764,6 +765,7 @@ Public Class frmPAT040
                                 DisplayStatus("Save Complete")
                             Case 4
                                 remDatabaseEventHandles()
+                                _IsSaved = False
                                 _IsProcessing = False
                                 DisplayStatus("Update failed")
 
@@ -794,10 +796,12 @@ Public Class frmPAT040
 
     End Sub
     ''' <summary>
-    ''' Clears both wait flags so that whichever DoEvents loop is running can exit.
+    ''' Clears both wait flags so that whichever DoEvents loop is running can exit, and marks a
+    ''' save that was waiting as not done.
     ''' </summary>
     Private Sub HandleTimeout(ByVal sender As Object)
         remDatabaseEventHandles()
+        _IsSaved = False
         _IsSearching = False
         _IsProcessing = False
 
@@ -1015,17 +1019,18 @@ Public Class frmPAT040
     End Sub
 
     ''' <summary>
-    ''' Sends the header key, an empty row list and the closing call. It then re-reads the record so
-    ''' the grid shows what the server now holds.
+    ''' Sends the header key, an empty row list and the closing call, stopping at a call that fails.
+    ''' It then re-reads the record so the grid shows what the server now holds.
     ''' </summary>
     Private Sub tsbDelete_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmDelete.Click, tsbDelete.Click
 
         qgrdCrossRef.CommitEdit(DataGridViewDataErrorContexts.CurrentCellChange)
+        _IsSaved = True
         SaveDataFirstCall(EntryPoint._MySocketProxy, True)
-        SaveDataSecondCall(EntryPoint._MySocketProxy, True)
-        SaveDataThirdCall(EntryPoint._MySocketProxy)
+        If _IsSaved Then SaveDataSecondCall(EntryPoint._MySocketProxy, True)
+        If _IsSaved Then SaveDataThirdCall(EntryPoint._MySocketProxy)
         ReadCrossRefRecord()
-        DisplayStatus("Record deleted.")
+        DisplayStatus(If(_IsSaved, "Record deleted.", "Update failed"))
     End Sub
 
     Private Sub qcmbCode_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles qcmbCode.SelectedIndexChanged
