@@ -559,7 +559,8 @@ Public Class frmPAT040
         EntryPoint._MySocketProxy.SendCommand(New TELTANORSystem.ConstantsAndStructures.TELTANORDataStructures.ServerCommandInfo(EntryPoint._MySocketProxy.TaskInfo, "06", "01", "00", "Y", strInfo))
 
         DisplayStatus(Nothing)
-        _IsDirty = False
+        ' An existence check leaves the unsaved rows marked as changed.
+        If booReadifExists = False Then _IsDirty = False
 
         ' Blocks until ProcessCrossRef or HandleTimeout clears both flags.
         While _IsSearching = True
@@ -695,7 +696,7 @@ Public Class frmPAT040
                 _IsProcessing = False
                 _IsSearching = False
                 DisplayStatus(Nothing)
-                _IsDirty = False
+                If booReadifExists = False Then _IsDirty = False
                 DisplayStatus(Nothing)
                 Exit Sub
 
