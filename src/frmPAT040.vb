@@ -624,10 +624,11 @@ Public Class frmPAT040
         Dim sckinfo As TELTANORSystem.ConstantsAndStructures.TELTANORDataStructures.ServerCommandInfo
         ' Each row contributes 9 characters: the first 8 of Code and the first letter of Flag. For
         ' example, "CRED0001 - Name" with "Credential" gives "CRED0001C". This matches the layout
-        ' ProcessCrossRef reads back. Code values must have at least 8 characters.
+        ' ProcessCrossRef reads back. A shorter Code, such as the blank one of a row added and not yet
+        ' filled in, is padded with spaces.
         For X As Integer = 0 To Me.qgrdCrossRef.RowCount - 1
 
-            strInfo = strInfo & Me.qgrdCrossRef(1, X).Value.ToString.Substring(0, 8) & Me.qgrdCrossRef(0, X).Value.ToString.Substring(0, 1)
+            strInfo = strInfo & Me.qgrdCrossRef(1, X).Value.ToString.PadRight(8, " ").Substring(0, 8) & Me.qgrdCrossRef(0, X).Value.ToString.Substring(0, 1)
 
         Next
 

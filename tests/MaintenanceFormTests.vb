@@ -135,6 +135,8 @@ Public Class MaintenanceFormTests
              End Sub)
         Assert.Equal(before.Length - 1, Requirements("X", "ENG101  A").Length)
         F.Ui(Sub()
+                 form.tsbGetPreset.PerformClick()
+                 form.tsbAdd.PerformClick()
                  form.tsbDelete.PerformClick()
                  form.Close()
              End Sub)
