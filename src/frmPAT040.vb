@@ -356,6 +356,7 @@ Public Class frmPAT040
                 Exit Sub
             ElseIf result = MsgBoxResult.Yes Then
 
+                _IsSaved = False
                 If DataValidation() = False Then
                     SaveData(Nothing)
                 End If
@@ -974,7 +975,7 @@ Public Class frmPAT040
 
             ElseIf result = MsgBoxResult.Yes Then
 
-
+                _IsSaved = False
                 If DataValidation() = False Then
                     SaveData(Nothing)
                 End If
