@@ -22,7 +22,8 @@ Partial Public Class frmMain
         ' The selected node's Tag picks the report code passed to the report screen, lower-cased
         ' (e.g. "PAY800sd" becomes "pay800sd"). If no branch matches, selectTree keeps the value
         ' from the previous click, so the last report is loaded again; before any match it is
-        ' Nothing. With no node selected, SelectedNode is Nothing and reading its Tag throws.
+        ' Nothing. With no node selected there is no Tag to read, and nothing is opened.
+        If tvHRX.SelectedNode Is Nothing Then Exit Sub
         If tvHRX.SelectedNode.Tag Is "ABT400" Then
             selectTree = "abt400"
         ElseIf tvHRX.SelectedNode.Tag Is "ABT920" Then

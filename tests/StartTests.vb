@@ -56,6 +56,16 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub SelectWithNoNodeSelectedOpensNothing()
+        Dim before As Integer = F.Ui(Function() Application.OpenForms.Count)
+        F.Ui(Sub()
+                 F.MainForm.tvHRX.SelectedNode = Nothing
+                 F.MainForm.SelectFormToolStripMenuItem.PerformClick()
+             End Sub)
+        Assert.Equal(before, F.Ui(Function() Application.OpenForms.Count))
+    End Sub
+
+    <Fact>
     Public Sub ReportProgramsFromTheTreeLoadTheListsTheirCommandLineLoads()
         ' The fixture starts with no program, so nothing else has loaded these lists.
         F.Ui(Sub() Array.ForEach({_ReportCycleDataTable, _PYCSUBReportList, _PYCSUBReportListAllowed, _FormatDataTable}, Sub(t) t.Clear()))
