@@ -533,16 +533,16 @@ Public Class frmPAT040
         strInfo = TELTANORClass.UserDiNo.PadLeft(3, "0")
         Select Case qcmbType.Text
             Case "Assignment"
-                ' Substring(0, 8) and Substring(0, 6) need the code text to be at least that long.
-                ' The dropdown entries are padded to 8 or 6 characters before " - ".
-                strInfo = strInfo & qcmbCode.Text.ToUpper.Substring(0, 8) & qcmbType.Text.Substring(0, 1)
+                ' The dropdown entries are padded to 8 or 6 characters before " - "; a shorter code
+                ' text, such as none picked, is padded with spaces to that length.
+                strInfo = strInfo & qcmbCode.Text.ToUpper.PadRight(8, " ").Substring(0, 8) & qcmbType.Text.Substring(0, 1)
             Case "Course Number"
                 ' Course numbers are typed in, up to 6 characters, and padded to 8 with spaces.
                 strInfo = strInfo & qcmbCode.Text.ToUpper.PadRight(8, " ") & qcmbType.Text.Substring(0, 1)
             Case "Job Code"
-                strInfo = strInfo & qcmbCode.Text.ToUpper.Substring(0, 6) & Space(2) & qcmbType.Text.Substring(0, 1)
+                strInfo = strInfo & qcmbCode.Text.ToUpper.PadRight(6, " ").Substring(0, 6) & Space(2) & qcmbType.Text.Substring(0, 1)
             Case "Position Number"
-                strInfo = strInfo & qcmbCode.Text.ToUpper.Substring(0, 6) & Space(2) & qcmbType.Text.Substring(0, 1)
+                strInfo = strInfo & qcmbCode.Text.ToUpper.PadRight(6, " ").Substring(0, 6) & Space(2) & qcmbType.Text.Substring(0, 1)
 
         End Select
 

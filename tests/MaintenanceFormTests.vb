@@ -217,6 +217,17 @@ Public Class MaintenanceFormTests
         Assert.Empty(Requirements("X", "100200  J"))
     End Sub
 
+    <Fact>
+    Public Sub Pat040GetsAnEmptyListWhenNoCodeIsPicked()
+        Dim form As frmPAT040 = Start(Of frmPAT040)("pat040")
+        Assert.Equal(0, F.Ui(Function()
+                                 form.qcmbType.SelectedItem = "Job Code"
+                                 form.tsbGetPreset.PerformClick()
+                                 Return form.qgrdCrossRef.RowCount
+                             End Function))
+        F.Ui(Sub() form.Close())
+    End Sub
+
     Private Shared Function FormatFields(ByVal format As String) As String()
         Return StandIn.BackEnd.Table("PERPAY.PHST_D_FORMAT").Where(Function(r) Val(r("DiNo")) = 5 AndAlso r("FormatId") = format).Select(Function(r) r("LineIdArea") & r("LineIdNo").Trim & " " & r("FieldName").Trim).ToArray
     End Function
