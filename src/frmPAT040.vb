@@ -314,6 +314,8 @@ Public Class frmPAT040
     End Sub
 
     Private Sub tsbDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmDeleteRow.Click, tsbDeleteRow.Click
+        ' An empty grid has no current row, and nothing is removed or changed.
+        If qgrdCrossRef.CurrentRow Is Nothing Then Exit Sub
         _IsDirty = True
         qgrdCrossRef.Rows.Remove(qgrdCrossRef.CurrentRow)
 

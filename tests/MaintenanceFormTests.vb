@@ -228,6 +228,16 @@ Public Class MaintenanceFormTests
         F.Ui(Sub() form.Close())
     End Sub
 
+    <Fact>
+    Public Sub Pat040DeleteRowOnAnEmptyGridLeavesItEmpty()
+        Dim form As frmPAT040 = Start(Of frmPAT040)("pat040")
+        Assert.Equal(0, F.Ui(Function()
+                                 form.tsbDeleteRow.PerformClick()
+                                 Return form.qgrdCrossRef.RowCount
+                             End Function))
+        F.Ui(Sub() form.Close())
+    End Sub
+
     Private Shared Function FormatFields(ByVal format As String) As String()
         Return StandIn.BackEnd.Table("PERPAY.PHST_D_FORMAT").Where(Function(r) Val(r("DiNo")) = 5 AndAlso r("FormatId") = format).Select(Function(r) r("LineIdArea") & r("LineIdNo").Trim & " " & r("FieldName").Trim).ToArray
     End Function
