@@ -855,6 +855,8 @@ Public Class frmPAT040
 
     Private Sub qgrdNtMedical_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles qgrdCrossRef.CellValueChanged
 
+        ' A changed Flag or Code is an unsaved change, as an added or removed row is.
+        _IsDirty = True
 
         ' Changing Flag empties Code and swaps in the matching list, so the Code value always
         ' comes from the list for that flag.

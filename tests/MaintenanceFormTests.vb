@@ -238,6 +238,19 @@ Public Class MaintenanceFormTests
         F.Ui(Sub() form.Close())
     End Sub
 
+    <Fact>
+    Public Sub Pat040AsksBeforeClosingOnAChangedCode()
+        Dim form As frmPAT040 = Start(Of frmPAT040)("pat040")
+        F.Ui(Sub()
+                 form.qcmbType.SelectedItem = "Position Number"
+                 form.qcmbCode.SelectedItem = form.qcmbCode.Items.Cast(Of String).First(Function(i) i.StartsWith("000101"))
+                 form.tsbGetPreset.PerformClick()
+                 Dim cell As DataGridViewComboBoxCell = CType(form.qgrdCrossRef.Rows(0).Cells("Code"), DataGridViewComboBoxCell)
+                 cell.Value = cell.Items.Cast(Of String).First(Function(i) i <> CStr(cell.Value) AndAlso Not i.Contains("NOT ON FILE"))
+             End Sub)
+        Assert.Equal({"You have unsaved changes in this form. Do you want to save them before closing?"}, F.UiAnswers(Sub() form.Close(), DialogResult.No))
+    End Sub
+
     Private Shared Function FormatFields(ByVal format As String) As String()
         Return StandIn.BackEnd.Table("PERPAY.PHST_D_FORMAT").Where(Function(r) Val(r("DiNo")) = 5 AndAlso r("FormatId") = format).Select(Function(r) r("LineIdArea") & r("LineIdNo").Trim & " " & r("FieldName").Trim).ToArray
     End Function
