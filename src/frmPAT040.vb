@@ -35,8 +35,9 @@ Public Class frmPAT040
     Private arrayPosition As String()
     Private arrayAssignments As String()
     ''' <summary>
-    ''' booRecordRead is True once the current type and code have been fully read. Changing either
-    ''' combo clears it, which makes the next save check the server for an existing record first.
+    ''' booRecordRead is True once the current type and code have been fully read or saved.
+    ''' Changing either combo clears it, which makes the next save check the server for an existing
+    ''' record first.
     ''' </summary>
     Private booRecordRead As Boolean
     ''' <summary>
@@ -514,6 +515,8 @@ Public Class frmPAT040
         SaveDataFirstCall(EntryPoint._MySocketProxy)
         If _IsSaved Then SaveDataSecondCall(EntryPoint._MySocketProxy)
         If _IsSaved Then SaveDataThirdCall(EntryPoint._MySocketProxy)
+        ' The saved list is what the grid shows, so a later save needs no existence check.
+        If _IsSaved Then booRecordRead = True
     End Sub
 
     Private Sub FillWindows()
@@ -574,7 +577,7 @@ Public Class frmPAT040
 
         End While
         ' After an existence check the flag is reset, and booRecordRead stays False, so a later
-        ' save repeats the check.
+        ' save repeats the check unless the save that ran it goes through.
         If booReadifExists = False Then
             Me.SetupGrid()
             booRecordRead = True
@@ -837,8 +840,9 @@ Public Class frmPAT040
                 End If
             Next
         End With
-        ' When the selected code was picked but never read, the server is asked whether a record
-        ' already exists. A save is refused in that case, so an unseen list is not overwritten.
+        ' When the selected code was picked but neither read nor saved, the server is asked whether
+        ' a record already exists. A save is refused in that case, so an unseen list is not
+        ' overwritten.
         If booRecordRead = False Then
             booReadifExists = True
             booRecordFound = False

@@ -251,6 +251,26 @@ Public Class MaintenanceFormTests
         Assert.Equal({"You have unsaved changes in this form. Do you want to save them before closing?"}, F.UiAnswers(Sub() form.Close(), DialogResult.No))
     End Sub
 
+    <Fact>
+    Public Sub Pat040SavesANewListTwice()
+        Dim form As frmPAT040 = Start(Of frmPAT040)("pat040")
+        F.Ui(Sub()
+                 form.qcmbType.SelectedItem = "Job Code"
+                 form.qcmbCode.SelectedItem = form.qcmbCode.Items.Cast(Of String).First(Function(i) i.StartsWith("200100"))
+                 For Each item As Integer In {1, 2}
+                     form.tsbAdd.PerformClick()
+                     Dim cell As DataGridViewComboBoxCell = CType(LastRow(form.qgrdCrossRef).Cells("Code"), DataGridViewComboBoxCell)
+                     cell.Value = cell.Items(item)
+                     form.tsbSave.PerformClick()
+                 Next
+             End Sub)
+        Assert.Equal(2, Requirements("X", "200100  J").Length)
+        F.Ui(Sub()
+                 form.tsbDelete.PerformClick()
+                 form.Close()
+             End Sub)
+    End Sub
+
     Private Shared Function FormatFields(ByVal format As String) As String()
         Return StandIn.BackEnd.Table("PERPAY.PHST_D_FORMAT").Where(Function(r) Val(r("DiNo")) = 5 AndAlso r("FormatId") = format).Select(Function(r) r("LineIdArea") & r("LineIdNo").Trim & " " & r("FieldName").Trim).ToArray
     End Function
