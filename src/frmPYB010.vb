@@ -1899,6 +1899,8 @@ Public Class frmPYB010
         socketproxy.TaskInfo = New ServerTaskInfo("HRE", "HRUTL", "GENERAL")
         Dim Cmd As ServerCommandInfo
         Cmd = New ServerCommandInfo(socketproxy.TaskInfo, "05", "23", "00", "N", strSearch)
+        ' Reset here so an earlier success does not count for this request.
+        _booSaveSuccessful = False
         _IsProcessing = True
         With socketproxy
             .CommandInfo = Cmd
@@ -2002,6 +2004,7 @@ Public Class frmPYB010
         socketproxy.TaskInfo = New ServerTaskInfo("HRE", "HRUTL", "GENERAL")
         Dim Cmd As ServerCommandInfo
         Cmd = New ServerCommandInfo(socketproxy.TaskInfo, strCommand, strOption, "00", "N", strSearch)
+        _booSaveSuccessful = False
         _IsProcessing = True
         With socketproxy
             .CommandInfo = Cmd
@@ -2053,6 +2056,7 @@ Public Class frmPYB010
 
         ' Site changes use option 23, while batch changes use option 22.
         Cmd = New ServerCommandInfo(socketproxy.TaskInfo, "04", "23", "00", "N", strSearch)
+        _booSaveSuccessful = False
         _IsProcessing = True
         With socketproxy
             .CommandInfo = Cmd

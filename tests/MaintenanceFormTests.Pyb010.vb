@@ -37,7 +37,20 @@ Partial Public Class MaintenanceFormTests
              End Sub)
         Assert.Equal({"T17 CHANGED BATCH", "04"}, {Batch("0002")("PbcDesc").Trim, Batch("0002")("PbcPayrollEnd")})
         Assert.Contains("0002 T17 CHANGED BATCH", F.Ui(Function() Shown(form.qgrdBatches, "PbcNo", "PbcDesc")))
-        F.Ui(Sub() form.Close())
+        ' A refused add after that success is not taken for one: the unsaved row stays.
+        F.Ui(Sub()
+                 form.tlStrpBttnAdd.PerformClick()
+                 Dim row As DataGridViewRow = LastRow(form.qgrdBatches)
+                 form.qgrdBatches.CurrentCell = row.Cells("PbcDesc")
+                 row.Cells("PbcNo").Value = "0001"
+                 row.Cells("PbcDesc").Value = "T17 TAKEN NUMBER"
+                 form.tlStrpBttnSave.PerformClick()
+             End Sub)
+        Assert.Contains("0001 T17 TAKEN NUMBER", F.Ui(Function() Shown(form.qgrdBatches, "PbcNo", "PbcDesc")))
+        F.Ui(Sub()
+                 form.qgrdBatches.RemoveRow(LastRow(form.qgrdBatches).Index)
+                 form.Close()
+             End Sub)
     End Sub
 
     <Fact>
@@ -73,7 +86,19 @@ Partial Public Class MaintenanceFormTests
              End Sub)
         Assert.Equal("O", StandIn.BackEnd.Table("PERPAY.D_PAY_BATCH_SITE").Single(Function(r) r("PbsRefDist") = "05" AndAlso r("PbsNo") = "0002" AndAlso r("PbsSite") = "0001")("PbsStatus"))
         Assert.Contains("0002 0001 Open", F.Ui(Function() Shown(form.qgrdBatches, "PbsNo", "PbsSite", "PbsStatus")))
-        F.Ui(Sub() form.Close())
+        ' The site is on batch 0001 already, so that add is refused and its row stays unsaved.
+        F.Ui(Sub()
+                 form.tlStrpBttnAdd.PerformClick()
+                 Dim row As DataGridViewRow = LastRow(form.qgrdBatches)
+                 form.qgrdBatches.CurrentCell = row.Cells("PbsNo")
+                 row.Cells("PbsNo").Value = "0001"
+                 form.tlStrpBttnSave.PerformClick()
+             End Sub)
+        Assert.Contains("0001 0001 New", F.Ui(Function() Shown(form.qgrdBatches, "PbsNo", "PbsSite", "PbsStatus")))
+        F.Ui(Sub()
+                 form.qgrdBatches.RemoveRow(LastRow(form.qgrdBatches).Index)
+                 form.Close()
+             End Sub)
     End Sub
 
     <Fact>
