@@ -950,12 +950,11 @@ Public Class frmPYB010
         _SSManager.setStatusMessage(msg)
     End Sub
 
-    Private Sub tlStrpBttnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-        Handles tsmPrintScreen.Click
+    Private Sub tlStrpBttnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ClearField()
     End Sub
 
-    Private Sub tlStrpBttnPrtScreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlStrpBttnPrtScreen.Click
+    Private Sub tlStrpBttnPrtScreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlStrpBttnPrtScreen.Click, tsmPrintScreen.Click
         'Print Grid utility parameters 
         TELTANORFormPrinter.PrintForm(Me, True, True)
     End Sub

@@ -21,6 +21,10 @@ Partial Public Class MaintenanceFormTests
                      F.Ui(Function() Shown(form.qgrdBatches, "PbcNo", "PbcDesc")))
         F.Ui(Sub() form.mnuProfile1.PerformClick())
         Assert.Equal(BatchSites("0001"), F.Ui(Function() Shown(form.qgrdBatches, "PbsNo", "PbsSite")))
+        ' Options > Print Screen (F11) prints the form, as the toolbar button does.
+        Dim pictures As Integer = IO.Directory.GetFiles(F.Runtime, "frmPYB010-*.png").Length
+        F.Ui(Sub() form.tsmPrintScreen.PerformClick())
+        Assert.Equal(pictures + 1, IO.Directory.GetFiles(F.Runtime, "frmPYB010-*.png").Length)
         F.Ui(Sub() form.Close())
     End Sub
 
