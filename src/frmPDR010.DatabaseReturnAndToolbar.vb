@@ -551,15 +551,14 @@ Partial Public Class frmPDR010
 
     End Sub
 
-    Private Sub tlStrpBttnClear_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
-            Handles tsmPrintScreen.Click
+    Private Sub tlStrpBttnClear_Click(ByVal sender As Object, ByVal e As System.EventArgs)
 
         ClearField()
 
     End Sub
 
     Private Sub tlStrpBttnPrtScreen_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
-    Handles tlStrpBttnPrtScreen.Click
+    Handles tlStrpBttnPrtScreen.Click, tsmPrintScreen.Click
 
         Call PrintForm(Me, True, True)
 

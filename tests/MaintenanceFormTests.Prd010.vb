@@ -125,6 +125,16 @@ Partial Public Class MaintenanceFormTests
         End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Prd010PrintScreenMenuWritesThePicture()
+        AsPrd010User("Y411Y", Sub()
+            Dim form As frmPDR010 = Start(Of frmPDR010)("prd010")
+            Dim before As Integer = IO.Directory.GetFiles(F.Runtime, "frmPDR010-*.png").Length
+            F.Ui(Sub() form.tsmPrintScreen.PerformClick())
+            Assert.Equal(before + 1, IO.Directory.GetFiles(F.Runtime, "frmPDR010-*.png").Length)
+        End Sub)
+    End Sub
+
     Private Function StartPrograms(ByVal id As String) As frmPDR010
         Dim form As frmPDR010 = Start(Of frmPDR010)("prd010")
         UiNoPrompt(Sub()
