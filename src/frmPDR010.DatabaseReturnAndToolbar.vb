@@ -208,7 +208,7 @@ Partial Public Class frmPDR010
                                         End If
                                         If strLines(i).Substring(10, 1) = "N" Then
                                             _GroupEditFailedWarning = True
-                                            _GroupWarning &= strLines(i).Substring(0, 8)
+                                            _GroupWarning &= strLines(i).Substring(2, 8)
                                         End If
                                     End If
 
