@@ -55,7 +55,7 @@ Public Class ucABT990
             .ValueMember = "Key"
             .DisplayMember = "Description"
             Try
-                ' This selects "N" on load. ClearField picks index 0, which is "Y".
+                ' This selects "N" on load, and ClearField goes back to it.
                 .SelectedIndex = 1
             Catch ex As Exception
             End Try
@@ -280,7 +280,7 @@ Public Class ucABT990
             DirectCast(Controls(ctrlName), TELTANORSystem.GUI.Controls.TELTANORTextBox).Clear()
         Next
         qtxtBxRpTitle.Clear()
-        qcmbUpdate.SelectedIndex = 0
+        qcmbUpdate.SelectedIndex = 1
         qcmbDistrict.SelectedIndex = holdDistIndex
     End Sub
 

@@ -131,6 +131,18 @@ Public Class BenefitsPanelTests
     End Sub
 
     <Fact>
+    Public Sub Abt990ClearGoesBackToNoUpdate()
+        Dim report As frmReport = PanelSteps.Open(F, "abt990")
+        Dim p As ucABT990 = report.ABT990
+        F.Ui(Sub()
+                 p.qcmbUpdate.SelectedIndex = 0
+                 report.tlStrpBttnClear.PerformClick()
+             End Sub)
+        Assert.Equal("N", F.Ui(Function() CStr(p.qcmbUpdate.SelectedValue)))
+        PanelSteps.Close(F, report)
+    End Sub
+
+    <Fact>
     Public Sub Abt998NeedsAnSsnMask()
         Dim report As frmReport = PanelSteps.Open(F, "abt998")
         Dim p As ucABT998 = report.ABT998
