@@ -178,6 +178,8 @@ Public Class ucBM0810
 
     Public Sub ClearField()
         modGlobal.ClearControls2(Controls)
+        ' ClearControls2 picks index 0, the update run; Clear goes back to "Report Only".
+        qcmbBxRunMode.SelectedIndex = 1
     End Sub
 
 #End Region

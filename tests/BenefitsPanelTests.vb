@@ -448,6 +448,15 @@ Public Class BenefitsPanelTests
     End Sub
 
     <Fact>
+    Public Sub Bm0810ClearGoesBackToReportOnly()
+        Dim report As frmReport = PanelSteps.Open(F, "bm0810")
+        Dim p As ucBM0810 = report.BM0810
+        F.Ui(Sub() report.tlStrpBttnClear.PerformClick())
+        Assert.Equal("Report Only", F.Ui(Function() CStr(p.qcmbBxRunMode.SelectedItem)))
+        PanelSteps.Close(F, report)
+    End Sub
+
+    <Fact>
     Public Sub Bm0400And0410NeedTheirMaskDatesAndYear()
         Dim report As frmReport = PanelSteps.Open(F, "bm0400")
         Dim p As ucBM0400 = report.BM0400
