@@ -474,7 +474,8 @@ Public Class ucBMGAMFidelity
             sb.Append(.qtxtBxRpTitle3.Text.PadRight(30, " "c))
             sb.Append(.qcmbRunMode2.SelectedValue.ToString)
 
-            sb.Append(.qcmbBxSsnMask3.SelectedItem)
+            ' No mask check guards this tab, so the "Select One ..." prompt goes out as one space.
+            sb.Append(If(.qcmbBxSsnMask3.SelectedIndex = 0, " ", .qcmbBxSsnMask3.SelectedItem))
 
             'ElectionDate
             sb.Append(getCCYYMMDDStringFromDate(.qdateElection2.DateOnScreen))

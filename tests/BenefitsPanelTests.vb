@@ -494,4 +494,16 @@ Public Class BenefitsPanelTests
         PanelSteps.Close(F, report)
     End Sub
 
+    <Fact>
+    Public Sub Bmgafi0401SendsABlankForTheMaskPrompt()
+        Dim report As frmReport = PanelSteps.Open(F, "bmgafi")
+        Dim p As ucBMGAMFidelity = report.BMGAFI
+        F.Ui(Sub()
+                 p.tabctrlMain.SelectedTab = p.tabctrlBM0401
+                 p.qdateElection2.DateOnScreen = Today
+             End Sub)
+        Assert.Contains("1 " & Today.ToString("yyyyMMdd"), PanelSteps.Submit(F, report))
+        PanelSteps.Close(F, report)
+    End Sub
+
 End Class
