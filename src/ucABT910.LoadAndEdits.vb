@@ -208,7 +208,7 @@ Partial Public Class ucABT910
         qcmbBxNew.Enabled = True
 
         ' The new list is rebuilt only while it has a selected item. Items.Clear drops that
-        ' selection.
+        ' selection, so the prompt at index 0 is selected again after the rebuild.
         If Not qcmbBxNew.SelectedItem Is Nothing Then
 
             ' A new group equal to the current one is reset first, so a group cannot be moved onto
@@ -226,6 +226,7 @@ Partial Public Class ucABT910
                     qcmbBxNew.Items.Add(o)
                 End If
             Next
+            qcmbBxNew.SelectedIndex = 0
         End If
 
         For Each o As KeyValuePair(Of String, TELTANORNetBase.IMasterfileRetriever) In EntryPoint._LvCodeDictionary

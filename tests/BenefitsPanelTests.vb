@@ -79,6 +79,20 @@ Public Class BenefitsPanelTests
     End Sub
 
     <Fact>
+    Public Sub Abt910NewGroupsFollowASecondCurrentGroup()
+        Dim report As frmReport = PanelSteps.Open(F, "abt910")
+        Dim p As ucABT910 = report.ABT910
+        Dim first As Object = F.Ui(Function() p.qcmbBxCurrent.Items(1))
+        Dim second As Object = F.Ui(Function() p.qcmbBxCurrent.Items(2))
+        F.Ui(Sub()
+                 p.qcmbBxCurrent.SelectedIndex = 1
+                 p.qcmbBxCurrent.SelectedIndex = 2
+             End Sub)
+        Assert.True(F.Ui(Function() p.qcmbBxNew.Items.Contains(first) AndAlso Not p.qcmbBxNew.Items.Contains(second)))
+        PanelSteps.Close(F, report)
+    End Sub
+
+    <Fact>
     Public Sub Abt500NeedsTheFromDate()
         Dim report As frmReport = PanelSteps.Open(F, "abt500")
         Dim p As ucABT500 = report.ABT500
