@@ -309,9 +309,9 @@ Partial Public Class frmReport
     Private Function CheckABT910() As Boolean
         With ABT910
             If Not isZeroDate(.qdateStart.DateOnScreen) AndAlso Not isZeroDate(.qdateEnd.DateOnScreen) AndAlso
-               .qdateStart.DateOnScreen > .qdateEnd.DateOnScreen Then
+               .qdateStart.DateOnScreen < .qdateEnd.DateOnScreen Then
                 .qdateStart.Focus()
-                DisplayMsg("Date Start may not be greater than Date End.")
+                DisplayMsg("Date Start may not be before Date End.")
                 Return True
             End If
         End With

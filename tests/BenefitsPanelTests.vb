@@ -66,15 +66,16 @@ Public Class BenefitsPanelTests
                                                                                     p.qtxtBxMap0.Text = "01"
                                                                                     p.qtxtBxMap1.Text = "01"
                                                                                 End Sub))
-        Assert.Contains("Date Start may not be greater than Date End.", PanelSteps.Refused(F, report, Sub()
-                                                                                                          p.qtxtBxMap1.Text = ""
-                                                                                                          p.qdateStart.DateOnScreen = Today
-                                                                                                          p.qdateEnd.DateOnScreen = Today.AddDays(-1)
-                                                                                                      End Sub))
-        F.Ui(Sub() p.qdateEnd.DateOnScreen = Today)
+        Assert.Contains("Date Start may not be before Date End.", PanelSteps.Refused(F, report, Sub()
+                                                                                                    p.qtxtBxMap1.Text = ""
+                                                                                                    p.qdateStart.DateOnScreen = Today.AddDays(-1)
+                                                                                                    p.qdateEnd.DateOnScreen = Today
+                                                                                                End Sub))
+        ' The new group may start the day after the current one ends, as the load sets it.
+        F.Ui(Sub() p.qdateStart.DateOnScreen = Today.AddDays(1))
         Dim job As String = PanelSteps.Submit(F, report)
         Assert.Contains("abt910st", job)
-        Assert.Contains(Today.ToString("MM/dd/yyyy") & Today.ToString("MM/dd/yyyy"), job)
+        Assert.Contains(Today.ToString("MM/dd/yyyy") & Today.AddDays(1).ToString("MM/dd/yyyy"), job)
         PanelSteps.Close(F, report)
     End Sub
 
