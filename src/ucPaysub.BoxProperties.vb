@@ -315,8 +315,8 @@ Partial Public Class ucPaysub
     End Property
 
     ''' <summary>
-    ''' Comment types follow the n+1 rule from BxCT0 on qtxtBxCmtType1 through BxCT8 on
-    ''' qtxtBxCmtType9. The declared comment type fields run from qtxtBxCmtType1 to qtxtBxCmtType9.
+    ''' Comment types follow the n+1 rule from BxCT0 on qtxtBxCmtType1 through BxCT9 on
+    ''' qtxtBxCmtType10. The declared comment type fields run from qtxtBxCmtType1 to qtxtBxCmtType10.
     ''' </summary>
     Public Property BxCT0() As TELTANORSystem.GUI.Controls.TELTANORTextBox
         Get
@@ -401,10 +401,10 @@ Partial Public Class ucPaysub
 
     Public Property BxCT9() As TELTANORSystem.GUI.Controls.TELTANORTextBox
         Get
-            Return qtxtBxCmtType1
+            Return qtxtBxCmtType10
         End Get
         Set(value As TELTANORSystem.GUI.Controls.TELTANORTextBox)
-            qtxtBxCmtType1 = value
+            qtxtBxCmtType10 = value
         End Set
     End Property
 

@@ -541,6 +541,26 @@ Public Class PayrollPanelTests
         Close(report)
     End Sub
 
+    ''' <summary>PAYSUB with RCA500 ticked: the comment type the user picks lands in the first comment type box.</summary>
+    <Fact>
+    Public Sub PaysubCommentTypePickerFillsTheFirstBox()
+        Dim report As frmReport = Open("PAYSUB", "PAYSUB1")
+        Dim panel As ucPaysub = report.PAYSUB1
+        F.Ui(Sub()
+                 panel.qtbCntrlPaySub1.SelectedIndex = 2
+                 panel.qgrdNtLstRpt.Item(0, 3).Value = True
+                 panel.qtbCntrlPaySub1.SelectedIndex = 3
+             End Sub)
+        Dim picker As frmMasterFileSelect = F.OpenWindow(Of frmMasterFileSelect)(Sub() panel.qbttnCmnType.PerformClick())
+        F.Ui(Sub()
+                 picker.qlstBxFrom.SetSelected(0, True)
+                 picker.qbttnAdd.PerformClick()
+                 picker.tlStrpBttnReturn.PerformClick()
+             End Sub)
+        Assert.Equal("EV", F.Ui(Function() panel.qtxtBxCmtType1.Text))
+        Close(report)
+    End Sub
+
     ''' <summary>PAYSUB's Exclude From - To, chosen first, lists the districts outside the range.</summary>
     <Fact>
     Public Sub PaysubExcludeListsTheDistrictsOutsideTheRange()
