@@ -120,7 +120,7 @@ Partial Class ucPAY836
         Me.qtxtBxRepTitle3.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.qtxtBxRepTitle3.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
         Me.qtxtBxRepTitle3.ChangeBackColorOnFocus = True
-        Me.qtxtBxRepTitle3.ContentSpec = QSSSystem.ConstantsAndStructures.QSSEnumerations.QSSTextSpec.ssOnlyNumbers
+        Me.qtxtBxRepTitle3.ContentSpec = QSSSystem.ConstantsAndStructures.QSSEnumerations.QSSTextSpec.None
         Me.qtxtBxRepTitle3.Editable = True
         Me.qtxtBxRepTitle3.EnforceLowerCase = False
         Me.qtxtBxRepTitle3.EnforceNormalCase = False

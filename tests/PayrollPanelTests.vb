@@ -179,7 +179,7 @@ Public Class PayrollPanelTests
         Close(report)
     End Sub
 
-    ''' <summary>PAY835 and PAY836: the year and title go out; a blank year is refused.</summary>
+    ''' <summary>PAY835 and PAY836: the year and title go out, the title takes letters; a blank year is refused.</summary>
     <Theory>
     <InlineData("PAY835sd", "PAY835")>
     <InlineData("PAY836ld", "PAY836")>
@@ -193,6 +193,9 @@ Public Class PayrollPanelTests
                                            End Sub)
         Assert.Contains(panelName.ToLower & "st.!pjsch.!pact         05YTD RECON", job)
         Assert.Contains("YTD RECON                     24", job)
+        Dim typed As New KeyPressEventArgs("Y"c)
+        F.Ui(Sub() GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ctl(PanelOf(report, panelName), "qtxtBxRepTitle3"), {typed}))
+        Assert.False(typed.Handled, "a letter typed into the report title is refused")
         Assert.Equal("24", PresetRoundTrip(report, Function() CStr(year.Text)))
         Close(report)
     End Sub
