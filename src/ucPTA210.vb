@@ -65,6 +65,8 @@ Public Class ucPTA210
             Else
                 MsgReq.Append(GetFixedLengthString(.qcmbSite.SelectedValue.ToString, 4, " "c, False))
             End If
+            MsgReq.Append(.qcmbTransactionType.SelectedValue.ToString)
+            MsgReq.Append(GetFixedLengthString(.qtxtBxTitle.Text, 30, " "c, True))
 
         End With
 

@@ -264,13 +264,17 @@ Public Class PositionPanelTests
     End Sub
 
     <Fact>
-    Public Sub Pta210SendsTheBatch()
+    Public Sub Pta210SendsTheBatchTypeAndTitle()
         Dim report As frmReport = Open("pta210")
         Dim p As ucPTA210 = report.PTA210
         Assert.Contains("Batch is required", Refused(report, Sub() p.txtBatch.Text = ""))
-        F.Ui(Sub() p.txtBatch.Text = "34")
+        F.Ui(Sub()
+                 p.txtBatch.Text = "34"
+                 p.qcmbTransactionType.SelectedValue = "A"
+                 p.qtxtBxTitle.Text = "ADDED ONLY"
+             End Sub)
         PresetRoundTrip(report, p.txtBatch)
-        Assert.StartsWith("0034" & Space(4), Submit(report, "PTA210"))
+        Assert.StartsWith("0034" & Space(4) & "A" & "ADDED ONLY".PadRight(30), Submit(report, "PTA210"))
         Close(report)
     End Sub
 
