@@ -846,12 +846,16 @@ Public Class frmPYB010
 
     Private Sub tlStrpBttnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlStrpBttnClose.Click, CancelCloseF12ToolStripMenuItem.Click
         Dim messageBoxResult As DialogResult
-        ' Only Cancel keeps the form open; Yes and No both go on to Close, which does not save
-        ' batches.
+        ' Cancel keeps the form open; Yes saves first and stays open when nothing was saved; No
+        ' closes without saving.
         If _IsDirty = True Then
             messageBoxResult = MessageBox.Show("You have unsaved changes in this form. Do you want to save them before closing?", "Save Dialog", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
             If messageBoxResult = DialogResult.Cancel Then
                 Exit Sub
+            End If
+            If messageBoxResult = DialogResult.Yes Then
+                tlStrpBttnSave_Click(sender, e)
+                If _IsDirty = True Then Exit Sub
             End If
         End If
         Me.Close()
@@ -980,12 +984,25 @@ Public Class frmPYB010
             Case "0", "1"
                 If VerifyData0() = False Then Exit Sub
 
-                ' Only rows with status New are sent, one request per row.
+                ' Only rows with status New are sent, one request per row. The profile is reloaded
+                ' once, after the last row, so that the reload drops no row not yet sent.
+                Dim booAdded As Boolean = False
                 For i As Integer = 0 To qgrdBatches.RowCount - 1
                     If qgrdBatches.Item("PbsStatus", i).Value.ToString = _strNewLiteral Then
-                        AddPayBatchSites(_MySocketProxy, i)
+                        AddPayBatchSites(_MySocketProxy, i, False)
+                        booAdded = booAdded Or _booSaveSuccessful
                     End If
                 Next
+                If booAdded Then
+                    _IsDirty = False
+                    Select Case _CurrentProfile
+                        Case "1"
+                            LoadProfile1()
+                        Case Else
+                            LoadProfile0()
+                    End Select
+                    DisplayMsg("Add Complete")
+                End If
             Case "2"
                 ' Every row is checked before anything is sent, so one bad row stops the whole
                 ' save.
@@ -1006,6 +1023,7 @@ Public Class frmPYB010
                 Next
 
                 If _booSaveSuccessful = True Then
+                    _IsDirty = False
                     LoadProfile2()
                     DisplayMsg("Update Complete")
                 End If
@@ -1865,7 +1883,7 @@ Public Class frmPYB010
         Return strError
     End Function
 
-    Public Function AddPayBatchSites(ByRef SearchSocket As TELTANORSocketProxy, ByVal intRow As Integer) As String
+    Public Function AddPayBatchSites(ByRef SearchSocket As TELTANORSocketProxy, ByVal intRow As Integer, Optional ByVal booReload As Boolean = True) As String
         Dim strError As String = Nothing
         Dim strSearch As String = ""
 
@@ -1911,8 +1929,8 @@ Public Class frmPYB010
         End While
 
         ' On success the whole profile is reloaded from the server, which rebuilds the grid and
-        ' its row indexes.
-        If _booSaveSuccessful Then
+        ' its row indexes. Save reloads once itself, after its last row.
+        If _booSaveSuccessful AndAlso booReload Then
             Select Case _CurrentProfile
                 Case "1"
                     LoadProfile1()

@@ -51,10 +51,16 @@ Partial Public Class MaintenanceFormTests
                  form.tlStrpBttnSave.PerformClick()
              End Sub)
         Assert.Contains("0001 T17 TAKEN NUMBER", F.Ui(Function() Shown(form.qgrdBatches, "PbcNo", "PbcDesc")))
+        ' Yes to saving before closing saves the change, then closes.
         F.Ui(Sub()
                  form.qgrdBatches.RemoveRow(LastRow(form.qgrdBatches).Index)
-                 form.Close()
+                 Dim row As DataGridViewRow = form.qgrdBatches.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("PbcNo").Value) = "0002")
+                 form.qgrdBatches.CurrentCell = row.Cells("PbcDesc")
+                 row.Cells("PbcDesc").Value = "T17 SAVED ON CLOSE"
              End Sub)
+        F.UiAnswers(Sub() form.tlStrpBttnClose.PerformClick(), DialogResult.Yes)
+        Assert.Equal("T17 SAVED ON CLOSE", Batch("0002")("PbcDesc").Trim)
+        Assert.True(F.Ui(Function() form.IsDisposed))
     End Sub
 
     <Fact>
@@ -81,11 +87,15 @@ Partial Public Class MaintenanceFormTests
     Public Sub Pyb010AddsTheUsersSiteToABatch()
         Dim form As frmPYB010 = Start(Of frmPYB010)("pyb010")
         Assert.DoesNotContain("0002 0001", BatchSites("0001"))
+        ' Two new rows in one save: the first one's success does not drop the second before it is sent.
         F.Ui(Sub()
                  form.tlStrpBttnAdd.PerformClick()
-                 Dim row As DataGridViewRow = LastRow(form.qgrdBatches)
-                 form.qgrdBatches.CurrentCell = row.Cells("PbsNo")
-                 row.Cells("PbsNo").Value = "0002"
+                 form.tlStrpBttnAdd.PerformClick()
+                 For Each batch As String In {"0002", "0001"}
+                     Dim row As DataGridViewRow = form.qgrdBatches.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("PbsNo").Value) = "")
+                     form.qgrdBatches.CurrentCell = row.Cells("PbsSite")
+                     row.Cells("PbsNo").Value = batch
+                 Next
                  form.tlStrpBttnSave.PerformClick()
              End Sub)
         Assert.Equal("O", StandIn.BackEnd.Table("PERPAY.D_PAY_BATCH_SITE").Single(Function(r) r("PbsRefDist") = "05" AndAlso r("PbsNo") = "0002" AndAlso r("PbsSite") = "0001")("PbsStatus"))
@@ -99,6 +109,9 @@ Partial Public Class MaintenanceFormTests
                  form.tlStrpBttnSave.PerformClick()
              End Sub)
         Assert.Contains("0001 0001 New", F.Ui(Function() Shown(form.qgrdBatches, "PbsNo", "PbsSite", "PbsStatus")))
+        ' Yes to saving before closing: the save is refused again, so the form stays open.
+        F.UiAnswers(Sub() form.tlStrpBttnClose.PerformClick(), DialogResult.Yes)
+        Assert.False(F.Ui(Function() form.IsDisposed))
         F.Ui(Sub()
                  form.qgrdBatches.RemoveRow(LastRow(form.qgrdBatches).Index)
                  form.Close()
